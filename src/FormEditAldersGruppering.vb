@@ -1,0 +1,51 @@
+Public Class FormEditAldersGruppering
+
+  Private Sub FormEditAldersGruppering_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    EditStatistikAldersGrupperTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
+    EditStatistikAldersGrupperTableAdapter.Fill(DsStatistik.EditStatistikAldersGrupper)
+
+    ' The stored final band is the open-ended one that saving re-adds, so it is marked Deleted:
+    ' hidden from the grid, and removed from the database by Update.
+    If DsStatistik.EditStatistikAldersGrupper.Rows.Count > 0 Then
+      'Remove last row
+      DsStatistik.EditStatistikAldersGrupper.Last.Delete()
+    End If
+  End Sub
+
+  Private Sub ButtonGem_Click(sender As Object, e As EventArgs) Handles ButtonGem.Click
+    Dim FraAlder As Integer = 0
+
+    For i As Integer = 0 To DsStatistik.EditStatistikAldersGrupper.Rows.Count - 1
+      ' Fields of deleted rows cannot be read, and those rows take no part in the chain.
+      If DsStatistik.EditStatistikAldersGrupper.Rows(i).RowState <> DataRowState.Deleted Then
+        DsStatistik.EditStatistikAldersGrupper.Rows(i).Item("FraAlder") = FraAlder
+        DsStatistik.EditStatistikAldersGrupper.Rows(i).Item("Tekst") = (IIf(CInt(DsStatistik.EditStatistikAldersGrupper.Rows(i).Item("FraAlder")) = 0, " ", DsStatistik.EditStatistikAldersGrupper.Rows(i).Item("FraAlder")).ToString & " - " & DsStatistik.EditStatistikAldersGrupper.Rows(i).Item("TilAlder").ToString)
+        ' Each band starts one above the previous upper age: TilAlder 17 gives " - 17", then "18 -
+        ' 29".
+        FraAlder = CInt(DsStatistik.EditStatistikAldersGrupper.Rows(i).Item("TilAlder")) + 1
+      End If
+    Next
+
+
+    If DsStatistik.EditStatistikAldersGrupper.Rows.Count > 0 Then
+      'Add last row
+      Dim MyRow As dsStatistik.EditStatistikAldersGrupperRow
+      MyRow = Me.DsStatistik.EditStatistikAldersGrupper.NewEditStatistikAldersGrupperRow
+      MyRow.FraAlder = FraAlder
+      ' 999 stands as the upper age of the open-ended final band.
+      MyRow.TilAlder = 999
+      MyRow.Tekst = MyRow.FraAlder.ToString & " -   "
+      Me.DsStatistik.EditStatistikAldersGrupper.AddEditStatistikAldersGrupperRow(MyRow)
+
+    End If
+
+
+    Me.EditStatistikAldersGrupperBindingSource.EndEdit()
+    'Save
+    Me.EditStatistikAldersGrupperTableAdapter.Update(Me.DsStatistik.EditStatistikAldersGrupper)
+
+    DialogResult = DialogResult.OK
+    Me.Close()
+
+  End Sub
+End Class

@@ -1,0 +1,67 @@
+Partial Class Medlem
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MedlemGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents btnRedgider As System.Windows.Forms.Button
+    Friend WithEvents bsMedlemStamkort1 As System.Windows.Forms.BindingSource
+    Friend WithEvents MedlemIdentDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MedlemNummerDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MedlemNavnDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MedlemAdresseDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MedlemNummerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MedlemStednavnTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MedlemAdresseTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MedlemNavnTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PostbyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MedlemCPRMaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MedlemFodselsDatoMaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MedlemPostnrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ByTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BemærkningTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MedlemMobilMaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MedlemTelefonMaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MedlemUdmeldDatoMaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MedlemIndmeldDatoMaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MedlemKoenTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents StatusTekstTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents KommuneNavnTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents btnNew As System.Windows.Forms.Button
+    Friend WithEvents btnSlet As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents RytterDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents tabStamkort As System.Windows.Forms.TabPage
+    Friend WithEvents tabKonto As System.Windows.Forms.TabPage
+    Friend WithEvents EmailTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DsviewMedlem As IxdeRix.dsviewMedlem
+    Friend WithEvents ViewMedlemBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ViewMedlemTableAdapter As IxdeRix.dsviewMedlemTableAdapters.viewMedlemTableAdapter
+    Friend WithEvents ViewMedlemviewMedlemAftalerBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ViewMedlemAftalerTableAdapter As IxdeRix.dsviewMedlemTableAdapters.viewMedlemAftalerTableAdapter
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents btnVisBilag As System.Windows.Forms.Button
+    Friend WithEvents btnFakturakladde As System.Windows.Forms.Button
+    Friend WithEvents btnVisUdskriftRykker As System.Windows.Forms.Button
+    Friend WithEvents btnUdskrivKontoUdtog As System.Windows.Forms.Button
+    Friend WithEvents gbKontoUdtog As System.Windows.Forms.GroupBox
+    Friend WithEvents gbRykker As System.Windows.Forms.GroupBox
+    Friend WithEvents cbOpkrevRykkerGebyr As System.Windows.Forms.CheckBox
+    Friend WithEvents gbFakturering As System.Windows.Forms.GroupBox
+    Friend WithEvents btnKreditNota As System.Windows.Forms.Button
+    Friend WithEvents gbBilag As System.Windows.Forms.GroupBox
+    Friend WithEvents gwAftaler As System.Windows.Forms.DataGridView
+    Friend WithEvents btnUdskrivMedlemskort As System.Windows.Forms.Button
+    Friend WithEvents btnUdskrivStamkort As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents DataGridView3 As System.Windows.Forms.DataGridView
+    Friend WithEvents gbAktiviteter As System.Windows.Forms.GroupBox
+    Friend WithEvents btnRedigerAktiviteter As System.Windows.Forms.Button
+    Friend WithEvents ViewMedlemdsviewMedlemAktiviteterBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ViewMedlemAktiviteterTableAdapter As IxdeRix.dsviewMedlemTableAdapters.viewMedlemAktiviteterTableAdapter
+    Friend WithEvents gbAftaler As System.Windows.Forms.GroupBox
+    Friend WithEvents btnStopStartAftale As System.Windows.Forms.Button
+    Friend WithEvents btnRedigerAftale As System.Windows.Forms.Button
+    Friend WithEvents btnOpretAftale As System.Windows.Forms.Button
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Regnskab
+    Inherits System.Windows.Forms.Form
+
+End Class

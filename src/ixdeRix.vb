@@ -1,0 +1,152 @@
+''' <summary>
+''' MDI main window. It keeps one instance of each child window in the fields below, so a menu click
+''' either creates that window or brings the existing one forward.
+''' </summary>
+Public Class ixdeRix
+    Dim gemUserID As Integer
+    Dim frmMedlem As Medlem
+    Dim frmKatalog As Katalog
+    Dim frmRegnskab As Regnskab
+    Dim frmKasseKladde As KasseKladde
+    Dim frmKontoplan As KontoPlan
+    Dim frmSetup As Setup
+
+
+    ''' <summary>
+    ''' This runs on every close, including the Me.Close in Load when the login dialog is not
+    ''' confirmed.
+    ''' </summary>
+    Private Sub ixdeRix_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        funcForening.closeLoginTime(My.Settings.UserID)
+        funcForening.saveUserSettings(My.Settings.UserID)
+    End Sub
+
+    Private Sub ixdeRix_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Dim frmLogin As New formLogin
+        ' Everything below needs a confirmed login, because it reads My.Settings.UserID and the
+        ' user's settings.
+        If frmLogin.ShowDialog() = DialogResult.OK Then
+            'ixdeRix kan kun starte efter at brugen er logget ind.
+            funcForening.setLoginTime(My.Settings.UserID)
+            funcForening.getUserSettings(My.Settings.UserID)
+            ' The connection string must be set before Fill. The designer creates the adapter
+            ' without one.
+            SystemTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
+            SystemTableAdapter.Fill(DsForeningStamData.Forening)
+            ' Catalogue, accounts and cash journal need existing current accounts. Both branches
+            ' set Enabled explicitly, since the designer leaves these items enabled.
+            If funcArsRegnskab.existsRegnskab(My.Settings.currRegnskab) Then
+                KatalogToolStripMenuItem.Enabled = True
+                RegnskabToolStripMenuItem.Enabled = True
+                KassekladdeToolStripMenuItem.Enabled = True
+                Dim sAfdeling As New IxdeRix.dsAfdelingTableAdapters.AfdelingTableAdapter
+                sAfdeling.Connection.ConnectionString = evtaNor.Settings.rdConnStr
+                ' The CPR display flag is read per current department. Without current accounts it
+                ' falls back to False.
+                My.Settings.VisCpr = sAfdeling.getVisCpr(My.Settings.currAfdeling)
+                sAfdeling.Dispose()
+            Else
+                KatalogToolStripMenuItem.Enabled = False
+                RegnskabToolStripMenuItem.Enabled = False
+                KassekladdeToolStripMenuItem.Enabled = False
+                My.Settings.VisCpr = False
+            End If
+            ' The title has the form "ProgramNavn - association - Afdeling: department - Regnskab:
+            ' accounts".
+            Me.Text = My.Settings.ProgramNavn & " - " & funcForening.lookupForeningNavn() & " - Afdeling: " & funcForening.getAfdelingNavn(My.Settings.currAfdeling) & " - Regnskab: " & funcForening.lookupRegnskabNavn(My.Settings.currRegnskab)
+        Else
+            ' Closing from Load means the main window is never shown.
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub MedlemToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MedlemToolStripMenuItem.Click
+        ' A second click maximises and activates the existing window instead of opening another.
+        If frmMedlem Is Nothing Then
+            frmMedlem = New Medlem
+            frmMedlem.soegMedlem = 0
+            frmMedlem.MdiParent = Me
+            frmMedlem.WindowState = FormWindowState.Maximized
+            frmMedlem.Show()
+        Else
+            frmMedlem.WindowState = FormWindowState.Maximized
+            frmMedlem.Activate()
+        End If
+    End Sub
+
+    Private Sub KatalogToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KatalogToolStripMenuItem.Click
+        If frmKatalog Is Nothing Then
+            frmKatalog = New Katalog
+            frmKatalog.MdiParent = Me
+            frmKatalog.WindowState = FormWindowState.Maximized
+            frmKatalog.Show()
+        Else
+            frmKatalog.WindowState = FormWindowState.Maximized
+            frmKatalog.Activate()
+        End If
+    End Sub
+    Private Sub RegnskabToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RegnskabToolStripMenuItem.Click
+        ' AppStarting shows while the child window is being created, and the cursor is reset after
+        ' Show or Activate.
+        Me.Cursor = Cursors.AppStarting
+        If frmRegnskab Is Nothing Then
+            frmRegnskab = New Regnskab
+            frmRegnskab.MdiParent = Me
+            frmRegnskab.WindowState = FormWindowState.Maximized
+            frmRegnskab.Show()
+        Else
+            frmRegnskab.WindowState = FormWindowState.Maximized
+            frmRegnskab.Activate()
+        End If
+        Me.Cursor = Cursors.Default
+    End Sub
+    Private Sub KassekladdeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KassekladdeToolStripMenuItem.Click
+        Me.Cursor = Cursors.AppStarting
+        If frmKasseKladde Is Nothing Then
+            frmKasseKladde = New KasseKladde
+            frmKasseKladde.MdiParent = Me
+            frmKasseKladde.WindowState = FormWindowState.Maximized
+            frmKasseKladde.Show()
+        Else
+            frmKasseKladde.WindowState = FormWindowState.Maximized
+            frmKasseKladde.Activate()
+        End If
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    Private Sub OpsætningToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpsætningToolStripMenuItem.Click
+        If frmSetup Is Nothing Then
+            frmSetup = New Setup
+            frmSetup.MdiParent = Me
+            frmSetup.WindowState = FormWindowState.Maximized
+            frmSetup.Show()
+        Else
+            frmSetup.WindowState = FormWindowState.Maximized
+            frmSetup.Activate()
+        End If
+    End Sub
+    Private Sub AfdelingerToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim frmAfdelinger As New formSetupAfdeling
+        frmAfdelinger.ShowDialog()
+    End Sub
+
+    Private Sub AfdelingerOgRegnskaberToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim frmAfd As New formSetupAfdeling
+        frmAfd.ShowDialog()
+    End Sub
+
+
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
+        Dim frmAbout As New About_ixdeRix
+        frmAbout.ShowDialog()
+    End Sub
+
+    Private Sub SendMailToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SendMailToolStripMenuItem.Click
+    End Sub
+    Private Sub AfslutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AfslutToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub TestToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestToolStripMenuItem.Click
+    End Sub
+End Class
