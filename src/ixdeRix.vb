@@ -2,7 +2,7 @@
 ''' MDI main window. It keeps one instance of each child window in the fields below, so a menu click
 ''' either creates that window or brings the existing one forward.
 ''' </summary>
-Public Class ixdeRix
+Public Class formIxdeRix
     Dim gemUserID As Integer
     Dim frmMedlem As Medlem
     Dim frmKatalog As Katalog
