@@ -1,6 +1,6 @@
 Namespace evtaNor
 Friend NotInheritable Class Settings
-    Public Shared rdLoginConnStr As String = "Data Source=sql.example;Initial Catalog=appdb;User ID=appuser;Password=<password>"
+    Public Shared rdLoginConnStr As String = Global.System.Configuration.ConfigurationManager.ConnectionStrings("rdLoginConnStr").ConnectionString
     ''' <summary>
     ''' Has no default. It must be set before any database helper runs, since they all read it.
     ''' </summary>

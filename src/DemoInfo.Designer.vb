@@ -1,0 +1,531 @@
+Option Strict Off
+Option Explicit On
+
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true)>  _
+Partial Public Class DemoInfo
+    Inherits Global.System.Data.DataSet
+
+    Private tableDemoInfo As DemoInfoDataTable
+
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property DemoInfo() As DemoInfoDataTable
+        Get
+            Return Me.tableDemoInfo
+        End Get
+    End Property
+
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As DemoInfo = CType(MyBase.Clone,DemoInfo)
+        cln.InitVars
+        Return cln
+    End Function
+
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableDemoInfo = CType(MyBase.Tables("DemoInfo"),DemoInfoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDemoInfo) Is Nothing) Then
+                Me.tableDemoInfo.InitVars
+            End If
+        End If
+    End Sub
+
+    Private Sub InitClass()
+        Me.DataSetName = "DemoInfo"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/DemoInfo.xsd"
+        Me.EnforceConstraints = true
+        Me.tableDemoInfo = New DemoInfoDataTable()
+        MyBase.Tables.Add(Me.tableDemoInfo)
+    End Sub
+
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+
+    Public Delegate Sub DemoInfoRowChangeEventHandler(ByVal sender As Object, ByVal e As DemoInfoRowChangeEvent)
+
+    Public Class DemoInfoRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As DemoInfoRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As DemoInfoRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As DemoInfoRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+
+    <Global.System.Serializable()>  _
+    Partial Public Class DemoInfoDataTable
+        Inherits Global.System.Data.TypedTableBase(Of DemoInfoRow)
+        Private columnDemoID As Global.System.Data.DataColumn
+        Private columndemoForening As Global.System.Data.DataColumn
+        Private columndemoNavn As Global.System.Data.DataColumn
+        Private columndemoMail As Global.System.Data.DataColumn
+        Private columndemoDato As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DemoInfo"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+
+        Public ReadOnly Property DemoIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDemoID
+            End Get
+        End Property
+
+        Public ReadOnly Property demoForeningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndemoForening
+            End Get
+        End Property
+
+        Public ReadOnly Property demoNavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndemoNavn
+            End Get
+        End Property
+
+        Public ReadOnly Property demoMailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndemoMail
+            End Get
+        End Property
+
+        Public ReadOnly Property demoDatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndemoDato
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As DemoInfoRow
+            Get
+                Return CType(Me.Rows(index),DemoInfoRow)
+            End Get
+        End Property
+
+        Public Event DemoInfoRowChanging As DemoInfoRowChangeEventHandler
+
+        Public Event DemoInfoRowChanged As DemoInfoRowChangeEventHandler
+
+        Public Event DemoInfoRowDeleting As DemoInfoRowChangeEventHandler
+
+        Public Event DemoInfoRowDeleted As DemoInfoRowChangeEventHandler
+
+        Public Overloads Sub AddDemoInfoRow(ByVal row As DemoInfoRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddDemoInfoRow(ByVal demoForening As String, ByVal demoNavn As String, ByVal demoMail As String, ByVal demoDato As Date) As DemoInfoRow
+            Dim rowDemoInfoRow As DemoInfoRow = CType(Me.NewRow,DemoInfoRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, demoForening, demoNavn, demoMail, demoDato}
+            rowDemoInfoRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDemoInfoRow)
+            Return rowDemoInfoRow
+        End Function
+
+        Public Function FindByDemoID(ByVal DemoID As Integer) As DemoInfoRow
+            Return CType(Me.Rows.Find(New Object() {DemoID}),DemoInfoRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As DemoInfoDataTable = CType(MyBase.Clone,DemoInfoDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New DemoInfoDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnDemoID = MyBase.Columns("DemoID")
+            Me.columndemoForening = MyBase.Columns("demoForening")
+            Me.columndemoNavn = MyBase.Columns("demoNavn")
+            Me.columndemoMail = MyBase.Columns("demoMail")
+            Me.columndemoDato = MyBase.Columns("demoDato")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnDemoID = New Global.System.Data.DataColumn("DemoID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDemoID)
+            Me.columndemoForening = New Global.System.Data.DataColumn("demoForening", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndemoForening)
+            Me.columndemoNavn = New Global.System.Data.DataColumn("demoNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndemoNavn)
+            Me.columndemoMail = New Global.System.Data.DataColumn("demoMail", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndemoMail)
+            Me.columndemoDato = New Global.System.Data.DataColumn("demoDato", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndemoDato)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnDemoID}, true))
+            Me.columnDemoID.AutoIncrement = true
+            Me.columnDemoID.AutoIncrementSeed = -1
+            Me.columnDemoID.AutoIncrementStep = -1
+            Me.columnDemoID.AllowDBNull = false
+            Me.columnDemoID.ReadOnly = true
+            Me.columnDemoID.Unique = true
+            Me.columndemoForening.MaxLength = 100
+            Me.columndemoNavn.MaxLength = 100
+            Me.columndemoMail.MaxLength = 100
+        End Sub
+
+        Public Function NewDemoInfoRow() As DemoInfoRow
+            Return CType(Me.NewRow,DemoInfoRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DemoInfoRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DemoInfoRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent DemoInfoRowChanged(Me, New DemoInfoRowChangeEvent(CType(e.Row,DemoInfoRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent DemoInfoRowChanging(Me, New DemoInfoRowChangeEvent(CType(e.Row,DemoInfoRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent DemoInfoRowDeleted(Me, New DemoInfoRowChangeEvent(CType(e.Row,DemoInfoRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent DemoInfoRowDeleting(Me, New DemoInfoRowChangeEvent(CType(e.Row,DemoInfoRow), e.Action))
+        End Sub
+
+        Public Sub RemoveDemoInfoRow(ByVal row As DemoInfoRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class DemoInfoRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableDemoInfo As DemoInfoDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDemoInfo = CType(Me.Table,DemoInfoDataTable)
+        End Sub
+
+        Public Property DemoID() As Integer
+            Get
+                Return CType(Me(Me.tableDemoInfo.DemoIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableDemoInfo.DemoIDColumn) = value
+            End Set
+        End Property
+
+        Public Property demoForening() As String
+            Get
+                Try
+                    Return CType(Me(Me.tableDemoInfo.demoForeningColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'demoForening' in table 'DemoInfo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDemoInfo.demoForeningColumn) = value
+            End Set
+        End Property
+
+        Public Property demoNavn() As String
+            Get
+                Try
+                    Return CType(Me(Me.tableDemoInfo.demoNavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'demoNavn' in table 'DemoInfo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDemoInfo.demoNavnColumn) = value
+            End Set
+        End Property
+
+        Public Property demoMail() As String
+            Get
+                Try
+                    Return CType(Me(Me.tableDemoInfo.demoMailColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'demoMail' in table 'DemoInfo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDemoInfo.demoMailColumn) = value
+            End Set
+        End Property
+
+        Public Property demoDato() As Date
+            Get
+                Try
+                    Return CType(Me(Me.tableDemoInfo.demoDatoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'demoDato' in table 'DemoInfo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDemoInfo.demoDatoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsdemoForeningNull() As Boolean
+            Return Me.IsNull(Me.tableDemoInfo.demoForeningColumn)
+        End Function
+
+        Public Sub SetdemoForeningNull()
+            Me(Me.tableDemoInfo.demoForeningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsdemoNavnNull() As Boolean
+            Return Me.IsNull(Me.tableDemoInfo.demoNavnColumn)
+        End Function
+
+        Public Sub SetdemoNavnNull()
+            Me(Me.tableDemoInfo.demoNavnColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsdemoMailNull() As Boolean
+            Return Me.IsNull(Me.tableDemoInfo.demoMailColumn)
+        End Function
+
+        Public Sub SetdemoMailNull()
+            Me(Me.tableDemoInfo.demoMailColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsdemoDatoNull() As Boolean
+            Return Me.IsNull(Me.tableDemoInfo.demoDatoColumn)
+        End Function
+
+        Public Sub SetdemoDatoNull()
+            Me(Me.tableDemoInfo.demoDatoColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+End Class
+
+Namespace DemoInfoTableAdapters
+
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true)>  _
+    Partial Public Class DemoInfoTableAdapter
+        Inherits Global.System.ComponentModel.Component
+
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+
+        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
+
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+
+        Private _clearBeforeFill As Boolean
+
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+
+        Friend Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
+            Get
+                Return Me._transaction
+            End Get
+            Set
+                Me._transaction = value
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    Me.CommandCollection(i).Transaction = Me._transaction
+                    i = (i + 1)
+                Loop
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                    Me.Adapter.InsertCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
+                End If
+            End Set
+        End Property
+
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "DemoInfo"
+            tableMapping.ColumnMappings.Add("DemoID", "DemoID")
+            tableMapping.ColumnMappings.Add("demoForening", "demoForening")
+            tableMapping.ColumnMappings.Add("demoNavn", "demoNavn")
+            tableMapping.ColumnMappings.Add("demoMail", "demoMail")
+            tableMapping.ColumnMappings.Add("demoDato", "demoDato")
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
+            Me._adapter.InsertCommand.Connection = Me.Connection
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [DemoInfo] ([demoForening], [demoNavn], [demoMail], [demoDato]) VALUES (@demoForening, @demoNavn, @demoMail, @demoDato);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT DemoID, demoForening, demoNavn, demoMail, demoDato FROM DemoInfo WHERE (DemoID = SCOPE_IDENTITY())"
+            Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@demoForening", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "demoForening", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@demoNavn", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "demoNavn", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@demoMail", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "demoMail", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@demoDato", Global.System.Data.SqlDbType.SmallDateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "demoDato", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        End Sub
+
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = Global.IxdeRix.My.MySettings.Default.Conn
+        End Sub
+
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(-1) {}
+        End Sub
+
+        Public Overloads Overridable Function Update(ByVal dataTable As DemoInfo.DemoInfoDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+
+        Public Overloads Overridable Function Update(ByVal dataSet As DemoInfo) As Integer
+            Return Me.Adapter.Update(dataSet, "DemoInfo")
+        End Function
+
+        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+        End Function
+
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+End Namespace
