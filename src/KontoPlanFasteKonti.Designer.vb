@@ -92,7 +92,7 @@ Namespace KontoPlanFasteKontiTableAdapters
         Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Get
                 If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT FastKontoID, FastKontoNavn FROM FasteKonti ORDER BY FastKontoID", Me.Connection)
+                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT FastKontoID, FastKontoNavn FROM KontoPlanFastKonto ORDER BY FastKontoID", Me.Connection)
                 End If
                 Return Me._adapter
             End Get
