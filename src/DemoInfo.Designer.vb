@@ -93,7 +93,7 @@ Partial Public Class DemoInfo
     <Global.System.Serializable()>  _
     Partial Public Class DemoInfoDataTable
         Inherits Global.System.Data.TypedTableBase(Of DemoInfoRow)
-        Private columnDemoID As Global.System.Data.DataColumn
+        Private columnDemoInfoID As Global.System.Data.DataColumn
         Private columndemoForening As Global.System.Data.DataColumn
         Private columndemoNavn As Global.System.Data.DataColumn
         Private columndemoMail As Global.System.Data.DataColumn
@@ -128,9 +128,9 @@ Partial Public Class DemoInfo
             Me.InitVars
         End Sub
 
-        Public ReadOnly Property DemoIDColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property DemoInfoIDColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnDemoID
+                Return Me.columnDemoInfoID
             End Get
         End Property
 
@@ -191,8 +191,8 @@ Partial Public Class DemoInfo
             Return rowDemoInfoRow
         End Function
 
-        Public Function FindByDemoID(ByVal DemoID As Integer) As DemoInfoRow
-            Return CType(Me.Rows.Find(New Object() {DemoID}),DemoInfoRow)
+        Public Function FindByDemoInfoID(ByVal DemoInfoID As Integer) As DemoInfoRow
+            Return CType(Me.Rows.Find(New Object() {DemoInfoID}),DemoInfoRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -206,7 +206,7 @@ Partial Public Class DemoInfo
         End Function
 
         Friend Sub InitVars()
-            Me.columnDemoID = MyBase.Columns("DemoID")
+            Me.columnDemoInfoID = MyBase.Columns("DemoInfoID")
             Me.columndemoForening = MyBase.Columns("demoForening")
             Me.columndemoNavn = MyBase.Columns("demoNavn")
             Me.columndemoMail = MyBase.Columns("demoMail")
@@ -214,8 +214,8 @@ Partial Public Class DemoInfo
         End Sub
 
         Private Sub InitClass()
-            Me.columnDemoID = New Global.System.Data.DataColumn("DemoID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDemoID)
+            Me.columnDemoInfoID = New Global.System.Data.DataColumn("DemoInfoID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDemoInfoID)
             Me.columndemoForening = New Global.System.Data.DataColumn("demoForening", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndemoForening)
             Me.columndemoNavn = New Global.System.Data.DataColumn("demoNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -224,13 +224,13 @@ Partial Public Class DemoInfo
             MyBase.Columns.Add(Me.columndemoMail)
             Me.columndemoDato = New Global.System.Data.DataColumn("demoDato", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndemoDato)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnDemoID}, true))
-            Me.columnDemoID.AutoIncrement = true
-            Me.columnDemoID.AutoIncrementSeed = -1
-            Me.columnDemoID.AutoIncrementStep = -1
-            Me.columnDemoID.AllowDBNull = false
-            Me.columnDemoID.ReadOnly = true
-            Me.columnDemoID.Unique = true
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnDemoInfoID}, true))
+            Me.columnDemoInfoID.AutoIncrement = true
+            Me.columnDemoInfoID.AutoIncrementSeed = -1
+            Me.columnDemoInfoID.AutoIncrementStep = -1
+            Me.columnDemoInfoID.AllowDBNull = false
+            Me.columnDemoInfoID.ReadOnly = true
+            Me.columnDemoInfoID.Unique = true
             Me.columndemoForening.MaxLength = 100
             Me.columndemoNavn.MaxLength = 100
             Me.columndemoMail.MaxLength = 100
@@ -283,12 +283,12 @@ Partial Public Class DemoInfo
             Me.tableDemoInfo = CType(Me.Table,DemoInfoDataTable)
         End Sub
 
-        Public Property DemoID() As Integer
+        Public Property DemoInfoID() As Integer
             Get
-                Return CType(Me(Me.tableDemoInfo.DemoIDColumn),Integer)
+                Return CType(Me(Me.tableDemoInfo.DemoInfoIDColumn),Integer)
             End Get
             Set
-                Me(Me.tableDemoInfo.DemoIDColumn) = value
+                Me(Me.tableDemoInfo.DemoInfoIDColumn) = value
             End Set
         End Property
 
@@ -487,7 +487,7 @@ Namespace DemoInfoTableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "DemoInfo"
-            tableMapping.ColumnMappings.Add("DemoID", "DemoID")
+            tableMapping.ColumnMappings.Add("DemoInfoID", "DemoInfoID")
             tableMapping.ColumnMappings.Add("demoForening", "demoForening")
             tableMapping.ColumnMappings.Add("demoNavn", "demoNavn")
             tableMapping.ColumnMappings.Add("demoMail", "demoMail")
@@ -495,7 +495,7 @@ Namespace DemoInfoTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [DemoInfo] ([demoForening], [demoNavn], [demoMail], [demoDato]) VALUES (@demoForening, @demoNavn, @demoMail, @demoDato);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT DemoID, demoForening, demoNavn, demoMail, demoDato FROM DemoInfo WHERE (DemoID = SCOPE_IDENTITY())"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [DemoInfo] ([demoForening], [demoNavn], [demoMail], [demoDato]) VALUES (@demoForening, @demoNavn, @demoMail, @demoDato);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT DemoInfoID, demoForening, demoNavn, demoMail, demoDato FROM DemoInfo WHERE (DemoInfoID = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@demoForening", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "demoForening", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@demoNavn", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "demoNavn", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -1,0 +1,125 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the SQL Server stand-in once on a free port and hands each test a fresh catalog made from
+''' the schema in src/Database. What the login would set is set by BehindLogin.
+''' </summary>
+Public Module TestDb
+
+    Private server As Process
+    Private port As Integer
+
+    Public ReadOnly Property RepoRoot As String
+        Get
+            Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+            Do Until dir Is Nothing OrElse Directory.Exists(Path.Combine(dir.FullName, "stubs"))
+                dir = dir.Parent
+            Loop
+            Return dir.FullName
+        End Get
+    End Property
+
+    Private Sub StartServer()
+        If server IsNot Nothing Then Exit Sub
+        Dim listener As New TcpListener(IPAddress.Loopback, 0)
+        listener.Start()
+        port = CType(listener.LocalEndpoint, IPEndPoint).Port
+        listener.Stop()
+        Dim pg As String = If(Environment.GetEnvironmentVariable("IXDERIX_PG"), "Host=127.0.0.1;Username=postgres;Password=postgres")
+        Dim dll As String = Path.Combine(RepoRoot, "stubs", "SqlServer", "bin", "Debug", "net10.0", "SqlServer.dll")
+        Dim info As New ProcessStartInfo("dotnet", String.Format("""{0}"" --port {1} --pg ""{2}"" --schema ""{3}""", dll, port, pg, Path.Combine(RepoRoot, "src", "Database")))
+        info.UseShellExecute = False
+        server = Process.Start(info)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not server.HasExited Then server.Kill()
+        For i As Integer = 1 To 200
+            Try
+                Using c As New TcpClient("127.0.0.1", port)
+                    Exit Sub
+                End Using
+            Catch ex As SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+        Throw New InvalidOperationException("The SQL Server stand-in did not start.")
+    End Sub
+
+    Public Function ConnectionString(ByVal catalog As String) As String
+        StartServer()
+        Return String.Format("Data Source=127.0.0.1,{0};Initial Catalog={1};User ID=test;Password=test", port, catalog)
+    End Function
+
+    ''' <summary>A fresh customer catalog; every connection the program reads points at it.</summary>
+    Public Function NewCustomerDb() As String
+        Dim conn As String = ConnectionString("t" & Guid.NewGuid.ToString("N").Substring(0, 12))
+        evtaNor.Settings.rdConnStr = conn
+        For Each name As String In New String() {"Conn", "stdConn", "Testconn", "_62632667ConnectionString"}
+            My.Settings.Item(name) = conn
+        Next
+        Return conn
+    End Function
+
+    ''' <summary>A fresh login catalog (no account, no customer).</summary>
+    Public Function NewLoginDb() As String
+        Dim conn As String = ConnectionString("login" & Guid.NewGuid.ToString("N").Substring(0, 12))
+        evtaNor.Settings.rdLoginConnStr = conn
+        Return conn
+    End Function
+
+    ''' <summary>What a passed login sets.</summary>
+    Public Sub BehindLogin(ByVal afdeling As Integer, ByVal regnskab As Integer)
+        My.Settings.UserID = 1
+        My.Settings.ForeningIdent = "T1"
+        My.Settings.currAfdeling = afdeling
+        My.Settings.currRegnskab = regnskab
+    End Sub
+
+    Private Function Command(ByVal conn As SqlConnection, ByVal sql As String, ByVal args() As Object) As SqlCommand
+        Dim cmd As New SqlCommand(sql, conn)
+        For i As Integer = 0 To args.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, If(args(i), DBNull.Value))
+        Next
+        Return cmd
+    End Function
+
+    ''' <summary>Plain SQL on the current customer catalog (or the login catalog with Login*), args as @p0, @p1 ...</summary>
+    Public Function Exec(ByVal sql As String, ByVal ParamArray args() As Object) As Integer
+        Return OnDb(evtaNor.Settings.rdConnStr, Function(c) Command(c, sql, args).ExecuteNonQuery())
+    End Function
+
+    Public Function Scalar(ByVal sql As String, ByVal ParamArray args() As Object) As Object
+        Return OnDb(evtaNor.Settings.rdConnStr, Function(c) Command(c, sql, args).ExecuteScalar())
+    End Function
+
+    Public Function Table(ByVal sql As String, ByVal ParamArray args() As Object) As DataTable
+        Return OnDb(evtaNor.Settings.rdConnStr, Function(c)
+                                                    Dim t As New DataTable
+                                                    t.Load(Command(c, sql, args).ExecuteReader())
+                                                    Return t
+                                                End Function)
+    End Function
+
+    Public Function LoginExec(ByVal sql As String, ByVal ParamArray args() As Object) As Integer
+        Return OnDb(evtaNor.Settings.rdLoginConnStr, Function(c) Command(c, sql, args).ExecuteNonQuery())
+    End Function
+
+    Public Function LoginTable(ByVal sql As String, ByVal ParamArray args() As Object) As DataTable
+        Return OnDb(evtaNor.Settings.rdLoginConnStr, Function(c)
+                                                         Dim t As New DataTable
+                                                         t.Load(Command(c, sql, args).ExecuteReader())
+                                                         Return t
+                                                     End Function)
+    End Function
+
+    Private Function OnDb(Of T)(ByVal conn As String, ByVal work As Func(Of SqlConnection, T)) As T
+        Using c As New SqlConnection(conn)
+            c.Open()
+            Return work(c)
+        End Using
+    End Function
+
+End Module

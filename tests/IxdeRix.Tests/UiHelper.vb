@@ -1,0 +1,57 @@
+Imports System.Reflection
+
+''' <summary>
+''' Answers the message boxes and dialogs that the code under test opens, so that no test hangs.
+''' A Windows Forms timer on the test's thread looks at the open forms while a modal loop runs.
+''' </summary>
+Public Module UiHelper
+
+    Private ReadOnly timers As New List(Of Timer)
+
+    Private Function Watch(ByVal look As Action) As Timer
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub() look()
+        t.Start()
+        timers.Add(t)
+        Return t
+    End Function
+
+    ''' <summary>Stops every watcher that an earlier call started.</summary>
+    Public Sub StopWatching()
+        For Each t As Timer In timers
+            t.Stop()
+            t.Dispose()
+        Next
+        timers.Clear()
+    End Sub
+
+    ''' <summary>Answers every message box with the result; the list collects their texts.</summary>
+    Public Function AnswerMessageBoxes(ByVal result As DialogResult) As List(Of String)
+        StopWatching()
+        Dim texts As New List(Of String)
+        Watch(Sub()
+                  For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                      If f.GetType.Name = "MessageBoxForm" AndAlso f.Visible Then
+                          Dim field As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                          texts.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
+                          f.DialogResult = result
+                      End If
+                  Next
+              End Sub)
+        Return texts
+    End Function
+
+    ''' <summary>Runs the action once on the next visible dialog of type T.</summary>
+    Public Sub OnDialog(Of T As Form)(ByVal action As Action(Of T))
+        Dim done As Boolean = False
+        Watch(Sub()
+                  If done Then Exit Sub
+                  Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                  If f IsNot Nothing Then
+                      done = True
+                      action(f)
+                  End If
+              End Sub)
+    End Sub
+
+End Module
