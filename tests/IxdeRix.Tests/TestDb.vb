@@ -34,7 +34,12 @@ Public Module TestDb
         Dim dll As String = Path.Combine(RepoRoot, "stubs", "SqlServer", "bin", "Debug", "net10.0", "SqlServer.dll")
         Dim info As New ProcessStartInfo("dotnet", String.Format("""{0}"" --port {1} --pg ""{2}"" --schema ""{3}""", dll, port, pg, Path.Combine(RepoRoot, "src", "Database")))
         info.UseShellExecute = False
+        info.RedirectStandardOutput = True
+        info.RedirectStandardError = True
         server = Process.Start(info)
+        server.BeginOutputReadLine()
+        server.BeginErrorReadLine()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not server.HasExited Then server.Kill()
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not server.HasExited Then server.Kill()
         For i As Integer = 1 To 200
             Try
