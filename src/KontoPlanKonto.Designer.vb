@@ -172,7 +172,7 @@ Namespace KontoPlanKontoTableAdapters
         Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Get
                 If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlanFastKonto.FastKontoNavn, KontoPlan.KontoNummer, KontoPlan.KontoNavn FROM KontoPlanFastKontoOpsatning INNER JOIN KontoPlanFastKonto ON KontoPlanFastKonto.FastKontoID = KontoPlanFastKontoOpsatning.FastKonto LEFT OUTER JOIN KontoPlan ON KontoPlan.KontoIdent = KontoPlanFastKontoOpsatning.KontoIdent AND KontoPlan.ArsRegnskab = KontoPlanFastKontoOpsatning.ArsRegnskab WHERE (KontoPlanFastKontoOpsatning.ArsRegnskab = @ArsRegnskab) ORDER BY KontoPlanFastKontoOpsatning.FastKonto", Me.Connection)
+                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlanFastKonto.FastKontoNavn, KontoPlan.KontoNummer, KontoPlan.KontoNavn FROM KontoPlanFastKontoOpsatning INNER JOIN KontoPlanFastKonto ON KontoPlanFastKonto.FastKontoID = KontoPlanFastKontoOpsatning.FastKonto LEFT OUTER JOIN KontoPlan ON KontoPlan.KontoIdent = KontoPlanFastKontoOpsatning.KontoIdent AND KontoPlan.ArsRegnskab = KontoPlanFastKontoOpsatning.ArsRegnskab AND KontoPlan.DriftFinans <> 0 WHERE (KontoPlanFastKontoOpsatning.ArsRegnskab = @ArsRegnskab) ORDER BY KontoPlanFastKontoOpsatning.FastKonto", Me.Connection)
                     Me._adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 4, "ArsRegnskab")
                 End If
                 Return Me._adapter

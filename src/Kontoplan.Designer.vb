@@ -203,7 +203,7 @@ Partial Class KontoPlan
         'AutoAfloftMomsCheckBox
         '
         Me.AutoAfloftMomsCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.AutoAfloftMomsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.KontoPlanBindingSource, "AutoAfloftMoms", True))
+        Me.AutoAfloftMomsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.KontoPlanBindingSource, "AutoAfloftMoms", True))
         Me.AutoAfloftMomsCheckBox.Location = New System.Drawing.Point(153, 53)
         Me.AutoAfloftMomsCheckBox.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.AutoAfloftMomsCheckBox.Name = "AutoAfloftMomsCheckBox"

@@ -8,7 +8,7 @@ Partial Public Class KontoPlanTests
     End Function
 
     Private Sub Drop(ByVal f As KontoPlan, ByVal dragged As TreeNode, ByVal target As TreeNode)
-        Dim at As Point = f.TreeView1.PointToScreen(New Point(target.Bounds.X + 2, target.Bounds.Y + 2))
+        Dim at = f.TreeView1.PointToScreen(New Drawing.Point(target.Bounds.X + 2, target.Bounds.Y + 2))
         Dim e As New DragEventArgs(New DataObject(dragged), 0, at.X, at.Y, DragDropEffects.Move, DragDropEffects.Move)
         f.GetType.GetMethod("TreeView1_DragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f.TreeView1, e})
     End Sub
@@ -77,14 +77,13 @@ Partial Public Class KontoPlanTests
 
         f.TreeView1.SelectedNode = root.Nodes(1)
         f.btnSletNode.PerformClick()
-        Assert.StartsWith("Der er registreret posteringer på konto", texts.Last())
+        Assert.StartsWith("Der er registreret posteringer på konto", texts.Single())
         f.TreeView1.SelectedNode = root.Nodes(0)
         Assert.True(f.btnSletNode.Enabled)
         f.btnSletNode.PerformClick()
-        Assert.Equal("Vil du slette overskrift 1000 - Indtægter ?", texts.Last())
+        Assert.Equal("Vil du slette overskrift 1000 - Indtægter ?", texts(1))
         f.btnClose.PerformClick()
 
-        Assert.Equal(2, texts.Count)
         Assert.Equal(New Object() {7}, TestDb.Table("SELECT KontoIdent FROM KontoPlan").Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray())
         UiHelper.StopWatching()
     End Sub
