@@ -96,54 +96,25 @@ Namespace KontoPlanEditTableAdapters
     '''Reads a year's fixed-account rows and writes new rows and changed accounts back; a row is
     '''known by its year and role.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class FastKontoTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterBase
         
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-        
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-        
-        Public Property ClearBeforeFill() As Boolean = true
-        
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-        
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me.InitAdapter
-                End If
-                Return Me._adapter
-            End Get
-        End Property
-        
-        Private Sub InitAdapter()
-            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT ArsRegnskab, FastKonto, KontoIdent FROM KontoPlanFastKontoOpsatning WHERE (ArsRegnskab = @ArsRegnskab) ORDER BY FastKonto", Me.Connection)
-            Me._adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 4, "ArsRegnskab")
-            Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand("INSERT INTO [KontoPlanFastKontoOpsatning] ([ArsRegnskab], [FastKonto], [KontoIdent]) VALUES (@ArsRegnskab, @FastKonto, @KontoIdent)", Me.Connection)
-            Me._adapter.InsertCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 0, "ArsRegnskab")
-            Me._adapter.InsertCommand.Parameters.Add("@FastKonto", Global.System.Data.SqlDbType.Int, 0, "FastKonto")
-            Me._adapter.InsertCommand.Parameters.Add("@KontoIdent", Global.System.Data.SqlDbType.Int, 0, "KontoIdent")
-            Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand("UPDATE [KontoPlanFastKontoOpsatning] SET [KontoIdent] = @KontoIdent WHERE ([ArsRegnskab] = @Original_ArsRegnskab) AND ([FastKonto] = @Original_FastKonto)", Me.Connection)
-            Me._adapter.UpdateCommand.Parameters.Add("@KontoIdent", Global.System.Data.SqlDbType.Int, 0, "KontoIdent")
-            Me._adapter.UpdateCommand.Parameters.Add("@Original_ArsRegnskab", Global.System.Data.SqlDbType.Int, 0, "ArsRegnskab").SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add("@Original_FastKonto", Global.System.Data.SqlDbType.Int, 0, "FastKonto").SourceVersion = Global.System.Data.DataRowVersion.Original
-        End Sub
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT ArsRegnskab, FastKonto, KontoIdent FROM KontoPlanFastKontoOpsatning WHERE (ArsRegnskab = @ArsRegnskab) ORDER BY FastKonto", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 4, "ArsRegnskab")
+            adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand("INSERT INTO [KontoPlanFastKontoOpsatning] ([ArsRegnskab], [FastKonto], [KontoIdent]) VALUES (@ArsRegnskab, @FastKonto, @KontoIdent)", Me.Connection)
+            adapter.InsertCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 0, "ArsRegnskab")
+            adapter.InsertCommand.Parameters.Add("@FastKonto", Global.System.Data.SqlDbType.Int, 0, "FastKonto")
+            adapter.InsertCommand.Parameters.Add("@KontoIdent", Global.System.Data.SqlDbType.Int, 0, "KontoIdent")
+            adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand("UPDATE [KontoPlanFastKontoOpsatning] SET [KontoIdent] = @KontoIdent WHERE ([ArsRegnskab] = @Original_ArsRegnskab) AND ([FastKonto] = @Original_FastKonto)", Me.Connection)
+            adapter.UpdateCommand.Parameters.Add("@KontoIdent", Global.System.Data.SqlDbType.Int, 0, "KontoIdent")
+            adapter.UpdateCommand.Parameters.Add("@Original_ArsRegnskab", Global.System.Data.SqlDbType.Int, 0, "ArsRegnskab").SourceVersion = Global.System.Data.DataRowVersion.Original
+            adapter.UpdateCommand.Parameters.Add("@Original_FastKonto", Global.System.Data.SqlDbType.Int, 0, "FastKonto").SourceVersion = Global.System.Data.DataRowVersion.Original
+            Return adapter
+        End Function
         
         Public Overloads Overridable Function Fill(ByVal dataTable As KontoPlanEdit.FastKontoDataTable, ByVal ArsRegnskab As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = ArsRegnskab
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable, ArsRegnskab)
         End Function
         
         Public Overloads Overridable Function Update(ByVal dataTable As KontoPlanEdit.FastKontoDataTable) As Integer

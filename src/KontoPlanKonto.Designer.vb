@@ -76,45 +76,19 @@ Namespace KontoPlanKontoTableAdapters
     '''<summary>
     '''All columns of a year's KontoPlan rows; an insert reads the row back for its new KontoPlanIdent.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class KontoPlanTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterBase
         
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-        
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-        
-        Public Property ClearBeforeFill() As Boolean = true
-        
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-        
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me.InitAdapter
-                End If
-                Return Me._adapter
-            End Get
-        End Property
-        
-        Private Sub InitAdapter()
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Const columns As String = "KontoPlanIdent, Parent, NodeLevel, ArsRegnskab, KontoIdent, GruppeKonto, SamleKonto, DriftFinans, KontoNummer, KontoNavn, BudgetKredit, PrimoSaldo, AutoAfloftMoms, KreditDebet, Modpostering"
-            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT " & columns & " FROM KontoPlan WHERE (ArsRegnskab = @ArsRegnskab)", Me.Connection)
-            Me._adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 4, "ArsRegnskab")
-            Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand("DELETE FROM [KontoPlan] WHERE ([KontoPlanIdent] = @Original_KontoPlanIdent)", Me.Connection)
-            Me._adapter.DeleteCommand.Parameters.Add("@Original_KontoPlanIdent", Global.System.Data.SqlDbType.Int, 0, "KontoPlanIdent").SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand("INSERT INTO [KontoPlan] ([Parent], [NodeLevel], [ArsRegnskab], [KontoIdent], [GruppeKonto], [SamleKonto], [DriftFinans], [KontoNummer], [KontoNavn], [BudgetKredit], [PrimoSaldo], [AutoAfloftMoms], [KreditDebet], [Modpostering]) VALUES (@Parent, @NodeLevel, @ArsRegnskab, @KontoIdent, @GruppeKonto, @SamleKonto, @DriftFinans, @KontoNummer, @KontoNavn, @BudgetKredit, @PrimoSaldo, @AutoAfloftMoms, @KreditDebet, @Modpostering);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT " & columns & " FROM KontoPlan WHERE (ArsRegnskab = @ArsRegnskab)", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 4, "ArsRegnskab")
+            adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand("DELETE FROM [KontoPlan] WHERE ([KontoPlanIdent] = @Original_KontoPlanIdent)", Me.Connection)
+            adapter.DeleteCommand.Parameters.Add("@Original_KontoPlanIdent", Global.System.Data.SqlDbType.Int, 0, "KontoPlanIdent").SourceVersion = Global.System.Data.DataRowVersion.Original
+            adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand("INSERT INTO [KontoPlan] ([Parent], [NodeLevel], [ArsRegnskab], [KontoIdent], [GruppeKonto], [SamleKonto], [DriftFinans], [KontoNummer], [KontoNavn], [BudgetKredit], [PrimoSaldo], [AutoAfloftMoms], [KreditDebet], [Modpostering]) VALUES (@Parent, @NodeLevel, @ArsRegnskab, @KontoIdent, @GruppeKonto, @SamleKonto, @DriftFinans, @KontoNummer, @KontoNavn, @BudgetKredit, @PrimoSaldo, @AutoAfloftMoms, @KreditDebet, @Modpostering);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "SELECT " & columns & " FROM KontoPlan WHERE (KontoPlanIdent = SCOPE_IDENTITY())", Me.Connection)
-            Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand("UPDATE [KontoPlan] SET [Parent] = @Parent, [NodeLevel] = @NodeLevel, [ArsRegnskab] = @ArsRegnskab, [KontoIdent] = @KontoIdent, [GruppeKonto] = @GruppeKonto, [SamleKonto] = @SamleKonto, [DriftFinans] = @DriftFinans, [KontoNummer] = @KontoNummer, [KontoNavn] = @KontoNavn, [BudgetKredit] = @BudgetKredit, [PrimoSaldo] = @PrimoSaldo, [AutoAfloftMoms] = @AutoAfloftMoms, [KreditDebet] = @KreditDebet, [Modpostering] = @Modpostering WHERE ([KontoPlanIdent] = @Original_KontoPlanIdent)", Me.Connection)
-            For Each command As Global.System.Data.SqlClient.SqlCommand In New Global.System.Data.SqlClient.SqlCommand() {Me._adapter.InsertCommand, Me._adapter.UpdateCommand}
+            adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand("UPDATE [KontoPlan] SET [Parent] = @Parent, [NodeLevel] = @NodeLevel, [ArsRegnskab] = @ArsRegnskab, [KontoIdent] = @KontoIdent, [GruppeKonto] = @GruppeKonto, [SamleKonto] = @SamleKonto, [DriftFinans] = @DriftFinans, [KontoNummer] = @KontoNummer, [KontoNavn] = @KontoNavn, [BudgetKredit] = @BudgetKredit, [PrimoSaldo] = @PrimoSaldo, [AutoAfloftMoms] = @AutoAfloftMoms, [KreditDebet] = @KreditDebet, [Modpostering] = @Modpostering WHERE ([KontoPlanIdent] = @Original_KontoPlanIdent)", Me.Connection)
+            For Each command As Global.System.Data.SqlClient.SqlCommand In New Global.System.Data.SqlClient.SqlCommand() {adapter.InsertCommand, adapter.UpdateCommand}
                 command.Parameters.Add("@Parent", Global.System.Data.SqlDbType.Int, 0, "Parent")
                 command.Parameters.Add("@NodeLevel", Global.System.Data.SqlDbType.SmallInt, 0, "NodeLevel")
                 command.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 0, "ArsRegnskab")
@@ -130,15 +104,12 @@ Namespace KontoPlanKontoTableAdapters
                 command.Parameters.Add("@KreditDebet", Global.System.Data.SqlDbType.SmallInt, 0, "KreditDebet")
                 command.Parameters.Add("@Modpostering", Global.System.Data.SqlDbType.Int, 0, "Modpostering")
             Next
-            Me._adapter.UpdateCommand.Parameters.Add("@Original_KontoPlanIdent", Global.System.Data.SqlDbType.Int, 0, "KontoPlanIdent").SourceVersion = Global.System.Data.DataRowVersion.Original
-        End Sub
+            adapter.UpdateCommand.Parameters.Add("@Original_KontoPlanIdent", Global.System.Data.SqlDbType.Int, 0, "KontoPlanIdent").SourceVersion = Global.System.Data.DataRowVersion.Original
+            Return adapter
+        End Function
         
         Public Overloads Overridable Function Fill(ByVal dataTable As RDF0001DataSet.KontoPlanDataTable, ByVal ArsRegnskab As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = ArsRegnskab
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable, ArsRegnskab)
         End Function
         
         Public Overloads Overridable Function Update(ByVal dataTable As RDF0001DataSet.KontoPlanDataTable) As Integer
@@ -149,85 +120,34 @@ Namespace KontoPlanKontoTableAdapters
     '''<summary>
     '''The year's fixed-account roles, each with the name and number of the account that fills it.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class FastKontoOpsatningTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterBase
         
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-        
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-        
-        Public Property ClearBeforeFill() As Boolean = true
-        
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-        
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlanFastKonto.FastKontoNavn, KontoPlan.KontoNummer, KontoPlan.KontoNavn FROM KontoPlanFastKontoOpsatning INNER JOIN KontoPlanFastKonto ON KontoPlanFastKonto.FastKontoID = KontoPlanFastKontoOpsatning.FastKonto LEFT OUTER JOIN KontoPlan ON KontoPlan.KontoIdent = KontoPlanFastKontoOpsatning.KontoIdent AND KontoPlan.ArsRegnskab = KontoPlanFastKontoOpsatning.ArsRegnskab AND KontoPlan.DriftFinans <> 0 WHERE (KontoPlanFastKontoOpsatning.ArsRegnskab = @ArsRegnskab) ORDER BY KontoPlanFastKontoOpsatning.FastKonto", Me.Connection)
-                    Me._adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 4, "ArsRegnskab")
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlanFastKonto.FastKontoNavn, KontoPlan.KontoNummer, KontoPlan.KontoNavn FROM KontoPlanFastKontoOpsatning INNER JOIN KontoPlanFastKonto ON KontoPlanFastKonto.FastKontoID = KontoPlanFastKontoOpsatning.FastKonto LEFT OUTER JOIN KontoPlan ON KontoPlan.KontoIdent = KontoPlanFastKontoOpsatning.KontoIdent AND KontoPlan.ArsRegnskab = KontoPlanFastKontoOpsatning.ArsRegnskab AND KontoPlan.DriftFinans <> 0 WHERE (KontoPlanFastKontoOpsatning.ArsRegnskab = @ArsRegnskab) ORDER BY KontoPlanFastKontoOpsatning.FastKonto", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 4, "ArsRegnskab")
+            Return adapter
+        End Function
         
         Public Overloads Overridable Function Fill(ByVal dataTable As KontoPlanKonto.FastKontoOpsatningDataTable, ByVal ArsRegnskab As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = ArsRegnskab
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable, ArsRegnskab)
         End Function
     End Class
     
     '''<summary>
     '''The KontoPlan rows under one parent node (0: the top of the tree) in a year, by account number.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class KontoPlanNodesTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterBase
         
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-        
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-        
-        Public Property ClearBeforeFill() As Boolean = true
-        
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-        
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me.InitAdapter
-                End If
-                Return Me._adapter
-            End Get
-        End Property
-        
-        Private Sub InitAdapter()
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Const columns As String = "KontoPlanIdent, Parent, NodeLevel, ArsRegnskab, KontoIdent, DriftFinans, KontoNummer, KontoNavn, AutoAfloftMoms, KreditDebet, Modpostering"
-            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT " & columns & " FROM KontoPlan WHERE (Parent = @Parent) AND (ArsRegnskab = @ArsRegnskab) ORDER BY KontoNummer", Me.Connection)
-            Me._adapter.SelectCommand.Parameters.Add("@Parent", Global.System.Data.SqlDbType.Int, 4, "Parent")
-            Me._adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 4, "ArsRegnskab")
-            Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand("INSERT INTO [KontoPlan] ([Parent], [NodeLevel], [ArsRegnskab], [KontoIdent], [DriftFinans], [KontoNummer], [KontoNavn], [AutoAfloftMoms], [KreditDebet], [Modpostering]) VALUES (@Parent, @NodeLevel, @ArsRegnskab, @KontoIdent, @DriftFinans, @KontoNummer, @KontoNavn, @AutoAfloftMoms, @KreditDebet, @Modpostering);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT " & columns & " FROM KontoPlan WHERE (Parent = @Parent) AND (ArsRegnskab = @ArsRegnskab) ORDER BY KontoNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@Parent", Global.System.Data.SqlDbType.Int, 4, "Parent")
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 4, "ArsRegnskab")
+            adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand("INSERT INTO [KontoPlan] ([Parent], [NodeLevel], [ArsRegnskab], [KontoIdent], [DriftFinans], [KontoNummer], [KontoNavn], [AutoAfloftMoms], [KreditDebet], [Modpostering]) VALUES (@Parent, @NodeLevel, @ArsRegnskab, @KontoIdent, @DriftFinans, @KontoNummer, @KontoNavn, @AutoAfloftMoms, @KreditDebet, @Modpostering);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "SELECT " & columns & " FROM KontoPlan WHERE (KontoPlanIdent = SCOPE_IDENTITY())", Me.Connection)
-            With Me._adapter.InsertCommand.Parameters
+            With adapter.InsertCommand.Parameters
                 .Add("@Parent", Global.System.Data.SqlDbType.Int, 0, "Parent")
                 .Add("@NodeLevel", Global.System.Data.SqlDbType.SmallInt, 0, "NodeLevel")
                 .Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 0, "ArsRegnskab")
@@ -239,15 +159,11 @@ Namespace KontoPlanKontoTableAdapters
                 .Add("@KreditDebet", Global.System.Data.SqlDbType.SmallInt, 0, "KreditDebet")
                 .Add("@Modpostering", Global.System.Data.SqlDbType.Int, 0, "Modpostering")
             End With
-        End Sub
+            Return adapter
+        End Function
         
         Public Overloads Overridable Function Fill(ByVal dataTable As KontoPlanKonto.KontoPlanNodesDataTable, ByVal Parent As Integer, ByVal ArsRegnskab As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = Parent
-            Me.Adapter.SelectCommand.Parameters(1).Value = ArsRegnskab
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable, Parent, ArsRegnskab)
         End Function
         
         Public Overloads Overridable Function Update(ByVal dataTable As KontoPlanKonto.KontoPlanNodesDataTable) As Integer

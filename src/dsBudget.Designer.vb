@@ -81,45 +81,20 @@ Namespace dsBudgetTableAdapters
     '''<summary>
     '''A year's Drift accounts with their BudgetKredit; Update saves BudgetKredit.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class BudgetTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterBase
         
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-        
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-        
-        Public Property ClearBeforeFill() As Boolean = true
-        
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-        
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlanIdent, KontoIdent, DriftFinans, KontoNummer, KontoNavn, BudgetKredit FROM KontoPlan WHERE (ArsRegnskab = @Regnskab) AND (DriftFinans = 1) ORDER BY KontoNummer", Me.Connection)
-                    Me._adapter.SelectCommand.Parameters.Add("@Regnskab", Global.System.Data.SqlDbType.Int, 4, "ArsRegnskab")
-                    Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand("UPDATE [KontoPlan] SET [BudgetKredit] = @BudgetKredit WHERE ([KontoPlanIdent] = @Original_KontoPlanIdent)", Me.Connection)
-                    Me._adapter.UpdateCommand.Parameters.Add("@BudgetKredit", Global.System.Data.SqlDbType.Money, 0, "BudgetKredit")
-                    Me._adapter.UpdateCommand.Parameters.Add("@Original_KontoPlanIdent", Global.System.Data.SqlDbType.Int, 0, "KontoPlanIdent").SourceVersion = Global.System.Data.DataRowVersion.Original
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlanIdent, KontoIdent, DriftFinans, KontoNummer, KontoNavn, BudgetKredit FROM KontoPlan WHERE (ArsRegnskab = @Regnskab) AND (DriftFinans = 1) ORDER BY KontoNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@Regnskab", Global.System.Data.SqlDbType.Int, 4, "ArsRegnskab")
+            adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand("UPDATE [KontoPlan] SET [BudgetKredit] = @BudgetKredit WHERE ([KontoPlanIdent] = @Original_KontoPlanIdent)", Me.Connection)
+            adapter.UpdateCommand.Parameters.Add("@BudgetKredit", Global.System.Data.SqlDbType.Money, 0, "BudgetKredit")
+            adapter.UpdateCommand.Parameters.Add("@Original_KontoPlanIdent", Global.System.Data.SqlDbType.Int, 0, "KontoPlanIdent").SourceVersion = Global.System.Data.DataRowVersion.Original
+            Return adapter
+        End Function
         
         Public Overloads Overridable Function Fill(ByVal dataTable As dsBudget.BudgetDataTable, ByVal Regnskab As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = Regnskab
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable, Regnskab)
         End Function
         
         Public Overloads Overridable Function Update(ByVal dataTable As dsBudget.BudgetDataTable) As Integer

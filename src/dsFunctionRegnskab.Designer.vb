@@ -80,45 +80,20 @@ Namespace dsFunctionRegnskabTableAdapters
     '''<summary>
     '''A year's Finans accounts with their PrimoSaldo; Update saves PrimoSaldo.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class PrimoKontiTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterBase
         
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-        
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-        
-        Public Property ClearBeforeFill() As Boolean = true
-        
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-        
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlanIdent, KontoIdent, KontoNummer, KontoNavn, PrimoSaldo FROM KontoPlan WHERE (ArsRegnskab = @Regnskab) AND (DriftFinans = 2) ORDER BY KontoNummer", Me.Connection)
-                    Me._adapter.SelectCommand.Parameters.Add("@Regnskab", Global.System.Data.SqlDbType.Int, 4, "ArsRegnskab")
-                    Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand("UPDATE [KontoPlan] SET [PrimoSaldo] = @PrimoSaldo WHERE ([KontoPlanIdent] = @Original_KontoPlanIdent)", Me.Connection)
-                    Me._adapter.UpdateCommand.Parameters.Add("@PrimoSaldo", Global.System.Data.SqlDbType.Money, 0, "PrimoSaldo")
-                    Me._adapter.UpdateCommand.Parameters.Add("@Original_KontoPlanIdent", Global.System.Data.SqlDbType.Int, 0, "KontoPlanIdent").SourceVersion = Global.System.Data.DataRowVersion.Original
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlanIdent, KontoIdent, KontoNummer, KontoNavn, PrimoSaldo FROM KontoPlan WHERE (ArsRegnskab = @Regnskab) AND (DriftFinans = 2) ORDER BY KontoNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@Regnskab", Global.System.Data.SqlDbType.Int, 4, "ArsRegnskab")
+            adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand("UPDATE [KontoPlan] SET [PrimoSaldo] = @PrimoSaldo WHERE ([KontoPlanIdent] = @Original_KontoPlanIdent)", Me.Connection)
+            adapter.UpdateCommand.Parameters.Add("@PrimoSaldo", Global.System.Data.SqlDbType.Money, 0, "PrimoSaldo")
+            adapter.UpdateCommand.Parameters.Add("@Original_KontoPlanIdent", Global.System.Data.SqlDbType.Int, 0, "KontoPlanIdent").SourceVersion = Global.System.Data.DataRowVersion.Original
+            Return adapter
+        End Function
         
         Public Overloads Overridable Function Fill(ByVal dataTable As dsFunctionRegnskab.PrimoKontiDataTable, ByVal Regnskab As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = Regnskab
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable, Regnskab)
         End Function
         
         Public Overloads Overridable Function Update(ByVal dataTable As dsFunctionRegnskab.PrimoKontiDataTable) As Integer
@@ -130,21 +105,12 @@ Namespace dsFunctionRegnskabTableAdapters
     '''Single-value queries on fiscal years, their opening balances and their booked postings.
     '''Balances are debit less credit; an operating result is credit less debit, like BudgetKredit.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class ArsRegnskabTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterBase
         
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-        
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return New Global.System.Data.SqlClient.SqlDataAdapter()
+        End Function
         
         '''<summary>
         '''Runs the query with its @-parameters bound in order; a NULL or missing value gives Nothing.
