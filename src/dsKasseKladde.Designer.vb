@@ -678,8 +678,6 @@ Namespace dsKasseKladdeTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
         Private _clearBeforeFill As Boolean
@@ -795,8 +793,6 @@ Namespace dsKasseKladdeTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
         Private _clearBeforeFill As Boolean
@@ -910,8 +906,6 @@ Namespace dsKasseKladdeTableAdapters
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
 
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
@@ -1029,8 +1023,6 @@ Namespace dsKasseKladdeTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
         Private _clearBeforeFill As Boolean
@@ -1147,8 +1139,6 @@ Namespace dsKasseKladdeTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
         Private _clearBeforeFill As Boolean
@@ -1260,8 +1250,6 @@ Namespace dsKasseKladdeTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
         Private _clearBeforeFill As Boolean
@@ -1369,8 +1357,6 @@ Namespace dsKasseKladdeTableAdapters
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
 
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 

@@ -741,8 +741,6 @@ Namespace dsKasseKladdeBogføringTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
         Private _clearBeforeFill As Boolean
@@ -851,8 +849,6 @@ Namespace dsKasseKladdeBogføringTableAdapters
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
 
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 

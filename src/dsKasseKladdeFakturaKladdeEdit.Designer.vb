@@ -22,8 +22,6 @@ Namespace dsKasseKladdeFakturaKladdeEditTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
         Private _clearBeforeFill As Boolean

@@ -304,8 +304,6 @@ Namespace dslookupKontiTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
         Private _clearBeforeFill As Boolean
@@ -420,8 +418,6 @@ Namespace dslookupKontiTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
         Private _clearBeforeFill As Boolean
@@ -535,8 +531,6 @@ Namespace dslookupKontiTableAdapters
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
 
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 

@@ -567,8 +567,6 @@ Namespace dslookupMedlemTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
         Private _clearBeforeFill As Boolean
@@ -683,8 +681,6 @@ Namespace dslookupMedlemTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
         Private _clearBeforeFill As Boolean
@@ -798,8 +794,6 @@ Namespace dslookupMedlemTableAdapters
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
 
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
@@ -916,8 +910,6 @@ Namespace dslookupMedlemTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
         Private _clearBeforeFill As Boolean
@@ -1029,8 +1021,6 @@ Namespace dslookupMedlemTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
         Private _clearBeforeFill As Boolean
@@ -1138,8 +1128,6 @@ Namespace dslookupMedlemTableAdapters
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
 
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
 
