@@ -169,7 +169,6 @@ Partial Public Class dsKasseKladde
         End If
     End Sub
 
-    <Global.System.Serializable()>  _
     Partial Public Class PosteringOversigtDataTable
         Inherits Global.System.Data.TypedTableBase(Of PosteringOversigtRow)
         Private columnTmpBilagNummer As Global.System.Data.DataColumn
@@ -245,7 +244,6 @@ Partial Public Class dsKasseKladde
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class FakturaKladdeOversigtDataTable
         Inherits Global.System.Data.TypedTableBase(Of FakturaKladdeOversigtRow)
         Private columnMedlemIdent As Global.System.Data.DataColumn
@@ -320,7 +318,6 @@ Partial Public Class dsKasseKladde
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class FakturaKladdeDataTable
         Inherits Global.System.Data.TypedTableBase(Of FakturaKladdeRow)
         Private columnPosteringIdent As Global.System.Data.DataColumn
@@ -405,7 +402,6 @@ Partial Public Class dsKasseKladde
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class IndbetalingDataTable
         Inherits Global.System.Data.TypedTableBase(Of IndbetalingRow)
         Private columnPosteringIdent As Global.System.Data.DataColumn
@@ -491,7 +487,6 @@ Partial Public Class dsKasseKladde
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class getFakturaBetalerDataTable
         Inherits Global.System.Data.TypedTableBase(Of getFakturaBetalerRow)
         Private columnMedlemIdent As Global.System.Data.DataColumn
@@ -544,7 +539,6 @@ Partial Public Class dsKasseKladde
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class getMedlemIdentDataTable
         Inherits Global.System.Data.TypedTableBase(Of getMedlemIdentRow)
         Private columnMedlemIdent As Global.System.Data.DataColumn
@@ -593,7 +587,6 @@ Partial Public Class dsKasseKladde
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class BogfoerIndbetalingDataTable
         Inherits Global.System.Data.TypedTableBase(Of BogfoerIndbetalingRow)
         Private columnPosteringIdent As Global.System.Data.DataColumn

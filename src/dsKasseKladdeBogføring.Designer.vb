@@ -79,7 +79,6 @@ Partial Public Class dsKasseKladdeBogføring
         End If
     End Sub
 
-    <Global.System.Serializable()>  _
     Partial Public Class FakturaTotalDataTable
         Inherits Global.System.Data.TypedTableBase(Of FakturaTotalRow)
         Private columnFakturabelob As Global.System.Data.DataColumn
@@ -131,7 +130,6 @@ Partial Public Class dsKasseKladdeBogføring
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class FakturaLinierDataTable
         Inherits Global.System.Data.TypedTableBase(Of FakturaLinierRow)
         Private columnPosteringIdent As Global.System.Data.DataColumn

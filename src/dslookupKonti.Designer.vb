@@ -97,7 +97,6 @@ Partial Public Class dslookupKonti
         End If
     End Sub
 
-    <Global.System.Serializable()>  _
     Partial Public Class KontoPlanNummerDataTable
         Inherits Global.System.Data.TypedTableBase(Of KontoPlanNummerRow)
         Private columnKontoIdent As Global.System.Data.DataColumn
@@ -165,7 +164,6 @@ Partial Public Class dslookupKonti
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class KontoPlanNavnDataTable
         Inherits Global.System.Data.TypedTableBase(Of KontoPlanNavnRow)
         Private columnKontoIdent As Global.System.Data.DataColumn
@@ -233,7 +231,6 @@ Partial Public Class dslookupKonti
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class KontoPlanDataTable
         Inherits Global.System.Data.TypedTableBase(Of KontoPlanRow)
         Private columnKontoIdent As Global.System.Data.DataColumn

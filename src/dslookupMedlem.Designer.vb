@@ -151,7 +151,6 @@ Partial Public Class dslookupMedlem
         End If
     End Sub
 
-    <Global.System.Serializable()>  _
     Partial Public Class SkyldigeMedlemmerDataTable
         Inherits Global.System.Data.TypedTableBase(Of SkyldigeMedlemmerRow)
         Private columnMedlemIdent As Global.System.Data.DataColumn
@@ -219,7 +218,6 @@ Partial Public Class dslookupMedlem
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class SkyldigeMedlemmerNavnDataTable
         Inherits Global.System.Data.TypedTableBase(Of SkyldigeMedlemmerNavnRow)
         Private columnMedlemIdent As Global.System.Data.DataColumn
@@ -283,7 +281,6 @@ Partial Public Class dslookupMedlem
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class SkyldigeMedlemmerAdresseDataTable
         Inherits Global.System.Data.TypedTableBase(Of SkyldigeMedlemmerAdresseRow)
         Private columnMedlemIdent As Global.System.Data.DataColumn
@@ -352,7 +349,6 @@ Partial Public Class dslookupMedlem
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class MedlemmerDataTable
         Inherits Global.System.Data.TypedTableBase(Of MedlemmerRow)
         Private columnMedlemIdent As Global.System.Data.DataColumn
@@ -421,7 +417,6 @@ Partial Public Class dslookupMedlem
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class MedlemmerAlleDataTable
         Inherits Global.System.Data.TypedTableBase(Of MedlemmerAlleRow)
         Private columnMedlemIdent As Global.System.Data.DataColumn
@@ -485,7 +480,6 @@ Partial Public Class dslookupMedlem
 
     End Class
 
-    <Global.System.Serializable()>  _
     Partial Public Class MedlemmerNavnDataTable
         Inherits Global.System.Data.TypedTableBase(Of MedlemmerNavnRow)
         Private columnMedlemIdent As Global.System.Data.DataColumn
