@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports IxdeRix.dsKontoTableAdapters
 Imports IxdeRix.dsKasseKladdeTableAdapters
 Imports IxdeRix.dsDebitorTableAdapters
-Imports IxdeRix.evtaNor
+Imports IxdeRix.evtaNor.Settings
 Imports Microsoft.Reporting.WinForms
 
 Partial Public Class KasseKladde

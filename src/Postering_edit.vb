@@ -1,4 +1,4 @@
-Imports IxdeRix.evtaNor
+Imports IxdeRix.evtaNor.Settings
 
 Public Class Postering_edit
     ''' <summary>

@@ -768,6 +768,37 @@ Module funcKasseKladde
         getMomsPct = RC
     End Function
 
+    ''' <summary>
+    ''' Returns the member's balance on the debtor account of the current year, from posted lines
+    ''' with the member as payer, as credit less debit: a member who owes 250.00 gets -250. It
+    ''' returns 0 when there are no lines or the read fails, after the message.
+    ''' </summary>
+    Public Function getMedlemKontoSaldo(ByVal MedlemIdent As Integer) As Double
+        Dim CS As String = evtaNor.Settings.rdConnStr
+        Dim SQL As String
+        Dim RC As Double
+
+        SQL = "SELECT SUM(Kredit - Debet) AS Saldo FROM Posteringer WHERE BetalerMedlemIdent = @MedlemIdent AND Konto = @Konto AND BogførDato IS NOT NULL"
+        RC = 0
+        Using Conn As New SqlConnection(CS)
+            Dim Cmd As SqlCommand
+            Dim Saldo As Object
+            Try
+                Cmd = New SqlCommand(SQL, Conn)
+                Cmd.Parameters.AddWithValue("@MedlemIdent", MedlemIdent)
+                Cmd.Parameters.AddWithValue("@Konto", FastKontoOpslag.getDebitorKonto(My.Settings.currRegnskab))
+                Conn.Open()
+                Saldo = Cmd.ExecuteScalar
+                If Not IsDBNull(Saldo) Then RC = CDbl(Saldo)
+                Conn.Close()
+            Catch Exp As Exception
+                MessageBox.Show("funcKasseKladde.getMedlemKontoSaldo:" & Exp.Message, evtaNor.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
+        End Using
+
+        Return RC
+    End Function
+
     Public Sub laesSektion(ByRef laesFil As StreamReader, ByRef Linie As String, ByVal tmpBilagnummer As Integer, ByRef AdvisWarning As Boolean)
         Dim laes0211 As Boolean = False
         Dim laes0215 As Boolean = False
