@@ -102,11 +102,15 @@ Partial Public Class KasseKladde
     End Sub
 
     Private Sub btnMarkerAlle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMarkerAlleIndbetalinger.Click
-
+        For Each r As DataGridViewRow In gwIndbetalingsKladdeOversigt.Rows
+            r.Selected = True
+        Next
     End Sub
 
     Private Sub btnMarkerIngen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMarkerIngenIndbetalinger.Click
-
+        For Each r As DataGridViewRow In gwIndbetalingsKladdeOversigt.Rows
+            r.Selected = False
+        Next
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
