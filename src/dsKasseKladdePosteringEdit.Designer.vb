@@ -24,6 +24,10 @@ Partial Public Class dsKasseKladdePosteringEdit
     
     Private tableBilagExists As BilagExistsDataTable
     
+    Private tableinsPosteringer As insPosteringerDataTable
+    
+    Private tablePBS_Advis As PBS_AdvisDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -164,6 +168,26 @@ Partial Public Class dsKasseKladdePosteringEdit
     Public ReadOnly Property BilagExists() As BilagExistsDataTable
         Get
             Return Me.tableBilagExists
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property insPosteringer() As insPosteringerDataTable
+        Get
+            Return Me.tableinsPosteringer
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property PBS_Advis() As PBS_AdvisDataTable
+        Get
+            Return Me.tablePBS_Advis
         End Get
     End Property
     
