@@ -1,0 +1,78 @@
+Imports System.Text
+Imports Microsoft.Reporting.WinForms
+
+''' <summary>Issue 13: the cash journal (vouchers, invoice drafts, payments).</summary>
+Public Class KasseKladdeTests
+
+    ''' <summary>Department 1 (25 % VAT, invoice counter 100), fiscal year 1 = 2026 with debtors 1000,
+    ''' bank 2000, membership fees 3000 (automatic VAT), sales VAT 4000, purchase VAT 4100, debtor
+    ''' payments 2100 as KontoIdent 1 to 6, and member 1 (number 7, Ann).</summary>
+    Private Sub Klub()
+        TestDb.NewCustomerDb()
+        TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn, MomsProcent, FakturaNummer) VALUES ('Klub', 25, 100)")
+        TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn, FraDato, Tildato) VALUES (1, '2026', @p0, @p1)", #1/1/2026#, #12/31/2026#)
+        TestDb.Exec("INSERT INTO KontoPlan (Parent, NodeLevel, ArsRegnskab, KontoIdent, DriftFinans, KontoNummer, KontoNavn, AutoAfloftMoms) VALUES " &
+                    "(0, 1, 1, 1, 2, 1000, 'Debitorer', 0), (0, 1, 1, 2, 2, 2000, 'Bank', 0), (0, 1, 1, 3, 1, 3000, 'Kontingent', 1), " &
+                    "(0, 1, 1, 4, 2, 4000, 'Salgsmoms', 0), (0, 1, 1, 5, 2, 4100, 'Købsmoms', 0), (0, 1, 1, 6, 2, 2100, 'Indbetalinger', 0)")
+        TestDb.Exec("INSERT INTO KontoPlanFastKontoOpsatning (ArsRegnskab, FastKonto, KontoIdent) VALUES (1, 1, 1), (1, 3, 6), (1, 4, 5), (1, 5, 4)")
+        TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn, MedlemAdresse) VALUES (7, 'Ann', 'Vej 1')")
+        TestDb.BehindLogin(1, 1)
+    End Sub
+
+    ''' <summary>One journal line; dates as Date or Nothing.</summary>
+    Private Sub Linie(ByVal type As String, ByVal konto As Integer, ByVal kredit As Decimal, ByVal debet As Decimal, Optional ByVal bilag As Integer = 0, Optional ByVal tmpBilag As Integer = 0,
+                      Optional ByVal bogfoert As Object = Nothing, Optional ByVal fra As Object = Nothing, Optional ByVal betaler As Integer = 0, Optional ByVal kMoms As Decimal = 0, Optional ByVal dMoms As Decimal = 0,
+                      Optional ByVal aftale As Integer = 0, Optional ByVal til As Object = Nothing, Optional ByVal tekst As String = "Tekst")
+        TestDb.Exec("INSERT INTO Posteringer (ArsRegnskab, Konto, MedlemIdent, BetalerMedlemIdent, AftaleIdent, PosteringType, BilagNummer, TmpBilagNummer, [BogførDato], PeriodeFra, PeriodeTil, KortPosteringText, LangPosteringText, Kredit, Debet, KreditMoms, DebetMoms) " &
+                    "VALUES (1, @p0, @p1, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p9, @p10, @p11, @p12, @p13)",
+                    konto, betaler, aftale, type, bilag, tmpBilag, bogfoert, fra, til, tekst, kredit, debet, kMoms, dMoms)
+    End Sub
+
+    Private Function Tekst(ByVal report As LocalReport) As String
+        Return Encoding.UTF8.GetString(report.Render("TEXT"))
+    End Function
+
+    ' Job 5
+    <Fact>
+    Public Sub Posting_list_prints_the_draft_vouchers()
+        Klub()
+        Linie("P", 3, 100, 0, bilag:=12, tmpBilag:=1, fra:=#3/5/2026#, kMoms:=25)
+        Linie("P", 2, 0, 125, bilag:=12, tmpBilag:=1, fra:=#3/5/2026#)
+        Using f As New Posteringliste
+            f.Show()
+            Dim text = Tekst(f.ReportViewer1.LocalReport)
+            Assert.Equal(1, f.dsKasseKladde.PosteringOversigt.Count)
+            Assert.Equal(0D, CDec(f.dsKasseKladde.PosteringOversigt.Rows(0)("Balance")))
+            Assert.Contains("12", text)
+        End Using
+    End Sub
+
+    ' Job 10
+    <Fact>
+    Public Sub Invoice_draft_list_prints_the_drafts_of_the_department()
+        Klub()
+        TestDb.Exec("INSERT INTO [System] (LicensIdent, LicensNavn) VALUES ('T1', 'Roklubben')")
+        Linie("L", 3, 300, 0, betaler:=1, kMoms:=75, tekst:="Kontingent marts")
+        Using f As New repFakturaKladde
+            f.Show()
+            Dim text = Tekst(f.rvFakturaKladder.LocalReport)
+            Assert.Contains("Kontingent marts", text)
+            Assert.Contains("Ann", text)
+        End Using
+    End Sub
+
+    ' Job 13 (print)
+    <Fact>
+    Public Sub Payment_list_prints_the_unposted_payments()
+        Klub()
+        Linie("I", 1, 250, 0, fra:=#3/5/2026#, betaler:=1, tekst:="Indbetaling")
+        Linie("I", 1, 80, 0, bogfoert:=#3/5/2026#, betaler:=1, tekst:="Bogført")
+        Using f As New repIndbetalingsKladde
+            f.Show()
+            Dim text = Tekst(f.ReportViewer1.LocalReport)
+            Assert.Contains("Indbetaling", text)
+            Assert.DoesNotContain("Bogført", text)
+        End Using
+    End Sub
+
+End Class
