@@ -158,7 +158,7 @@ Public Class AftaleEdit
         End If
     End Sub
 
-    Private Sub cbMedlem_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub cbMedlem_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles mccbMedlem.Validating
         If Me.mccbMedlem.SelectedValue IsNot Nothing Then
             Me.ErrorProvider1.SetError(Me.mccbMedlem, "")
         Else
