@@ -128,4 +128,31 @@ Public Class AftaleTests
         Assert.Equal(#2/1/2026#, CDate(r("StartDato")))
     End Sub
 
+    ' Rules the jobs rest on
+
+    <Fact>
+    Public Sub Lists_hold_the_departments_services_and_the_members_not_resigned_before_today()
+        Klub()
+        TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn, MedlemUdmeldDato) VALUES (9, 'Udmeldt', @p0)", Today.AddDays(-1))
+        VisAftale(1, 0, 1, 0, Sub(f)
+                                  Assert.False(f.mccbMedlem.Enabled)
+                                  Assert.True(f.cbYdelse.Enabled)
+                                  Assert.Equal({"Ann", "Bo"}, f.DslookupMedlem.MedlemmerNavn.AsEnumerable.Select(Function(r) CStr(r("MedlemNavn"))))
+                                  Assert.Equal({"Kontingent"}, f.DslookupYdelse.Katalog.AsEnumerable.Select(Function(r) CStr(r("YdelseNavn"))))
+                                  f.btnFortryd.PerformClick()
+                              End Sub)
+        Assert.Equal(1, CInt(TestDb.Scalar("SELECT COUNT(*) FROM Aftaler")))
+    End Sub
+
+    <Fact>
+    Public Sub Stop_on_the_start_day_itself_is_accepted()
+        Klub()
+        Using f As New FormStopAftale With {.AftaleID = 1}
+            f.Show()
+            f.SlutDatoDateTimePicker.Value = #2/1/2026#
+            f.ButtonOK.PerformClick()
+        End Using
+        Assert.Equal(#2/1/2026#, CDate(Aftale(1)("SlutDato")))
+    End Sub
+
 End Class
