@@ -13,7 +13,7 @@ Module Opkrevning
     ''' postings. The runs below use 1 for printed invoices, 2 for e-mail and 3 for PBS.
     ''' </summary>
     Public Sub setOpkrevningMarkering(ByVal PosteringIdent As Integer)
-        Dim connectionString As String = evtaNor.rdConnStr
+        Dim connectionString As String = evtaNor.Settings.rdConnStr
         Dim sqlConnection1 As New SqlConnection(connectionString)
         Dim Cmd As SqlCommand
 
@@ -31,7 +31,7 @@ Module Opkrevning
     ''' </summary>
     Public Sub resetOpkrevningMarkering(ByVal Opkrevtype As Int16, ByVal Gennemfort As Boolean)
 
-        Dim connectionString As String = evtaNor.rdConnStr
+        Dim connectionString As String = evtaNor.Settings.rdConnStr
         Dim sqlConnection1 As New SqlConnection(connectionString)
         Dim Cmd As SqlCommand
 
@@ -59,7 +59,7 @@ Module Opkrevning
     End Sub
     Public Sub OpkrevMarkeredeFakturaer()
         'get Bank data
-        taBank.Connection.ConnectionString = evtaNor.rdConnStr
+        taBank.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         ' Each of the three steps reads only postings flagged with its own type (1, 2, 3), so one
         ' step does not pick up another's postings.
         taBank.Fill(Bank, My.Settings.currAfdeling)
@@ -95,7 +95,7 @@ Module Opkrevning
         Dim AntalAfsendtFejl As Int32 = 0
         Dim AntalAfsendt As Int32 = 0
 
-        FakturaTableAdapter.Connection.ConnectionString = evtaNor.rdConnStr
+        FakturaTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         ' Loads only the postings flagged 2 for e-mail.
         FakturaTableAdapter.Fill(FakturaTable, 2)
         ' Nothing is flagged for e-mail, so there is nothing to reset.
@@ -104,7 +104,7 @@ Module Opkrevning
         'check mailopsætning
         eMailTable = New dsOpkrevning.System_eMailDataTable
         eMailTableAdapter = New IxdeRix.dsOpkrevningTableAdapters.System_eMailTableAdapter
-        eMailTableAdapter.Connection.ConnectionString = evtaNor.rdConnStr
+        eMailTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         eMailTableAdapter.Fill(eMailTable, My.Settings.currAfdeling)
         If eMailTable.Rows.Count <= 0 Then
             MessageBox.Show("Opkrævning via email" & vbLf & "Opsætning ikke fundet" & vbLf & "Fakturaer kan ikke opkræves", My.Settings.ProgramNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -125,11 +125,11 @@ Module Opkrevning
         'klargør system PBS tekst
         BetalerTable = New dsOpkrevning.BetalerDataTable
         BetalerTableAdapter = New IxdeRix.dsOpkrevningTableAdapters.BetalerTableAdapter
-        BetalerTableAdapter.Connection.ConnectionString = evtaNor.rdConnStr
+        BetalerTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
 
         SystemPBSTable = New dsOpkrevning.System_PBSDataTable
         SystemPBSTableAdapter = New IxdeRix.dsOpkrevningTableAdapters.System_PBSTableAdapter
-        SystemPBSTableAdapter.Connection.ConnectionString = evtaNor.rdConnStr
+        SystemPBSTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         SystemPBSTableAdapter.Fill(SystemPBSTable, My.Settings.currAfdeling)
 
         'initiate SMTP Client Ops. settings may vary depending on your service
@@ -240,7 +240,7 @@ Module Opkrevning
         Dim FakturaTableAdapter As New IxdeRix.dsOpkrevningTableAdapters.FakturaerTableAdapter
 
         'check Fakturaer
-        FakturaTableAdapter.Connection.ConnectionString = evtaNor.rdConnStr
+        FakturaTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         ' Loads only the postings flagged 3 for PBS.
         FakturaTableAdapter.Fill(FakturaTable, 3)
         If FakturaTable.Rows.Count <= 0 Then Exit Sub
@@ -251,7 +251,7 @@ Module Opkrevning
 
         SystemPBSTable = New dsOpkrevning.System_PBSDataTable
         SystemPBSTableAdapter = New IxdeRix.dsOpkrevningTableAdapters.System_PBSTableAdapter
-        SystemPBSTableAdapter.Connection.ConnectionString = evtaNor.rdConnStr
+        SystemPBSTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         SystemPBSTableAdapter.Fill(SystemPBSTable, My.Settings.currAfdeling)
         ' Each check below exits before the reset at the end, so on a setup error the PBS marks
         ' remain for the next attempt.
@@ -357,10 +357,10 @@ Module Opkrevning
                 'klargør betaler og fakturalinier
                 Dim BetalerTable As New dsOpkrevning.BetalerDataTable
                 Dim BetalerTableAdapter As New IxdeRix.dsOpkrevningTableAdapters.BetalerTableAdapter
-                BetalerTableAdapter.Connection.ConnectionString = evtaNor.rdConnStr
+                BetalerTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
                 Dim FakturaLinierTable As New dsOpkrevning.FakturaLinierDataTable
                 Dim FakturaLinierTableAdapter As New IxdeRix.dsOpkrevningTableAdapters.FakturaLinierTableAdapter
-                FakturaLinierTableAdapter.Connection.ConnectionString = evtaNor.rdConnStr
+                FakturaLinierTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
 
                 For Each Row As dsOpkrevning.FakturaerRow In FakturaTable
                     BetalerTableAdapter.Fill(BetalerTable, Row("BetalerMedlemIdent"))
@@ -550,7 +550,7 @@ Module Opkrevning
         'check mailopsætning
         eMailTable = New dsOpkrevning.System_eMailDataTable
         eMailTableAdapter = New IxdeRix.dsOpkrevningTableAdapters.System_eMailTableAdapter
-        eMailTableAdapter.Connection.ConnectionString = evtaNor.rdConnStr
+        eMailTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         ' Rows(0) is read below without a count check, so a mail setup row must exist for the
         ' current department.
         eMailTableAdapter.Fill(eMailTable, My.Settings.currAfdeling)
@@ -558,7 +558,7 @@ Module Opkrevning
         'klargør system PBS tekst
         SystemPBSTable = New dsOpkrevning.System_PBSDataTable
         SystemPBSTableAdapter = New IxdeRix.dsOpkrevningTableAdapters.System_PBSTableAdapter
-        SystemPBSTableAdapter.Connection.ConnectionString = evtaNor.rdConnStr
+        SystemPBSTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         SystemPBSTableAdapter.Fill(SystemPBSTable, My.Settings.currAfdeling)
 
         'create PDF

@@ -1647,18 +1647,6 @@ Partial Public Class dsFaktura
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Public ReadOnly Property BilagNummerColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBilagNummer
-            End Get
-        End Property
-
-        Public ReadOnly Property BetalerNrColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBetalerNr
-            End Get
-        End Property
-
         Friend Sub InitVars()
             Me.columnBilagNummer = MyBase.Columns("BilagNummer")
             Me.columnBetaler = MyBase.Columns("Betaler")
@@ -1732,32 +1720,6 @@ Partial Public Class dsFaktura
             Me.tableFakt = CType(Me.Table,FaktDataTable)
         End Sub
 
-        Public Property BilagNummer() As Integer
-            Get
-                Try
-                    Return CType(Me(Me.tableFakt.BilagNummerColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'BilagNummer' in table 'Fakt' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFakt.BilagNummerColumn) = value
-            End Set
-        End Property
-
-        Public Property BetalerNr() As Integer
-            Get
-                Try
-                    Return CType(Me(Me.tableFakt.BetalerNrColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'BetalerNr' in table 'Fakt' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFakt.BetalerNrColumn) = value
-            End Set
-        End Property
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -1802,18 +1764,6 @@ Partial Public Class dsFaktura
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
-
-        Public ReadOnly Property BilagNummerColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBilagNummer
-            End Get
-        End Property
-
-        Public ReadOnly Property BetalerNrColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBetalerNr
-            End Get
-        End Property
 
         Friend Sub InitVars()
             Me.columnBilagNummer = MyBase.Columns("BilagNummer")
@@ -1887,32 +1837,6 @@ Partial Public Class dsFaktura
             MyBase.New(rb)
             Me.tableFaktList = CType(Me.Table,FaktListDataTable)
         End Sub
-
-        Public Property BilagNummer() As Integer
-            Get
-                Try
-                    Return CType(Me(Me.tableFaktList.BilagNummerColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'BilagNummer' in table 'FaktList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFaktList.BilagNummerColumn) = value
-            End Set
-        End Property
-
-        Public Property BetalerNr() As Integer
-            Get
-                Try
-                    Return CType(Me(Me.tableFaktList.BetalerNrColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'BetalerNr' in table 'FaktList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFaktList.BetalerNrColumn) = value
-            End Set
-        End Property
 
     End Class
 
