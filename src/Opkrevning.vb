@@ -302,7 +302,7 @@ Module Opkrevning
             ' Scans back to the last backslash. SaveFileDialog returns a full path, so one is
             ' found. For "C:\PBS\fil.txt", i ends at 7 and the saved folder is "C:\PBS".
             i = Len(dialog.FileName)
-            While i > 0 And Not Mid(dialog.FileName, i, 1) = "\"
+            While i > 0 And Not Mid(dialog.FileName, i, 1) = IO.Path.DirectorySeparatorChar
                 i -= 1
             End While
             My.Settings.PBS_Path = Mid(dialog.FileName, 1, i - 1)
