@@ -1,0 +1,217 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Text
+
+''' <summary>Issue 11: collecting invoices on paper, by mail and through PBS, showing an invoice,
+''' changing an invoice's medium.</summary>
+Public Class OpkrevningTests
+
+    ''' <summary>Association, department 1 with its invoice, mail and PBS setup, fiscal year 1 and
+    ''' member 1 (no. 12), behind the login.</summary>
+    Private Sub Seed()
+        TestDb.NewCustomerDb()
+        TestDb.Exec("INSERT INTO Postby (Postnummer, [By]) VALUES ('8000', 'Aarhus C')")
+        TestDb.Exec("INSERT INTO [System] (LicensIdent, LicensNavn, LicensPostNummer, SE_Nummer) VALUES ('T1', 'Roklubben', '8000', '12345678')")
+        TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn, visBetalerIdent, visBetalerIdentTekst, KreditorNummer, KortNummer, BetIdMedlemNr, PBS_Nummer, PBS_DelSystem, PBS_DebitorGruppe, RegNr, KontoNr, eMail_From, eMail_FromName, eMailOpkrTxt) " &
+                    "VALUES ('Ro', 1, 'Indbetales med', '87654321', '71', 1, '11112222', 'BS1', '00001', '1234', '0012345678', 'kasserer@klub.dk', 'Kassereren', 'Faktura vedlagt')")
+        TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn, FraDato, Tildato) VALUES (1, 'Aar', @p0, @p1)", New Date(Today.Year, 1, 1), New Date(Today.Year, 12, 31))
+        TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn, MedlemAdresse, MedlemStednavn, MedlemPostnr, Email) VALUES (12, 'Ole Hansen', 'Havnevej 1', 'Vejlby', '8000', 'ole@example.org')")
+        TestDb.BehindLogin(1, 1)
+    End Sub
+
+    ''' <summary>Invoice nr to member 1: a head (F) of 250 to collect by medie and its line (L).
+    ''' Returns the head's PosteringIdent.</summary>
+    Private Function Faktura(ByVal nr As Integer, ByVal medie As Integer) As Integer
+        TestDb.Exec("INSERT INTO Posteringer (ArsRegnskab, Konto, MedlemIdent, BetalerMedlemIdent, PosteringType, BilagNummer, BogførDato, PeriodeTil, Debet, OpkrevMedie, LangPosteringText) VALUES (1, 1, 1, 1, 'F', @p0, @p1, @p1, 250, @p2, 'Faktura')", nr, Today, medie)
+        TestDb.Exec("INSERT INTO Posteringer (ArsRegnskab, Konto, MedlemIdent, BetalerMedlemIdent, PosteringType, BilagNummer, BogførDato, PeriodeFra, PeriodeTil, Kredit, LangPosteringText) VALUES (1, 2, 1, 1, 'L', @p0, @p1, @p1, @p1, 250, 'Kontingent')", nr, Today)
+        Return CInt(TestDb.Scalar("SELECT PosteringIdent FROM Posteringer WHERE PosteringType = 'F' AND BilagNummer = @p0", nr))
+    End Function
+
+    Private Function Head(ByVal id As Integer) As DataRow
+        Return TestDb.Table("SELECT Flag, PeriodeFra, OpkrevMedie FROM Posteringer WHERE PosteringIdent = @p0", id).Rows(0)
+    End Function
+
+    Private Sub AssertCollectedToday(ByVal id As Integer)
+        Assert.Equal(0, CInt(Head(id)("Flag")))
+        Assert.Equal(Today, CDate(Head(id)("PeriodeFra")))
+    End Sub
+
+    ''' <summary>Marks the invoice as Regnskab's ButtonOpkrev does and answers the collection dialog.</summary>
+    Private Function Opkraev(ByVal id As Integer, ByVal ja As Boolean) As formOpkrevFakturaer
+        Opkrevning.setOpkrevningMarkering(id)
+        Dim shown As formOpkrevFakturaer = Nothing
+        UiHelper.OnDialog(Of formOpkrevFakturaer)(Sub(f)
+                                                       shown = f
+                                                       If ja Then f.ButtonJa.PerformClick() Else f.ButtonNej.PerformClick()
+                                                   End Sub)
+        Using f As New formOpkrevFakturaer
+            f.ShowDialog()
+        End Using
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub Paper_invoices_are_printed_and_stamped_collected()
+        Seed()
+        Dim id = Faktura(7, 1)
+        Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before As Integer = If(Directory.Exists(folder), Directory.GetFiles(folder).Length, 0)
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        Dim f = Opkraev(id, True)
+        UiHelper.StopWatching()
+        Assert.Equal("1", f.AntalPapirTextBox.Text)
+        Assert.Equal("0", f.AntalMailTextBox.Text)
+        Assert.Empty(texts)
+        AssertCollectedToday(id)
+        For i As Integer = 1 To 100
+            If Directory.Exists(folder) AndAlso Directory.GetFiles(folder).Length > before Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.True(Directory.GetFiles(folder).Length > before)
+    End Sub
+
+    <Fact>
+    Public Sub Mail_invoices_go_one_mail_each_with_the_pdf_and_are_stamped_collected()
+        Seed()
+        Dim id = Faktura(7, 2)
+        Dim id2 = Faktura(8, 2)
+        Dim listener As New TcpListener(IPAddress.Loopback, 0)
+        listener.Start()
+        Dim port As Integer = CType(listener.LocalEndpoint, IPEndPoint).Port
+        listener.Stop()
+        Dim maildir As String = Path.Combine(Path.GetTempPath(), "ixderix-mail-" & Guid.NewGuid.ToString("N"))
+        Dim smtp = Process.Start(New ProcessStartInfo("/usr/bin/python3", String.Format("-m aiosmtpd -n -l 127.0.0.1:{0} -c aiosmtpd.handlers.Mailbox {1}", port, maildir)) With {.UseShellExecute = False})
+        Try
+            For i As Integer = 1 To 100
+                Try
+                    Using c As New TcpClient("127.0.0.1", port)
+                        Exit For
+                    End Using
+                Catch ex As SocketException
+                    Threading.Thread.Sleep(100)
+                End Try
+            Next
+            My.Settings.smtpServer = "127.0.0.1"
+            My.Settings.smtpPort = port
+            My.Settings.smtpSSL = False
+            My.Settings.smtpUseAuth = False
+            Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+            Opkrevning.setOpkrevningMarkering(id2)
+            Opkraev(id, True)
+            UiHelper.StopWatching()
+            Assert.Empty(texts)
+            AssertCollectedToday(id)
+            AssertCollectedToday(id2)
+            Dim mails = Directory.GetFiles(Path.Combine(maildir, "new")).Select(Function(m) File.ReadAllText(m)).ToList()
+            Assert.Equal(2, mails.Count)
+            Assert.All(mails, Sub(m) Assert.Contains("ole@example.org", m))
+            Assert.Contains(mails, Function(m) m.Contains("Faktura 7.pdf"))
+            Assert.Contains(mails, Function(m) m.Contains("Faktura 8.pdf"))
+        Finally
+            smtp.Kill()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Pbs_collection_file_is_written_in_the_chosen_folder_and_postings_stamped()
+        Seed()
+        Dim id = Faktura(7, 3)
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "ixderix-pbs-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(folder)
+        My.Settings.PBS_Path = folder
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        SaveInFileDialog()
+        Opkraev(id, True)
+        UiHelper.StopWatching()
+        Assert.Empty(texts)
+        AssertCollectedToday(id)
+        Dim lines = File.ReadAllLines(Directory.GetFiles(folder).Single())
+        Assert.Equal(New String() {"BS002", "BS012", "BS022", "BS022", "BS022", "BS022", "BS042", "BS052", "BS052", "BS092", "BS992"}, lines.Select(Function(l) l.Substring(0, 5)).ToArray())
+        Assert.StartsWith("BS00212345678BS10601", lines(0))
+        Assert.StartsWith("BS0421111222202800000000001000000000000012", lines(6))
+        Assert.Contains("0000000025000", lines(6))
+        Assert.Contains("Vedr. 12 Ole Hansen", lines(7))
+        Assert.Equal(128, lines(0).Length)
+    End Sub
+
+    ''' <summary>Clicks Save in the next file dialog (Mono's own dialog form).</summary>
+    Private Sub SaveInFileDialog()
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   Dim save = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Save")
+                                   If f.Visible AndAlso save IsNot Nothing Then
+                                       t.Stop()
+                                       save.PerformClick()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    <Fact>
+    Public Sub Invoice_is_shown_with_lines_texts_and_payer_identification()
+        Seed()
+        Faktura(7, 1)
+        Using f As New Faktura With {.parmFakturaNr = 7, .parmFakturaDato = Today}
+            f.Show()
+            Dim text As String = Encoding.UTF8.GetString(f.ReportViewer1.LocalReport.Render("Text"))
+            Assert.Contains("Ole Hansen", text)
+            Assert.Contains("Kontingent", text)
+            Assert.Contains("Indbetales med", text)
+            Assert.Contains("Roklubben", text)
+            Assert.Contains("+71< 000000000001214+87654321<", text)
+        End Using
+    End Sub
+
+    ' --- the rules the jobs rest on ---
+
+    <Fact>
+    Public Sub Declining_the_collection_clears_every_mark()
+        Seed()
+        Dim id = Faktura(7, 1)
+        Dim id2 = Faktura(8, 3)
+        Opkrevning.setOpkrevningMarkering(id2)
+        Dim f = Opkraev(id, False)
+        UiHelper.StopWatching()
+        Assert.Equal("1", f.AntalPBSTextBox.Text)
+        For Each i In {id, id2}
+            Assert.Equal(0, CInt(Head(i)("Flag")))
+            Assert.True(IsDBNull(Head(i)("PeriodeFra")))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Pbs_setup_error_keeps_the_marks_and_writes_no_file()
+        Seed()
+        TestDb.Exec("UPDATE [System] SET SE_Nummer = '1234567'")
+        Dim id = Faktura(7, 3)
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        Opkraev(id, True)
+        UiHelper.StopWatching()
+        Assert.Contains("Fejl i SE-Nummer", texts.Single())
+        Assert.Equal(3, CInt(Head(id)("Flag")))
+        Assert.True(IsDBNull(Head(id)("PeriodeFra")))
+    End Sub
+
+    <Fact>
+    Public Sub Mail_without_sender_address_clears_the_mail_marks_uncollected()
+        Seed()
+        TestDb.Exec("UPDATE Afdeling SET eMail_From = NULL")
+        Dim id = Faktura(7, 2)
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        Opkraev(id, True)
+        UiHelper.StopWatching()
+        Assert.Contains("Mail-Fra adresse skal udfyldes", texts.Single())
+        Assert.Equal(0, CInt(Head(id)("Flag")))
+        Assert.True(IsDBNull(Head(id)("PeriodeFra")))
+    End Sub
+
+    <Fact>
+    Public Sub Payer_identification_pads_to_fifteen_digits_with_a_mod10_check_digit()
+        Assert.Equal("+71< 000000000012310+87654321<", Opkrevning.BetalerIdentifikation("71", 123, "87654321", 1))
+        Assert.Equal("+71< 000000000000125+87654321<", Opkrevning.BetalerIdentifikation("71", 1, "87654321", 2))
+    End Sub
+
+End Class
