@@ -165,6 +165,19 @@ Public Class OpkrevningTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Changing_an_invoice_medium_saves_OpkrevMedie()
+        Seed()
+        Dim id = Faktura(7, 1)
+        Using f As New formSkiftMedie With {.PosteringIdent = id}
+            f.Show()
+            f.OpkrevMedieComboBox.SelectedValue = CShort(3)
+            f.ButtonGem.PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Assert.Equal(3, CInt(Head(id)("OpkrevMedie")))
+    End Sub
+
     ' --- the rules the jobs rest on ---
 
     <Fact>
