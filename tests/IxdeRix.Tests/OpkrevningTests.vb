@@ -110,6 +110,9 @@ Public Class OpkrevningTests
             Assert.Contains(mails, Function(m) m.Contains("Faktura 8.pdf"))
         Finally
             smtp.Kill()
+            For Each p In Application.OpenForms.OfType(Of formProgress).ToList()
+                p.Close()
+            Next
         End Try
     End Sub
 
@@ -186,8 +189,10 @@ Public Class OpkrevningTests
         Dim id = Faktura(7, 1)
         Dim id2 = Faktura(8, 3)
         Opkrevning.setOpkrevningMarkering(id2)
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
         Dim f = Opkraev(id, False)
         UiHelper.StopWatching()
+        Assert.Empty(texts)
         Assert.Equal("1", f.AntalPBSTextBox.Text)
         For Each i In {id, id2}
             Assert.Equal(0, CInt(Head(i)("Flag")))
