@@ -28,12 +28,14 @@ Public Class OpkrevningTests
         Return CInt(TestDb.Scalar("SELECT PosteringIdent FROM Posteringer WHERE PosteringType = 'F' AND BilagNummer = @p0", nr))
     End Function
 
+    ''' <summary>Flag is read under another name: the stand-in types every column named Flag as bit
+    ''' (PBS_Advis.Flag is one), which would turn a mark of 3 into 1.</summary>
     Private Function Head(ByVal id As Integer) As DataRow
-        Return TestDb.Table("SELECT Flag, PeriodeFra, OpkrevMedie FROM Posteringer WHERE PosteringIdent = @p0", id).Rows(0)
+        Return TestDb.Table("SELECT Flag AS Markering, PeriodeFra, OpkrevMedie FROM Posteringer WHERE PosteringIdent = @p0", id).Rows(0)
     End Function
 
     Private Sub AssertCollectedToday(ByVal id As Integer)
-        Assert.Equal(0, CInt(Head(id)("Flag")))
+        Assert.Equal(0, CInt(Head(id)("Markering")))
         Assert.Equal(Today, CDate(Head(id)("PeriodeFra")))
     End Sub
 
@@ -174,7 +176,9 @@ Public Class OpkrevningTests
         Dim id = Faktura(7, 1)
         Using f As New formSkiftMedie With {.PosteringIdent = id}
             f.Show()
+            f.OpkrevMedieComboBox.Select()
             f.OpkrevMedieComboBox.SelectedValue = CShort(3)
+            f.ButtonGem.Select()   ' a click moves the focus, which commits the choice
             f.ButtonGem.PerformClick()
             Assert.Equal(DialogResult.OK, f.DialogResult)
         End Using
@@ -195,7 +199,7 @@ Public Class OpkrevningTests
         Assert.Empty(texts)
         Assert.Equal("1", f.AntalPBSTextBox.Text)
         For Each i In {id, id2}
-            Assert.Equal(0, CInt(Head(i)("Flag")))
+            Assert.Equal(0, CInt(Head(i)("Markering")))
             Assert.True(IsDBNull(Head(i)("PeriodeFra")))
         Next
     End Sub
@@ -209,7 +213,7 @@ Public Class OpkrevningTests
         Opkraev(id, True)
         UiHelper.StopWatching()
         Assert.Contains("Fejl i SE-Nummer", texts.Single())
-        Assert.Equal(3, CInt(Head(id)("Flag")))
+        Assert.Equal(3, CInt(Head(id)("Markering")))
         Assert.True(IsDBNull(Head(id)("PeriodeFra")))
     End Sub
 
@@ -222,7 +226,7 @@ Public Class OpkrevningTests
         Opkraev(id, True)
         UiHelper.StopWatching()
         Assert.Contains("Mail-Fra adresse skal udfyldes", texts.Single())
-        Assert.Equal(0, CInt(Head(id)("Flag")))
+        Assert.Equal(0, CInt(Head(id)("Markering")))
         Assert.True(IsDBNull(Head(id)("PeriodeFra")))
     End Sub
 
