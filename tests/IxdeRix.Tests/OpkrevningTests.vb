@@ -23,8 +23,8 @@ Public Class OpkrevningTests
     ''' <summary>Invoice nr to member 1: a head (F) of 250 to collect by medie and its line (L).
     ''' Returns the head's PosteringIdent.</summary>
     Private Function Faktura(ByVal nr As Integer, ByVal medie As Integer) As Integer
-        TestDb.Exec("INSERT INTO Posteringer (ArsRegnskab, Konto, MedlemIdent, BetalerMedlemIdent, PosteringType, BilagNummer, BogførDato, PeriodeTil, Debet, OpkrevMedie, LangPosteringText) VALUES (1, 1, 1, 1, 'F', @p0, @p1, @p1, 250, @p2, 'Faktura')", nr, Today, medie)
-        TestDb.Exec("INSERT INTO Posteringer (ArsRegnskab, Konto, MedlemIdent, BetalerMedlemIdent, PosteringType, BilagNummer, BogførDato, PeriodeFra, PeriodeTil, Kredit, LangPosteringText) VALUES (1, 2, 1, 1, 'L', @p0, @p1, @p1, @p1, 250, 'Kontingent')", nr, Today)
+        TestDb.Exec("INSERT INTO Posteringer (ArsRegnskab, Konto, MedlemIdent, BetalerMedlemIdent, PosteringType, BilagNummer, BogførDato, PeriodeTil, Debet, DebetMoms, KreditMoms, OpkrevMedie, LangPosteringText) VALUES (1, 1, 1, 1, 'F', @p0, @p1, @p1, 250, 0, 0, @p2, 'Faktura')", nr, Today, medie)
+        TestDb.Exec("INSERT INTO Posteringer (ArsRegnskab, Konto, MedlemIdent, BetalerMedlemIdent, PosteringType, BilagNummer, BogførDato, PeriodeFra, PeriodeTil, Kredit, KreditMoms, DebetMoms, LangPosteringText) VALUES (1, 2, 1, 1, 'L', @p0, @p1, @p1, @p1, 250, 0, 0, 'Kontingent')", nr, Today)
         Return CInt(TestDb.Scalar("SELECT PosteringIdent FROM Posteringer WHERE PosteringType = 'F' AND BilagNummer = @p0", nr))
     End Function
 
