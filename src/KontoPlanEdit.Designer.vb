@@ -97,7 +97,7 @@ Namespace KontoPlanEditTableAdapters
     '''known by its year and role.
     '''</summary>
     Partial Public Class FastKontoTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
         
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT ArsRegnskab, FastKonto, KontoIdent FROM KontoPlanFastKontoOpsatning WHERE (ArsRegnskab = @ArsRegnskab) ORDER BY FastKonto", Me.Connection)

@@ -70,7 +70,7 @@ Namespace KontoPlanFasteKontiTableAdapters
     '''The fixed roles (1 debtors … 6 year result).
     '''</summary>
     Partial Public Class FasteKontiTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
         
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Return New Global.System.Data.SqlClient.SqlDataAdapter("SELECT FastKontoID, FastKontoNavn FROM KontoPlanFastKonto ORDER BY FastKontoID", Me.Connection)
@@ -85,7 +85,7 @@ Namespace KontoPlanFasteKontiTableAdapters
     '''The accounts (not the headings) of a year that a fixed role can be given.
     '''</summary>
     Partial Public Class KontoPlanTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
         
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoIdent, KontoNavn FROM KontoPlan WHERE (ArsRegnskab = @ArsRegnskab) AND (DriftFinans <> 0) ORDER BY KontoNummer", Me.Connection)

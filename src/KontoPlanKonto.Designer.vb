@@ -77,7 +77,7 @@ Namespace KontoPlanKontoTableAdapters
     '''All columns of a year's KontoPlan rows; an insert reads the row back for its new KontoPlanIdent.
     '''</summary>
     Partial Public Class KontoPlanTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
         
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Const columns As String = "KontoPlanIdent, Parent, NodeLevel, ArsRegnskab, KontoIdent, GruppeKonto, SamleKonto, DriftFinans, KontoNummer, KontoNavn, BudgetKredit, PrimoSaldo, AutoAfloftMoms, KreditDebet, Modpostering"
@@ -121,7 +121,7 @@ Namespace KontoPlanKontoTableAdapters
     '''The year's fixed-account roles, each with the name and number of the account that fills it.
     '''</summary>
     Partial Public Class FastKontoOpsatningTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
         
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlanFastKonto.FastKontoNavn, KontoPlan.KontoNummer, KontoPlan.KontoNavn FROM KontoPlanFastKontoOpsatning INNER JOIN KontoPlanFastKonto ON KontoPlanFastKonto.FastKontoID = KontoPlanFastKontoOpsatning.FastKonto LEFT OUTER JOIN KontoPlan ON KontoPlan.KontoIdent = KontoPlanFastKontoOpsatning.KontoIdent AND KontoPlan.ArsRegnskab = KontoPlanFastKontoOpsatning.ArsRegnskab AND KontoPlan.DriftFinans <> 0 WHERE (KontoPlanFastKontoOpsatning.ArsRegnskab = @ArsRegnskab) ORDER BY KontoPlanFastKontoOpsatning.FastKonto", Me.Connection)
@@ -138,7 +138,7 @@ Namespace KontoPlanKontoTableAdapters
     '''The KontoPlan rows under one parent node (0: the top of the tree) in a year, by account number.
     '''</summary>
     Partial Public Class KontoPlanNodesTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
         
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Const columns As String = "KontoPlanIdent, Parent, NodeLevel, ArsRegnskab, KontoIdent, DriftFinans, KontoNummer, KontoNavn, AutoAfloftMoms, KreditDebet, Modpostering"

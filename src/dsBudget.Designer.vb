@@ -82,7 +82,7 @@ Namespace dsBudgetTableAdapters
     '''A year's Drift accounts with their BudgetKredit; Update saves BudgetKredit.
     '''</summary>
     Partial Public Class BudgetTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
         
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlanIdent, KontoIdent, DriftFinans, KontoNummer, KontoNavn, BudgetKredit FROM KontoPlan WHERE (ArsRegnskab = @Regnskab) AND (DriftFinans = 1) ORDER BY KontoNummer", Me.Connection)

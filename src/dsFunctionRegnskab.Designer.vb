@@ -81,7 +81,7 @@ Namespace dsFunctionRegnskabTableAdapters
     '''A year's Finans accounts with their PrimoSaldo; Update saves PrimoSaldo.
     '''</summary>
     Partial Public Class PrimoKontiTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
         
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlanIdent, KontoIdent, KontoNummer, KontoNavn, PrimoSaldo FROM KontoPlan WHERE (ArsRegnskab = @Regnskab) AND (DriftFinans = 2) ORDER BY KontoNummer", Me.Connection)
@@ -106,7 +106,7 @@ Namespace dsFunctionRegnskabTableAdapters
     '''Balances are debit less credit; an operating result is credit less debit, like BudgetKredit.
     '''</summary>
     Partial Public Class ArsRegnskabTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
         
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Return New Global.System.Data.SqlClient.SqlDataAdapter()

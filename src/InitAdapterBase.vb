@@ -3,7 +3,7 @@
 ''' sets its ConnectionString), the SqlDataAdapter that InitAdapter builds on first use, and Fill.
 ''' </summary>
 <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
-Public MustInherit Class TableAdapterBase
+Public MustInherit Class InitAdapterBase
     Inherits Global.System.ComponentModel.Component
     
     Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
