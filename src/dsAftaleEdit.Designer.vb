@@ -179,7 +179,7 @@ Namespace dsAftaleEditTableAdapters
     '''The member and service of one agreement, read through viewAftaler.
     '''</summary>
     Partial Public Class viewAftalerTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
         
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Aftaleident, MedlemIdent, YdelseIdent FROM viewAftaler WHERE (Aftaleident = @AftaleIdent)", Me.Connection)

@@ -35,7 +35,7 @@ End Class
 Namespace dslookupYdelseTableAdapters
     
     Partial Public Class KatalogTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
         
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT YdelseIdent, YdelseNavn FROM Katalog WHERE (AfdelingID = @AfdelingID) ORDER BY YdelseNavn", Me.Connection)
