@@ -161,7 +161,7 @@ Partial Public Class Regnskab
                 ' other method prints it.
                 If CInt(DebitorerDataGridView.SelectedRows(0).Cells("OpkrevningsMetode").Value) = 2 Then
                     Opkrevning.mailBilag("Rykker", lr, DebitorerDataGridView.SelectedRows(0).Cells("MedlemNavnDataGridViewTextBoxColumn").Value.ToString, DebitorerDataGridView.SelectedRows(0).Cells("Email").Value.ToString)
-                    MsgBox("Der er sendt Kontoudtog til " & DebitorerDataGridView.SelectedRows(0).Cells("MedlemNavnDataGridViewTextBoxColumn").Value.ToString, MsgBoxStyle.Information, My.Settings.ProgramNavn)
+                    MsgBox("Der er sendt Rykker til " & DebitorerDataGridView.SelectedRows(0).Cells("MedlemNavnDataGridViewTextBoxColumn").Value.ToString, MsgBoxStyle.Information, My.Settings.ProgramNavn)
                 Else
                     Report.UdskrivRapport(lr)
                 End If
