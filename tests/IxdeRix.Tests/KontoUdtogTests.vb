@@ -5,11 +5,11 @@ Imports System.Text
 Imports Microsoft.Reporting.WinForms
 
 ''' <summary>Issue 10: the account statement and the reminder of one member, shown, printed and
-''' mailed. The Medlem window's buttons are in KontoUdtogTests.Medlem.vb.</summary>
-Public Class KontoUdtogTests
+''' mailed. The Medlem window's buttons are in KontoUdtogTests.Medlem.vb and KontoUdtogTests.Kasse.vb.</summary>
+Partial Public Class KontoUdtogTests
 
     ''' <summary>Department 1 with its statement, reminder and mail texts (3 months back, only its
-    ''' own years), department 2, fiscal years 1 and 2 (one each) with debtor account 1, and member 1
+    ''' own years), department 2, fiscal years 1 and 2 (this year, one each) with debtor account 1, and member 1
     ''' (no. 12, Ole Hansen, 8000 Aarhus C) whose debtor lines are: 300 five months ago, 250 a month
     ''' ago and a payment of 300 ten days ago; 1000 in department 2; an unbooked 99; 250 on another
     ''' account.</summary>
@@ -20,7 +20,7 @@ Public Class KontoUdtogTests
         TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn, KontoUdtogFastTekst, RykkerText1, RykkerTekst2, KontoudtogMailFolgeText, RykkerMailFolgeText, eMail_From, eMail_FromName) " &
                     "VALUES ('Ro', 'Betal venligst', 'Vi savner din betaling', 'Se bort herfra hvis betalt', 'Her er dit kontoudtog', 'Her er din rykker', 'kasserer@klub.dk', 'Kassereren')")
         TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn) VALUES ('Kajak')")
-        TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn) VALUES (1, 'Ro'), (2, 'Kajak')")
+        TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn, FraDato, Tildato) VALUES (1, 'Ro', @p0, @p1), (2, 'Kajak', @p0, @p1)", New Date(Today.Year, 1, 1), New Date(Today.Year, 12, 31))
         TestDb.Exec("INSERT INTO KontoPlanFastKontoOpsatning (ArsRegnskab, FastKonto, KontoIdent) VALUES (1, 1, 1), (2, 1, 1)")
         TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn, MedlemAdresse, MedlemPostnr, Email) VALUES (12, 'Ole Hansen', 'Havnevej 1', '8000', 'ole@example.org')")
         Linie(1, 1, Today.AddMonths(-5), 300, 0, "Kontingent efterår")
@@ -83,16 +83,26 @@ Public Class KontoUdtogTests
     <Fact>
     Public Sub Statement_is_printed()
         Klub()
-        Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim before As Integer = If(Directory.Exists(folder), Directory.GetFiles(folder).Length, 0)
+        Dim foer = PdfFiler()
         Dim lr As New LocalReport With {.ReportEmbeddedResource = "IxdeRix.KontoUdtog.rdlc"}
         funcKontoUdtog.createKontoUdtog(1, lr)
         Report.UdskrivRapport(lr)
+        VentPaaPdf(foer)
+    End Sub
+
+    ''' <summary>The printed pages so far (CUPS-PDF's folder).</summary>
+    Private Function PdfFiler() As Integer
+        Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Return If(Directory.Exists(folder), Directory.GetFiles(folder).Length, 0)
+    End Function
+
+    ''' <summary>Waits for a page more than foer.</summary>
+    Private Sub VentPaaPdf(ByVal foer As Integer)
         For i As Integer = 1 To 100
-            If Directory.Exists(folder) AndAlso Directory.GetFiles(folder).Length > before Then Exit For
+            If PdfFiler() > foer Then Exit Sub
             Threading.Thread.Sleep(100)
         Next
-        Assert.True(Directory.GetFiles(folder).Length > before)
+        Assert.True(PdfFiler() > foer)
     End Sub
 
     ' Job 2: the reminder window (Medlem's Vis udskrift under Rykker).
