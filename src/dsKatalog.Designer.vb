@@ -141,7 +141,6 @@ Namespace dsKatalogTableAdapters
 
         Public Enum UpdateOrderOption
             InsertUpdateDelete = 0
-            UpdateInsertDelete = 1
         End Enum
 
         Public Property UpdateOrder() As UpdateOrderOption
