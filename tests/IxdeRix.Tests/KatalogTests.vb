@@ -1,0 +1,152 @@
+Imports System.IO
+
+''' <summary>Issue 6: the catalogue window (subscriptions and cash-sale items) and its edit dialog.</summary>
+Public Class KatalogTests
+
+    Private Const WaitsForAftaleEdit As String = "Katalog.vb is out of the build until AftaleEdit (issue 8) compiles"
+
+    ' Department 1, fiscal year 1 with operating account 10 "Kontingent"; subscription "Roning"
+    ' (monthly, July free, prepaid, 150 + 37,50) with one agreement active today and one ended, cash
+    ' sale "T-shirt", and a subscription of department 2. Returns Roning's YdelseIdent.
+    Private Function Seed() As Integer
+        TestDb.NewCustomerDb()
+        TestDb.BehindLogin(1, 1)
+        TestDb.Exec("INSERT INTO KontoPlan (Parent, NodeLevel, ArsRegnskab, KontoIdent, DriftFinans, KontoNummer, KontoNavn) VALUES (0, 1, 1, 10, 1, 1010, 'Kontingent')")
+        TestDb.Exec("INSERT INTO KontoPlan (Parent, NodeLevel, ArsRegnskab, KontoIdent, DriftFinans, KontoNummer, KontoNavn) VALUES (0, 1, 1, 20, 2, 5010, 'Bank')")
+        Dim sql As String = "INSERT INTO Katalog (YdelseNavn, YdelsePris, YdelseMoms, PrisPeriode, ForudBetaling, FakturaTextKort, FakturaTextLang, BetalingsFri, Abonnement, KontoIdent, AfdelingID) " &
+            "VALUES (@p0, @p1, @p2, @p3, @p4, 'Kort', 'Lang', @p5, @p6, 10, @p7)"
+        TestDb.Exec(sql, "Roning", 1234.5D, 308.63D, 3S, True, 7S, True, 1)
+        TestDb.Exec(sql, "T-shirt", 100D, 25D, 1S, False, 0S, False, 1)
+        TestDb.Exec(sql, "Kajak", 50D, 0D, 6S, True, 0S, True, 2)
+        Dim id As Integer = CInt(TestDb.Scalar("SELECT YdelseIdent FROM Katalog WHERE YdelseNavn = 'Roning'"))
+        TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn) VALUES (7, 'Ann Hansen')")
+        TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn) VALUES (8, 'Bo Berg')")
+        TestDb.Exec("INSERT INTO Aftaler (MedlemIdent, YdelseIdent, StartDato, OpkrævetTilDato) VALUES (1, @p0, @p1, @p1)", id, Today.AddMonths(-2))
+        TestDb.Exec("INSERT INTO Aftaler (MedlemIdent, YdelseIdent, StartDato, SlutDato) VALUES (2, @p0, @p1, @p2)", id, Today.AddYears(-2), Today.AddYears(-1))
+        Return id
+    End Function
+
+    Private Function OpenKatalog() As Katalog
+        Dim f As New Katalog
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' Presses the save dialog's accept button (with the file name the code gives) once it opens.
+    Private Sub SaveWhenAsked(ByVal owner As Form)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x IsNot owner AndAlso x.Visible AndAlso x.AcceptButton IsNot Nothing)
+                               If d IsNot Nothing Then
+                                   t.Stop()
+                                   d.AcceptButton.PerformClick()
+                               End If
+                           End Sub
+        t.Start()
+    End Sub
+
+    <Fact(Skip:=WaitsForAftaleEdit)>
+    Public Sub Browse_lists_the_departments_subscriptions_and_cash_sales_with_their_agreements()
+        Seed()
+        Dim f = OpenKatalog()
+        Assert.Equal(New String() {"Roning"}, f.gwYdelse.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
+        Assert.Equal("T-shirt", f.gwKasseSalg.Rows(0).Cells(0).Value)
+        Assert.Equal(1, f.gwKasseSalg.Rows.Count)
+        Assert.Equal("Kontingent", f.lbKonto.Text)
+        Assert.Equal("1.234,50", f.lbPris.Text)
+        Assert.Equal("Måned", f.lbPrisPeriode.Text)
+        Assert.Equal("Juli", f.lbBetalingsFri.Text)
+        Assert.Equal("Ja", f.lbForud.Text)
+        Assert.Equal("Ann Hansen", f.AftaleMedlemmerDataGridView.Rows.Cast(Of DataGridViewRow).Single().Cells(1).Value)
+
+        TestDb.Exec("UPDATE Katalog SET YdelsePris = 99 WHERE YdelseNavn = 'T-shirt'")
+        f.Hide()
+        f.Show()
+        Assert.Equal("99,00", f.lbkPris.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Edit_dialog_checks_then_inserts_or_updates_the_item()
+        Dim id As Integer = Seed()
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        Dim dlg As New Katalog_Edit With {.parmYdelseIdent = 0}
+        dlg.Show()
+        dlg.btnGem.PerformClick()
+        Assert.Equal("Du skal angive en bogføringskonto.", texts.Last())
+        Assert.Equal(1, dlg.BogforKontoComboBox.Items.Count)
+        dlg.BogforKontoComboBox.SelectedValue = 10
+        dlg.YdelseNavnTextBox.Text = "Svømning"
+        dlg.FakturaTextKortTextBox.Text = "Svøm"
+        dlg.ValidateChildren()
+        dlg.btnGem.PerformClick()
+        Assert.Equal("Du skal angive lang fakturatekst.", texts.Last())
+        dlg.FakturaTextLangTextBox.Text = "Svømning pr. måned"
+        dlg.ValidateChildren()
+        dlg.btnGem.PerformClick()
+        Dim row = TestDb.Table("SELECT Abonnement, KontoIdent, AfdelingID, PrisPeriode FROM Katalog WHERE YdelseNavn = 'Svømning'").Rows(0)
+        Assert.Equal(New Object() {True, 10, 1, 3S}, row.ItemArray)
+
+        dlg = New Katalog_Edit With {.parmYdelseIdent = -1}
+        dlg.Show()
+        Assert.False(dlg.PrisPeriodeComboBox.Enabled)
+        dlg.BogforKontoComboBox.SelectedValue = 10
+        dlg.YdelseNavnTextBox.Text = "Kasket"
+        dlg.FakturaTextKortTextBox.Text = "Kasket"
+        dlg.FakturaTextLangTextBox.Text = "Kasket"
+        dlg.ValidateChildren()
+        dlg.btnGem.PerformClick()
+        Assert.False(CBool(TestDb.Scalar("SELECT Abonnement FROM Katalog WHERE YdelseNavn = 'Kasket'")))
+
+        TestDb.Exec("UPDATE Katalog SET PrisPeriode = 4 WHERE YdelseIdent = @p0", id)
+        dlg = New Katalog_Edit With {.parmYdelseIdent = id}
+        dlg.Show()
+        Assert.Equal("Redigér ydelse - Abonnement", dlg.Text)
+        Assert.False(dlg.BetalingsFriComboBox.Enabled)
+        dlg.YdelseNavnTextBox.Text = "Roning 2"
+        dlg.ValidateChildren()
+        dlg.btnGem.PerformClick()
+        Assert.Equal("Roning 2", TestDb.Scalar("SELECT YdelseNavn FROM Katalog WHERE YdelseIdent = @p0", id))
+        Assert.Equal(4, TestDb.Scalar("SELECT COUNT(*) FROM Katalog"))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact(Skip:=WaitsForAftaleEdit)>
+    Public Sub Delete_refuses_a_subscription_with_agreements_and_deletes_others()
+        Dim id As Integer = Seed()
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.Yes)
+        Dim f = OpenKatalog()
+        f.btnSletYdelse.PerformClick()
+        Assert.Equal("Der er aftaler på abonnementet - det kan ikke slettes", texts.Single())
+        Assert.Equal(1, f.gwYdelse.Rows.Count)
+        f.btnkSlet.PerformClick()
+        Assert.Equal("Vil du slette kassesalg T-shirt", texts.Last())
+        Assert.Equal(0, f.gwKasseSalg.Rows.Count)
+
+        TestDb.Exec("DELETE FROM Aftaler")
+        f.btnSletYdelse.PerformClick()
+        Assert.Equal(New Object() {"Kajak"}, TestDb.Table("SELECT YdelseNavn FROM Katalog").Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray())
+        f.Close()
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact(Skip:=WaitsForAftaleEdit)>
+    Public Sub Recipients_list_holds_the_agreements_active_today()
+        Seed()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "katalog" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim old As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = folder
+        Dim f = OpenKatalog()
+        SaveWhenAsked(f)
+        f.ExcelButton.PerformClick()
+        Environment.CurrentDirectory = old
+        f.Close()
+        UiHelper.StopWatching()
+        Dim text As String = File.ReadAllText(Path.Combine(folder, "Ydelsesmodtagere Roning.xls"))
+        Assert.Contains("Ann Hansen", text)
+        Assert.DoesNotContain("Bo Berg", text)
+    End Sub
+
+End Class
