@@ -25,11 +25,16 @@ End Class
 Namespace KontoPlanDriftKontiTableAdapters
 
     Public Class KontoPlanDriftTableAdapter
-        Inherits dsKatalogTableAdapters.AdapterBase
+        Inherits TableAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoIdent, KontoNummer, KontoNavn FROM KontoPlan WHERE (ArsRegnskab = @RegnskabID) AND (DriftFinans = 1) ORDER BY KontoNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@RegnskabID", Global.System.Data.SqlDbType.Int, 4)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As KontoPlanDriftKonti.KontoPlanDriftDataTable, ByVal RegnskabID As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT KontoIdent, KontoNummer, KontoNavn FROM KontoPlan WHERE (ArsRegnskab = @RegnskabID) AND (DriftFinans = 1) ORDER BY KontoNummer",
-                "@RegnskabID", RegnskabID)
+            Return Me.FillBy(dataTable, RegnskabID)
         End Function
     End Class
 End Namespace

@@ -62,48 +62,9 @@ End Class
 
 Namespace dsKatalogTableAdapters
 
-    '''<summary>
-    '''What each generated table adapter carries, kept once for the catalogue's adapters: the
-    '''connection (My.Settings' Conn until the caller sets it), ClearBeforeFill, and a Fill from one
-    '''query whose parameters come as name, value pairs.
-    '''</summary>
-    Public MustInherit Class AdapterBase
-        Inherits Global.System.ComponentModel.Component
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Protected ReadOnly Adapter As New Global.System.Data.SqlClient.SqlDataAdapter()
-
-        Public Property ClearBeforeFill() As Boolean = True
-
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-            Set(value As Global.System.Data.SqlClient.SqlConnection)
-                Me._connection = value
-            End Set
-        End Property
-
-        Protected Function FillBy(ByVal dataTable As Global.System.Data.DataTable, ByVal sql As String, ByVal ParamArray nameValues() As Object) As Integer
-            Dim cmd As New Global.System.Data.SqlClient.SqlCommand(sql, Me.Connection)
-            For i As Integer = 0 To nameValues.Length - 2 Step 2
-                cmd.Parameters.AddWithValue(CStr(nameValues(i)), nameValues(i + 1))
-            Next
-            Me.Adapter.SelectCommand = cmd
-            If (Me.ClearBeforeFill = True) Then
-                dataTable.Clear()
-            End If
-            Return Me.Adapter.Fill(dataTable)
-        End Function
-    End Class
-
     '''<summary>The department's subscriptions (Abonnement set), with the account's name in the given fiscal year.</summary>
     Public Class KatalogTableAdapter
-        Inherits AdapterBase
+        Inherits TableAdapterBase
 
         Protected Overridable ReadOnly Property Abonnement() As Boolean
             Get
@@ -111,27 +72,38 @@ Namespace dsKatalogTableAdapters
             End Get
         End Property
 
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsKatalog.KatalogDataTable, ByVal AfdelingID As Integer, ByVal RegnskabID As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT Katalog.YdelseIdent, Katalog.YdelseNavn, Katalog.YdelseBemarkning, Katalog.YdelsePris, Katalog.YdelseMoms, " &
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Katalog.YdelseIdent, Katalog.YdelseNavn, Katalog.YdelseBemarkning, Katalog.YdelsePris, Katalog.YdelseMoms, " &
                 "Katalog.FakturaTextKort, Katalog.FakturaTextLang, Katalog.KontoIdent, KontoPlan.KontoNavn AS BogforKonto, " &
                 "CASE WHEN Katalog.ForudBetaling = 1 THEN 'Ja' ELSE 'Nej' END AS Forudbetaling, " &
                 "lookupPrisPeriode.PrisPeriodeTekst AS PrisPeriode, lookupBetalingsfri.BetalingsfriTekst AS Betalingsfri " &
                 "FROM Katalog LEFT OUTER JOIN KontoPlan ON KontoPlan.KontoIdent = Katalog.KontoIdent AND KontoPlan.ArsRegnskab = @RegnskabID " &
                 "LEFT OUTER JOIN lookupPrisPeriode ON lookupPrisPeriode.PrisPeriode = Katalog.PrisPeriode " &
                 "LEFT OUTER JOIN lookupBetalingsfri ON lookupBetalingsfri.BetalingsFriID = Katalog.BetalingsFri " &
-                "WHERE (Katalog.AfdelingID = @AfdelingID) AND (Katalog.Abonnement = @Abonnement) ORDER BY Katalog.YdelseNavn",
-                "@RegnskabID", RegnskabID, "@AfdelingID", AfdelingID, "@Abonnement", Me.Abonnement)
+                "WHERE (Katalog.AfdelingID = @AfdelingID) AND (Katalog.Abonnement = @Abonnement) ORDER BY Katalog.YdelseNavn", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@RegnskabID", Global.System.Data.SqlDbType.Int, 4)
+            adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int, 4)
+            adapter.SelectCommand.Parameters.Add("@Abonnement", Global.System.Data.SqlDbType.Bit, 1)
+            Return adapter
+        End Function
+
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsKatalog.KatalogDataTable, ByVal AfdelingID As Integer, ByVal RegnskabID As Integer) As Integer
+            Return Me.FillBy(dataTable, RegnskabID, AfdelingID, Me.Abonnement)
         End Function
     End Class
 
     '''<summary>Agreements not ended before today, with the member's number and name.</summary>
     Public Class AftaleMedlemmerTableAdapter
-        Inherits AdapterBase
+        Inherits TableAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, Aftaler.StartDato, Aftaler.YdelseIdent, Aftaler.OpkrævetTilDato " &
+                "FROM Aftaler INNER JOIN Medlemmer ON Medlemmer.MedlemIdent = Aftaler.MedlemIdent " &
+                "WHERE (Aftaler.SlutDato IS NULL OR Aftaler.SlutDato > DATEADD(day, -1, GETDATE())) ORDER BY Medlemmer.MedlemNummer", Me.Connection)
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsKatalog.AftaleMedlemmerDataTable) As Integer
-            Return Me.FillBy(dataTable, "SELECT Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, Aftaler.StartDato, Aftaler.YdelseIdent, Aftaler.OpkrævetTilDato " &
-                "FROM Aftaler INNER JOIN Medlemmer ON Medlemmer.MedlemIdent = Aftaler.MedlemIdent " &
-                "WHERE (Aftaler.SlutDato IS NULL OR Aftaler.SlutDato > DATEADD(day, -1, GETDATE())) ORDER BY Medlemmer.MedlemNummer")
+            Return Me.FillBy(dataTable)
         End Function
     End Class
 

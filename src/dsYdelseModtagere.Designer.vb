@@ -28,14 +28,20 @@ End Class
 Namespace dsYdelseModtagereTableAdapters
 
     Public Class YdelseModtagereTableAdapter
-        Inherits dsKatalogTableAdapters.AdapterBase
+        Inherits TableAdapterBase
 
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsYdelseModtagere.YdelseModtagereDataTable, ByVal Dato As Date, ByVal YdelseIdent As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT Katalog.YdelseNavn, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, Aftaler.StartDato, Aftaler.SlutDato, Aftaler.OpkrævetTilDato " &
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Katalog.YdelseNavn, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, Aftaler.StartDato, Aftaler.SlutDato, Aftaler.OpkrævetTilDato " &
                 "FROM Aftaler INNER JOIN Medlemmer ON Medlemmer.MedlemIdent = Aftaler.MedlemIdent INNER JOIN Katalog ON Katalog.YdelseIdent = Aftaler.YdelseIdent " &
                 "WHERE (Aftaler.YdelseIdent = @YdelseIdent) AND (Aftaler.StartDato <= @Dato) AND (Aftaler.SlutDato IS NULL OR Aftaler.SlutDato >= @Dato) " &
-                "ORDER BY Medlemmer.MedlemNummer",
-                "@YdelseIdent", YdelseIdent, "@Dato", Dato)
+                "ORDER BY Medlemmer.MedlemNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@Dato", Global.System.Data.SqlDbType.SmallDateTime, 4)
+            adapter.SelectCommand.Parameters.Add("@YdelseIdent", Global.System.Data.SqlDbType.Int, 4)
+            Return adapter
+        End Function
+
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsYdelseModtagere.YdelseModtagereDataTable, ByVal Dato As Date, ByVal YdelseIdent As Integer) As Integer
+            Return Me.FillBy(dataTable, Dato, YdelseIdent)
         End Function
     End Class
 End Namespace

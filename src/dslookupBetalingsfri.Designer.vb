@@ -24,10 +24,14 @@ End Class
 Namespace dslookupBetalingsfriTableAdapters
 
     Public Class lookupBetalingsfriTableAdapter
-        Inherits dsKatalogTableAdapters.AdapterBase
+        Inherits TableAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return New Global.System.Data.SqlClient.SqlDataAdapter("SELECT BetalingsFriID, BetalingsfriTekst FROM lookupBetalingsfri ORDER BY BetalingsFriID", Me.Connection)
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dslookupBetalingsfri.lookupBetalingsfriDataTable) As Integer
-            Return Me.FillBy(dataTable, "SELECT BetalingsFriID, BetalingsfriTekst FROM lookupBetalingsfri ORDER BY BetalingsFriID")
+            Return Me.FillBy(dataTable)
         End Function
     End Class
 End Namespace

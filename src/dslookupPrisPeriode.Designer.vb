@@ -24,10 +24,14 @@ End Class
 Namespace dslookupPrisPeriodeTableAdapters
 
     Public Class lookupPrisPeriodeTableAdapter
-        Inherits dsKatalogTableAdapters.AdapterBase
+        Inherits TableAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return New Global.System.Data.SqlClient.SqlDataAdapter("SELECT PrisPeriode, PrisPeriodeTekst FROM lookupPrisPeriode ORDER BY PrisPeriode", Me.Connection)
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dslookupPrisPeriode.lookupPrisPeriodeDataTable) As Integer
-            Return Me.FillBy(dataTable, "SELECT PrisPeriode, PrisPeriodeTekst FROM lookupPrisPeriode ORDER BY PrisPeriode")
+            Return Me.FillBy(dataTable)
         End Function
     End Class
 End Namespace
