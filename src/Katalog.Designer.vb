@@ -690,8 +690,8 @@ Partial Class Katalog
         '
         'AftaleMedlemmerBindingSource
         '
-        Me.AftaleMedlemmerBindingSource.DataMember = "Katalog_AftaleMedlemmer"
         Me.AftaleMedlemmerBindingSource.DataSource = Me.KatalogBindingSource
+        Me.AftaleMedlemmerBindingSource.DataMember = "Katalog_AftaleMedlemmer"
         '
         'TabPage2
         '

@@ -121,6 +121,10 @@ Public Class Katalog
     ''' </summary>
     Private Sub Katalog_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         KatalogTableAdapter.Fill(DsKatalog.Katalog, My.Settings.currAfdeling, My.Settings.currRegnskab)
+        ' Mono's grid binds its columns only when it binds, and before the items are filled the
+        ' agreement list has no columns yet: bind the agreements grid again.
+        AftaleMedlemmerDataGridView.DataSource = Nothing
+        AftaleMedlemmerDataGridView.DataSource = AftaleMedlemmerBindingSource
         ' The price and VAT labels are set by hand in CurrentChanged, not bound. Without clearing
         ' them, an empty list would keep the last item's values.
         If (DsKatalog.Katalog.Count = 0) Then

@@ -293,7 +293,7 @@ Partial Class Katalog_Edit
         '
         'ForudBetalingCheckBox
         '
-        Me.ForudBetalingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.KatalogBindingSource, "ForudBetaling", True))
+        Me.ForudBetalingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.KatalogBindingSource, "ForudBetaling", True))
         Me.ForudBetalingCheckBox.Location = New System.Drawing.Point(105, 118)
         Me.ForudBetalingCheckBox.Name = "ForudBetalingCheckBox"
         Me.ForudBetalingCheckBox.Size = New System.Drawing.Size(121, 24)

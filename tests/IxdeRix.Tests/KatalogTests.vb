@@ -26,10 +26,15 @@ Public Class KatalogTests
         Return id
     End Function
 
+    ' Xvfb has no window manager to give the window the focus: raise Activated as it would.
+    Private Sub Activate(ByVal f As Form)
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
+    End Sub
+
     Private Function OpenKatalog() As Katalog
         Dim f As New Katalog
         f.Show()
-        Application.DoEvents()
+        Activate(f)
         Return f
     End Function
 
@@ -61,10 +66,25 @@ Public Class KatalogTests
         Assert.Equal("Ann Hansen", f.AftaleMedlemmerDataGridView.Rows.Cast(Of DataGridViewRow).Single().Cells(1).Value)
 
         TestDb.Exec("UPDATE Katalog SET YdelsePris = 99 WHERE YdelseNavn = 'T-shirt'")
-        f.Hide()
-        f.Show()
+        Activate(f)
         Assert.Equal("99,00", f.lbkPris.Text)
         f.Close()
+    End Sub
+
+    ' Types into the dialog's fields as a user does: each field gets the focus (Nothing: only passes
+    ' through it), and clicking Gem moves it away, which commits the value to the row.
+    Private Sub Fill(ByVal dlg As Katalog_Edit, ByVal ParamArray fields() As Object)
+        For i As Integer = 0 To fields.Length - 1 Step 2
+            Dim c As Control = CType(fields(i), Control)
+            c.Select()
+            If TypeOf c Is ComboBox Then
+                CType(c, ComboBox).SelectedValue = fields(i + 1)
+            ElseIf fields(i + 1) IsNot Nothing Then
+                c.Text = CStr(fields(i + 1))
+            End If
+        Next
+        dlg.btnGem.Select()
+        dlg.btnGem.PerformClick()
     End Sub
 
     <Fact>
@@ -73,30 +93,19 @@ Public Class KatalogTests
         Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
         Dim dlg As New Katalog_Edit With {.parmYdelseIdent = 0}
         dlg.Show()
-        dlg.btnGem.PerformClick()
+        Fill(dlg)
         Assert.Equal("Du skal angive en bogføringskonto.", texts.Last())
         Assert.Equal(1, dlg.BogforKontoComboBox.Items.Count)
-        dlg.BogforKontoComboBox.SelectedValue = 10
-        dlg.YdelseNavnTextBox.Text = "Svømning"
-        dlg.FakturaTextKortTextBox.Text = "Svøm"
-        dlg.ValidateChildren()
-        dlg.btnGem.PerformClick()
+        Fill(dlg, dlg.BogforKontoComboBox, 10, dlg.YdelseNavnTextBox, "Svømning", dlg.FakturaTextKortTextBox, "Svøm")
         Assert.Equal("Du skal angive lang fakturatekst.", texts.Last())
-        dlg.FakturaTextLangTextBox.Text = "Svømning pr. måned"
-        dlg.ValidateChildren()
-        dlg.btnGem.PerformClick()
-        Dim row = TestDb.Table("SELECT Abonnement, KontoIdent, AfdelingID, PrisPeriode FROM Katalog WHERE YdelseNavn = 'Svømning'").Rows(0)
-        Assert.Equal(New Object() {True, 10, 1, 3S}, row.ItemArray)
+        Fill(dlg, dlg.FakturaTextLangTextBox, "Svømning pr. måned", dlg.YdelsePrisMaskedTextBox, "150,50", dlg.ForudBetalingCheckBox, Nothing)
+        Dim row = TestDb.Table("SELECT Abonnement, KontoIdent, AfdelingID, PrisPeriode, BetalingsFri, ForudBetaling, YdelsePris FROM Katalog WHERE YdelseNavn = 'Svømning'").Rows(0)
+        Assert.Equal(New Object() {True, 10, 1, 3S, 0S, True, 150.5D}, row.ItemArray)
 
         dlg = New Katalog_Edit With {.parmYdelseIdent = -1}
         dlg.Show()
         Assert.False(dlg.PrisPeriodeComboBox.Enabled)
-        dlg.BogforKontoComboBox.SelectedValue = 10
-        dlg.YdelseNavnTextBox.Text = "Kasket"
-        dlg.FakturaTextKortTextBox.Text = "Kasket"
-        dlg.FakturaTextLangTextBox.Text = "Kasket"
-        dlg.ValidateChildren()
-        dlg.btnGem.PerformClick()
+        Fill(dlg, dlg.BogforKontoComboBox, 10, dlg.YdelseNavnTextBox, "Kasket", dlg.FakturaTextKortTextBox, "Kasket", dlg.FakturaTextLangTextBox, "Kasket")
         Assert.False(CBool(TestDb.Scalar("SELECT Abonnement FROM Katalog WHERE YdelseNavn = 'Kasket'")))
 
         TestDb.Exec("UPDATE Katalog SET PrisPeriode = 4 WHERE YdelseIdent = @p0", id)
@@ -104,11 +113,34 @@ Public Class KatalogTests
         dlg.Show()
         Assert.Equal("Redigér ydelse - Abonnement", dlg.Text)
         Assert.False(dlg.BetalingsFriComboBox.Enabled)
-        dlg.YdelseNavnTextBox.Text = "Roning 2"
-        dlg.ValidateChildren()
-        dlg.btnGem.PerformClick()
+        Fill(dlg, dlg.YdelseNavnTextBox, "Roning 2")
         Assert.Equal("Roning 2", TestDb.Scalar("SELECT YdelseNavn FROM Katalog WHERE YdelseIdent = @p0", id))
-        Assert.Equal(4, TestDb.Scalar("SELECT COUNT(*) FROM Katalog"))
+        Assert.Equal(5, TestDb.Scalar("SELECT COUNT(*) FROM Katalog"))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact(Skip:=WaitsForAftaleEdit)>
+    Public Sub New_and_edit_buttons_open_the_dialog_and_refresh_their_list()
+        Seed()
+        Dim f = OpenKatalog()
+        Dim title As String = Nothing
+        UiHelper.OnDialog(Of Katalog_Edit)(Sub(d)
+                                              title = d.Text
+                                              Fill(d, d.BogforKontoComboBox, 10, d.YdelseNavnTextBox, "Atletik", d.FakturaTextKortTextBox, "A", d.FakturaTextLangTextBox, "A")
+                                          End Sub)
+        f.btnNyYdelse.PerformClick()
+        Assert.Equal("Opret ny ydelse - Abonnement", title)
+        Assert.Equal("Atletik", f.gwYdelse.Rows(0).Cells(0).Value)
+
+        f.TabControl1.SelectedIndex = 1
+        UiHelper.OnDialog(Of Katalog_Edit)(Sub(d)
+                                              title = d.Text
+                                              Fill(d, d.YdelseNavnTextBox, "Hue")
+                                          End Sub)
+        f.btnkRediger.PerformClick()
+        Assert.Equal("Redigér ydelse - Kassesalg", title)
+        Assert.Equal("Hue", f.gwKasseSalg.Rows(0).Cells(0).Value)
+        f.Close()
         UiHelper.StopWatching()
     End Sub
 
@@ -120,12 +152,15 @@ Public Class KatalogTests
         f.btnSletYdelse.PerformClick()
         Assert.Equal("Der er aftaler på abonnementet - det kan ikke slettes", texts.Single())
         Assert.Equal(1, f.gwYdelse.Rows.Count)
+        f.TabControl1.SelectedIndex = 1
         f.btnkSlet.PerformClick()
         Assert.Equal("Vil du slette kassesalg T-shirt", texts.Last())
         Assert.Equal(0, f.gwKasseSalg.Rows.Count)
 
         TestDb.Exec("DELETE FROM Aftaler")
+        f.TabControl1.SelectedIndex = 0
         f.btnSletYdelse.PerformClick()
+        Assert.Equal("Vil du slette abonnement Roning", texts.Last())
         Assert.Equal(New Object() {"Kajak"}, TestDb.Table("SELECT YdelseNavn FROM Katalog").Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray())
         f.Close()
         UiHelper.StopWatching()
