@@ -121,6 +121,9 @@ Public Class Katalog_Edit
             BetalingsFriComboBox.Enabled = False
             ' When any other period is chosen, the payment-free value is reset to 0.
             BetalingsFriComboBox.SelectedValue = 0
+            ' The box is disabled and never validated, and Mono's EndEdit does not read the
+            ' controls: write the 0 to the row here.
+            BetalingsFriComboBox.DataBindings("SelectedValue").WriteValue()
         End If
     End Sub
 

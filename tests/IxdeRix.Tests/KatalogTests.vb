@@ -119,6 +119,23 @@ Public Class KatalogTests
         UiHelper.StopWatching()
     End Sub
 
+    ' --- the rules the jobs rest on ---
+
+    <Fact>
+    Public Sub A_price_period_other_than_month_clears_and_locks_the_payment_free_month()
+        Dim id As Integer = Seed()
+        Dim dlg As New Katalog_Edit With {.parmYdelseIdent = id}
+        dlg.Show()
+        Assert.True(dlg.BetalingsFriComboBox.Enabled)
+        Assert.Equal("Juli", dlg.BetalingsFriComboBox.Text)
+        dlg.PrisPeriodeComboBox.Select()
+        dlg.PrisPeriodeComboBox.SelectedValue = CShort(6)
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg.PrisPeriodeComboBox, New Object() {EventArgs.Empty})
+        Assert.False(dlg.BetalingsFriComboBox.Enabled)
+        Fill(dlg)
+        Assert.Equal(New Object() {6S, 0S}, TestDb.Table("SELECT PrisPeriode, BetalingsFri FROM Katalog WHERE YdelseIdent = @p0", id).Rows(0).ItemArray)
+    End Sub
+
     <Fact(Skip:=WaitsForAftaleEdit)>
     Public Sub New_and_edit_buttons_open_the_dialog_and_refresh_their_list()
         Seed()
