@@ -25,7 +25,7 @@ End Class
 Namespace KontoPlanDriftKontiTableAdapters
 
     Public Class KontoPlanDriftTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoIdent, KontoNummer, KontoNavn FROM KontoPlan WHERE (ArsRegnskab = @RegnskabID) AND (DriftFinans = 1) ORDER BY KontoNummer", Me.Connection)

@@ -64,7 +64,7 @@ Namespace dsKatalogTableAdapters
 
     '''<summary>The department's subscriptions (Abonnement set), with the account's name in the given fiscal year.</summary>
     Public Class KatalogTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overridable ReadOnly Property Abonnement() As Boolean
             Get
@@ -94,7 +94,7 @@ Namespace dsKatalogTableAdapters
 
     '''<summary>Agreements not ended before today, with the member's number and name.</summary>
     Public Class AftaleMedlemmerTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Return New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, Aftaler.StartDato, Aftaler.YdelseIdent, Aftaler.OpkrævetTilDato " &

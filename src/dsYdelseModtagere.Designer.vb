@@ -28,7 +28,7 @@ End Class
 Namespace dsYdelseModtagereTableAdapters
 
     Public Class YdelseModtagereTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Katalog.YdelseNavn, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, Aftaler.StartDato, Aftaler.SlutDato, Aftaler.OpkrævetTilDato " &

@@ -24,7 +24,7 @@ End Class
 Namespace dslookupBetalingsfriTableAdapters
 
     Public Class lookupBetalingsfriTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Return New Global.System.Data.SqlClient.SqlDataAdapter("SELECT BetalingsFriID, BetalingsfriTekst FROM lookupBetalingsfri ORDER BY BetalingsFriID", Me.Connection)

@@ -24,7 +24,7 @@ End Class
 Namespace dslookupPrisPeriodeTableAdapters
 
     Public Class lookupPrisPeriodeTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Return New Global.System.Data.SqlClient.SqlDataAdapter("SELECT PrisPeriode, PrisPeriodeTekst FROM lookupPrisPeriode ORDER BY PrisPeriode", Me.Connection)

@@ -2,7 +2,7 @@ Namespace KatalogEditTableAdapters
 
     '''<summary>One catalogue item for the edit dialog; a new row is inserted and refreshed with its identity.</summary>
     Public Class KatalogTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Const columns As String = "YdelseIdent, YdelseNavn, YdelseBemarkning, YdelsePris, YdelseMoms, PrisPeriode, ForudBetaling, FakturaTextKort, FakturaTextLang, BetalingsFri, MomsKonto, PrisPeriodeAntal, OpkrævningsPeriode, Abonnement, KontoIdent, AfdelingID"

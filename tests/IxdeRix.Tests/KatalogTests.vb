@@ -3,8 +3,6 @@ Imports System.IO
 ''' <summary>Issue 6: the catalogue window (subscriptions and cash-sale items) and its edit dialog.</summary>
 Public Class KatalogTests
 
-    Private Const WaitsForAftaleEdit As String = "Katalog.vb is out of the build until AftaleEdit (issue 8) compiles"
-
     ' Department 1, fiscal year 1 with operating account 10 "Kontingent"; subscription "Roning"
     ' (monthly, July free, prepaid, 150 + 37,50) with one agreement active today and one ended, cash
     ' sale "T-shirt", and a subscription of department 2. Returns Roning's YdelseIdent.
@@ -51,7 +49,8 @@ Public Class KatalogTests
         t.Start()
     End Sub
 
-    <Fact(Skip:=WaitsForAftaleEdit)>
+    ' Job 1
+    <Fact>
     Public Sub Browse_lists_the_departments_subscriptions_and_cash_sales_with_their_agreements()
         Seed()
         Dim f = OpenKatalog()
@@ -87,6 +86,7 @@ Public Class KatalogTests
         dlg.btnGem.PerformClick()
     End Sub
 
+    ' Job 2: the dialog itself, then through the window's buttons
     <Fact>
     Public Sub Edit_dialog_checks_then_inserts_or_updates_the_item()
         Dim id As Integer = Seed()
@@ -119,24 +119,7 @@ Public Class KatalogTests
         UiHelper.StopWatching()
     End Sub
 
-    ' --- the rules the jobs rest on ---
-
     <Fact>
-    Public Sub A_price_period_other_than_month_clears_and_locks_the_payment_free_month()
-        Dim id As Integer = Seed()
-        Dim dlg As New Katalog_Edit With {.parmYdelseIdent = id}
-        dlg.Show()
-        Assert.True(dlg.BetalingsFriComboBox.Enabled)
-        Assert.Equal("Juli", dlg.BetalingsFriComboBox.Text)
-        dlg.PrisPeriodeComboBox.Select()
-        dlg.PrisPeriodeComboBox.SelectedValue = CShort(6)
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg.PrisPeriodeComboBox, New Object() {EventArgs.Empty})
-        Assert.False(dlg.BetalingsFriComboBox.Enabled)
-        Fill(dlg)
-        Assert.Equal(New Object() {6S, 0S}, TestDb.Table("SELECT PrisPeriode, BetalingsFri FROM Katalog WHERE YdelseIdent = @p0", id).Rows(0).ItemArray)
-    End Sub
-
-    <Fact(Skip:=WaitsForAftaleEdit)>
     Public Sub New_and_edit_buttons_open_the_dialog_and_refresh_their_list()
         Seed()
         Dim f = OpenKatalog()
@@ -161,7 +144,8 @@ Public Class KatalogTests
         UiHelper.StopWatching()
     End Sub
 
-    <Fact(Skip:=WaitsForAftaleEdit)>
+    ' Job 3
+    <Fact>
     Public Sub Delete_refuses_a_subscription_with_agreements_and_deletes_others()
         Dim id As Integer = Seed()
         Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.Yes)
@@ -183,7 +167,27 @@ Public Class KatalogTests
         UiHelper.StopWatching()
     End Sub
 
-    <Fact(Skip:=WaitsForAftaleEdit)>
+    ' Job 4
+    <Fact>
+    Public Sub New_agreement_is_made_for_the_selected_subscription_and_listed_below_it()
+        Dim id As Integer = Seed()
+        Dim f = OpenKatalog()
+        Dim given As Object() = Nothing
+        UiHelper.OnDialog(Of AftaleEdit)(Sub(d)
+                                            given = New Object() {d.Funktion, d.parmYdelseIdent}
+                                            d.mccbMedlem.SelectedValue = 2
+                                            d.btnGem.Focus()
+                                            d.btnGem.PerformClick()
+                                        End Sub)
+        f.btnNyAftale.PerformClick()
+        Assert.Equal(New Object() {1S, id}, given)
+        Assert.Equal(New Object() {"Ann Hansen", "Bo Berg"}, f.AftaleMedlemmerDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value).ToArray())
+        f.Close()
+        UiHelper.StopWatching()
+    End Sub
+
+    ' Job 5
+    <Fact>
     Public Sub Recipients_list_holds_the_agreements_active_today()
         Seed()
         Dim folder As String = Path.Combine(Path.GetTempPath(), "katalog" & Guid.NewGuid.ToString("N"))
@@ -199,6 +203,23 @@ Public Class KatalogTests
         Dim text As String = File.ReadAllText(Path.Combine(folder, "Ydelsesmodtagere Roning.xls"))
         Assert.Contains("Ann Hansen", text)
         Assert.DoesNotContain("Bo Berg", text)
+    End Sub
+
+    ' --- the rules the jobs rest on ---
+
+    <Fact>
+    Public Sub A_price_period_other_than_month_clears_and_locks_the_payment_free_month()
+        Dim id As Integer = Seed()
+        Dim dlg As New Katalog_Edit With {.parmYdelseIdent = id}
+        dlg.Show()
+        Assert.True(dlg.BetalingsFriComboBox.Enabled)
+        Assert.Equal("Juli", dlg.BetalingsFriComboBox.Text)
+        dlg.PrisPeriodeComboBox.Select()
+        dlg.PrisPeriodeComboBox.SelectedValue = CShort(6)
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg.PrisPeriodeComboBox, New Object() {EventArgs.Empty})
+        Assert.False(dlg.BetalingsFriComboBox.Enabled)
+        Fill(dlg)
+        Assert.Equal(New Object() {6S, 0S}, TestDb.Table("SELECT PrisPeriode, BetalingsFri FROM Katalog WHERE YdelseIdent = @p0", id).Rows(0).ItemArray)
     End Sub
 
 End Class
