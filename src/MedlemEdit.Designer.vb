@@ -721,16 +721,16 @@ Partial Class MedlemEdit
     Friend WithEvents MedlemMobilMaskedTextBox As System.Windows.Forms.MaskedTextBox
     Friend WithEvents MedlemPostnrComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents MedlemKommuneComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents DslookupKommuner As IxdeRix.dslookupKommuner
-    Friend WithEvents KommunerTableAdapter As IxdeRix.dslookupKommunerTableAdapters.KommunerTableAdapter
+    Friend WithEvents DslookupKommuner As IxdeRix.dsMedlem
+    Friend WithEvents KommunerTableAdapter As IxdeRix.dsMedlemTableAdapters.KommunerTableAdapter
     Friend WithEvents StatusComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents DslookupStatus As IxdeRix.dslookupStatus
+    Friend WithEvents DslookupStatus As IxdeRix.dsMedlem
     Friend WithEvents LookupStatusBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents LookupStatusTableAdapter As IxdeRix.dslookupStatusTableAdapters.lookupStatusTableAdapter
+    Friend WithEvents LookupStatusTableAdapter As IxdeRix.dsMedlemTableAdapters.lookupStatusTableAdapter
     Friend WithEvents MedlemKoenComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents DslookupKoen As IxdeRix.dslookupKoen
+    Friend WithEvents DslookupKoen As IxdeRix.dsMedlem
     Friend WithEvents LookupKoenBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents LookupKoenTableAdapter As IxdeRix.dslookupKoenTableAdapters.lookupKoenTableAdapter
+    Friend WithEvents LookupKoenTableAdapter As IxdeRix.dsMedlemTableAdapters.lookupKoenTableAdapter
     Friend WithEvents BemærkningTextBox As System.Windows.Forms.TextBox
     Friend WithEvents EmailTextBox As System.Windows.Forms.TextBox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
