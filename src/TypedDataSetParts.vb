@@ -76,16 +76,17 @@ Public MustInherit Class TableAdapterBase
 
     '''<summary>
     '''Writes the table's changes back. Each command gets @column (current value) for every column
-    '''and @Original_key for the key column; a command that is Nothing is not offered.
+    '''and @Original_column (value as loaded) for each key column; a command that is Nothing is not
+    '''offered.
     '''</summary>
-    Protected Function UpdateBy(ByVal dataTable As Global.System.Data.DataTable, ByVal key As String, ByVal insertSql As String, ByVal updateSql As String, ByVal deleteSql As String) As Integer
-        Me.Adapter.InsertCommand = Me.RowCommand(dataTable, key, insertSql)
-        Me.Adapter.UpdateCommand = Me.RowCommand(dataTable, key, updateSql)
-        Me.Adapter.DeleteCommand = Me.RowCommand(dataTable, key, deleteSql)
+    Protected Function UpdateBy(ByVal dataTable As Global.System.Data.DataTable, ByVal insertSql As String, ByVal updateSql As String, ByVal deleteSql As String, ByVal ParamArray keys() As String) As Integer
+        Me.Adapter.InsertCommand = Me.RowCommand(dataTable, keys, insertSql)
+        Me.Adapter.UpdateCommand = Me.RowCommand(dataTable, keys, updateSql)
+        Me.Adapter.DeleteCommand = Me.RowCommand(dataTable, keys, deleteSql)
         Return Me.Adapter.Update(dataTable)
     End Function
 
-    Private Function RowCommand(ByVal dataTable As Global.System.Data.DataTable, ByVal key As String, ByVal sql As String) As Global.System.Data.SqlClient.SqlCommand
+    Private Function RowCommand(ByVal dataTable As Global.System.Data.DataTable, ByVal keys() As String, ByVal sql As String) As Global.System.Data.SqlClient.SqlCommand
         If sql Is Nothing Then
             Return Nothing
         End If
@@ -98,8 +99,8 @@ Public MustInherit Class TableAdapterBase
             If col.DataType Is GetType(Short) Then t = Global.System.Data.SqlDbType.SmallInt
             If col.DataType Is GetType(Boolean) Then t = Global.System.Data.SqlDbType.Bit
             cmd.Parameters.Add("@" & col.ColumnName, t, 0, col.ColumnName)
-            If col.ColumnName = key Then
-                cmd.Parameters.Add("@Original_" & key, t, 0, key).SourceVersion = Global.System.Data.DataRowVersion.Original
+            If Global.System.Array.IndexOf(keys, col.ColumnName) >= 0 Then
+                cmd.Parameters.Add("@Original_" & col.ColumnName, t, 0, col.ColumnName).SourceVersion = Global.System.Data.DataRowVersion.Original
             End If
         Next
         Return cmd

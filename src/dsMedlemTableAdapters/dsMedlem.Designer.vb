@@ -16,7 +16,7 @@ Namespace dsMedlemTableAdapters
         End Function
 
         Public Overloads Overridable Function Update(ByVal dataTable As dsMedlem.MedlemmerDataTable) As Integer
-            Return Me.UpdateBy(dataTable, "MedlemIdent",
+            Return Me.UpdateBy(dataTable,
                 "INSERT INTO [Medlemmer] (" & Felter & ") VALUES (@MedlemNummer, @MedlemFodselsDato, @MedlemCPR, @MedlemKoen, @MedlemIndmeldDato, @MedlemUdmeldDato, " &
                 "@MedlemNavn, @MedlemAdresse, @MedlemStednavn, @MedlemPostnr, @MedlemTelefon, @MedlemMobil, @MedlemFunktionInstruktør, @MedlemFunktionHjælper, @Handicap, " &
                 "@Bemærkning, @FakturaMedlemIdent, @Status, @Email, @OpkrevningsMetode, @MedlemKommune, @Email2, @MedlCheck1, @MedlCheck2);" & vbCrLf &
@@ -27,7 +27,7 @@ Namespace dsMedlemTableAdapters
                 "[MedlemFunktionInstruktør] = @MedlemFunktionInstruktør, [MedlemFunktionHjælper] = @MedlemFunktionHjælper, [Handicap] = @Handicap, [Bemærkning] = @Bemærkning, " &
                 "[FakturaMedlemIdent] = @FakturaMedlemIdent, [Status] = @Status, [Email] = @Email, [OpkrevningsMetode] = @OpkrevningsMetode, [MedlemKommune] = @MedlemKommune, " &
                 "[Email2] = @Email2, [MedlCheck1] = @MedlCheck1, [MedlCheck2] = @MedlCheck2 WHERE ([MedlemIdent] = @Original_MedlemIdent)",
-                "DELETE FROM [Medlemmer] WHERE ([MedlemIdent] = @Original_MedlemIdent)")
+                "DELETE FROM [Medlemmer] WHERE ([MedlemIdent] = @Original_MedlemIdent)", "MedlemIdent")
         End Function
     End Class
 
