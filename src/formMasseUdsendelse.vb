@@ -25,9 +25,9 @@ Public Class formMasseUdsendelse
         If MailAdresserDataGridView.SelectedRows.Count > 0 Then
             Dim iSendFailed As Integer = 0
             Dim smtpMaster As New SmtpClient(My.Settings.smtpServer, My.Settings.smtpPort)
-            smtpMaster.UseDefaultCredentials = My.Settings.smtpSSL
+            smtpMaster.UseDefaultCredentials = My.Settings.smtpUseAuth
             smtpMaster.Credentials = New System.Net.NetworkCredential(My.Settings.smtpUser, My.Settings.smtpPwd)
-            smtpMaster.EnableSsl = My.Settings.smtpUseAuth
+            smtpMaster.EnableSsl = My.Settings.smtpSSL
             Dim eMailMaster As New MailMessage
             eMailMaster.BodyEncoding = System.Text.Encoding.UTF8
             eMailMaster.IsBodyHtml = True
