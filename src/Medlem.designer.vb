@@ -881,7 +881,7 @@ Partial Class Medlem
         'MedlemCheck2TextBox
         '
         Me.MedlemCheck2TextBox.BackColor = System.Drawing.SystemColors.Control
-        Me.MedlemCheck2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ViewMedlemBindingSource, "MedlemCheck2", True))
+        Me.MedlemCheck2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ViewMedlemBindingSource, "MedlCheck2", True))
         Me.MedlemCheck2TextBox.ForeColor = System.Drawing.Color.Blue
         Me.MedlemCheck2TextBox.Location = New System.Drawing.Point(645, 265)
         Me.MedlemCheck2TextBox.Name = "MedlemCheck2TextBox"
@@ -892,7 +892,7 @@ Partial Class Medlem
         'MedlemCheck1TextBox
         '
         Me.MedlemCheck1TextBox.BackColor = System.Drawing.SystemColors.Control
-        Me.MedlemCheck1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ViewMedlemBindingSource, "MedlemCheck1", True))
+        Me.MedlemCheck1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ViewMedlemBindingSource, "MedlCheck1", True))
         Me.MedlemCheck1TextBox.ForeColor = System.Drawing.Color.Blue
         Me.MedlemCheck1TextBox.Location = New System.Drawing.Point(645, 239)
         Me.MedlemCheck1TextBox.Name = "MedlemCheck1TextBox"
