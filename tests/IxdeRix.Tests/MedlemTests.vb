@@ -1,0 +1,330 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+
+''' <summary>Issue 7: the Medlem window and its dialogs.</summary>
+Public Class MedlemTests
+
+    ' A club behind the login: department 1, fiscal year 1 with debtor account 100, the association row.
+    Private Sub Klub()
+        TestDb.NewCustomerDb()
+        TestDb.BehindLogin(1, 1)
+        TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn, eMail_From, eMail_FromName) VALUES ('Klubben', 'klub@example.org', 'Klubben')")
+        TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn, FraDato, Tildato) VALUES (1, 'År', @p0, @p1)", New Date(Today.Year, 1, 1), New Date(Today.Year, 12, 31))
+        TestDb.Exec("INSERT INTO KontoPlanFastKontoOpsatning (ArsRegnskab, FastKonto, KontoIdent) VALUES (1, 1, 100)")
+        TestDb.Exec("INSERT INTO [System] (LicensIdent, LicensNavn, MedlCheck1, MedlCheck1Tekst, MedlCheck2) VALUES ('T1', 'Roklubben', 1, 'Frivillig', 0)")
+    End Sub
+
+    Private Function Medlem(ByVal nr As Integer, ByVal navn As String, ByVal indmeldt As Date?, Optional ByVal udmeldt As Date? = Nothing, Optional ByVal email As String = "") As Integer
+        TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn, MedlemAdresse, MedlemIndmeldDato, MedlemUdmeldDato, Email, OpkrevningsMetode, FakturaMedlemIdent) " &
+                    "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 1, 0)", nr, navn, navn & "vej " & nr, indmeldt, udmeldt, email)
+        Return CInt(TestDb.Scalar("SELECT MedlemIdent FROM Medlemmer WHERE MedlemNummer = @p0", nr))
+    End Function
+
+    Private Sub Postering(ByVal medlem As Integer, ByVal debet As Decimal)
+        TestDb.Exec("INSERT INTO Posteringer (ArsRegnskab, Konto, MedlemIdent, PosteringType, BilagNummer, BogførDato, Debet) VALUES (1, 100, @p0, 'F', 7, @p1, @p2)", medlem, Today, debet)
+    End Sub
+
+    Private Function Vindue(Optional ByVal valgt As Integer = 0) As Medlem
+        Dim w As New Medlem
+        w.Show()
+        Application.DoEvents()
+        If valgt <> 0 Then w.ViewMedlemBindingSource.Position = w.ViewMedlemBindingSource.Find("MedlemIdent", valgt)
+        Return w
+    End Function
+
+    ' Runs the action once on the next visible form with the title (the report windows the code builds itself).
+    Private Sub OnForm(ByVal titel As String, ByVal action As Action(Of Form))
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Text = titel)
+                               If f Is Nothing Then Exit Sub
+                               t.Dispose()
+                               action(f)
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Function Rapportdata(ByVal f As Form) As DataTable
+        Dim rv = f.Controls.OfType(Of Microsoft.Reporting.WinForms.ReportViewer).Single()
+        Return CType(rv.LocalReport.DataSources(0).Value, DataTable)
+    End Function
+
+    <Fact>
+    Public Sub Window_lists_filters_and_shows_the_account()
+        Klub()
+        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
+        Medlem(2, "Bo Berg", #1/1/2020#, #1/1/2021#)
+        Postering(a, 250D)
+        Dim w = Vindue(a)
+        Assert.Equal(1, w.MedlemGridView.Rows.Count)
+        w.RadioButtonAlle.Checked = True
+        Assert.Equal(2, w.MedlemGridView.Rows.Count)
+        w.MedlemNavnFilter.Text = "berg"
+        Assert.Equal("Bo Berg", w.MedlemNavnTextBox.Text)
+        w.MedlemNavnFilter.Text = ""
+        w.MedlemNrFilter.Text = "1"
+        Assert.Equal(1, w.MedlemGridView.Rows.Count)
+        Assert.Equal(1, w.DataGridView1.Rows.Count)
+        Assert.Equal(250D, CDec(w.TextBox1.Text))
+        Assert.True(w.MedlCheck1TekstLabel1.Visible)
+        Assert.Equal("Frivillig", w.MedlCheck1TekstLabel1.Text)
+        Assert.False(w.MedlCheck2TekstLabel1.Visible)
+        w.PeriodeStartDateTimePicker.Value = Today.AddDays(1)
+        Assert.Equal(0, w.DataGridView1.Rows.Count)
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub New_member_gets_the_next_number_and_a_checked_mail()
+        Klub()
+        Medlem(41, "Anna Hansen", #1/1/2020#)
+        Dim w = Vindue()
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        UiHelper.OnDialog(Of MedlemEdit)(Sub(f)
+                                             f.MedlemNavnTextBox.Text = "Carl"
+                                             f.ComboBoxFaktureringsmetode.SelectedValue = CShort(2)
+                                             f.btnGem.PerformClick()
+                                             f.EmailTextBox.Text = "carl@example.org"
+                                             f.btnGem.PerformClick()
+                                         End Sub)
+        w.btnNew.PerformClick()
+        Assert.Equal("eMailadresse er ikke gyldig", texts.Single())
+        Dim ny = TestDb.Table("SELECT MedlemNummer, OpkrevningsMetode, Email FROM Medlemmer WHERE MedlemNavn = 'Carl'").Rows(0)
+        Assert.Equal(42, CInt(ny("MedlemNummer")))
+        Assert.Equal(2, CInt(ny("OpkrevningsMetode")))
+        Assert.Equal("Carl", w.MedlemNavnTextBox.Text)
+        UiHelper.StopWatching()
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Edit_member_bills_through_another_member()
+        Klub()
+        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
+        Dim b = Medlem(2, "Bo Berg", #1/1/2020#)
+        Dim w = Vindue(b)
+        UiHelper.OnDialog(Of MedlemEdit)(Sub(f)
+                                             f.MedlemNavnTextBox.Text = "Bo Berg-Hansen"
+                                             f.CheckBoxFakturerHosAnden.Checked = True
+                                             f.ComboBoxFakturaMedlem.SelectedValue = a
+                                             f.btnGem.PerformClick()
+                                         End Sub)
+        w.btnRedgider.PerformClick()
+        Dim rettet = TestDb.Table("SELECT MedlemNavn, FakturaMedlemIdent, OpkrevningsMetode FROM Medlemmer WHERE MedlemIdent = @p0", b).Rows(0)
+        Assert.Equal("Bo Berg-Hansen", rettet("MedlemNavn"))
+        Assert.Equal(a, CInt(rettet("FakturaMedlemIdent")))
+        Assert.Equal(0, CInt(rettet("OpkrevningsMetode")))
+        Assert.Equal("Anna Hansen", w.FakturaMedlemTextBox.Text)
+        UiHelper.StopWatching()
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Delete_refuses_a_member_with_postings()
+        Klub()
+        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
+        Dim b = Medlem(2, "Bo Berg", #1/1/2020#)
+        Postering(a, 100D)
+        Dim w = Vindue(a)
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.Yes)
+        w.btnSlet.PerformClick()
+        Assert.Equal("Medlemmet har posteringer og kan ikke slettes.", texts.Single())
+        w.ViewMedlemBindingSource.Position = w.ViewMedlemBindingSource.Find("MedlemIdent", b)
+        w.btnSlet.PerformClick()
+        Assert.Equal(1, CInt(TestDb.Scalar("SELECT COUNT(*) FROM Medlemmer")))
+        Assert.Equal(a, CInt(TestDb.Scalar("SELECT MedlemIdent FROM Medlemmer")))
+        UiHelper.StopWatching()
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Resign_ends_the_agreements_and_reenrol_clears_the_date()
+        Klub()
+        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
+        TestDb.Exec("INSERT INTO Katalog (YdelseNavn, AfdelingID) VALUES ('Kontingent', 1)")
+        TestDb.Exec("INSERT INTO Aftaler (MedlemIdent, YdelseIdent, StartDato, OpkrævetTilDato) VALUES (@p0, 1, @p1, @p2)", a, #1/1/2024#, #3/31/2024#)
+        Dim w = Vindue(a)
+        Assert.Equal("&Udmeld", w.ButtonUdmeld.Text)
+        UiHelper.OnDialog(Of FormUdmeldMedlem)(Sub(f)
+                                                   f.MedlemUdmeldDatoDateTimePicker.Value = #4/15/2024#
+                                                   f.ButtonOk.PerformClick()
+                                               End Sub)
+        w.ButtonUdmeld.PerformClick()
+        Assert.Equal(#4/15/2024#, CDate(TestDb.Scalar("SELECT SlutDato FROM Aftaler")))
+        Assert.Equal(#4/15/2024#, CDate(TestDb.Scalar("SELECT MedlemUdmeldDato FROM Medlemmer")))
+        w.RadioButtonUdmeldte.Checked = True
+        Assert.Equal("&Genindmeld", w.ButtonUdmeld.Text)
+        UiHelper.OnDialog(Of FormGenindmeld)(Sub(f)
+                                                 Assert.Equal("01-01-2020  -  15-04-2024", f.Label5.Text)
+                                                 f.DateTimePicker1.Value = Today
+                                                 f.ButtonOK.PerformClick()
+                                             End Sub)
+        w.ButtonUdmeld.PerformClick()
+        Dim igen = TestDb.Table("SELECT MedlemIndmeldDato, MedlemUdmeldDato FROM Medlemmer").Rows(0)
+        Assert.Equal(Today, CDate(igen("MedlemIndmeldDato")).Date)
+        Assert.True(IsDBNull(igen("MedlemUdmeldDato")))
+        UiHelper.StopWatching()
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Activities_are_linked_and_a_duplicate_is_refused()
+        Klub()
+        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
+        TestDb.Exec("INSERT INTO Aktiviteter (AktivitetNavn) VALUES ('Roning')")
+        TestDb.Exec("INSERT INTO Aktiviteter (AktivitetNavn) VALUES ('Svømning')")
+        TestDb.Exec("INSERT INTO MedlemAktiviteter (MedlemID, AktivitetID) VALUES (@p0, 1)", a)
+        Dim w = Vindue(a)
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        UiHelper.OnDialog(Of MedlemAktiviteter)(Sub(f)
+                                                    Dim g = f.DataGridView1
+                                                    g.CurrentCell = g.Rows(g.NewRowIndex).Cells(1)
+                                                    g.NotifyCurrentCellDirty(True)
+                                                    g.CurrentCell.Value = 1
+                                                    g.CurrentCell = g.Rows(0).Cells(1)
+                                                    f.DsMedlemAktiviteter.MedlemAktiviteter.RejectChanges()
+                                                    f.FKMedlemAktiviteterMedlemmerBindingSource.AddNew()("AktivitetID") = 2
+                                                    f.btnGem.PerformClick()
+                                                End Sub)
+        w.btnRedigerAktiviteter.PerformClick()
+        Assert.Contains("Medlemmet er allerede knyttet til aktiviteten.", texts)
+        Assert.Equal(2, CInt(TestDb.Scalar("SELECT COUNT(*) FROM MedlemAktiviteter WHERE MedlemID = @p0", a)))
+        Assert.Equal(2, w.DataGridView3.Rows.Count)
+        UiHelper.StopWatching()
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Membership_card_for_the_member_and_for_all()
+        Klub()
+        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
+        Medlem(2, "Bo Berg", #1/1/2020#)
+        Medlem(3, "Cai Udmeldt", #1/1/2020#, #1/1/2021#)
+        Dim w = Vindue(a)
+        Dim kort As New List(Of DataTable)
+        For Each knap In {w.btnUdskrivMedlemskort, w.ButtonPrintMedlemskort}
+            UiHelper.OnDialog(Of MedlemsKortGyldighed)(Sub(f)
+                                                           f.TextBoxGyldighed.Text = "2025"
+                                                           f.OK_Button.PerformClick()
+                                                       End Sub)
+            UiHelper.OnDialog(Of frmMedlemskort)(Sub(f)
+                                                     kort.Add(Rapportdata(f))
+                                                     f.Close()
+                                                 End Sub)
+            knap.PerformClick()
+        Next
+        Assert.Equal("Anna Hansen", kort(0).Rows.Cast(Of DataRow).Single()("MedlemNavn"))
+        Assert.Equal("Roklubben", kort(0).Rows(0)("LicensNavn"))
+        Assert.Equal(2, kort(1).Rows.Count)
+        UiHelper.StopWatching()
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Record_card_is_printed()
+        Klub()
+        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
+        Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before As Integer = If(Directory.Exists(folder), Directory.GetFiles(folder).Length, 0)
+        Dim w = Vindue(a)
+        w.btnUdskrivStamkort.PerformClick()
+        For i As Integer = 1 To 100
+            If Directory.Exists(folder) AndAlso Directory.GetFiles(folder).Length > before Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.True(Directory.GetFiles(folder).Length > before)
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Member_list_at_a_date_or_for_the_year_and_mail_list()
+        Klub()
+        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#, email:="anna@example.org")
+        Medlem(2, "Bo Berg", #1/1/2020#, #6/1/2021#, "bo@example.org")
+        Dim w = Vindue(a)
+        Dim lister As New List(Of DataTable)
+        w.DateTimePickerMedlemListe.Value = #7/1/2021#
+        For Each periode In {False, True}
+            w.RadioButtonPeriode.Checked = periode
+            OnForm("Medlemsliste", Sub(f)
+                                       lister.Add(Rapportdata(f))
+                                       f.Close()
+                                   End Sub)
+            w.ButtonVisMedlemListe.PerformClick()
+        Next
+        OnForm("Mailliste", Sub(f)
+                                lister.Add(Rapportdata(f))
+                                f.Close()
+                            End Sub)
+        w.ButtonMailList.PerformClick()
+        Assert.Equal({"Anna Hansen"}, lister(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("MedlemNavn"))))
+        Assert.Equal(2, lister(1).Rows.Count)
+        Assert.Equal({"anna@example.org"}, lister(2).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Email"))))
+        UiHelper.StopWatching()
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Collection_overview_shows_todays_members_and_saves_on_close()
+        Klub()
+        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
+        Medlem(2, "Bo Berg", #1/1/2020#, #1/1/2021#)
+        Dim w = Vindue(a)
+        Dim antal As Integer
+        UiHelper.OnDialog(Of MedlemOpkrevningOversigt)(Sub(f)
+                                                           antal = f.MedlemmerDataGridView.Rows.Count
+                                                           f.DsMedlemOpkrevningOversigt.Medlemmer.Rows(0)("OpkrevningsMetode") = CShort(3)
+                                                           f.Close()
+                                                       End Sub)
+        w.ButtonVisOpkrOversigt.PerformClick()
+        Assert.Equal(1, antal)
+        Assert.Equal(3, CInt(TestDb.Scalar("SELECT OpkrevningsMetode FROM Medlemmer WHERE MedlemIdent = @p0", a)))
+        UiHelper.StopWatching()
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Mass_mail_sends_one_mail_each_and_counts_failures()
+        Klub()
+        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#, email:="anna@example.org")
+        Medlem(2, "Bo Berg", #1/1/2020#, email:="ikke en adresse")
+        Dim listener As New TcpListener(IPAddress.Loopback, 0)
+        listener.Start()
+        Dim port As Integer = CType(listener.LocalEndpoint, IPEndPoint).Port
+        listener.Stop()
+        Dim smtp As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-u -m aiosmtpd -n -l 127.0.0.1:" & port) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Try
+            For i As Integer = 1 To 100
+                Try
+                    Using c As New TcpClient("127.0.0.1", port)
+                        Exit For
+                    End Using
+                Catch ex As SocketException
+                    Threading.Thread.Sleep(100)
+                End Try
+            Next
+            My.Settings.smtpServer = "127.0.0.1"
+            My.Settings.smtpPort = port
+            My.Settings.smtpSSL = False
+            My.Settings.smtpUseAuth = False
+            Dim w = Vindue(a)
+            Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+            UiHelper.OnDialog(Of formMasseUdsendelse)(Sub(f)
+                                                          f.MailAdresserDataGridView.SelectAll()
+                                                          f.TextBoxEmne.Text = "Generalforsamling"
+                                                          f.TextBoxMailtekst.Text = "Kom og vær med"
+                                                          f.ButtonSendMail.PerformClick()
+                                                          f.Close()
+                                                      End Sub)
+            w.ButtonSendMail.PerformClick()
+            Assert.Equal("Mailen blev sendt til 1 modtagere." & vbLf & "Afsendelse til 1 modtagere fejlede pga fejl i adresse.", texts.Single())
+            UiHelper.StopWatching()
+            w.Close()
+        Finally
+            smtp.Kill()
+        End Try
+        Assert.Contains("anna@example.org", smtp.StandardOutput.ReadToEnd())
+    End Sub
+
+End Class
