@@ -67,6 +67,12 @@ Partial Class Medlem
                 PosteringerTableAdapter, SaldiTableAdapter, ViewStatistikAldersGrupperTableAdapter, TilskudKrevetKontoTableAdapter, MedlCheckTableAdapter}
             adapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         Next
+        ' Mono's BindingSource drops a relation given as DataMember while the form is being built: set
+        ' them again (on .NET this changes nothing).
+        ViewMedlemviewMedlemAftalerBindingSource.DataMember = "viewMedlem_viewMedlemAftaler"
+        ViewMedlemdsviewMedlemAktiviteterBindingSource.DataMember = "viewMedlem_dsviewMedlemAktiviteter"
+        ViewMedlemPosteringerBindingSource.DataMember = "viewMedlem_Posteringer"
+        ViewMedlemSaldiBindingSource.DataMember = "viewMedlem_Saldi"
         ' The account shows the last KontoVisDage days up to today.
         PeriodeSlutDateTimePicker.Value = Today
         PeriodeStartDateTimePicker.Value = Today.AddDays(-My.Settings.KontoVisDage)
@@ -128,20 +134,22 @@ Partial Class Medlem
     End Function
 
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
-        Dim frm As New MedlemEdit
-        frm.parmMedlemIdent = -1
-        If frm.ShowDialog() = DialogResult.OK Then
-            visMedlem(CInt(frm.DsMedlem.Medlemmer.Rows(0)("MedlemIdent")))
-        End If
+        Using frm As New MedlemEdit
+            frm.parmMedlemIdent = -1
+            If frm.ShowDialog() = DialogResult.OK Then
+                visMedlem(CInt(frm.DsMedlem.Medlemmer.Rows(0)("MedlemIdent")))
+            End If
+        End Using
     End Sub
 
     Private Sub btnRedgider_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRedgider.Click, MedlemGridView.DoubleClick
         If valgtMedlem() Is Nothing Then Exit Sub
-        Dim frm As New MedlemEdit
-        frm.parmMedlemIdent = CInt(valgtMedlem()("MedlemIdent"))
-        If frm.ShowDialog() = DialogResult.OK Then
-            visMedlem(frm.parmMedlemIdent)
-        End If
+        Using frm As New MedlemEdit
+            frm.parmMedlemIdent = CInt(valgtMedlem()("MedlemIdent"))
+            If frm.ShowDialog() = DialogResult.OK Then
+                visMedlem(frm.parmMedlemIdent)
+            End If
+        End Using
     End Sub
 
     Private Sub MedlemGridView_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MedlemGridView.SelectionChanged
@@ -173,13 +181,15 @@ Partial Class Medlem
         Dim MedlemIdent As Integer = CInt(valgtMedlem()("MedlemIdent"))
         Dim svar As DialogResult
         If skalGenindmeldes(valgtMedlem()) Then
-            Dim frm As New FormGenindmeld
-            frm.MedlemID = MedlemIdent
-            svar = frm.ShowDialog()
+            Using frm As New FormGenindmeld
+                frm.MedlemID = MedlemIdent
+                svar = frm.ShowDialog()
+            End Using
         Else
-            Dim frm As New FormUdmeldMedlem
-            frm.MedlemID = MedlemIdent
-            svar = frm.ShowDialog()
+            Using frm As New FormUdmeldMedlem
+                frm.MedlemID = MedlemIdent
+                svar = frm.ShowDialog()
+            End Using
         End If
         If svar = DialogResult.OK Then
             visMedlem(MedlemIdent)
@@ -188,9 +198,10 @@ Partial Class Medlem
 
     Private Sub btnRedigerAktiviteter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRedigerAktiviteter.Click
         If valgtMedlem() Is Nothing Then Exit Sub
-        Dim frm As New MedlemAktiviteter
-        frm.parmMedlemID = CInt(valgtMedlem()("MedlemIdent"))
-        frm.ShowDialog()
+        Using frm As New MedlemAktiviteter
+            frm.parmMedlemID = CInt(valgtMedlem()("MedlemIdent"))
+            frm.ShowDialog()
+        End Using
         Me.ViewMedlemAktiviteterTableAdapter.Fill(Me.DsviewMedlem.viewMedlemAktiviteter)
     End Sub
 
@@ -200,13 +211,15 @@ Partial Class Medlem
     End Sub
 
     Private Sub ButtonSendMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSendMail.Click
-        Dim frm As New formMasseUdsendelse
-        frm.ShowDialog()
+        Using frm As New formMasseUdsendelse
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub ButtonVisOpkrOversigt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonVisOpkrOversigt.Click
-        Dim frm As New MedlemOpkrevningOversigt
-        frm.ShowDialog()
+        Using frm As New MedlemOpkrevningOversigt
+            frm.ShowDialog()
+        End Using
         Medlem_Activated(Me, EventArgs.Empty)
     End Sub
 

@@ -19,15 +19,17 @@ Partial Class Medlem
 
     Private Sub btnUdskrivMedlemskort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUdskrivMedlemskort.Click
         If valgtMedlem() Is Nothing Then Exit Sub
-        Dim frm As New MedlemsKortGyldighed
-        frm.MedlemIdent = CInt(valgtMedlem()("MedlemIdent"))
-        frm.ShowDialog()
+        Using frm As New MedlemsKortGyldighed
+            frm.MedlemIdent = CInt(valgtMedlem()("MedlemIdent"))
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub ButtonPrintMedlemskort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrintMedlemskort.Click
         ' MedlemIdent 0: a card for every member enrolled today.
-        Dim frm As New MedlemsKortGyldighed
-        frm.ShowDialog()
+        Using frm As New MedlemsKortGyldighed
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub ButtonVisMedlemListe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonVisMedlemListe.Click
@@ -64,13 +66,14 @@ Partial Class Medlem
 
     ''' <summary>Shows the report (IxdeRix.[navn].rdlc, data set of the same name) in a window of its own.</summary>
     Private Sub visRapport(ByVal titel As String, ByVal navn As String, ByVal data As DataTable, ByVal params As List(Of ReportParameter))
-        Dim frm As New Form With {.Text = titel, .Size = New Size(900, 700), .ShowIcon = False, .ShowInTaskbar = False}
-        Dim rv As New ReportViewer With {.Dock = DockStyle.Fill}
-        rv.LocalReport.ReportEmbeddedResource = "IxdeRix." & navn & ".rdlc"
-        rv.LocalReport.DataSources.Add(New ReportDataSource(navn, data))
-        rv.LocalReport.SetParameters(params)
-        frm.Controls.Add(rv)
-        rv.RefreshReport()
-        frm.ShowDialog()
+        Using frm As New Form With {.Text = titel, .Size = New Size(900, 700), .ShowIcon = False, .ShowInTaskbar = False}
+            Dim rv As New ReportViewer With {.Dock = DockStyle.Fill}
+            rv.LocalReport.ReportEmbeddedResource = "IxdeRix." & navn & ".rdlc"
+            rv.LocalReport.DataSources.Add(New ReportDataSource(navn, data))
+            rv.LocalReport.SetParameters(params)
+            frm.Controls.Add(rv)
+            rv.RefreshReport()
+            frm.ShowDialog()
+        End Using
     End Sub
 End Class

@@ -30,6 +30,9 @@ Public Class MedlemAktiviteter
         ' parmMedlemID must be set before the form loads; the grid shows only this member's links
         ' through the relation.
         Me.MedlemmerTableAdapter.Fill(Me.DsMedlemAktiviteter.Medlemmer, parmMedlemID)
+        ' Mono's BindingSource drops a relation given as DataMember while the form is being built: set it
+        ' again (on .NET this changes nothing).
+        Me.FKMedlemAktiviteterMedlemmerBindingSource.DataMember = "FK_MedlemAktiviteter_Medlemmer"
     End Sub
 
     ''' <summary>

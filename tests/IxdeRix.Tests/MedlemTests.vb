@@ -25,9 +25,11 @@ Public Class MedlemTests
         TestDb.Exec("INSERT INTO Posteringer (ArsRegnskab, Konto, MedlemIdent, PosteringType, BilagNummer, BogførDato, Debet) VALUES (1, 100, @p0, 'F', 7, @p1, @p2)", medlem, Today, debet)
     End Sub
 
+    ' Opens the window and raises Activated, as a window manager does when it comes to the front (Xvfb runs none).
     Private Function Vindue(Optional ByVal valgt As Integer = 0) As Medlem
         Dim w As New Medlem
         w.Show()
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(w, {EventArgs.Empty})
         Application.DoEvents()
         If valgt <> 0 Then w.ViewMedlemBindingSource.Position = w.ViewMedlemBindingSource.Find("MedlemIdent", valgt)
         Return w
@@ -43,6 +45,14 @@ Public Class MedlemTests
                                action(f)
                            End Sub
         t.Start()
+    End Sub
+
+    ' Sets a bound control's value and writes it to its row, as leaving the control does.
+    Private Sub Udfyld(ByVal c As Control, ByVal egenskab As String, ByVal værdi As Object)
+        CallByName(c, egenskab, CallType.Let, værdi)
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
     End Sub
 
     Private Function Rapportdata(ByVal f As Form) As DataTable
@@ -82,10 +92,10 @@ Public Class MedlemTests
         Dim w = Vindue()
         Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
         UiHelper.OnDialog(Of MedlemEdit)(Sub(f)
-                                             f.MedlemNavnTextBox.Text = "Carl"
-                                             f.ComboBoxFaktureringsmetode.SelectedValue = CShort(2)
+                                             Udfyld(f.MedlemNavnTextBox, "Text", "Carl")
+                                             Udfyld(f.ComboBoxFaktureringsmetode, "SelectedValue", CShort(2))
                                              f.btnGem.PerformClick()
-                                             f.EmailTextBox.Text = "carl@example.org"
+                                             Udfyld(f.EmailTextBox, "Text", "carl@example.org")
                                              f.btnGem.PerformClick()
                                          End Sub)
         w.btnNew.PerformClick()
@@ -105,9 +115,9 @@ Public Class MedlemTests
         Dim b = Medlem(2, "Bo Berg", #1/1/2020#)
         Dim w = Vindue(b)
         UiHelper.OnDialog(Of MedlemEdit)(Sub(f)
-                                             f.MedlemNavnTextBox.Text = "Bo Berg-Hansen"
+                                             Udfyld(f.MedlemNavnTextBox, "Text", "Bo Berg-Hansen")
                                              f.CheckBoxFakturerHosAnden.Checked = True
-                                             f.ComboBoxFakturaMedlem.SelectedValue = a
+                                             Udfyld(f.ComboBoxFakturaMedlem, "SelectedValue", a)
                                              f.btnGem.PerformClick()
                                          End Sub)
         w.btnRedgider.PerformClick()
@@ -172,24 +182,31 @@ Public Class MedlemTests
     Public Sub Activities_are_linked_and_a_duplicate_is_refused()
         Klub()
         Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
-        TestDb.Exec("INSERT INTO Aktiviteter (AktivitetNavn) VALUES ('Roning')")
-        TestDb.Exec("INSERT INTO Aktiviteter (AktivitetNavn) VALUES ('Svømning')")
-        TestDb.Exec("INSERT INTO MedlemAktiviteter (MedlemID, AktivitetID) VALUES (@p0, 1)", a)
+        For Each navn In {"Roning", "Svømning", "Løb"}
+            TestDb.Exec("INSERT INTO Aktiviteter (AktivitetNavn) VALUES (@p0)", navn)
+        Next
+        TestDb.Exec("INSERT INTO MedlemAktiviteter (MedlemID, AktivitetID) VALUES (@p0, 1), (@p0, 2)", a)
         Dim w = Vindue(a)
         Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
         UiHelper.OnDialog(Of MedlemAktiviteter)(Sub(f)
+                                                    ' The second link changed into the first in the grid.
                                                     Dim g = f.DataGridView1
-                                                    g.CurrentCell = g.Rows(g.NewRowIndex).Cells(1)
-                                                    g.NotifyCurrentCellDirty(True)
+                                                    g.CurrentCell = g.Rows(1).Cells(1)
+                                                    g.BeginEdit(False)
                                                     g.CurrentCell.Value = 1
+                                                    g.EndEdit()
                                                     g.CurrentCell = g.Rows(0).Cells(1)
-                                                    f.DsMedlemAktiviteter.MedlemAktiviteter.RejectChanges()
-                                                    f.FKMedlemAktiviteterMedlemmerBindingSource.AddNew()("AktivitetID") = 2
+                                                    Dim links = f.FKMedlemAktiviteterMedlemmerBindingSource
+                                                    links.CancelEdit()
+                                                    links.RemoveAt(0)
+                                                    Dim ny = CType(links.AddNew(), DataRowView)
+                                                    ny("AktivitetID") = 3
+                                                    ny.EndEdit()
                                                     f.btnGem.PerformClick()
                                                 End Sub)
         w.btnRedigerAktiviteter.PerformClick()
         Assert.Contains("Medlemmet er allerede knyttet til aktiviteten.", texts)
-        Assert.Equal(2, CInt(TestDb.Scalar("SELECT COUNT(*) FROM MedlemAktiviteter WHERE MedlemID = @p0", a)))
+        Assert.Equal({2, 3}, TestDb.Table("SELECT AktivitetID FROM MedlemAktiviteter ORDER BY AktivitetID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
         Assert.Equal(2, w.DataGridView3.Rows.Count)
         UiHelper.StopWatching()
         w.Close()
@@ -204,6 +221,7 @@ Public Class MedlemTests
         Dim w = Vindue(a)
         Dim kort As New List(Of DataTable)
         For Each knap In {w.btnUdskrivMedlemskort, w.ButtonPrintMedlemskort}
+            w.TabControl1.SelectedTab = CType(knap.Parent.Parent, TabPage)
             UiHelper.OnDialog(Of MedlemsKortGyldighed)(Sub(f)
                                                            f.TextBoxGyldighed.Text = "2025"
                                                            f.OK_Button.PerformClick()
@@ -243,6 +261,7 @@ Public Class MedlemTests
         Dim a = Medlem(1, "Anna Hansen", #1/1/2020#, email:="anna@example.org")
         Medlem(2, "Bo Berg", #1/1/2020#, #6/1/2021#, "bo@example.org")
         Dim w = Vindue(a)
+        w.TabControl1.SelectedTab = w.TabPage1
         Dim lister As New List(Of DataTable)
         w.DateTimePickerMedlemListe.Value = #7/1/2021#
         For Each periode In {False, True}
@@ -271,6 +290,7 @@ Public Class MedlemTests
         Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
         Medlem(2, "Bo Berg", #1/1/2020#, #1/1/2021#)
         Dim w = Vindue(a)
+        w.TabControl1.SelectedTab = w.TabPage1
         Dim antal As Integer
         UiHelper.OnDialog(Of MedlemOpkrevningOversigt)(Sub(f)
                                                            antal = f.MedlemmerDataGridView.Rows.Count
@@ -309,6 +329,7 @@ Public Class MedlemTests
             My.Settings.smtpSSL = False
             My.Settings.smtpUseAuth = False
             Dim w = Vindue(a)
+            w.TabControl1.SelectedTab = w.TabPage1
             Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
             UiHelper.OnDialog(Of formMasseUdsendelse)(Sub(f)
                                                           f.MailAdresserDataGridView.SelectAll()
