@@ -80,8 +80,9 @@ Public Class MedlemTests
         Assert.True(w.MedlCheck1TekstLabel1.Visible)
         Assert.Equal("Frivillig", w.MedlCheck1TekstLabel1.Text)
         Assert.False(w.MedlCheck2TekstLabel1.Visible)
-        w.PeriodeStartDateTimePicker.Value = Today.AddDays(1)
+        w.PeriodeSlutDateTimePicker.Value = Today.AddDays(-1)
         Assert.Equal(0, w.DataGridView1.Rows.Count)
+        Assert.Equal(0, w.DsviewMedlem.Saldi.Rows.Count)
         w.Close()
     End Sub
 
@@ -100,8 +101,9 @@ Public Class MedlemTests
                                          End Sub)
         w.btnNew.PerformClick()
         Assert.Equal("eMailadresse er ikke gyldig", texts.Single())
-        Dim ny = TestDb.Table("SELECT MedlemNummer, OpkrevningsMetode, Email FROM Medlemmer WHERE MedlemNavn = 'Carl'").Rows(0)
+        Dim ny = TestDb.Table("SELECT MedlemNummer, OpkrevningsMetode, FakturaMedlemIdent FROM Medlemmer WHERE MedlemNavn = 'Carl'").Rows(0)
         Assert.Equal(42, CInt(ny("MedlemNummer")))
+        Assert.Equal(0, CInt(ny("FakturaMedlemIdent")))
         Assert.Equal(2, CInt(ny("OpkrevningsMetode")))
         Assert.Equal("Carl", w.MedlemNavnTextBox.Text)
         UiHelper.StopWatching()
@@ -346,6 +348,41 @@ Public Class MedlemTests
             smtp.Kill()
         End Try
         Assert.Contains("anna@example.org", smtp.StandardOutput.ReadToEnd())
+    End Sub
+
+    ' Rules the jobs rest on.
+
+    <Fact>
+    Public Sub Resign_ends_each_open_agreement_at_the_later_of_paid_up_and_resignation_date()
+        Klub()
+        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
+        TestDb.Exec("INSERT INTO Katalog (YdelseNavn, AfdelingID) VALUES ('Kontingent', 1)")
+        For Each aftale In {New Object() {#3/31/2024#, Nothing}, New Object() {#6/30/2024#, Nothing}, New Object() {#12/31/2023#, #12/31/2023#}}
+            TestDb.Exec("INSERT INTO Aftaler (MedlemIdent, YdelseIdent, StartDato, OpkrævetTilDato, SlutDato) VALUES (@p0, 1, @p1, @p2, @p3)", a, #1/1/2023#, aftale(0), aftale(1))
+        Next
+        Dim w = Vindue(a)
+        UiHelper.OnDialog(Of FormUdmeldMedlem)(Sub(f)
+                                                   f.MedlemUdmeldDatoDateTimePicker.Value = #4/15/2024#
+                                                   f.ButtonOk.PerformClick()
+                                               End Sub)
+        w.ButtonUdmeld.PerformClick()
+        Assert.Equal({#4/15/2024#, #6/30/2024#, #12/31/2023#}, TestDb.Table("SELECT SlutDato FROM Aftaler ORDER BY Aftaleident").Rows.Cast(Of DataRow).Select(Function(r) CDate(r(0))))
+        UiHelper.StopWatching()
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Filter_takes_quotes_brackets_and_wildcards_literally()
+        Klub()
+        Medlem(1, "Sean O'Brien", #1/1/2020#)
+        Medlem(2, "Bo [junior]", #1/1/2020#)
+        Medlem(3, "Cai 100%", #1/1/2020#)
+        Dim w = Vindue()
+        For Each tekst In {"o'b", "[j", "0%"}
+            w.MedlemNavnFilter.Text = tekst
+            Assert.Equal(1, w.MedlemGridView.Rows.Count)
+        Next
+        w.Close()
     End Sub
 
 End Class
