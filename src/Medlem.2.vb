@@ -63,7 +63,7 @@ Partial Class Medlem
 
     Private Sub Medlem_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Every adapter uses the customer database of the login before the first Fill.
-        For Each adapter As TableAdapterBase In New TableAdapterBase() {ViewMedlemTableAdapter, ViewMedlemAftalerTableAdapter, ViewMedlemAktiviteterTableAdapter,
+        For Each adapter As InitAdapterBase In New InitAdapterBase() {ViewMedlemTableAdapter, ViewMedlemAftalerTableAdapter, ViewMedlemAktiviteterTableAdapter,
                 PosteringerTableAdapter, SaldiTableAdapter, ViewStatistikAldersGrupperTableAdapter, TilskudKrevetKontoTableAdapter, MedlCheckTableAdapter}
             adapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         Next
@@ -73,6 +73,7 @@ Partial Class Medlem
         ViewMedlemdsviewMedlemAktiviteterBindingSource.DataMember = "viewMedlem_dsviewMedlemAktiviteter"
         ViewMedlemPosteringerBindingSource.DataMember = "viewMedlem_Posteringer"
         ViewMedlemSaldiBindingSource.DataMember = "viewMedlem_Saldi"
+        Me.ViewStatistikAldersGrupperTableAdapter.Fill(Me.DsStatistik.viewStatistikAldersGrupper)
         ' The account shows the last KontoVisDage days up to today.
         PeriodeSlutDateTimePicker.Value = Today
         PeriodeStartDateTimePicker.Value = Today.AddDays(-My.Settings.KontoVisDage)

@@ -69,21 +69,32 @@ Namespace dsMasseudsendelseTableAdapters
 
     '''<summary>Today's members with an e-mail address, with their status.</summary>
     Public Class MailAdresserTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits InitAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Medlemmer.MedlemIdent, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, Medlemmer.Email AS eMail, " &
+                "lookupStatus.StatusTekst FROM Medlemmer LEFT OUTER JOIN lookupStatus ON lookupStatus.StatusID = Medlemmer.Status WHERE (Medlemmer.Email <> '') AND " &
+                "(Medlemmer.MedlemUdmeldDato IS NULL OR Medlemmer.MedlemUdmeldDato > GETDATE()) ORDER BY Medlemmer.MedlemNummer", Me.Connection)
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable) As Integer
-            Return Me.FillBy(dataTable, "SELECT Medlemmer.MedlemIdent, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, Medlemmer.Email AS eMail, lookupStatus.StatusTekst " &
-                "FROM Medlemmer LEFT OUTER JOIN lookupStatus ON lookupStatus.StatusID = Medlemmer.Status WHERE (Medlemmer.Email <> '') AND " &
-                "(Medlemmer.MedlemUdmeldDato IS NULL OR Medlemmer.MedlemUdmeldDato > GETDATE()) ORDER BY Medlemmer.MedlemNummer")
+            Return Me.FillBy(dataTable)
         End Function
     End Class
 
     '''<summary>The department's sender and reply-to address.</summary>
     Public Class MailSetupTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits InitAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT eMail_From, eMail_FromName, eMail_ReplyTo, eMail_ReplyToName FROM Afdeling " &
+                "WHERE (AfdelingID = @AfdelingID)", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int, 4)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable, ByVal AfdelingID As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT eMail_From, eMail_FromName, eMail_ReplyTo, eMail_ReplyToName FROM Afdeling WHERE (AfdelingID = @AfdelingID)", "@AfdelingID", AfdelingID)
+            Return Me.FillBy(dataTable, AfdelingID)
         End Function
     End Class
 End Namespace

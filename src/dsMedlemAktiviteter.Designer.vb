@@ -24,25 +24,46 @@ End Class
 Namespace dsMedlemAktiviteterTableAdapters
 
     Public Class MedlemmerTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits InitAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT MedlemIdent, MedlemNavn FROM Medlemmer WHERE (MedlemIdent = @MedlemIdent)", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@MedlemIdent", Global.System.Data.SqlDbType.Int, 4)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable, ByVal MedlemIdent As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT MedlemIdent, MedlemNavn FROM Medlemmer WHERE (MedlemIdent = @MedlemIdent)", "@MedlemIdent", MedlemIdent)
+            Return Me.FillBy(dataTable, MedlemIdent)
         End Function
     End Class
 
+    '''<summary>Every member-activity link; added, changed and removed links are written back.</summary>
     Public Class MedlemAktiviteterTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits InitAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT MedlemID, AktivitetID FROM MedlemAktiviteter", Me.Connection)
+            adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand("INSERT INTO [MedlemAktiviteter] ([MedlemID], [AktivitetID]) VALUES (@MedlemID, @AktivitetID)", Me.Connection)
+            adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand("UPDATE [MedlemAktiviteter] SET [AktivitetID] = @AktivitetID " &
+                "WHERE ([MedlemID] = @Original_MedlemID) AND ([AktivitetID] = @Original_AktivitetID)", Me.Connection)
+            adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand("DELETE FROM [MedlemAktiviteter] " &
+                "WHERE ([MedlemID] = @Original_MedlemID) AND ([AktivitetID] = @Original_AktivitetID)", Me.Connection)
+            adapter.InsertCommand.Parameters.Add("@MedlemID", Global.System.Data.SqlDbType.Int, 0, "MedlemID")
+            adapter.InsertCommand.Parameters.Add("@AktivitetID", Global.System.Data.SqlDbType.Int, 0, "AktivitetID")
+            adapter.UpdateCommand.Parameters.Add("@AktivitetID", Global.System.Data.SqlDbType.Int, 0, "AktivitetID")
+            For Each command As Global.System.Data.SqlClient.SqlCommand In New Global.System.Data.SqlClient.SqlCommand() {adapter.UpdateCommand, adapter.DeleteCommand}
+                command.Parameters.Add("@Original_MedlemID", Global.System.Data.SqlDbType.Int, 0, "MedlemID").SourceVersion = Global.System.Data.DataRowVersion.Original
+                command.Parameters.Add("@Original_AktivitetID", Global.System.Data.SqlDbType.Int, 0, "AktivitetID").SourceVersion = Global.System.Data.DataRowVersion.Original
+            Next
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable) As Integer
-            Return Me.FillBy(dataTable, "SELECT MedlemID, AktivitetID FROM MedlemAktiviteter")
+            Return Me.FillBy(dataTable)
         End Function
 
         Public Overloads Overridable Function Update(ByVal dataSet As dsMedlemAktiviteter) As Integer
-            Return Me.UpdateBy(dataSet.MedlemAktiviteter,
-                "INSERT INTO [MedlemAktiviteter] ([MedlemID], [AktivitetID]) VALUES (@MedlemID, @AktivitetID)",
-                "UPDATE [MedlemAktiviteter] SET [AktivitetID] = @AktivitetID WHERE ([MedlemID] = @Original_MedlemID) AND ([AktivitetID] = @Original_AktivitetID)",
-                "DELETE FROM [MedlemAktiviteter] WHERE ([MedlemID] = @Original_MedlemID) AND ([AktivitetID] = @Original_AktivitetID)", "MedlemID", "AktivitetID")
+            Return Me.Adapter.Update(dataSet.MedlemAktiviteter)
         End Function
     End Class
 End Namespace

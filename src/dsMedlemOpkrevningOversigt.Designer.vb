@@ -59,34 +59,37 @@ Namespace dsMedlemOpkrevningOversigtTableAdapters
 
     '''<summary>Members enrolled on the day; the collection method, e-mail and payer are written back.</summary>
     Public Class MedlemmerTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits InitAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT MedlemIdent, MedlemNummer, MedlemNavn, OpkrevningsMetode, Email, FakturaMedlemIdent FROM Medlemmer " &
+                "WHERE (MedlemIndmeldDato <= @Dato) AND (MedlemUdmeldDato IS NULL OR MedlemUdmeldDato > @Dato) ORDER BY MedlemNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@Dato", Global.System.Data.SqlDbType.SmallDateTime, 4)
+            adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand("UPDATE [Medlemmer] SET [OpkrevningsMetode] = @OpkrevningsMetode, [Email] = @Email, " &
+                "[FakturaMedlemIdent] = @FakturaMedlemIdent WHERE ([MedlemIdent] = @Original_MedlemIdent)", Me.Connection)
+            With adapter.UpdateCommand.Parameters
+                .Add("@OpkrevningsMetode", Global.System.Data.SqlDbType.SmallInt, 0, "OpkrevningsMetode")
+                .Add("@Email", Global.System.Data.SqlDbType.NVarChar, 0, "Email")
+                .Add("@FakturaMedlemIdent", Global.System.Data.SqlDbType.Int, 0, "FakturaMedlemIdent")
+                .Add("@Original_MedlemIdent", Global.System.Data.SqlDbType.Int, 0, "MedlemIdent").SourceVersion = Global.System.Data.DataRowVersion.Original
+            End With
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable, ByVal Dato As Date) As Integer
-            Return Me.FillBy(dataTable, "SELECT MedlemIdent, MedlemNummer, MedlemNavn, OpkrevningsMetode, Email, FakturaMedlemIdent FROM Medlemmer " &
-                "WHERE (MedlemIndmeldDato <= @Dato) AND (MedlemUdmeldDato IS NULL OR MedlemUdmeldDato > @Dato) ORDER BY MedlemNummer", "@Dato", Dato)
+            Return Me.FillBy(dataTable, Dato)
         End Function
 
         Public Overloads Overridable Function Update(ByVal dataSet As dsMedlemOpkrevningOversigt) As Integer
-            Return Me.UpdateBy(dataSet.Medlemmer, Nothing,
-                "UPDATE [Medlemmer] SET [OpkrevningsMetode] = @OpkrevningsMetode, [Email] = @Email, [FakturaMedlemIdent] = @FakturaMedlemIdent " &
-                "WHERE ([MedlemIdent] = @Original_MedlemIdent)", Nothing, "MedlemIdent")
+            Return Me.Adapter.Update(dataSet.Medlemmer)
         End Function
     End Class
 
-    '''<summary>Every member, by name, as a possible payer.</summary>
     Public Class BetalereTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
-
-        Public Overloads Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable) As Integer
-            Return Me.FillBy(dataTable, "SELECT MedlemIdent, MedlemNavn FROM Medlemmer ORDER BY MedlemNavn")
-        End Function
+        Inherits dsMedlemTableAdapters.FakturaMedlemmerTableAdapter
     End Class
 
     Public Class OpkrevningsMetodeTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
-
-        Public Overloads Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable) As Integer
-            Return Me.FillBy(dataTable, "SELECT Opkrevningsmetode, OpkrevningsMetodeText FROM SystemOpkrevningsMetode ORDER BY Opkrevningsmetode")
-        End Function
+        Inherits dsMedlemTableAdapters.SystemOpkrevningsMetodeTableAdapter
     End Class
 End Namespace
