@@ -679,303 +679,76 @@ End Class
 
 Namespace dsKasseKladdePosteringEditTableAdapters
 
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true),  _
-     Global.System.ComponentModel.DataObjectAttribute(true)>  _
     Partial Public Class insPosteringerTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterBase
 
-        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
-
-        Private _clearBeforeFill As Boolean
-
-        Public Sub New()
-            MyBase.New
-            Me.ClearBeforeFill = true
-        End Sub
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me.InitAdapter
-                End If
-                Return Me._adapter
-            End Get
-        End Property
-
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me.InitConnection
-                End If
-                Return Me._connection
-            End Get
-            Set
-                Me._connection = value
-                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
-                    Me.Adapter.InsertCommand.Connection = value
-                End If
-                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
-                    Me.Adapter.DeleteCommand.Connection = value
-                End If
-                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
-                    Me.Adapter.UpdateCommand.Connection = value
-                End If
-                Dim i As Integer = 0
-                Do While (i < Me.CommandCollection.Length)
-                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
-                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
-                    End If
-                    i = (i + 1)
-                Loop
-            End Set
-        End Property
-
-        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
-            Get
-                If (Me._commandCollection Is Nothing) Then
-                    Me.InitCommandCollection
-                End If
-                Return Me._commandCollection
-            End Get
-        End Property
-
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
-
-        Private Sub InitAdapter()
-            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "insPosteringer"
-            tableMapping.ColumnMappings.Add("PosteringIdent", "PosteringIdent")
-            tableMapping.ColumnMappings.Add("ArsRegnskab", "ArsRegnskab")
-            tableMapping.ColumnMappings.Add("Konto", "Konto")
-            tableMapping.ColumnMappings.Add("MedlemIdent", "MedlemIdent")
-            tableMapping.ColumnMappings.Add("BetalerMedlemIdent", "BetalerMedlemIdent")
-            tableMapping.ColumnMappings.Add("KreditorIdent", "KreditorIdent")
-            tableMapping.ColumnMappings.Add("AftaleIdent", "AftaleIdent")
-            tableMapping.ColumnMappings.Add("HestIdent", "HestIdent")
-            tableMapping.ColumnMappings.Add("PosteringType", "PosteringType")
-            tableMapping.ColumnMappings.Add("BilagNummer", "BilagNummer")
-            tableMapping.ColumnMappings.Add("TmpBilagNummer", "TmpBilagNummer")
-            tableMapping.ColumnMappings.Add("BogførDato", "BogførDato")
-            tableMapping.ColumnMappings.Add("PeriodeFra", "PeriodeFra")
-            tableMapping.ColumnMappings.Add("PeriodeTil", "PeriodeTil")
-            tableMapping.ColumnMappings.Add("KortPosteringText", "KortPosteringText")
-            tableMapping.ColumnMappings.Add("LangPosteringText", "LangPosteringText")
-            tableMapping.ColumnMappings.Add("Kredit", "Kredit")
-            tableMapping.ColumnMappings.Add("Debet", "Debet")
-            tableMapping.ColumnMappings.Add("MomsKonto", "MomsKonto")
-            tableMapping.ColumnMappings.Add("KreditMoms", "KreditMoms")
-            tableMapping.ColumnMappings.Add("DebetMoms", "DebetMoms")
-            tableMapping.ColumnMappings.Add("MomsAfregningsDato", "MomsAfregningsDato")
-            tableMapping.ColumnMappings.Add("Flag", "Flag")
-            tableMapping.ColumnMappings.Add("OpkrevMedie", "OpkrevMedie")
-            tableMapping.ColumnMappings.Add("swSpecial", "swSpecial")
-            Me._adapter.TableMappings.Add(tableMapping)
-            Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
-            Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [Posteringer] ([ArsRegnskab], [Konto], [MedlemIdent], [BetalerMedlemIdent], [KreditorIdent], [AftaleIdent], [HestIdent], [PosteringType], [BilagNummer], [TmpBilagNummer], [BogførDato], [PeriodeFra], [PeriodeTil], [KortPosteringText], [LangPosteringText], [Kredit], [Debet], [MomsKonto], [KreditMoms], [DebetMoms], [MomsAfregningsDato], [Flag], [OpkrevMedie], [swSpecial]) VALUES (@ArsRegnskab, @Konto, @MedlemIdent, @BetalerMedlemIdent, @KreditorIdent, @AftaleIdent, @HestIdent, @PosteringType, @BilagNummer, @TmpBilagNummer, @BogførDato, @PeriodeFra, @PeriodeTil, @KortPosteringText, @LangPosteringText, @Kredit, @Debet, @MomsKonto, @KreditMoms, @DebetMoms, @MomsAfregningsDato, @Flag, @OpkrevMedie, @swSpecial);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT PosteringIdent, ArsRegnskab, Konto, MedlemIdent, BetalerMedlemIdent, KreditorIdent, AftaleIdent, HestIdent, PosteringType, BilagNummer, TmpBilagNummer, BogførDato, PeriodeFra, PeriodeTil, KortPosteringText, LangPosteringText, Kredit, Debet, MomsKonto, KreditMoms, DebetMoms, MomsAfregningsDato, Flag, OpkrevMedie, swSpecial FROM Posteringer WHERE (PosteringIdent = SCOPE_IDENTITY())"
-            Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ArsRegnskab", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Konto", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Konto", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MedlemIdent", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MedlemIdent", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BetalerMedlemIdent", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BetalerMedlemIdent", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KreditorIdent", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KreditorIdent", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AftaleIdent", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "AftaleIdent", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@HestIdent", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "HestIdent", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PosteringType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PosteringType", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BilagNummer", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BilagNummer", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TmpBilagNummer", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TmpBilagNummer", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BogførDato", Global.System.Data.SqlDbType.SmallDateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BogførDato", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PeriodeFra", Global.System.Data.SqlDbType.SmallDateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PeriodeFra", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PeriodeTil", Global.System.Data.SqlDbType.SmallDateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PeriodeTil", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KortPosteringText", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KortPosteringText", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LangPosteringText", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LangPosteringText", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Kredit", Global.System.Data.SqlDbType.Money, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Kredit", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Debet", Global.System.Data.SqlDbType.Money, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Debet", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MomsKonto", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MomsKonto", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KreditMoms", Global.System.Data.SqlDbType.Money, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KreditMoms", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DebetMoms", Global.System.Data.SqlDbType.Money, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DebetMoms", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MomsAfregningsDato", Global.System.Data.SqlDbType.SmallDateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MomsAfregningsDato", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Flag", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Flag", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OpkrevMedie", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "OpkrevMedie", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@swSpecial", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "swSpecial", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-        End Sub
-
-        Private Sub InitConnection()
-            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = Global.IxdeRix.My.MySettings.Default.Conn
-        End Sub
-
-        Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(-1) {}
-        End Sub
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter()
+            adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand("INSERT INTO [Posteringer] ([ArsRegnskab], [Konto], [MedlemIdent], [BetalerMedlemIdent], [KreditorIdent], [AftaleIdent], [HestIdent], [PosteringType], [BilagNummer], [TmpBilagNummer], [BogførDato], [PeriodeFra], [PeriodeTil], [KortPosteringText], [LangPosteringText], [Kredit], [Debet], [MomsKonto], [KreditMoms], [DebetMoms], [MomsAfregningsDato], [Flag], [OpkrevMedie], [swSpecial]) VALUES (@ArsRegnskab, @Konto, @MedlemIdent, @BetalerMedlemIdent, @KreditorIdent, @AftaleIdent, @HestIdent, @PosteringType, @BilagNummer, @TmpBilagNummer, @BogførDato, @PeriodeFra, @PeriodeTil, @KortPosteringText, @LangPosteringText, @Kredit, @Debet, @MomsKonto, @KreditMoms, @DebetMoms, @MomsAfregningsDato, @Flag, @OpkrevMedie, @swSpecial); SELECT PosteringIdent, ArsRegnskab, Konto, MedlemIdent, BetalerMedlemIdent, KreditorIdent, AftaleIdent, HestIdent, PosteringType, BilagNummer, TmpBilagNummer, BogførDato, PeriodeFra, PeriodeTil, KortPosteringText, LangPosteringText, Kredit, Debet, MomsKonto, KreditMoms, DebetMoms, MomsAfregningsDato, Flag, OpkrevMedie, swSpecial FROM Posteringer WHERE (PosteringIdent = SCOPE_IDENTITY())", Me.Connection)
+            adapter.InsertCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 0, "ArsRegnskab")
+            adapter.InsertCommand.Parameters.Add("@Konto", Global.System.Data.SqlDbType.Int, 0, "Konto")
+            adapter.InsertCommand.Parameters.Add("@MedlemIdent", Global.System.Data.SqlDbType.Int, 0, "MedlemIdent")
+            adapter.InsertCommand.Parameters.Add("@BetalerMedlemIdent", Global.System.Data.SqlDbType.Int, 0, "BetalerMedlemIdent")
+            adapter.InsertCommand.Parameters.Add("@KreditorIdent", Global.System.Data.SqlDbType.Int, 0, "KreditorIdent")
+            adapter.InsertCommand.Parameters.Add("@AftaleIdent", Global.System.Data.SqlDbType.Int, 0, "AftaleIdent")
+            adapter.InsertCommand.Parameters.Add("@HestIdent", Global.System.Data.SqlDbType.Int, 0, "HestIdent")
+            adapter.InsertCommand.Parameters.Add("@PosteringType", Global.System.Data.SqlDbType.NVarChar, 0, "PosteringType")
+            adapter.InsertCommand.Parameters.Add("@BilagNummer", Global.System.Data.SqlDbType.Int, 0, "BilagNummer")
+            adapter.InsertCommand.Parameters.Add("@TmpBilagNummer", Global.System.Data.SqlDbType.Int, 0, "TmpBilagNummer")
+            adapter.InsertCommand.Parameters.Add("@BogførDato", Global.System.Data.SqlDbType.SmallDateTime, 0, "BogførDato")
+            adapter.InsertCommand.Parameters.Add("@PeriodeFra", Global.System.Data.SqlDbType.SmallDateTime, 0, "PeriodeFra")
+            adapter.InsertCommand.Parameters.Add("@PeriodeTil", Global.System.Data.SqlDbType.SmallDateTime, 0, "PeriodeTil")
+            adapter.InsertCommand.Parameters.Add("@KortPosteringText", Global.System.Data.SqlDbType.NVarChar, 0, "KortPosteringText")
+            adapter.InsertCommand.Parameters.Add("@LangPosteringText", Global.System.Data.SqlDbType.NVarChar, 0, "LangPosteringText")
+            adapter.InsertCommand.Parameters.Add("@Kredit", Global.System.Data.SqlDbType.Money, 0, "Kredit")
+            adapter.InsertCommand.Parameters.Add("@Debet", Global.System.Data.SqlDbType.Money, 0, "Debet")
+            adapter.InsertCommand.Parameters.Add("@MomsKonto", Global.System.Data.SqlDbType.Int, 0, "MomsKonto")
+            adapter.InsertCommand.Parameters.Add("@KreditMoms", Global.System.Data.SqlDbType.Money, 0, "KreditMoms")
+            adapter.InsertCommand.Parameters.Add("@DebetMoms", Global.System.Data.SqlDbType.Money, 0, "DebetMoms")
+            adapter.InsertCommand.Parameters.Add("@MomsAfregningsDato", Global.System.Data.SqlDbType.SmallDateTime, 0, "MomsAfregningsDato")
+            adapter.InsertCommand.Parameters.Add("@Flag", Global.System.Data.SqlDbType.SmallInt, 0, "Flag")
+            adapter.InsertCommand.Parameters.Add("@OpkrevMedie", Global.System.Data.SqlDbType.SmallInt, 0, "OpkrevMedie")
+            adapter.InsertCommand.Parameters.Add("@swSpecial", Global.System.Data.SqlDbType.NVarChar, 0, "swSpecial")
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Update(ByVal dataTable As dsKasseKladdePosteringEdit.insPosteringerDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
-
     End Class
 
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true),  _
-     Global.System.ComponentModel.DataObjectAttribute(true)>  _
     Partial Public Class PBS_AdvisTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterBase
 
-        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
-
-        Private _clearBeforeFill As Boolean
-
-        Public Sub New()
-            MyBase.New
-            Me.ClearBeforeFill = true
-        End Sub
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me.InitAdapter
-                End If
-                Return Me._adapter
-            End Get
-        End Property
-
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me.InitConnection
-                End If
-                Return Me._connection
-            End Get
-            Set
-                Me._connection = value
-                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
-                    Me.Adapter.InsertCommand.Connection = value
-                End If
-                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
-                    Me.Adapter.DeleteCommand.Connection = value
-                End If
-                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
-                    Me.Adapter.UpdateCommand.Connection = value
-                End If
-                Dim i As Integer = 0
-                Do While (i < Me.CommandCollection.Length)
-                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
-                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
-                    End If
-                    i = (i + 1)
-                Loop
-            End Set
-        End Property
-
-        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
-            Get
-                If (Me._commandCollection Is Nothing) Then
-                    Me.InitCommandCollection
-                End If
-                Return Me._commandCollection
-            End Get
-        End Property
-
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
-
-        Private Sub InitAdapter()
-            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "PBS_Advis"
-            tableMapping.ColumnMappings.Add("PBSAdvisIdent", "PBSAdvisIdent")
-            tableMapping.ColumnMappings.Add("AfdelingID", "AfdelingID")
-            tableMapping.ColumnMappings.Add("AdvisType", "AdvisType")
-            tableMapping.ColumnMappings.Add("BilagNummer", "BilagNummer")
-            tableMapping.ColumnMappings.Add("HestIdent", "HestIdent")
-            tableMapping.ColumnMappings.Add("PeriodeTil", "PeriodeTil")
-            tableMapping.ColumnMappings.Add("AdvisText", "AdvisText")
-            tableMapping.ColumnMappings.Add("Konto", "Konto")
-            tableMapping.ColumnMappings.Add("MedlemIdent", "MedlemIdent")
-            tableMapping.ColumnMappings.Add("Kredit", "Kredit")
-            tableMapping.ColumnMappings.Add("Debet", "Debet")
-            tableMapping.ColumnMappings.Add("MomsKonto", "MomsKonto")
-            tableMapping.ColumnMappings.Add("KreditMoms", "KreditMoms")
-            tableMapping.ColumnMappings.Add("DebetMoms", "DebetMoms")
-            tableMapping.ColumnMappings.Add("Flag", "Flag")
-            Me._adapter.TableMappings.Add(tableMapping)
-            Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
-            Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [PBS_Advis] WHERE (([PBSAdvisIdent] = @Original_PBSAdvisIdent))"
-            Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_PBSAdvisIdent", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PBSAdvisIdent", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
-            Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [PBS_Advis] ([AfdelingID], [AdvisType], [BilagNummer], [HestIdent], [PeriodeTil], [AdvisText], [Konto], [MedlemIdent], [Kredit], [Debet], [MomsKonto], [KreditMoms], [DebetMoms], [Flag]) VALUES (@AfdelingID, @AdvisType, @BilagNummer, @HestIdent, @PeriodeTil, @AdvisText, @Konto, @MedlemIdent, @Kredit, @Debet, @MomsKonto, @KreditMoms, @DebetMoms, @Flag);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT PBSAdvisIdent, AfdelingID, AdvisType, BilagNummer, HestIdent, PeriodeTil, AdvisText, Konto, MedlemIdent, Kredit, Debet, MomsKonto, KreditMoms, DebetMoms, Flag FROM PBS_Advis WHERE (PBSAdvisIdent = SCOPE_IDENTITY())"
-            Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AfdelingID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "AfdelingID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AdvisType", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "AdvisType", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BilagNummer", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BilagNummer", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@HestIdent", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "HestIdent", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PeriodeTil", Global.System.Data.SqlDbType.SmallDateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PeriodeTil", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AdvisText", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "AdvisText", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Konto", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Konto", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MedlemIdent", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MedlemIdent", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Kredit", Global.System.Data.SqlDbType.Money, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Kredit", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Debet", Global.System.Data.SqlDbType.Money, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Debet", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MomsKonto", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MomsKonto", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KreditMoms", Global.System.Data.SqlDbType.Money, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KreditMoms", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DebetMoms", Global.System.Data.SqlDbType.Money, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DebetMoms", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Flag", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Flag", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-        End Sub
-
-        Private Sub InitConnection()
-            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = Global.IxdeRix.My.MySettings.Default.Conn
-        End Sub
-
-        Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
-            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT PBSAdvisIdent, AfdelingID, AdvisType, BilagNummer, HestIdent, PeriodeTil, AdvisText, Konto, MedlemIdent, Kredit, Debet, MomsKonto, KreditMoms, DebetMoms, Flag"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM PBS_Advis"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE (AfdelingID = @AfdelingID)"
-            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AfdelingID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "AfdelingID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-        End Sub
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT PBSAdvisIdent, AfdelingID, AdvisType, BilagNummer, HestIdent, PeriodeTil, AdvisText, Konto, MedlemIdent, Kredit, Debet, MomsKonto, KreditMoms, DebetMoms, Flag FROM PBS_Advis WHERE (AfdelingID = @AfdelingID)", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int, 0, "AfdelingID")
+            adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand("INSERT INTO [PBS_Advis] ([AfdelingID], [AdvisType], [BilagNummer], [HestIdent], [PeriodeTil], [AdvisText], [Konto], [MedlemIdent], [Kredit], [Debet], [MomsKonto], [KreditMoms], [DebetMoms], [Flag]) VALUES (@AfdelingID, @AdvisType, @BilagNummer, @HestIdent, @PeriodeTil, @AdvisText, @Konto, @MedlemIdent, @Kredit, @Debet, @MomsKonto, @KreditMoms, @DebetMoms, @Flag); SELECT PBSAdvisIdent, AfdelingID, AdvisType, BilagNummer, HestIdent, PeriodeTil, AdvisText, Konto, MedlemIdent, Kredit, Debet, MomsKonto, KreditMoms, DebetMoms, Flag FROM PBS_Advis WHERE (PBSAdvisIdent = SCOPE_IDENTITY())", Me.Connection)
+            adapter.InsertCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int, 0, "AfdelingID")
+            adapter.InsertCommand.Parameters.Add("@AdvisType", Global.System.Data.SqlDbType.SmallInt, 0, "AdvisType")
+            adapter.InsertCommand.Parameters.Add("@BilagNummer", Global.System.Data.SqlDbType.Int, 0, "BilagNummer")
+            adapter.InsertCommand.Parameters.Add("@HestIdent", Global.System.Data.SqlDbType.Int, 0, "HestIdent")
+            adapter.InsertCommand.Parameters.Add("@PeriodeTil", Global.System.Data.SqlDbType.SmallDateTime, 0, "PeriodeTil")
+            adapter.InsertCommand.Parameters.Add("@AdvisText", Global.System.Data.SqlDbType.NVarChar, 0, "AdvisText")
+            adapter.InsertCommand.Parameters.Add("@Konto", Global.System.Data.SqlDbType.Int, 0, "Konto")
+            adapter.InsertCommand.Parameters.Add("@MedlemIdent", Global.System.Data.SqlDbType.Int, 0, "MedlemIdent")
+            adapter.InsertCommand.Parameters.Add("@Kredit", Global.System.Data.SqlDbType.Money, 0, "Kredit")
+            adapter.InsertCommand.Parameters.Add("@Debet", Global.System.Data.SqlDbType.Money, 0, "Debet")
+            adapter.InsertCommand.Parameters.Add("@MomsKonto", Global.System.Data.SqlDbType.Int, 0, "MomsKonto")
+            adapter.InsertCommand.Parameters.Add("@KreditMoms", Global.System.Data.SqlDbType.Money, 0, "KreditMoms")
+            adapter.InsertCommand.Parameters.Add("@DebetMoms", Global.System.Data.SqlDbType.Money, 0, "DebetMoms")
+            adapter.InsertCommand.Parameters.Add("@Flag", Global.System.Data.SqlDbType.Bit, 0, "Flag")
+            adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand("DELETE FROM [PBS_Advis] WHERE ([PBSAdvisIdent] = @Original_PBSAdvisIdent)", Me.Connection)
+            adapter.DeleteCommand.Parameters.Add("@Original_PBSAdvisIdent", Global.System.Data.SqlDbType.Int, 0, "PBSAdvisIdent").SourceVersion = Global.System.Data.DataRowVersion.Original
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsKasseKladdePosteringEdit.PBS_AdvisDataTable, ByVal AfdelingID As Integer) As Integer
-            Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Me.Adapter.SelectCommand.Parameters(0).Value = CType(AfdelingID,Integer)
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            Return returnValue
+            Return Me.FillBy(dataTable, AfdelingID)
         End Function
 
         Public Overloads Overridable Function Update(ByVal dataTable As dsKasseKladdePosteringEdit.PBS_AdvisDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
-
     End Class
 End Namespace
