@@ -233,7 +233,7 @@ End Class
 Namespace dsAcceptOpkrevningTableAdapters
 
     Partial Public Class AntalFakturaTil_MailTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Antal FROM [AntalFakturaTil Mail]", Me.Connection)
@@ -246,7 +246,7 @@ Namespace dsAcceptOpkrevningTableAdapters
     End Class
 
     Partial Public Class AntalFakturaTil_PapirTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Antal FROM [AntalFakturaTil Papir]", Me.Connection)
@@ -259,7 +259,7 @@ Namespace dsAcceptOpkrevningTableAdapters
     End Class
 
     Partial Public Class AntalFakturaTil_PbsTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Antal FROM [AntalFakturaTil Pbs]", Me.Connection)

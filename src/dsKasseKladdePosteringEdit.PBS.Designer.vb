@@ -680,7 +680,7 @@ End Class
 Namespace dsKasseKladdePosteringEditTableAdapters
 
     Partial Public Class insPosteringerTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter()
@@ -718,7 +718,7 @@ Namespace dsKasseKladdePosteringEditTableAdapters
     End Class
 
     Partial Public Class PBS_AdvisTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT PBSAdvisIdent, AfdelingID, AdvisType, BilagNummer, HestIdent, PeriodeTil, AdvisText, Konto, MedlemIdent, Kredit, Debet, MomsKonto, KreditMoms, DebetMoms, Flag FROM PBS_Advis WHERE (AfdelingID = @AfdelingID)", Me.Connection)

@@ -933,7 +933,7 @@ End Class
 Namespace dsOpkrevningTableAdapters
 
     Partial Public Class FakturaerTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT PosteringIdent, BetalerMedlemIdent, PosteringType, BilagNummer, PeriodeFra, PeriodeTil, KortPosteringText, LangPosteringText, Kredit, Debet, BogførDato FROM Posteringer WHERE (Flag = @Flag) AND (PosteringType = N'F') ORDER BY BilagNummer", Me.Connection)
@@ -964,7 +964,7 @@ Namespace dsOpkrevningTableAdapters
     End Class
 
     Partial Public Class System_PBSTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT System.SE_Nummer, System.LicensNavn, Afdeling.PBS_Nummer, Afdeling.PBS_DelSystem, Afdeling.PBS_DebitorGruppe, Afdeling.RegNr, Afdeling.KontoNr FROM Afdeling CROSS JOIN System WHERE (Afdeling.AfdelingID = @Afdeling)", Me.Connection)
@@ -978,7 +978,7 @@ Namespace dsOpkrevningTableAdapters
     End Class
 
     Partial Public Class BetalerTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT MedlemIdent, MedlemNummer, MedlemNavn, MedlemAdresse, MedlemStednavn, MedlemPostnr, Email FROM Medlemmer WHERE (MedlemIdent = @MedlemIdent)", Me.Connection)
@@ -992,7 +992,7 @@ Namespace dsOpkrevningTableAdapters
     End Class
 
     Partial Public Class FakturaLinierTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, Posteringer.LangPosteringText, Posteringer.Kredit FROM Posteringer INNER JOIN Medlemmer ON Posteringer.MedlemIdent = Medlemmer.MedlemIdent WHERE (Posteringer.PosteringType = N'L') AND (Posteringer.BilagNummer = @BilagNummer) ORDER BY Medlemmer.MedlemNummer", Me.Connection)
@@ -1006,7 +1006,7 @@ Namespace dsOpkrevningTableAdapters
     End Class
 
     Partial Public Class System_eMailTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT eMail_From, eMail_FromName, eMailCCAdresse, eMailBccAdresse, eMail_ReplyTo, eMail_ReplyToName, eMailOpkrTxt, RykkerMailFolgeText, KontoudtogMailFolgeText FROM Afdeling WHERE (AfdelingID = @Afdeling)", Me.Connection)
@@ -1020,7 +1020,7 @@ Namespace dsOpkrevningTableAdapters
     End Class
 
     Partial Public Class BankTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT BankNavn, RegNr, KontoNr FROM Afdeling WHERE (AfdelingID = @Afdeling)", Me.Connection)
@@ -1034,7 +1034,7 @@ Namespace dsOpkrevningTableAdapters
     End Class
 
     Partial Public Class GebyrTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT CASE @Medie WHEN 1 THEN ISNULL(Gebyr1, 0) WHEN 2 THEN ISNULL(Gebyr2, 0) WHEN 3 THEN ISNULL(Gebyr3, 0) ELSE 0 END AS Gebyr FROM Afdeling WHERE (AfdelingID = @Afdeling)", Me.Connection)
@@ -1049,7 +1049,7 @@ Namespace dsOpkrevningTableAdapters
     End Class
 
     Partial Public Class GebyrKontoTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT PortoKonto FROM Afdeling WHERE (AfdelingID = @Afdeling)", Me.Connection)
@@ -1063,7 +1063,7 @@ Namespace dsOpkrevningTableAdapters
     End Class
 
     Partial Public Class GebyrTekstTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT PortoText FROM Afdeling WHERE (AfdelingID = @Afdeling)", Me.Connection)
@@ -1077,7 +1077,7 @@ Namespace dsOpkrevningTableAdapters
     End Class
 
     Partial Public Class MedieTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT OpkrevningsMetode FROM Medlemmer WHERE (MedlemIdent = @MedlemIdent)", Me.Connection)
@@ -1091,7 +1091,7 @@ Namespace dsOpkrevningTableAdapters
     End Class
 
     Partial Public Class SkiftMedieTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT PosteringIdent, LangPosteringText, OpkrevMedie FROM Posteringer WHERE (PosteringIdent = @PosteringIdent)", Me.Connection)

@@ -117,7 +117,7 @@ End Class
 Namespace dslookupOpkrevningsmetodeTableAdapters
 
     Partial Public Class SystemOpkrevningsMetodeTableAdapter
-        Inherits TableAdapterBase
+        Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Opkrevningsmetode, OpkrevningsMetodeText FROM SystemOpkrevningsMetode ORDER BY Opkrevningsmetode", Me.Connection)
