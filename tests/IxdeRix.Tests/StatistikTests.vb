@@ -1,7 +1,7 @@
 Imports Microsoft.Reporting.WinForms
 
 ''' <summary>Issue 9: the municipal grant count, the head federation count and the age groups.</summary>
-Public Class StatistikTests
+Partial Public Class StatistikTests
 
     ' Members of 2023: Anna (13 on 15-06, two activities, billed on 300), Bo (33 on 15-06, enrolled
     ' 10-05, billed), Carl (24, resigned 01-03, billed), Finn (43, billed on 400 only); not counted:
