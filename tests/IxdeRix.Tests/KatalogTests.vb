@@ -37,12 +37,20 @@ Public Class KatalogTests
     End Function
 
     ' Presses the save dialog's accept button (with the file name the code gives) once it opens.
-    Private Sub SaveWhenAsked(ByVal owner As Form)
+    ' Mono's save dialog opens in the folder used last, so the file name is given with the folder.
+    Private Sub SaveWhenAsked(ByVal folder As String)
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
-                               Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x IsNot owner AndAlso x.Visible AndAlso x.AcceptButton IsNot Nothing)
+                               Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name = "DialogForm" AndAlso x.Visible AndAlso x.AcceptButton IsNot Nothing)
                                If d IsNot Nothing Then
                                    t.Stop()
+                                   Dim all As New List(Of Control) From {d}
+                                   For i As Integer = 0 To Integer.MaxValue
+                                       If i >= all.Count Then Exit For
+                                       all.AddRange(all(i).Controls.Cast(Of Control))
+                                   Next
+                                   Dim name = all.OfType(Of ComboBox).First(Function(c) c.Text.EndsWith(".xls"))
+                                   name.Text = Path.Combine(folder, name.Text)
                                    d.AcceptButton.PerformClick()
                                End If
                            End Sub
@@ -192,12 +200,9 @@ Public Class KatalogTests
         Seed()
         Dim folder As String = Path.Combine(Path.GetTempPath(), "katalog" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(folder)
-        Dim old As String = Environment.CurrentDirectory
-        Environment.CurrentDirectory = folder
         Dim f = OpenKatalog()
-        SaveWhenAsked(f)
+        SaveWhenAsked(folder)
         f.ExcelButton.PerformClick()
-        Environment.CurrentDirectory = old
         f.Close()
         UiHelper.StopWatching()
         Dim text As String = File.ReadAllText(Path.Combine(folder, "Ydelsesmodtagere Roning.xls"))
