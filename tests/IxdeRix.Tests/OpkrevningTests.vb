@@ -126,7 +126,7 @@ Public Class OpkrevningTests
         Directory.CreateDirectory(folder)
         My.Settings.PBS_Path = folder
         Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
-        SaveInFileDialog()
+        SaveInFileDialog(folder)
         Opkraev(id, True)
         UiHelper.StopWatching()
         Assert.Empty(texts)
@@ -140,17 +140,18 @@ Public Class OpkrevningTests
         Assert.Equal(128, lines(0).Length)
     End Sub
 
-    ''' <summary>Clicks Save in the next file dialog (Mono's own dialog form).</summary>
-    Private Sub SaveInFileDialog()
-        Dim t As New Timer With {.Interval = 100}
+    ''' <summary>Saves in the next file dialog with the proposed name in the folder (Mono's dialog
+    ''' opens in the folder used last, not always in InitialDirectory).</summary>
+    Private Sub SaveInFileDialog(ByVal folder As String)
+        Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   Dim save = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Save")
-                                   If f.Visible AndAlso save IsNot Nothing Then
-                                       t.Stop()
-                                       save.PerformClick()
-                                   End If
-                               Next
+                               Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name = "DialogForm" AndAlso x.Visible AndAlso x.AcceptButton IsNot Nothing)
+                               If d IsNot Nothing Then
+                                   t.Stop()
+                                   Dim name = d.Controls.OfType(Of ComboBox).First(Function(c) c.Text.StartsWith("11112222"))
+                                   name.Text = Path.Combine(folder, name.Text)
+                                   d.AcceptButton.PerformClick()
+                               End If
                            End Sub
         t.Start()
     End Sub
