@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Reflection
 
 ''' <summary>Issue 12, through the Regnskab window (built once funcArsRegnskab, the statements' and billing's pieces are in).</summary>
@@ -92,75 +91,6 @@ Partial Public Class RegnskabTests
     End Sub
 
     <Fact>
-    Public Sub Account_card_runs_the_balance_from_primo_shows_the_voucher_prints_and_exports()
-        Dim f = OpenRegnskab()
-        f.TabControl1.SelectedIndex = 1
-        f.FinansRegnskabDataGridView.Rows(0).Selected = True   ' Bank
-        Dim saldi As Object() = Nothing, bilag As Integer, pdf As Byte() = Nothing
-        Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim printed As Integer = If(Directory.Exists(folder), Directory.GetFiles(folder).Length, 0)
-        UiHelper.OnDialog(Of KontoKort)(Sub(k)
-                                            saldi = k.DsKontoKort.KontoKort.Select(Function(r) r("Saldo")).ToArray()
-                                            k.KontoKortDataGridView.Rows(1).Selected = True
-                                            bilag = k.DsKontoKort.BilagView.Count
-                                            k.ButtonUdskriv.PerformClick()
-                                            Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".pdf")
-                                            AnswerFileDialog(k.SaveKontoKort, file)
-                                            k.ButtonVisKort.PerformClick()
-                                            pdf = IO.File.ReadAllBytes(file)
-                                            IO.File.Delete(file)
-                                            k.Close()
-                                        End Sub)
-        f.btnVisKontoKortFinans.PerformClick()
-        UiHelper.StopWatching()
-        Assert.Equal(New Object() {1000D, 1200D, 1150D, 1150D}, saldi)
-        Assert.Equal(2, bilag)
-        Assert.Equal("%PDF", Text.Encoding.ASCII.GetString(pdf, 0, 4))
-        For i As Integer = 1 To 100
-            If Directory.Exists(folder) AndAlso Directory.GetFiles(folder).Length > printed Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.True(Directory.GetFiles(folder).Length > printed)
-        f.Close()
-    End Sub
-
-    ''' <summary>Answers the next file dialog with OK and the given file name.</summary>
-    Private Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal file As String)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Text = dialog.Title)
-                               If form Is Nothing Then Exit Sub
-                               t.Stop()
-                               For Each c In Descendants(form).OfType(Of ComboBox).Where(Function(x) x.Text = dialog.FileName)
-                                   c.Text = file
-                               Next
-                               CType(form.AcceptButton, Button).PerformClick()
-                           End Sub
-        t.Start()
-    End Sub
-
-    Private Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Descendants(c)))
-    End Function
-
-    <Fact>
-    Public Sub Debtor_list_report_shows_the_balances_at_the_end_date()
-        Dim f = OpenRegnskab()
-        f.TabControl1.SelectedIndex = 2
-        Dim text As String = Nothing
-        UiHelper.OnDialog(Of DebitorListeRapport)(Sub(r)
-                                                      text = Shown(r.ReportViewer1)
-                                                      r.Close()
-                                                  End Sub)
-        f.btnUdskrivDebitorListe.PerformClick()
-        UiHelper.StopWatching()
-        Assert.Contains("Dato = 31-12-2024", text)
-        Assert.Contains("dsRegnskab_Debitorer: 2 rows", text)
-        Assert.Contains("ReportHeader: 1 row", text)
-        f.Close()
-    End Sub
-
-    <Fact>
     Public Sub Closing_the_operating_year_posts_the_result_to_the_result_account()
         Dim f = OpenRegnskab()
         Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.Yes)
@@ -194,26 +124,6 @@ Partial Public Class RegnskabTests
     End Sub
 
     ' Rules the jobs rest on.
-
-    <Fact>
-    Public Sub Operating_account_card_counts_credits_and_shows_the_invoice_of_a_line()
-        Dim f = OpenRegnskab()
-        f.DriftRegnskabDataGridView.Rows(0).Selected = True   ' Kontingent
-        Dim saldi As Object() = Nothing, linier As Object() = Nothing, bilag As String = Nothing
-        UiHelper.OnDialog(Of KontoKort)(Sub(k)
-                                            saldi = k.DsKontoKort.KontoKort.Select(Function(r) r("Saldo")).ToArray()
-                                            k.KontoKortDataGridView.Rows(1).Selected = True
-                                            linier = k.DsKontoKort.BilagView.Select(Function(r) r("KontoNavn")).ToArray()
-                                            bilag = k.lbBilag.Text
-                                            k.Close()
-                                        End Sub)
-        f.btnVisKontoKortDrift.PerformClick()
-        UiHelper.StopWatching()
-        Assert.Equal(New Object() {0D, 300D, 450D, 450D}, saldi)
-        Assert.Equal("Faktura 101", bilag)
-        Assert.Equal(New Object() {"Debitorer", "Kontingent"}, linier)
-        f.Close()
-    End Sub
 
     <Fact>
     Public Sub Debtors_at_the_end_date_leave_out_later_postings_settled_members_and_other_departments()

@@ -1,3 +1,5 @@
+Imports System.IO
+
 ''' <summary>Issue 12: the accounts window, its reports, the account card, the debtor list and the annual report.</summary>
 Partial Public Class RegnskabTests
 
@@ -56,6 +58,81 @@ Partial Public Class RegnskabTests
         Assert.Equal("Drift", konti("Udgifter")("Overskrift"))
         Assert.Contains("dsRegnskab: 5 rows", Shown(f.ReportViewer1))
         f.Close()
+    End Sub
+
+    ''' <summary>The account card as Regnskab's Vis button opens it ("F": balance account, else operating).</summary>
+    Private Function OpenKontoKort(ByVal konto As Integer, ByVal driftFinans As String) As KontoKort
+        Seed()
+        Dim k As New KontoKort With {.Konto = konto, .StartDato = #1/1/2024#, .SlutDato = #12/31/2024#, .Regnskab = 1, .DriftFinans = driftFinans}
+        k.Show()
+        Return k
+    End Function
+
+    <Fact>
+    Public Sub Account_card_runs_the_balance_from_primo_shows_the_voucher_prints_and_exports()
+        Dim k = OpenKontoKort(3, "F")   ' Bank
+        Assert.Equal(New Object() {1000D, 1200D, 1150D, 1150D}, k.DsKontoKort.KontoKort.Select(Function(r) r("Saldo")).ToArray())
+        k.KontoKortDataGridView.Rows(1).Selected = True
+        Assert.Equal(2, k.DsKontoKort.BilagView.Count)
+
+        Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim printed As Integer = If(Directory.Exists(folder), Directory.GetFiles(folder).Length, 0)
+        k.ButtonUdskriv.PerformClick()
+        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".pdf")
+        AnswerFileDialog(k.SaveKontoKort, file)
+        k.ButtonVisKort.PerformClick()
+        Assert.Equal("%PDF", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(file), 0, 4))
+        IO.File.Delete(file)
+        For i As Integer = 1 To 100
+            If Directory.Exists(folder) AndAlso Directory.GetFiles(folder).Length > printed Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.True(Directory.GetFiles(folder).Length > printed)
+        k.Close()
+    End Sub
+
+    ''' <summary>Answers the next file dialog: types the file name and clicks its OK button.</summary>
+    Private Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal file As String)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Text = dialog.Title)
+                               If form Is Nothing Then Exit Sub
+                               t.Stop()
+                               For Each c In Descendants(form).OfType(Of ComboBox).Where(Function(x) x.Text = dialog.FileName)
+                                   c.Text = file
+                               Next
+                               CType(form.AcceptButton, Button).PerformClick()
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
+
+    <Fact>
+    Public Sub Debtor_list_report_shows_the_balances_at_the_date()
+        Seed()
+        Dim r As New DebitorListeRapport With {.Dato = #12/31/2024#}
+        r.Show()
+        Dim text = Shown(r.ReportViewer1)
+        Assert.Contains("Dato = 31-12-2024", text)
+        Assert.Matches("Ann +100,0+", text)
+        Assert.Contains("dsRegnskab_Debitorer: 2 rows", text)
+        Assert.Contains("ReportHeader: 1 row", text)
+        r.Close()
+    End Sub
+
+    ' Rules the jobs rest on.
+
+    <Fact>
+    Public Sub Operating_account_card_counts_credits_and_shows_the_invoice_of_a_line()
+        Dim k = OpenKontoKort(1, "D")   ' Kontingent
+        Assert.Equal(New Object() {0D, 300D, 450D, 450D}, k.DsKontoKort.KontoKort.Select(Function(r) r("Saldo")).ToArray())
+        k.KontoKortDataGridView.Rows(1).Selected = True
+        Assert.Equal("Faktura 101", k.lbBilag.Text)
+        Assert.Equal(New Object() {"Debitorer", "Kontingent"}, k.DsKontoKort.BilagView.Select(Function(r) r("KontoNavn")).ToArray())
+        k.Close()
     End Sub
 
 End Class
