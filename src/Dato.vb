@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports Microsoft.VisualBasic.DateAndTime
 Module Dato
     ''' <summary>
     ''' Steps back to day 1 of the current month before adding a month, so the month add never

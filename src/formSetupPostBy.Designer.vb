@@ -23,9 +23,9 @@ Partial Class formSetupPostBy
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.DsSetupPostBy = New IxdeRix.dsSetupPostBy()
+        Me.DsSetupPostBy = New IxdeRix.dsForeningStamData()
         Me.PostbyBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.PostbyTableAdapter = New IxdeRix.dsSetupPostByTableAdapters.PostbyTableAdapter()
+        Me.PostbyTableAdapter = New IxdeRix.dsForeningStamDataTableAdapters.PostbyTableAdapter()
         Me.PostbyDataGridView = New System.Windows.Forms.DataGridView()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -120,9 +120,9 @@ Partial Class formSetupPostBy
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents DsSetupPostBy As dsSetupPostBy
+    Friend WithEvents DsSetupPostBy As dsForeningStamData
     Friend WithEvents PostbyBindingSource As BindingSource
-    Friend WithEvents PostbyTableAdapter As dsSetupPostByTableAdapters.PostbyTableAdapter
+    Friend WithEvents PostbyTableAdapter As dsForeningStamDataTableAdapters.PostbyTableAdapter
     Friend WithEvents PostbyDataGridView As DataGridView
     Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
