@@ -76,4 +76,141 @@ Partial Public Class Setup
 
     End Sub
 
+    ''' <summary>The department selected in the list; 0 when there is none.</summary>
+    Private Function valgtAfdeling() As Integer
+        If AfdelingListeBindingSource.Current Is Nothing Then Return 0
+        Return CInt(CType(AfdelingListeBindingSource.Current, DataRowView)("AfdelingID"))
+    End Function
+
+    ''' <summary>The fiscal year selected in the selected department's list; 0 when there is none.</summary>
+    Private Function valgtRegnskab() As Integer
+        If FKArsRegnskabAfdelingBindingSource.Current Is Nothing Then Return 0
+        Return CInt(CType(FKArsRegnskabAfdelingBindingSource.Current, DataRowView)("ArsRegnskabIdent"))
+    End Function
+
+    Private Sub AfdelingListeDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles AfdelingListeDataGridView.SelectionChanged
+        ' The reminder-fee account list holds every department's account; show the selected one's.
+        RykkerGebyrKontoBindingSource.Filter = "AfdelingID = " & valgtAfdeling()
+    End Sub
+
+    Private Sub ArsRegnskabListeDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles ArsRegnskabListeDataGridView.SelectionChanged
+        ' The selected year's opening balances and budget; none when the department has no year.
+        If valgtRegnskab() = 0 Then
+            DsArsRegnskabEdit.PrimoSaldi.Clear()
+            DsArsRegnskabEdit.Budget.Clear()
+        Else
+            PrimoSaldiTableAdapter.Fill(DsArsRegnskabEdit.PrimoSaldi, valgtRegnskab())
+            BudgetTableAdapter.Fill(DsArsRegnskabEdit.Budget, valgtRegnskab())
+        End If
+    End Sub
+
+    Private Sub ButtonRedigerStamData_Click(sender As Object, e As EventArgs) Handles ButtonRedigerStamData.Click
+        If New formSetupForening().ShowDialog() = DialogResult.OK Then Setup_Load(sender, e)
+    End Sub
+
+    Private Sub ButtonKommuner_Click(sender As Object, e As EventArgs) Handles ButtonKommuner.Click
+        Dim frm As New formSetupKommuner
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub ButtonPostnumre_Click(sender As Object, e As EventArgs) Handles ButtonPostnumre.Click
+        If New formSetupPostBy().ShowDialog() = DialogResult.OK Then StamDataTableAdapter.Fill(DsSetup.StamData)
+    End Sub
+
+    Private Sub ButtonAktiviteter_Click(sender As Object, e As EventArgs) Handles ButtonAktiviteter.Click
+        Dim frm As New Aktiviteter
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub ButtonNyAfdeling_Click(sender As Object, e As EventArgs) Handles ButtonNyAfdeling.Click
+        Dim frm As New Afdeling_Edit
+        frm.parmAfdelingID = 0
+        If frm.ShowDialog() = DialogResult.OK Then AfdelingListeTableAdapter.Fill(DsSetup.AfdelingListe)
+    End Sub
+
+    Private Sub ButtonRedigerAfdeling_Click(sender As Object, e As EventArgs) Handles ButtonRedigerAfdeling.Click, AfdelingListeDataGridView.DoubleClick
+        If valgtAfdeling() = 0 Then Exit Sub
+        Dim frm As New formSetupAfdeling
+        frm.formSetupAfdelingAfdelingID = valgtAfdeling()
+        frm.formSetupAfdelingRegnskabID = valgtRegnskab()
+        ' The dialog's tabs come in the same order as the detail tabs here.
+        frm.tabPageIndex = TabControl3.SelectedIndex
+        If frm.ShowDialog() = DialogResult.OK Then
+            Dim pos As Integer = AfdelingListeBindingSource.Position
+            AfdelingListeTableAdapter.Fill(DsSetup.AfdelingListe)
+            RykkerGebyrKontoTableAdapter.Fill(DsSetup.RykkerGebyrKonto)
+            AfdelingListeBindingSource.Position = pos
+        End If
+    End Sub
+
+    Private Sub ButtonSletAfdeling_Click(sender As Object, e As EventArgs) Handles ButtonSletAfdeling.Click
+        If valgtAfdeling() = 0 Then Exit Sub
+        If Afdeling_Regnskaber.AfdelingHasRegnskab(valgtAfdeling()) Then
+            MsgBox("Afdelingen har regnskaber og kan ikke slettes", MsgBoxStyle.Information, evtaNor.Settings.constPROGRAMNAVN)
+        ElseIf MsgBox("Slet afdelingen " & funcForening.getAfdelingNavn(valgtAfdeling()) & "?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, evtaNor.Settings.constPROGRAMNAVN) = MsgBoxResult.Yes Then
+            Dim afd As New dsAfdeling_Edit.AfdelingDataTable
+            Dim ta As New dsAfdeling_EditTableAdapters.AfdelingTableAdapter
+            ta.Connection.ConnectionString = evtaNor.Settings.rdConnStr
+            ta.Fill(afd, valgtAfdeling())
+            afd.Rows(0).Delete()
+            ta.Update(afd)
+            AfdelingListeTableAdapter.Fill(DsSetup.AfdelingListe)
+        End If
+    End Sub
+
+    Private Sub ButtonNyRegnskab_Click(sender As Object, e As EventArgs) Handles ButtonNyRegnskab.Click
+        If valgtAfdeling() = 0 Then Exit Sub
+        Dim frm As New Regnskab_Opret
+        frm.parmAfdelingID = valgtAfdeling()
+        If frm.ShowDialog() = DialogResult.OK Then ArsRegnskabListeTableAdapter.Fill(DsSetup.ArsRegnskabListe)
+    End Sub
+
+    Private Sub ButtonRedigerRegnskab_Click(sender As Object, e As EventArgs) Handles ButtonRedigerRegnskab.Click, ArsRegnskabListeDataGridView.DoubleClick
+        If valgtRegnskab() = 0 Then Exit Sub
+        Dim frm As New Regnskab_Edit
+        frm.parmRegnskab = valgtRegnskab()
+        If frm.ShowDialog() = DialogResult.OK Then ArsRegnskabListeTableAdapter.Fill(DsSetup.ArsRegnskabListe)
+    End Sub
+
+    Private Sub ButtonSletRegnskab_Click(sender As Object, e As EventArgs) Handles ButtonSletRegnskab.Click
+        If valgtRegnskab() = 0 Then Exit Sub
+        If MsgBox("Slet regnskabet " & funcArsRegnskab.getRegnskabNavn(valgtRegnskab()) & " med kontoplan?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, evtaNor.Settings.constPROGRAMNAVN) = MsgBoxResult.Yes Then
+            Afdeling_Regnskaber.SletRegnskab(valgtRegnskab())
+            ArsRegnskabListeTableAdapter.Fill(DsSetup.ArsRegnskabListe)
+        End If
+    End Sub
+
+    Private Sub ButtonAfslutRegnskab_Click(sender As Object, e As EventArgs) Handles ButtonAfslutRegnskab.Click
+        If valgtRegnskab() = 0 Then Exit Sub
+        funcArsRegnskab.afslutDrift(valgtRegnskab())
+        ArsRegnskabListeDataGridView_SelectionChanged(sender, e)
+    End Sub
+
+    Private Sub ButtonKontoPlan_Click(sender As Object, e As EventArgs) Handles ButtonKontoPlan.Click
+        If valgtRegnskab() = 0 Then Exit Sub
+        Dim frm As New KontoPlan
+        frm.parmKontoPlanArsRegnskab = valgtRegnskab()
+        frm.ShowDialog()
+        ArsRegnskabListeDataGridView_SelectionChanged(sender, e)
+    End Sub
+
+    Private Sub ButtonPrimo_Click(sender As Object, e As EventArgs) Handles ButtonPrimo.Click
+        If valgtRegnskab() = 0 Then Exit Sub
+        If funcArsRegnskab.getPrimoSaldo(valgtRegnskab()) Then ArsRegnskabListeDataGridView_SelectionChanged(sender, e)
+    End Sub
+
+    Private Sub ButtonBudget_Click(sender As Object, e As EventArgs) Handles ButtonBudget.Click
+        If valgtRegnskab() = 0 Then Exit Sub
+        Dim frm As New formBudget
+        frm.Regnskab = valgtRegnskab()
+        If frm.ShowDialog() = DialogResult.OK Then ArsRegnskabListeDataGridView_SelectionChanged(sender, e)
+    End Sub
+
+    Private Sub ButtonSkiftRegnskab_Click(sender As Object, e As EventArgs) Handles ButtonSkiftRegnskab.Click
+        If New Afdeling().ShowDialog() = DialogResult.OK Then
+            TextBoxcurrAfdeling.Text = funcForening.getAfdelingNavn(My.Settings.currAfdeling)
+            TextBoxcurrRegnskab.Text = funcArsRegnskab.getRegnskabNavn(My.Settings.currRegnskab)
+        End If
+    End Sub
+
 End Class
