@@ -1,0 +1,172 @@
+''' <summary>Issue 4: the Setup window (Opsætning) and its dialogs.</summary>
+Partial Public Class SetupTests
+
+    ''' <summary>Association T1 (postcode 4000 Roskilde), department 1 Kajak with years 1 "2025" and 2 "2026" (child of 1), behind the login in 1 / 2.</summary>
+    Private Shared Sub Forening()
+        TestDb.NewCustomerDb()
+        TestDb.Exec("INSERT INTO Postby (Postnummer, [By]) VALUES ('4000', 'Roskilde')")
+        TestDb.Exec("INSERT INTO System (LicensIdent, LicensNavn, LicensPostNummer) VALUES ('T1', 'Roklubben', '4000')")
+        TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn, Gebyr1) VALUES ('Kajak', 25)")
+        TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn, FraDato, Tildato, Parent, MomsPct) VALUES (1, '2025', @p0, @p1, 0, 25)", #1/1/2025#, #12/31/2025#)
+        TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn, FraDato, Tildato, Parent, MomsPct) VALUES (1, '2026', @p0, @p1, 1, 25)", #1/1/2026#, #12/31/2026#)
+        TestDb.BehindLogin(1, 2)
+    End Sub
+
+    ''' <summary>Types into a bound box and leaves it, so the binding writes the value.</summary>
+    Private Shared Sub Skriv(ByVal c As Control, ByVal tekst As String)
+        c.Text = tekst
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    Private Shared Function Antal(ByVal sql As String, ByVal ParamArray args() As Object) As Integer
+        Return CInt(TestDb.Scalar(sql, args))
+    End Function
+
+    <Fact>
+    Public Sub Association_data_is_created_with_the_association_ident_then_saved()
+        TestDb.NewCustomerDb()
+        TestDb.BehindLogin(0, 0)
+        Dim f As New formSetupForening
+        f.Show()
+        Skriv(f.LicensNavnTextBox, "Roklubben")
+        f.ButtonGem.PerformClick()
+        f = New formSetupForening
+        f.Show()
+        Assert.Equal("Roklubben", f.LicensNavnTextBox.Text)
+        Skriv(f.LicensMailTextBox, "post@roklubben.dk")
+        f.ButtonGem.PerformClick()
+        Dim r = TestDb.Table("SELECT LicensIdent, LicensNavn, LicensMail FROM System").Rows
+        Assert.Equal(1, r.Count)
+        Assert.Equal("T1", r(0)("LicensIdent"))
+        Assert.Equal("post@roklubben.dk", r(0)("LicensMail"))
+    End Sub
+
+    <Fact>
+    Public Sub Municipalities_and_postcodes_are_saved_from_their_grids()
+        TestDb.NewCustomerDb()
+        Dim k As New formSetupKommuner
+        k.Show()
+        k.DslookupKommuner.Kommuner.Rows.Add("Roskilde", "265")
+        k.ButtonGem.PerformClick()
+        k.DslookupKommuner.Kommuner.Rows(0)("KommuneNavn") = "Roskilde Kommune"
+        k.ButtonGem.PerformClick()
+        Assert.Equal("Roskilde Kommune", TestDb.Scalar("SELECT KommuneNavn FROM Kommuner WHERE KommuneNummer = '265'"))
+        Dim p As New formSetupPostBy
+        p.Show()
+        p.DsSetupPostBy.Postby.Rows.Add("4000", "Roskilde")
+        p.ButtonGem.PerformClick()
+        p = New formSetupPostBy
+        p.Show()
+        p.DsSetupPostBy.Postby.Rows(0).Delete()
+        p.ButtonGem.PerformClick()
+        Assert.Equal(0, Antal("SELECT COUNT(*) FROM Postby"))
+    End Sub
+
+    <Fact>
+    Public Sub Activities_are_added_renamed_and_deleted_unless_members_use_them()
+        TestDb.NewCustomerDb()
+        Dim f As New Aktiviteter
+        f.Show()
+        For Each navn As String In {"Roning", "Kajak"}
+            Dim r = f.DsAktiviteter.Aktiviteter.NewRow()
+            r("AktivitetNavn") = navn
+            f.DsAktiviteter.Aktiviteter.Rows.Add(r)
+        Next
+        f.btnGem.PerformClick()
+        Dim kajak As Integer = CInt(TestDb.Scalar("SELECT AktivitetID FROM Aktiviteter WHERE AktivitetNavn = 'Kajak'"))
+        TestDb.Exec("INSERT INTO MedlemAktiviteter (MedlemID, AktivitetID) VALUES (1, @p0)", kajak)
+
+        f = New Aktiviteter
+        f.Show()
+        f.DsAktiviteter.Aktiviteter.Select("AktivitetNavn = 'Roning'")(0)("AktivitetNavn") = "Ro"
+        f.btnGem.PerformClick()
+        Assert.Equal(1, Antal("SELECT COUNT(*) FROM Aktiviteter WHERE AktivitetNavn = 'Ro'"))
+
+        f = New Aktiviteter
+        f.Show()
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        f.DsAktiviteter.Aktiviteter.Select("AktivitetID = " & kajak)(0).Delete()
+        f.btnGem.PerformClick()
+        Assert.Equal({"Der er medlemmer tilknyttet aktiviteten, den kan ikke slettes"}, texts)
+        f.DsAktiviteter.Aktiviteter.RejectChanges()
+        f.DsAktiviteter.Aktiviteter.Select("AktivitetNavn = 'Ro'")(0).Delete()
+        f.btnGem.PerformClick()
+        Assert.Equal(1, Antal("SELECT COUNT(*) FROM Aktiviteter"))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
+    Public Sub A_new_department_is_inserted_and_its_settings_are_saved()
+        Forening()
+        Dim n As New Afdeling_Edit
+        n.parmAfdelingID = 0
+        n.Show()
+        Skriv(n.AfdelingNavnTextBox, "Roning")
+        n.btnGem.PerformClick()
+        Assert.Equal(2, n.DsAfdeling_Edit.Afdeling(0).AfdelingID)
+        Assert.Equal(25D, CDec(TestDb.Scalar("SELECT MomsProcent FROM Afdeling WHERE AfdelingNavn = 'Roning'")))
+
+        Dim f As New formSetupAfdeling
+        f.formSetupAfdelingAfdelingID = 1
+        f.formSetupAfdelingRegnskabID = 2
+        f.tabPageIndex = 5
+        f.Show()
+        Assert.Equal(5, f.TabControl1.SelectedIndex)
+        Assert.EndsWith(" - Kajak", f.Text)
+        Skriv(f.BankNavnTextBox, "Banken")
+        Skriv(f.PBS_NummerTextBox, "12345678")
+        Skriv(f.FakturaFastTekstTextBox, "Tak")
+        Skriv(f.KontoUdtogManederBagudTextBox, "6")
+        Skriv(f.RykkerText1TextBox, "Husk")
+        Skriv(f.FakturaGebyrTextBox, "30")
+        Skriv(f.EMail_FromTextBox, "kasserer@roklubben.dk")
+        Skriv(f.BrevHoved1TextBox, "Roklubben")
+        f.VisCprCheckBox.Checked = True
+        f.VisCprCheckBox.DataBindings(0).WriteValue()
+        f.btnClose.PerformClick()
+        Dim a = TestDb.Table("SELECT BankNavn, PBS_Nummer, FakturaFastTekst, KontoUdtogManederBagud, RykkerText1, Gebyr1, eMail_From, BrevHoved1, VisCpr FROM Afdeling WHERE AfdelingID = 1").Rows(0)
+        Assert.Equal({"Banken", "12345678", "Tak", "6", "Husk", "30,00", "kasserer@roklubben.dk", "Roklubben", "True"},
+                     a.ItemArray.Select(Function(v) If(TypeOf v Is Decimal, CDec(v).ToString("0.00"), v.ToString())).ToArray())
+        Assert.True(My.Settings.VisCpr)
+    End Sub
+
+    <Fact>
+    Public Sub Only_a_department_without_fiscal_years_counts_as_deletable()
+        Forening()
+        TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn) VALUES ('Roning')")
+        Assert.True(Afdeling_Regnskaber.AfdelingHasRegnskab(1))
+        Assert.False(Afdeling_Regnskaber.AfdelingHasRegnskab(2))
+    End Sub
+
+    <Fact>
+    Public Sub Deleting_a_fiscal_year_removes_its_fixed_accounts_groups_and_summaries_only()
+        Forening()
+        For Each y As Integer In {1, 2}
+            TestDb.Exec("INSERT INTO KontoPlanFastKontoOpsatning (ArsRegnskab, FastKonto, KontoIdent) VALUES (@p0, 1, 0)", y)
+            TestDb.Exec("INSERT INTO KontoPlanGruppeKonto (ArsRegnskabID, GruppeKontoNummer) VALUES (@p0, 10)", y)
+            TestDb.Exec("INSERT INTO KontoPlanSamleKonto (ArsRegnskabID, SamleKontoNummer) VALUES (@p0, 20)", y)
+        Next
+        Assert.True(Afdeling_Regnskaber.SletRegnskab(1))
+        For Each t As String In {"ArsRegnskab WHERE ArsRegnskabIdent", "KontoPlanFastKontoOpsatning WHERE ArsRegnskab", "KontoPlanGruppeKonto WHERE ArsRegnskabID", "KontoPlanSamleKonto WHERE ArsRegnskabID"}
+            Assert.Equal(0, Antal("SELECT COUNT(*) FROM " & t & " = 1"))
+            Assert.Equal(1, Antal("SELECT COUNT(*) FROM " & t & " = 2"))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Choosing_a_department_and_year_sets_the_current_ones()
+        Forening()
+        TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn) VALUES ('Roning')")
+        TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn, FraDato, Tildato) VALUES (2, 'R2026', @p0, @p1)", #1/1/2026#, #12/31/2026#)
+        Dim f As New Afdeling
+        f.Show()
+        Assert.Equal("Kajak", f.AfdelingDataGridView.SelectedRows(0).Cells(0).Value)
+        f.AfdelingBindingSource1.Position = f.AfdelingBindingSource1.Find("AfdelingID", 2)
+        f.btnSelect.PerformClick()
+        Assert.Equal(2, My.Settings.currAfdeling)
+        Assert.Equal(3, My.Settings.currRegnskab)
+    End Sub
+
+End Class
