@@ -26,5 +26,10 @@ Public Class Afdeling
         ' Moving the department position also refilters the accounts grid, which is bound through
         ' FK_ArsRegnskab_Afdeling.
         AfdelingBindingSource1.Position = AfdelingBindingSource1.Find("AfdelingID", My.Settings.currAfdeling)
+        ' Mono's BindingSource drops a relation given as DataMember while the form is being built: set it
+        ' again and bind the grid anew (on .NET this changes nothing).
+        FKArsRegnskabAfdelingBindingSource1.DataMember = "FK_ArsRegnskab_Afdeling"
+        ArsRegnskabDataGridView.DataSource = Nothing
+        ArsRegnskabDataGridView.DataSource = FKArsRegnskabAfdelingBindingSource1
     End Sub
 End Class

@@ -496,6 +496,8 @@ Partial Public Class dsForeningStamData
             Me.columnLicensIdent.AllowDBNull = false
             Me.columnLicensIdent.Unique = true
             Me.columnLicensIdent.MaxLength = 16
+            Me.columnMedlCheck1.DefaultValue = false
+            Me.columnMedlCheck2.DefaultValue = false
             Me.columnLicensNavn.MaxLength = 50
             Me.columnLicensAdresse1.MaxLength = 50
             Me.columnLicensAdresse2.MaxLength = 50

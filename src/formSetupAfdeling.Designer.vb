@@ -1028,7 +1028,7 @@ Partial Class formSetupAfdeling
         '
         'VisBetalerIdentCheckBox
         '
-        Me.VisBetalerIdentCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.AfdelingBindingSource, "visBetalerIdent", True))
+        Me.VisBetalerIdentCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AfdelingBindingSource, "visBetalerIdent", True))
         Me.VisBetalerIdentCheckBox.Location = New System.Drawing.Point(12, 23)
         Me.VisBetalerIdentCheckBox.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.VisBetalerIdentCheckBox.Name = "VisBetalerIdentCheckBox"
@@ -1137,7 +1137,7 @@ Partial Class formSetupAfdeling
         '
         'VisBankInfoCheckBox
         '
-        Me.VisBankInfoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.AfdelingBindingSource, "visBankInfo", True))
+        Me.VisBankInfoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AfdelingBindingSource, "visBankInfo", True))
         Me.VisBankInfoCheckBox.Location = New System.Drawing.Point(8, 91)
         Me.VisBankInfoCheckBox.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.VisBankInfoCheckBox.Name = "VisBankInfoCheckBox"
@@ -1630,7 +1630,7 @@ Partial Class formSetupAfdeling
         'VisCprCheckBox
         '
         Me.VisCprCheckBox.AutoSize = True
-        Me.VisCprCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.AfdelingBindingSource, "VisCpr", True))
+        Me.VisCprCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AfdelingBindingSource, "VisCpr", True))
         Me.VisCprCheckBox.Location = New System.Drawing.Point(29, 33)
         Me.VisCprCheckBox.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.VisCprCheckBox.Name = "VisCprCheckBox"

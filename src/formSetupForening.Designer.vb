@@ -472,7 +472,7 @@ Partial Class formSetupForening
         '
         'MedlCheck1CheckBox
         '
-        Me.MedlCheck1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ForeningBindingSource, "MedlCheck1", True))
+        Me.MedlCheck1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ForeningBindingSource, "MedlCheck1", True))
         Me.MedlCheck1CheckBox.Location = New System.Drawing.Point(6, 19)
         Me.MedlCheck1CheckBox.Name = "MedlCheck1CheckBox"
         Me.MedlCheck1CheckBox.Size = New System.Drawing.Size(104, 24)
@@ -500,7 +500,7 @@ Partial Class formSetupForening
         '
         'MedlCheck2CheckBox
         '
-        Me.MedlCheck2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ForeningBindingSource, "MedlCheck2", True))
+        Me.MedlCheck2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ForeningBindingSource, "MedlCheck2", True))
         Me.MedlCheck2CheckBox.Location = New System.Drawing.Point(6, 49)
         Me.MedlCheck2CheckBox.Name = "MedlCheck2CheckBox"
         Me.MedlCheck2CheckBox.Size = New System.Drawing.Size(104, 24)

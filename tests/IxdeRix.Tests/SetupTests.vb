@@ -12,12 +12,30 @@ Partial Public Class SetupTests
         TestDb.BehindLogin(1, 2)
     End Sub
 
-    ''' <summary>Types into a bound box and leaves it, so the binding writes the value.</summary>
+    ''' <summary>Brings the box's tab to the front, types into it and leaves it, so the binding writes the value.</summary>
     Private Shared Sub Skriv(ByVal c As Control, ByVal tekst As String)
-        c.Text = tekst
+        Dim p As Control = c.Parent
+        Do Until p Is Nothing
+            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
+            p = p.Parent
+        Loop
+        Application.DoEvents()
+        If TypeOf c Is CheckBox Then CType(c, CheckBox).Checked = CBool(tekst) Else c.Text = tekst
         For Each b As Binding In c.DataBindings
             b.WriteValue()
         Next
+    End Sub
+
+    ''' <summary>Raises Activated, as a window manager does when the window comes to the front (Xvfb runs none).</summary>
+    Private Shared Sub Aktiver(ByVal f As Form)
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Shows a grid window whose rows the test adds itself (Mono's grid otherwise keeps a new row of its own pending).</summary>
+    Private Shared Sub Vis(ByVal f As Form, ByVal grid As DataGridView)
+        grid.AllowUserToAddRows = False
+        f.Show()
+        Application.DoEvents()
     End Sub
 
     Private Shared Function Antal(ByVal sql As String, ByVal ParamArray args() As Object) As Integer
@@ -28,12 +46,16 @@ Partial Public Class SetupTests
     Public Sub Association_data_is_created_with_the_association_ident_then_saved()
         TestDb.NewCustomerDb()
         TestDb.BehindLogin(0, 0)
+        TestDb.Exec("INSERT INTO Postby (Postnummer, [By]) VALUES ('4000', 'Roskilde')")
         Dim f As New formSetupForening
         f.Show()
         Skriv(f.LicensNavnTextBox, "Roklubben")
+        f.ComboBox1.SelectedValue = "4000"
+        f.ComboBox1.DataBindings(0).WriteValue()
         f.ButtonGem.PerformClick()
         f = New formSetupForening
         f.Show()
+        Application.DoEvents()
         Assert.Equal("Roklubben", f.LicensNavnTextBox.Text)
         Skriv(f.LicensMailTextBox, "post@roklubben.dk")
         f.ButtonGem.PerformClick()
@@ -47,18 +69,18 @@ Partial Public Class SetupTests
     Public Sub Municipalities_and_postcodes_are_saved_from_their_grids()
         TestDb.NewCustomerDb()
         Dim k As New formSetupKommuner
-        k.Show()
+        Vis(k, k.KommunerDataGridView)
         k.DslookupKommuner.Kommuner.Rows.Add("Roskilde", "265")
         k.ButtonGem.PerformClick()
         k.DslookupKommuner.Kommuner.Rows(0)("KommuneNavn") = "Roskilde Kommune"
         k.ButtonGem.PerformClick()
         Assert.Equal("Roskilde Kommune", TestDb.Scalar("SELECT KommuneNavn FROM Kommuner WHERE KommuneNummer = '265'"))
         Dim p As New formSetupPostBy
-        p.Show()
+        Vis(p, p.PostbyDataGridView)
         p.DsSetupPostBy.Postby.Rows.Add("4000", "Roskilde")
         p.ButtonGem.PerformClick()
         p = New formSetupPostBy
-        p.Show()
+        Vis(p, p.PostbyDataGridView)
         p.DsSetupPostBy.Postby.Rows(0).Delete()
         p.ButtonGem.PerformClick()
         Assert.Equal(0, Antal("SELECT COUNT(*) FROM Postby"))
@@ -68,7 +90,7 @@ Partial Public Class SetupTests
     Public Sub Activities_are_added_renamed_and_deleted_unless_members_use_them()
         TestDb.NewCustomerDb()
         Dim f As New Aktiviteter
-        f.Show()
+        Vis(f, f.DataGridView1)
         For Each navn As String In {"Roning", "Kajak"}
             Dim r = f.DsAktiviteter.Aktiviteter.NewRow()
             r("AktivitetNavn") = navn
@@ -79,13 +101,13 @@ Partial Public Class SetupTests
         TestDb.Exec("INSERT INTO MedlemAktiviteter (MedlemID, AktivitetID) VALUES (1, @p0)", kajak)
 
         f = New Aktiviteter
-        f.Show()
+        Vis(f, f.DataGridView1)
         f.DsAktiviteter.Aktiviteter.Select("AktivitetNavn = 'Roning'")(0)("AktivitetNavn") = "Ro"
         f.btnGem.PerformClick()
         Assert.Equal(1, Antal("SELECT COUNT(*) FROM Aktiviteter WHERE AktivitetNavn = 'Ro'"))
 
         f = New Aktiviteter
-        f.Show()
+        Vis(f, f.DataGridView1)
         Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
         f.DsAktiviteter.Aktiviteter.Select("AktivitetID = " & kajak)(0).Delete()
         f.btnGem.PerformClick()
@@ -103,6 +125,7 @@ Partial Public Class SetupTests
         Dim n As New Afdeling_Edit
         n.parmAfdelingID = 0
         n.Show()
+        Aktiver(n)
         Skriv(n.AfdelingNavnTextBox, "Roning")
         n.btnGem.PerformClick()
         Assert.Equal(2, n.DsAfdeling_Edit.Afdeling(0).AfdelingID)
@@ -113,6 +136,7 @@ Partial Public Class SetupTests
         f.formSetupAfdelingRegnskabID = 2
         f.tabPageIndex = 5
         f.Show()
+        Application.DoEvents()
         Assert.Equal(5, f.TabControl1.SelectedIndex)
         Assert.EndsWith(" - Kajak", f.Text)
         Skriv(f.BankNavnTextBox, "Banken")
@@ -123,8 +147,7 @@ Partial Public Class SetupTests
         Skriv(f.FakturaGebyrTextBox, "30")
         Skriv(f.EMail_FromTextBox, "kasserer@roklubben.dk")
         Skriv(f.BrevHoved1TextBox, "Roklubben")
-        f.VisCprCheckBox.Checked = True
-        f.VisCprCheckBox.DataBindings(0).WriteValue()
+        Skriv(f.VisCprCheckBox, "True")
         f.btnClose.PerformClick()
         Dim a = TestDb.Table("SELECT BankNavn, PBS_Nummer, FakturaFastTekst, KontoUdtogManederBagud, RykkerText1, Gebyr1, eMail_From, BrevHoved1, VisCpr FROM Afdeling WHERE AfdelingID = 1").Rows(0)
         Assert.Equal({"Banken", "12345678", "Tak", "6", "Husk", "30,00", "kasserer@roklubben.dk", "Roklubben", "True"},
@@ -162,8 +185,10 @@ Partial Public Class SetupTests
         TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn, FraDato, Tildato) VALUES (2, 'R2026', @p0, @p1)", #1/1/2026#, #12/31/2026#)
         Dim f As New Afdeling
         f.Show()
+        Application.DoEvents()
         Assert.Equal("Kajak", f.AfdelingDataGridView.SelectedRows(0).Cells(0).Value)
         f.AfdelingBindingSource1.Position = f.AfdelingBindingSource1.Find("AfdelingID", 2)
+        f.ArsRegnskabDataGridView.Rows(0).Selected = True
         f.btnSelect.PerformClick()
         Assert.Equal(2, My.Settings.currAfdeling)
         Assert.Equal(3, My.Settings.currRegnskab)
