@@ -163,6 +163,49 @@ Partial Public Class SetupTests
         Assert.False(Afdeling_Regnskaber.AfdelingHasRegnskab(2))
     End Sub
 
+    ''' <summary>Year 2's chart: heading 1000 with operating account 1010 (budget 1000), balance account 5010 (opening 500); fixed role 6 is 5010.</summary>
+    Private Shared Sub Kontoplan()
+        Dim sql As String = "INSERT INTO KontoPlan (Parent, NodeLevel, ArsRegnskab, KontoIdent, DriftFinans, KontoNummer, KontoNavn, BudgetKredit, PrimoSaldo, KreditDebet, Modpostering) VALUES (@p0, @p1, 2, @p2, @p3, @p4, @p5, @p6, @p7, 0, 0)"
+        TestDb.Exec(sql, 0, 0, 1, 0, 1000, "Drift", 0D, 0D)
+        TestDb.Exec(sql, 1, 1, 2, 1, 1010, "Kontingent", 1000D, 0D)
+        TestDb.Exec(sql, 0, 0, 3, 2, 5010, "Bank", 0D, 500D)
+        TestDb.Exec("INSERT INTO KontoPlanFastKontoOpsatning (ArsRegnskab, FastKonto, KontoIdent) VALUES (2, 6, 3)")
+    End Sub
+
+    Private Shared Function OpretRegnskab(ByVal navn As String, ByVal kopierFra As Integer) As Integer
+        Dim f As New Regnskab_Opret
+        f.parmAfdelingID = 1
+        f.Show()
+        Application.DoEvents()
+        f.ArsRegnskabNavnTextBox.Text = navn
+        f.FraDatoDateTimePicker.Value = #1/1/2027#
+        f.TildatoDateTimePicker.Value = #12/31/2027#
+        f.TextBoxMomsPct.Text = "25"
+        If kopierFra <> 0 Then
+            f.cbKopierKontoplan.Checked = True
+            f.KopierKontoplanFra.SelectedValue = kopierFra
+        End If
+        f.btnOpret.PerformClick()
+        Assert.Equal(DialogResult.OK, f.DialogResult)
+        Return CInt(TestDb.Scalar("SELECT ArsRegnskabIdent FROM ArsRegnskab WHERE ArsRegnskabNavn = @p0", navn))
+    End Function
+
+    <Fact>
+    Public Sub A_new_fiscal_year_gets_empty_fixed_accounts_or_a_copy_of_the_chosen_years_chart()
+        Forening()
+        Kontoplan()
+        Dim tom As Integer = OpretRegnskab("2027", 0)
+        Dim a = TestDb.Table("SELECT AfdelingID, FraDato, Tildato, Afsluttet, MomsPct, Parent FROM ArsRegnskab WHERE ArsRegnskabIdent = @p0", tom).Rows(0)
+        Assert.Equal({"1", "01-01-2027 00:00:00", "31-12-2027 00:00:00", "False", "25,00", "0"}, a.ItemArray.Select(Function(v) v.ToString()).ToArray())
+        Assert.Equal(6, Antal("SELECT COUNT(*) FROM KontoPlanFastKontoOpsatning WHERE ArsRegnskab = @p0 AND KontoIdent = 0", tom))
+        Assert.Equal(0, Antal("SELECT COUNT(*) FROM KontoPlan WHERE ArsRegnskab = @p0", tom))
+
+        Dim kopi As Integer = OpretRegnskab("2027 kopi", 2)
+        Assert.Equal(2, Antal("SELECT Parent FROM ArsRegnskab WHERE ArsRegnskabIdent = @p0", kopi))
+        Assert.Equal(3, Antal("SELECT COUNT(*) FROM KontoPlan WHERE ArsRegnskab = @p0", kopi))
+        Assert.Equal(3, Antal("SELECT KontoIdent FROM KontoPlanFastKontoOpsatning WHERE ArsRegnskab = @p0 AND FastKonto = 6", kopi))
+    End Sub
+
     <Fact>
     Public Sub Deleting_a_fiscal_year_removes_its_fixed_accounts_groups_and_summaries_only()
         Forening()
