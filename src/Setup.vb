@@ -25,6 +25,10 @@ Partial Public Class Setup
         Me.KontoPlanTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         Me.RykkerGebyrKontoTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
 
+        ' Mono's BindingSource drops a relation given as DataMember while the form is being built: set
+        ' both again here, and bind the year grid anew once filled (on .NET this changes nothing).
+        FKArsRegnskabAfdelingBindingSource.DataMember = "FK_ArsRegnskab_Afdeling"
+        PortoKontoNavnBindingSource.DataMember = "PortoKontoNavn"
         Me.AfdelingListeTableAdapter.Fill(Me.DsSetup.AfdelingListe)
         Me.StamDataTableAdapter.Fill(Me.DsSetup.StamData)
         Me.ArsRegnskabListeTableAdapter.Fill(Me.DsSetup.ArsRegnskabListe)
@@ -33,6 +37,8 @@ Partial Public Class Setup
         Me.RykkerGebyrKontoTableAdapter.Fill(Me.DsSetup.RykkerGebyrKonto)
         ' Only users belonging to the association in the ForeningIdent setting are loaded.
         Me.UserTableAdapter.Fill(Me.DsSetup.User, My.Settings.ForeningIdent)
+        ArsRegnskabListeDataGridView.DataSource = Nothing
+        ArsRegnskabListeDataGridView.DataSource = FKArsRegnskabAfdelingBindingSource
 
         ' Both boxes show names looked up from the ids saved in the settings, not the rows
         ' selected in the lists.
@@ -136,10 +142,10 @@ Partial Public Class Setup
         ' The dialog's tabs come in the same order as the detail tabs here.
         frm.tabPageIndex = TabControl3.SelectedIndex
         If frm.ShowDialog() = DialogResult.OK Then
-            Dim pos As Integer = AfdelingListeBindingSource.Position
+            Dim id As Integer = valgtAfdeling()
             AfdelingListeTableAdapter.Fill(DsSetup.AfdelingListe)
             RykkerGebyrKontoTableAdapter.Fill(DsSetup.RykkerGebyrKonto)
-            AfdelingListeBindingSource.Position = pos
+            AfdelingListeBindingSource.Position = AfdelingListeBindingSource.Find("AfdelingID", id)
         End If
     End Sub
 

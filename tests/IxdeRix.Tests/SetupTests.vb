@@ -3,7 +3,7 @@ Partial Public Class SetupTests
 
     ''' <summary>Association T1 (postcode 4000 Roskilde), department 1 Kajak with years 1 "2025" and 2 "2026" (child of 1), behind the login in 1 / 2.</summary>
     Private Shared Sub Forening()
-        TestDb.NewCustomerDb()
+        NyDb()
         TestDb.Exec("INSERT INTO Postby (Postnummer, [By]) VALUES ('4000', 'Roskilde')")
         TestDb.Exec("INSERT INTO System (LicensIdent, LicensNavn, LicensPostNummer) VALUES ('T1', 'Roklubben', '4000')")
         TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn, Gebyr1) VALUES ('Kajak', 25)")
@@ -14,16 +14,36 @@ Partial Public Class SetupTests
 
     ''' <summary>Brings the box's tab to the front, types into it and leaves it, so the binding writes the value.</summary>
     Private Shared Sub Skriv(ByVal c As Control, ByVal tekst As String)
+        VisFane(c)
+        If TypeOf c Is CheckBox Then CType(c, CheckBox).Checked = CBool(tekst) Else c.Text = tekst
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    ''' <summary>Fresh customer and login catalogs; windows earlier tests left open are closed, so that the dialog watchers find only this test's.</summary>
+    Private Shared Sub NyDb()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Close()
+        Next
+        TestDb.NewCustomerDb()
+        TestDb.NewLoginDb()
+    End Sub
+
+    ''' <summary>Brings the tabs that hold the control to the front.</summary>
+    Private Shared Sub VisFane(ByVal c As Control)
         Dim p As Control = c.Parent
         Do Until p Is Nothing
             If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
             p = p.Parent
         Loop
         Application.DoEvents()
-        If TypeOf c Is CheckBox Then CType(c, CheckBox).Checked = CBool(tekst) Else c.Text = tekst
-        For Each b As Binding In c.DataBindings
-            b.WriteValue()
-        Next
+    End Sub
+
+    ''' <summary>Clicks the button on its tab.</summary>
+    Private Shared Sub Klik(ByVal b As Button)
+        VisFane(b)
+        b.PerformClick()
     End Sub
 
     ''' <summary>Raises Activated, as a window manager does when the window comes to the front (Xvfb runs none).</summary>
@@ -44,7 +64,7 @@ Partial Public Class SetupTests
 
     <Fact>
     Public Sub Association_data_is_created_with_the_association_ident_then_saved()
-        TestDb.NewCustomerDb()
+        NyDb()
         TestDb.BehindLogin(0, 0)
         TestDb.Exec("INSERT INTO Postby (Postnummer, [By]) VALUES ('4000', 'Roskilde')")
         Dim f As New formSetupForening
@@ -67,7 +87,7 @@ Partial Public Class SetupTests
 
     <Fact>
     Public Sub Municipalities_and_postcodes_are_saved_from_their_grids()
-        TestDb.NewCustomerDb()
+        NyDb()
         Dim k As New formSetupKommuner
         Vis(k, k.KommunerDataGridView)
         k.DslookupKommuner.Kommuner.Rows.Add("Roskilde", "265")
@@ -88,7 +108,7 @@ Partial Public Class SetupTests
 
     <Fact>
     Public Sub Activities_are_added_renamed_and_deleted_unless_members_use_them()
-        TestDb.NewCustomerDb()
+        NyDb()
         Dim f As New Aktiviteter
         Vis(f, f.DataGridView1)
         For Each navn As String In {"Roning", "Kajak"}
