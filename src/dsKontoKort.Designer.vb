@@ -19,11 +19,11 @@ Partial Public Class dsKontoKort
         Me.PosteringerFinans = New PosteringerFinansDataTable()
         Me.Bilag = New BilagDataTable()
         Me.Faktura = New FakturaDataTable()
-        Me.StartSaldo = New SaldoDataTable("StartSaldo", "Saldo")
-        Me.SlutSaldo = New SaldoDataTable("SlutSaldo", "Saldo")
-        Me.StartSaldoFinans = New SaldoDataTable("StartSaldoFinans", "Saldo")
-        Me.SlutSaldoFinans = New SaldoDataTable("SlutSaldoFinans", "Saldo")
-        Me.PrimoSaldo = New SaldoDataTable("PrimoSaldo", "Primo")
+        Me.StartSaldo = New Global.IxdeRix.SimpleDataTable("StartSaldo", "Saldo", GetType(Decimal))
+        Me.SlutSaldo = New Global.IxdeRix.SimpleDataTable("SlutSaldo", "Saldo", GetType(Decimal))
+        Me.StartSaldoFinans = New Global.IxdeRix.SimpleDataTable("StartSaldoFinans", "Saldo", GetType(Decimal))
+        Me.SlutSaldoFinans = New Global.IxdeRix.SimpleDataTable("SlutSaldoFinans", "Saldo", GetType(Decimal))
+        Me.PrimoSaldo = New Global.IxdeRix.SimpleDataTable("PrimoSaldo", "Primo", GetType(Decimal))
         MyBase.Tables.AddRange(New Global.System.Data.DataTable() {Me.KontoKort, Me.BilagView, Me.Posteringer, Me.PosteringerFinans, Me.Bilag, Me.Faktura,
             Me.StartSaldo, Me.SlutSaldo, Me.StartSaldoFinans, Me.SlutSaldoFinans, Me.PrimoSaldo})
     End Sub
@@ -40,25 +40,15 @@ Partial Public Class dsKontoKort
 
     Public ReadOnly Property Faktura() As FakturaDataTable
 
-    Public ReadOnly Property StartSaldo() As SaldoDataTable
+    Public ReadOnly Property StartSaldo() As Global.IxdeRix.SimpleDataTable
 
-    Public ReadOnly Property SlutSaldo() As SaldoDataTable
+    Public ReadOnly Property SlutSaldo() As Global.IxdeRix.SimpleDataTable
 
-    Public ReadOnly Property StartSaldoFinans() As SaldoDataTable
+    Public ReadOnly Property StartSaldoFinans() As Global.IxdeRix.SimpleDataTable
 
-    Public ReadOnly Property SlutSaldoFinans() As SaldoDataTable
+    Public ReadOnly Property SlutSaldoFinans() As Global.IxdeRix.SimpleDataTable
 
-    Public ReadOnly Property PrimoSaldo() As SaldoDataTable
-
-    '''<summary>One balance (or opening balance): the saldo queries always return one row.</summary>
-    Public Class SaldoDataTable
-        Inherits Global.System.Data.DataTable
-
-        Public Sub New(ByVal name As String, ByVal column As String)
-            MyBase.New(name)
-            Me.Columns.Add(column, GetType(Decimal))
-        End Sub
-    End Class
+    Public ReadOnly Property PrimoSaldo() As Global.IxdeRix.SimpleDataTable
 
     '''<summary>The card's lines: opening saldo, each posting with the running saldo, closing saldo.</summary>
     Public Class KontoKortDataTable
@@ -250,7 +240,7 @@ Namespace dsKontoKortTableAdapters
     '''<summary>The queries of the account card. Operating accounts count credit less debit, balance
     '''accounts debit less credit (Fortegn); every posting of the fiscal year counts, dated up to the end.</summary>
     Public MustInherit Class KontoKortAdapterBase
-        Inherits dsRegnskabViewTableAdapters.AdapterBase
+        Inherits Global.IxdeRix.TableAdapterBase
 
         Protected Overridable ReadOnly Property Fortegn() As String
             Get
@@ -264,7 +254,7 @@ Namespace dsKontoKortTableAdapters
                 "@Konto", Konto, "@Regnskab", Regnskab, "@Start", Start, "@Slut", Slut)
         End Function
 
-        '''<summary>The balance of the postings dated before Dato (Til = False) or up to and including it.</summary>
+        '''<summary>The balance of the postings dated before Dato (Til = False) or up to and including it: always one row.</summary>
         Protected Function FillSaldo(ByVal dataTable As Global.System.Data.DataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Dato As Date, ByVal Til As Boolean) As Integer
             Return Me.FillBy(dataTable, "SELECT ISNULL(SUM(" & Me.Fortegn & "), 0) AS Saldo FROM Posteringer " &
                 "WHERE (Konto = @Konto) AND (ArsRegnskab = @Regnskab) AND (BogførDato " & If(Til, "<=", "<") & " @Dato)",
@@ -310,7 +300,7 @@ Namespace dsKontoKortTableAdapters
     Public Class StartSaldoTableAdapter
         Inherits KontoKortAdapterBase
 
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsKontoKort.SaldoDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Start As Date) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As Global.IxdeRix.SimpleDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Start As Date) As Integer
             Return Me.FillSaldo(dataTable, Konto, Regnskab, Start, False)
         End Function
     End Class
@@ -318,7 +308,7 @@ Namespace dsKontoKortTableAdapters
     Public Class SlutSaldoTableAdapter
         Inherits KontoKortAdapterBase
 
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsKontoKort.SaldoDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Slut As Date) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As Global.IxdeRix.SimpleDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Slut As Date) As Integer
             Return Me.FillSaldo(dataTable, Konto, Regnskab, Slut, True)
         End Function
     End Class
@@ -326,7 +316,7 @@ Namespace dsKontoKortTableAdapters
     Public Class StartSaldoFinansTableAdapter
         Inherits KontoKortFinansAdapterBase
 
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsKontoKort.SaldoDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Start As Date) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As Global.IxdeRix.SimpleDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Start As Date) As Integer
             Return Me.FillSaldo(dataTable, Konto, Regnskab, Start, False)
         End Function
     End Class
@@ -334,16 +324,16 @@ Namespace dsKontoKortTableAdapters
     Public Class SlutSaldoFinansTableAdapter
         Inherits KontoKortFinansAdapterBase
 
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsKontoKort.SaldoDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Slut As Date) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As Global.IxdeRix.SimpleDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Slut As Date) As Integer
             Return Me.FillSaldo(dataTable, Konto, Regnskab, Slut, True)
         End Function
     End Class
 
     '''<summary>The account's opening balance in the fiscal year (0 when it has none).</summary>
     Public Class PrimoSaldoTableAdapter
-        Inherits dsRegnskabViewTableAdapters.AdapterBase
+        Inherits Global.IxdeRix.TableAdapterBase
 
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsKontoKort.SaldoDataTable, ByVal Regnskab As Integer, ByVal Konto As Integer) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As Global.IxdeRix.SimpleDataTable, ByVal Regnskab As Integer, ByVal Konto As Integer) As Integer
             Return Me.FillBy(dataTable, "SELECT ISNULL(SUM(PrimoSaldo), 0) AS Primo FROM KontoPlan WHERE (ArsRegnskab = @Regnskab) AND (KontoIdent = @Konto)",
                 "@Regnskab", Regnskab, "@Konto", Konto)
         End Function

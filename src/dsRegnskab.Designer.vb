@@ -19,8 +19,8 @@ Partial Public Class dsRegnskab
         Me.PosteringEdit = New PosteringEditDataTable()
         MyBase.Tables.AddRange(New Global.System.Data.DataTable() {Me.KontoplanHierakisk, Me.ArsRegnskabHovedtal, Me.Debitorer, Me.DriftResultat, Me.PosteringEdit})
         ' Bound by name in DriftRegnskabRapport's designer; its report reads dsRegnskabView.DriftRapport.
-        RegnskabTables.AddColumns(MyBase.Tables.Add("AarsRegnskabDrift"), "KontoNummer", GetType(Integer), "KontoNavn", GetType(String), "Resultat", GetType(Decimal), "Budget", GetType(Decimal))
-        RegnskabTables.AddColumns(MyBase.Tables.Add("Periode"), "FraDato", GetType(Date), "TilDato", GetType(Date))
+        MyBase.Tables.Add(New Global.IxdeRix.SimpleDataTable("AarsRegnskabDrift", "KontoNummer", GetType(Integer), "KontoNavn", GetType(String), "Resultat", GetType(Decimal), "Budget", GetType(Decimal)))
+        MyBase.Tables.Add(New Global.IxdeRix.SimpleDataTable("Periode", "FraDato", GetType(Date), "TilDato", GetType(Date)))
     End Sub
 
     Public ReadOnly Property KontoplanHierakisk() As KontoplanHierakiskDataTable
@@ -134,11 +134,10 @@ Partial Public Class dsRegnskab
 
     '''<summary>The year's operating result (credit less debit on the operating accounts): always one row.</summary>
     Public Class DriftResultatDataTable
-        Inherits Global.System.Data.DataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New("DriftResultat")
-            Me.Columns.Add("Resultat", GetType(Decimal))
+            MyBase.New("DriftResultat", "Resultat", GetType(Decimal))
         End Sub
 
         Public Default ReadOnly Property Item(ByVal index As Integer) As Global.System.Data.DataRow
@@ -395,7 +394,7 @@ Namespace dsRegnskabTableAdapters
 
     '''<summary>The accounts of a fiscal year, by type (operating, balance) and number, each with its heading.</summary>
     Public Class KontoplanHierakiskTableAdapter
-        Inherits dsRegnskabViewTableAdapters.AdapterBase
+        Inherits Global.IxdeRix.TableAdapterBase
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskab.KontoplanHierakiskDataTable, ByVal ArsRegnskab As Integer) As Integer
             Return Me.FillBy(dataTable, "SELECT KontoPlan.KontoPlanIdent, KontoPlan.Parent, KontoPlan.KontoIdent, KontoPlan.KontoNummer, KontoPlan.KontoNavn, " &
@@ -407,7 +406,7 @@ Namespace dsRegnskabTableAdapters
     End Class
 
     Public Class ArsRegnskabHovedtalTableAdapter
-        Inherits dsRegnskabViewTableAdapters.AdapterBase
+        Inherits Global.IxdeRix.TableAdapterBase
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskab.ArsRegnskabHovedtalDataTable, ByVal ArsRegnskab As Integer) As Integer
             Return Me.FillBy(dataTable, "SELECT Konto, SUM(Debet) AS Debet, SUM(Kredit) AS Kredit FROM Posteringer WHERE (ArsRegnskab = @ArsRegnskab) GROUP BY Konto",
@@ -422,11 +421,11 @@ Namespace dsRegnskabTableAdapters
 
     '''<summary>Declared by DriftRegnskabRapport's designer only: no query of its own.</summary>
     Public Class AarsRegnskabDriftTableAdapter
-        Inherits dsRegnskabViewTableAdapters.AdapterBase
+        Inherits Global.IxdeRix.TableAdapterBase
     End Class
 
     Public Class DriftResultatTableAdapter
-        Inherits dsRegnskabViewTableAdapters.AdapterBase
+        Inherits Global.IxdeRix.TableAdapterBase
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskab.DriftResultatDataTable, ByVal ArsRegnskab As Integer) As Integer
             Return Me.FillBy(dataTable, "SELECT ISNULL(SUM(Posteringer.Kredit - Posteringer.Debet), 0) AS Resultat " &
@@ -439,25 +438,18 @@ Namespace dsRegnskabTableAdapters
     '''<summary>Inserts postings (the row is refreshed with its new PosteringIdent) and deletes a year's special
     '''postings on an account.</summary>
     Public Class PosteringEditTableAdapter
-        Inherits dsRegnskabViewTableAdapters.AdapterBase
+        Inherits Global.IxdeRix.TableAdapterBase
 
         Public Overloads Overridable Function qDeleteResultat(ByVal Regnskab As Integer, ByVal Konto As Integer, ByVal swSpecial As String) As Integer
-            Return Me.Execute("DELETE FROM Posteringer WHERE (ArsRegnskab = @Regnskab) AND (Konto = @Konto) AND (swSpecial = @swSpecial)",
+            Return RegnskabTables.Execute(Me.Connection, "DELETE FROM Posteringer WHERE (ArsRegnskab = @Regnskab) AND (Konto = @Konto) AND (swSpecial = @swSpecial)",
                 "@Regnskab", Regnskab, "@Konto", Konto, "@swSpecial", swSpecial)
         End Function
 
         Public Overloads Overridable Function Update(ByVal dataTable As dsRegnskab.PosteringEditDataTable) As Integer
             Dim names = (From c As Global.System.Data.DataColumn In dataTable.Columns Where c.ColumnName <> "PosteringIdent" Select c.ColumnName).ToArray()
-            Dim insert As New Global.System.Data.SqlClient.SqlCommand("INSERT INTO Posteringer ([" & String.Join("], [", names) & "]) VALUES (@" & String.Join(", @", names) & ");" &
-                Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SELECT PosteringIdent, [" & String.Join("], [", names) & "] FROM Posteringer WHERE (PosteringIdent = SCOPE_IDENTITY())", Me.Connection)
-            For Each name In names
-                Dim type = dataTable.Columns(name).DataType
-                insert.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@" & name, If(type Is GetType(String), Global.System.Data.SqlDbType.NVarChar,
-                    If(type Is GetType(Date), Global.System.Data.SqlDbType.SmallDateTime, If(type Is GetType(Decimal), Global.System.Data.SqlDbType.Money,
-                    If(type Is GetType(Short), Global.System.Data.SqlDbType.SmallInt, Global.System.Data.SqlDbType.Int)))), 0, name))
-            Next
-            Me.Adapter.InsertCommand = insert
-            Return Me.Adapter.Update(dataTable)
+            Return Me.UpdateBy(dataTable, "INSERT INTO Posteringer ([" & String.Join("], [", names) & "]) VALUES (@" & String.Join(", @", names) & ");" &
+                Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SELECT PosteringIdent, [" & String.Join("], [", names) & "] FROM Posteringer WHERE (PosteringIdent = SCOPE_IDENTITY())",
+                Nothing, Nothing, "PosteringIdent")
         End Function
     End Class
 End Namespace

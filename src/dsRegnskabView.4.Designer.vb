@@ -58,49 +58,31 @@ Partial Public Class dsRegnskabView
     Public Delegate Sub NU___FinansRegnskabRowChangeEventHandler(ByVal sender As Object, ByVal e As NU___FinansRegnskabRowChangeEvent)
 
     Public Class NU___FinansRegnskabRowChangeEvent
-        Inherits Global.System.EventArgs
+        Inherits Global.IxdeRix.RowChangeEvent(Of NU___FinansRegnskabRow)
 
         Public Sub New(ByVal row As NU___FinansRegnskabRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.Row = row
-            Me.Action = action
+            MyBase.New(row, action)
         End Sub
-
-        Public ReadOnly Property Row() As NU___FinansRegnskabRow
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
     End Class
 
     Public Delegate Sub DebitorerRowChangeEventHandler(ByVal sender As Object, ByVal e As DebitorerRowChangeEvent)
 
     Public Class DebitorerRowChangeEvent
-        Inherits Global.System.EventArgs
+        Inherits Global.IxdeRix.RowChangeEvent(Of DebitorerRow)
 
         Public Sub New(ByVal row As DebitorerRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.Row = row
-            Me.Action = action
+            MyBase.New(row, action)
         End Sub
-
-        Public ReadOnly Property Row() As DebitorerRow
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
     End Class
 
     Public Delegate Sub KreditorerRowChangeEventHandler(ByVal sender As Object, ByVal e As KreditorerRowChangeEvent)
 
     Public Class KreditorerRowChangeEvent
-        Inherits Global.System.EventArgs
+        Inherits Global.IxdeRix.RowChangeEvent(Of KreditorerRow)
 
         Public Sub New(ByVal row As KreditorerRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.Row = row
-            Me.Action = action
+            MyBase.New(row, action)
         End Sub
-
-        Public ReadOnly Property Row() As KreditorerRow
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
     End Class
 
     '''<summary>One member's balance on the debtor account; the window adds a total row (MedlemNummer null).</summary>
@@ -320,8 +302,9 @@ Partial Public Class dsRegnskabView
     End Class
 End Class
 
-'''<summary>Adds the accounts datasets' columns (name, type pairs) to a table and returns them in order.</summary>
+'''<summary>What the accounts datasets (dsRegnskabView, dsRegnskab, dsKontoKort) share besides TypedDataSetParts.</summary>
 Friend Module RegnskabTables
+    '''<summary>Adds the columns (name, type pairs) to a typed table and returns them in order.</summary>
     Friend Function AddColumns(ByVal table As Global.System.Data.DataTable, ByVal ParamArray nameTypes() As Object) As Global.System.Data.DataColumn()
         Dim columns As New List(Of Global.System.Data.DataColumn)
         For i As Integer = 0 To nameTypes.Length - 2 Step 2
@@ -329,73 +312,28 @@ Friend Module RegnskabTables
         Next
         Return columns.ToArray()
     End Function
+
+    '''<summary>Runs a statement on the adapter's connection, its parameters given as name, value pairs.</summary>
+    Friend Function Execute(ByVal connection As Global.System.Data.SqlClient.SqlConnection, ByVal sql As String, ByVal ParamArray nameValues() As Object) As Integer
+        Dim cmd As New Global.System.Data.SqlClient.SqlCommand(sql, connection)
+        For i As Integer = 0 To nameValues.Length - 2 Step 2
+            cmd.Parameters.AddWithValue(CStr(nameValues(i)), nameValues(i + 1))
+        Next
+        Dim wasClosed As Boolean = (connection.State = Global.System.Data.ConnectionState.Closed)
+        If wasClosed Then connection.Open()
+        Try
+            Return cmd.ExecuteNonQuery()
+        Finally
+            If wasClosed Then connection.Close()
+        End Try
+    End Function
 End Module
 
 Namespace dsRegnskabViewTableAdapters
 
-    '''<summary>
-    '''What each generated table adapter carries, kept once for the accounts' adapters (dsRegnskabView,
-    '''dsRegnskab, dsKontoKort): the connection (My.Settings' Conn until the caller sets it),
-    '''ClearBeforeFill, a Fill from one query and a command, their parameters given as name, value pairs.
-    '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
-    Public MustInherit Class AdapterBase
-        Inherits Global.System.ComponentModel.Component
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Protected ReadOnly Adapter As New Global.System.Data.SqlClient.SqlDataAdapter()
-
-        Public Property ClearBeforeFill() As Boolean = True
-
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-            Set
-                Me._connection = value
-            End Set
-        End Property
-
-        Protected Function Command(ByVal sql As String, ByVal nameValues() As Object) As Global.System.Data.SqlClient.SqlCommand
-            Dim cmd As New Global.System.Data.SqlClient.SqlCommand(sql, Me.Connection)
-            For i As Integer = 0 To nameValues.Length - 2 Step 2
-                cmd.Parameters.AddWithValue(CStr(nameValues(i)), nameValues(i + 1))
-            Next
-            Return cmd
-        End Function
-
-        Protected Function FillBy(ByVal dataTable As Global.System.Data.DataTable, ByVal sql As String, ByVal ParamArray nameValues() As Object) As Integer
-            Me.Adapter.SelectCommand = Me.Command(sql, nameValues)
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
-        End Function
-
-        Protected Function Execute(ByVal sql As String, ByVal ParamArray nameValues() As Object) As Integer
-            Dim cmd = Me.Command(sql, nameValues)
-            Dim previousConnectionState As Global.System.Data.ConnectionState = cmd.Connection.State
-            If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                cmd.Connection.Open
-            End If
-            Try
-                Return cmd.ExecuteNonQuery
-            Finally
-                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    cmd.Connection.Close
-                End If
-            End Try
-        End Function
-    End Class
-
     '''<summary>Each member's balance on the debtor account at a date, over every fiscal year of the department.</summary>
     Public Class DebitorerTableAdapter
-        Inherits AdapterBase
+        Inherits Global.IxdeRix.TableAdapterBase
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.DebitorerDataTable, ByVal Dato As Date, ByVal DebitorKonto As Integer, ByVal AfdelingID As Integer) As Integer
             Return Me.FillBy(dataTable, "SELECT Medlemmer.MedlemIdent, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, SUM(Posteringer.Debet - Posteringer.Kredit) AS Saldo, " &
@@ -411,7 +349,7 @@ Namespace dsRegnskabViewTableAdapters
 
     '''<summary>Each creditor's balance (credit less debit) over every fiscal year of the department.</summary>
     Public Class KreditorerTableAdapter
-        Inherits AdapterBase
+        Inherits Global.IxdeRix.TableAdapterBase
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.KreditorerDataTable, ByVal AfdelingID As Integer) As Integer
             Return Me.FillBy(dataTable, "SELECT Kreditorer.KreditorNummer, Kreditorer.KreditorNavn, SUM(Posteringer.Kredit - Posteringer.Debet) AS Saldo " &
@@ -426,7 +364,7 @@ Namespace dsRegnskabViewTableAdapters
     '''<summary>The invoices (F) and credit notes (K) booked in the period, with the payer; PeriodeFra holds the
     '''date an invoice was collected and PeriodeTil its due date.</summary>
     Public Class FakturaerTableAdapter
-        Inherits AdapterBase
+        Inherits Global.IxdeRix.TableAdapterBase
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.FakturaerDataTable, ByVal ArsRegnskab As Integer, ByVal Fra As Date, ByVal Til As Date) As Integer
             Return Me.FillBy(dataTable, "SELECT Posteringer.PosteringIdent, CONVERT(nvarchar(10), Medlemmer.MedlemNummer) AS MedlemNummer, Posteringer.PosteringType, " &
@@ -444,7 +382,7 @@ Namespace dsRegnskabViewTableAdapters
     '''<summary>The balance accounts: primo = the account's opening balance plus the postings from PrimoFra to
     '''PrimoTil (debit less credit), the debits and credits from Fra to Til, and ultimo.</summary>
     Public Class FinansRapportTableAdapter
-        Inherits AdapterBase
+        Inherits Global.IxdeRix.TableAdapterBase
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.FinansRapportDataTable, ByVal ArsRegnskab As Integer, ByVal PrimoFra As Date, ByVal PrimoTil As Date, ByVal Fra As Date, ByVal Til As Date) As Integer
             Return Me.FillBy(dataTable, "SELECT KontoPlan.KontoNummer, KontoPlan.KontoNavn, KontoPlan.KontoIdent, KontoPlan.ArsRegnskab AS ArsRegnskabIdent, KontoPlan.Parent, " &
@@ -463,14 +401,14 @@ Namespace dsRegnskabViewTableAdapters
 
         '''<summary>Stamps a posting as collected on Dato without collecting it.</summary>
         Public Overloads Overridable Function FupOpkrev(ByVal Dato As Date, ByVal PosteringIdent As Integer) As Integer
-            Return Me.Execute("UPDATE Posteringer SET PeriodeFra = @Dato WHERE (PosteringIdent = @PosteringIdent)", "@Dato", Dato, "@PosteringIdent", PosteringIdent)
+            Return RegnskabTables.Execute(Me.Connection, "UPDATE Posteringer SET PeriodeFra = @Dato WHERE (PosteringIdent = @PosteringIdent)", "@Dato", Dato, "@PosteringIdent", PosteringIdent)
         End Function
     End Class
 
     '''<summary>The operating accounts: this period's credits (Indtægt), debits (Udgift) and result, the budgets
     '''of the fiscal year, its parent and its child, and the parent year's result.</summary>
     Public Class DriftRapportTableAdapter
-        Inherits AdapterBase
+        Inherits Global.IxdeRix.TableAdapterBase
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.DriftRapportDataTable, ByVal ArsRegnskab As Integer, ByVal Fra As Date, ByVal Til As Date) As Integer
             Return Me.FillBy(dataTable, "SELECT KontoPlan.KontoNummer, KontoPlan.KontoNavn, Sidste.BudgetKredit AS LastBudget, ISNULL(SidsteRes.Resultat, 0) AS LastResultat, " &

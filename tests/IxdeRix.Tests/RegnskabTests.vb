@@ -95,7 +95,7 @@ Partial Public Class RegnskabTests
     Private Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal file As String)
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
-                               Dim form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Text = dialog.Title)
+                               Dim form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name = "DialogForm" AndAlso x.Visible AndAlso x.Text = dialog.Title)
                                If form Is Nothing Then Exit Sub
                                t.Stop()
                                For Each c In Descendants(form).OfType(Of ComboBox).Where(Function(x) x.Text = dialog.FileName)
