@@ -97,136 +97,31 @@ Partial Public Class dsAcceptOpkrevning
         End If
     End Sub
 
-    <Global.System.Serializable()>  _
-    Partial Public Class AntalFakturaTil_MailDataTable
-        Inherits Global.System.Data.TypedTableBase(Of AntalFakturaTil_MailRow)
-        Private columnAntal As Global.System.Data.DataColumn
+    '''<summary>How many invoices are marked for mail.</summary>
+    Public Class AntalFakturaTil_MailDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "AntalFakturaTil Mail"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("AntalFakturaTil Mail", "Antal", GetType(Integer))
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnAntal = MyBase.Columns("Antal")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnAntal = New Global.System.Data.DataColumn("Antal", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAntal)
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New AntalFakturaTil_MailRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(AntalFakturaTil_MailRow)
-        End Function
-
     End Class
 
-    Partial Public Class AntalFakturaTil_MailRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableAntalFakturaTil_Mail As AntalFakturaTil_MailDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableAntalFakturaTil_Mail = CType(Me.Table,AntalFakturaTil_MailDataTable)
-        End Sub
-
-    End Class
-
-    <Global.System.Serializable()>  _
-    Partial Public Class AntalFakturaTil_PapirDataTable
-        Inherits Global.System.Data.TypedTableBase(Of AntalFakturaTil_PapirRow)
-        Private columnAntal As Global.System.Data.DataColumn
+    '''<summary>How many invoices are marked for paper.</summary>
+    Public Class AntalFakturaTil_PapirDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "AntalFakturaTil Papir"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("AntalFakturaTil Papir", "Antal", GetType(Integer))
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnAntal = MyBase.Columns("Antal")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnAntal = New Global.System.Data.DataColumn("Antal", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAntal)
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New AntalFakturaTil_PapirRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(AntalFakturaTil_PapirRow)
-        End Function
-
     End Class
 
-    Partial Public Class AntalFakturaTil_PapirRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableAntalFakturaTil_Papir As AntalFakturaTil_PapirDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableAntalFakturaTil_Papir = CType(Me.Table,AntalFakturaTil_PapirDataTable)
-        End Sub
-
-    End Class
-
-    <Global.System.Serializable()>  _
-    Partial Public Class AntalFakturaTil_PbsDataTable
-        Inherits Global.System.Data.TypedTableBase(Of AntalFakturaTil_PbsRow)
-        Private columnAntal As Global.System.Data.DataColumn
+    '''<summary>How many invoices are marked for PBS.</summary>
+    Public Class AntalFakturaTil_PbsDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "AntalFakturaTil Pbs"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("AntalFakturaTil Pbs", "Antal", GetType(Integer))
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnAntal = MyBase.Columns("Antal")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnAntal = New Global.System.Data.DataColumn("Antal", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAntal)
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New AntalFakturaTil_PbsRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(AntalFakturaTil_PbsRow)
-        End Function
-
-    End Class
-
-    Partial Public Class AntalFakturaTil_PbsRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableAntalFakturaTil_Pbs As AntalFakturaTil_PbsDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableAntalFakturaTil_Pbs = CType(Me.Table,AntalFakturaTil_PbsDataTable)
-        End Sub
-
     End Class
 End Class
 

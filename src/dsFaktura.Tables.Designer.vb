@@ -3,88 +3,18 @@ Option Explicit On
 
 Partial Public Class dsFaktura
 
-    Public Delegate Sub FakturaRowChangeEventHandler(ByVal sender As Object, ByVal e As FakturaRowChangeEvent)
+    Public Delegate Sub FakturaRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.IxdeRix.RowChangeEvent(Of FakturaRow))
 
-    Public Class FakturaRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As FakturaRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As FakturaRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As FakturaRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    Public Delegate Sub FakturaForsendelse_xxxRowChangeEventHandler(ByVal sender As Object, ByVal e As FakturaForsendelse_xxxRowChangeEvent)
-
-    Public Class FakturaForsendelse_xxxRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As FakturaForsendelse_xxxRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As FakturaForsendelse_xxxRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As FakturaForsendelse_xxxRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
+    Public Delegate Sub FakturaForsendelse_xxxRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.IxdeRix.RowChangeEvent(Of FakturaForsendelse_xxxRow))
 
     Public Delegate Sub Fakt_OLDRowChangeEventHandler(ByVal sender As Object, ByVal e As Fakt_OLDRowChangeEvent)
 
     Public Class Fakt_OLDRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As Fakt_OLDRow
-
-        Private eventAction As Global.System.Data.DataRowAction
+        Inherits Global.IxdeRix.RowChangeEvent(Of Fakt_OLDRow)
 
         Public Sub New(ByVal row As Fakt_OLDRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
-
-        Public ReadOnly Property Row() As Fakt_OLDRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class FakturaDataTable
@@ -490,97 +420,21 @@ Partial Public Class dsFaktura
 
     End Class
 
-    <Global.System.Serializable()>  _
-    Partial Public Class FakturaBetalerDataTable
-        Inherits Global.System.Data.TypedTableBase(Of FakturaBetalerRow)
-        Private columnBy As Global.System.Data.DataColumn
-        Private columnMedlemPostnr As Global.System.Data.DataColumn
-        Private columnMedlemStednavn As Global.System.Data.DataColumn
-        Private columnMedlemAdresse As Global.System.Data.DataColumn
-        Private columnMedlemNavn As Global.System.Data.DataColumn
-        Private columnMedlemNummer As Global.System.Data.DataColumn
-        Private columnPosteringType As Global.System.Data.DataColumn
-        Private columnBilagNummer As Global.System.Data.DataColumn
-        Private columnForfaldsdato As Global.System.Data.DataColumn
+    '''<summary>The payer of one invoice.</summary>
+    Public Class FakturaBetalerDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "FakturaBetaler"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("FakturaBetaler", "By", GetType(String), "MedlemPostnr", GetType(String), _
+                       "MedlemStednavn", GetType(String), "MedlemAdresse", GetType(String), _
+                       "MedlemNavn", GetType(String), "MedlemNummer", GetType(Integer), _
+                       "PosteringType", GetType(String), "BilagNummer", GetType(Integer), _
+                       "Forfaldsdato", GetType(Date))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
+            Me.New()
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnBy = MyBase.Columns("By")
-            Me.columnMedlemPostnr = MyBase.Columns("MedlemPostnr")
-            Me.columnMedlemStednavn = MyBase.Columns("MedlemStednavn")
-            Me.columnMedlemAdresse = MyBase.Columns("MedlemAdresse")
-            Me.columnMedlemNavn = MyBase.Columns("MedlemNavn")
-            Me.columnMedlemNummer = MyBase.Columns("MedlemNummer")
-            Me.columnPosteringType = MyBase.Columns("PosteringType")
-            Me.columnBilagNummer = MyBase.Columns("BilagNummer")
-            Me.columnForfaldsdato = MyBase.Columns("Forfaldsdato")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnBy = New Global.System.Data.DataColumn("By", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBy)
-            Me.columnMedlemPostnr = New Global.System.Data.DataColumn("MedlemPostnr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMedlemPostnr)
-            Me.columnMedlemStednavn = New Global.System.Data.DataColumn("MedlemStednavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMedlemStednavn)
-            Me.columnMedlemAdresse = New Global.System.Data.DataColumn("MedlemAdresse", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMedlemAdresse)
-            Me.columnMedlemNavn = New Global.System.Data.DataColumn("MedlemNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMedlemNavn)
-            Me.columnMedlemNummer = New Global.System.Data.DataColumn("MedlemNummer", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMedlemNummer)
-            Me.columnPosteringType = New Global.System.Data.DataColumn("PosteringType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPosteringType)
-            Me.columnBilagNummer = New Global.System.Data.DataColumn("BilagNummer", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBilagNummer)
-            Me.columnForfaldsdato = New Global.System.Data.DataColumn("Forfaldsdato", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnForfaldsdato)
-            Me.columnPosteringType.AllowDBNull = false
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New FakturaBetalerRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(FakturaBetalerRow)
-        End Function
-
-    End Class
-
-    Partial Public Class FakturaBetalerRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableFakturaBetaler As FakturaBetalerDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableFakturaBetaler = CType(Me.Table,FakturaBetalerDataTable)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -1604,240 +1458,42 @@ Partial Public Class dsFaktura
 
     End Class
 
-    <Global.System.Serializable()>  _
-    Partial Public Class FaktDataTable
-        Inherits Global.System.Data.TypedTableBase(Of FaktRow)
-        Private columnBilagNummer As Global.System.Data.DataColumn
-        Private columnBetaler As Global.System.Data.DataColumn
-        Private columnBetalerAdr1 As Global.System.Data.DataColumn
-        Private columnBetalerAdr2 As Global.System.Data.DataColumn
-        Private columnBetalerPostNr As Global.System.Data.DataColumn
-        Private columnBetalerBy As Global.System.Data.DataColumn
-        Private columnForfaldsdato As Global.System.Data.DataColumn
-        Private columnNyder As Global.System.Data.DataColumn
-        Private columnLangPosteringText As Global.System.Data.DataColumn
-        Private columnBogførDato As Global.System.Data.DataColumn
-        Private columnPosteringType As Global.System.Data.DataColumn
-        Private columnPeriodeFra As Global.System.Data.DataColumn
-        Private columnPeriodeTil As Global.System.Data.DataColumn
-        Private columnBeloeb As Global.System.Data.DataColumn
-        Private columnBetalerNr As Global.System.Data.DataColumn
+    '''<summary>The lines of one invoice (read by column name).</summary>
+    Public Class FaktDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "Fakt"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("Fakt", "BilagNummer", GetType(Integer), "Betaler", GetType(String), _
+                       "BetalerAdr1", GetType(String), "BetalerAdr2", GetType(String), _
+                       "BetalerPostNr", GetType(String), "BetalerBy", GetType(String), _
+                       "Forfaldsdato", GetType(Date), "Nyder", GetType(String), _
+                       "LangPosteringText", GetType(String), "BogførDato", GetType(Date), _
+                       "PosteringType", GetType(String), "PeriodeFra", GetType(Date), _
+                       "PeriodeTil", GetType(Date), "Beloeb", GetType(Decimal), "BetalerNr", GetType(Integer))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
+            Me.New()
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnBilagNummer = MyBase.Columns("BilagNummer")
-            Me.columnBetaler = MyBase.Columns("Betaler")
-            Me.columnBetalerAdr1 = MyBase.Columns("BetalerAdr1")
-            Me.columnBetalerAdr2 = MyBase.Columns("BetalerAdr2")
-            Me.columnBetalerPostNr = MyBase.Columns("BetalerPostNr")
-            Me.columnBetalerBy = MyBase.Columns("BetalerBy")
-            Me.columnForfaldsdato = MyBase.Columns("Forfaldsdato")
-            Me.columnNyder = MyBase.Columns("Nyder")
-            Me.columnLangPosteringText = MyBase.Columns("LangPosteringText")
-            Me.columnBogførDato = MyBase.Columns("BogførDato")
-            Me.columnPosteringType = MyBase.Columns("PosteringType")
-            Me.columnPeriodeFra = MyBase.Columns("PeriodeFra")
-            Me.columnPeriodeTil = MyBase.Columns("PeriodeTil")
-            Me.columnBeloeb = MyBase.Columns("Beloeb")
-            Me.columnBetalerNr = MyBase.Columns("BetalerNr")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnBilagNummer = New Global.System.Data.DataColumn("BilagNummer", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBilagNummer)
-            Me.columnBetaler = New Global.System.Data.DataColumn("Betaler", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBetaler)
-            Me.columnBetalerAdr1 = New Global.System.Data.DataColumn("BetalerAdr1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBetalerAdr1)
-            Me.columnBetalerAdr2 = New Global.System.Data.DataColumn("BetalerAdr2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBetalerAdr2)
-            Me.columnBetalerPostNr = New Global.System.Data.DataColumn("BetalerPostNr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBetalerPostNr)
-            Me.columnBetalerBy = New Global.System.Data.DataColumn("BetalerBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBetalerBy)
-            Me.columnForfaldsdato = New Global.System.Data.DataColumn("Forfaldsdato", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnForfaldsdato)
-            Me.columnNyder = New Global.System.Data.DataColumn("Nyder", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNyder)
-            Me.columnLangPosteringText = New Global.System.Data.DataColumn("LangPosteringText", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLangPosteringText)
-            Me.columnBogførDato = New Global.System.Data.DataColumn("BogførDato", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBogførDato)
-            Me.columnPosteringType = New Global.System.Data.DataColumn("PosteringType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPosteringType)
-            Me.columnPeriodeFra = New Global.System.Data.DataColumn("PeriodeFra", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPeriodeFra)
-            Me.columnPeriodeTil = New Global.System.Data.DataColumn("PeriodeTil", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPeriodeTil)
-            Me.columnBeloeb = New Global.System.Data.DataColumn("Beloeb", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBeloeb)
-            Me.columnBetalerNr = New Global.System.Data.DataColumn("BetalerNr", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBetalerNr)
-            Me.columnPosteringType.AllowDBNull = false
-            Me.columnBeloeb.ReadOnly = true
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New FaktRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(FaktRow)
-        End Function
-
     End Class
 
-    Partial Public Class FaktRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableFakt As FaktDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableFakt = CType(Me.Table,FaktDataTable)
-        End Sub
-
-    End Class
-
-    <Global.System.Serializable()>  _
-    Partial Public Class FaktListDataTable
-        Inherits Global.System.Data.TypedTableBase(Of FaktListRow)
-        Private columnBilagNummer As Global.System.Data.DataColumn
-        Private columnBetaler As Global.System.Data.DataColumn
-        Private columnBetalerAdr1 As Global.System.Data.DataColumn
-        Private columnBetalerAdr2 As Global.System.Data.DataColumn
-        Private columnBetalerPostNr As Global.System.Data.DataColumn
-        Private columnBetalerBy As Global.System.Data.DataColumn
-        Private columnForfaldsdato As Global.System.Data.DataColumn
-        Private columnNyder As Global.System.Data.DataColumn
-        Private columnLangPosteringText As Global.System.Data.DataColumn
-        Private columnBogførDato As Global.System.Data.DataColumn
-        Private columnPosteringType As Global.System.Data.DataColumn
-        Private columnPeriodeFra As Global.System.Data.DataColumn
-        Private columnPeriodeTil As Global.System.Data.DataColumn
-        Private columnBeloeb As Global.System.Data.DataColumn
-        Private columnBetalerNr As Global.System.Data.DataColumn
+    '''<summary>The lines of the invoices marked for one medium (read by column name).</summary>
+    Public Class FaktListDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "FaktList"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("FaktList", "BilagNummer", GetType(Integer), "Betaler", GetType(String), _
+                       "BetalerAdr1", GetType(String), "BetalerAdr2", GetType(String), _
+                       "BetalerPostNr", GetType(String), "BetalerBy", GetType(String), _
+                       "Forfaldsdato", GetType(Date), "Nyder", GetType(String), _
+                       "LangPosteringText", GetType(String), "BogførDato", GetType(Date), _
+                       "PosteringType", GetType(String), "PeriodeFra", GetType(Date), _
+                       "PeriodeTil", GetType(Date), "Beloeb", GetType(Decimal), "BetalerNr", GetType(Integer))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
+            Me.New()
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnBilagNummer = MyBase.Columns("BilagNummer")
-            Me.columnBetaler = MyBase.Columns("Betaler")
-            Me.columnBetalerAdr1 = MyBase.Columns("BetalerAdr1")
-            Me.columnBetalerAdr2 = MyBase.Columns("BetalerAdr2")
-            Me.columnBetalerPostNr = MyBase.Columns("BetalerPostNr")
-            Me.columnBetalerBy = MyBase.Columns("BetalerBy")
-            Me.columnForfaldsdato = MyBase.Columns("Forfaldsdato")
-            Me.columnNyder = MyBase.Columns("Nyder")
-            Me.columnLangPosteringText = MyBase.Columns("LangPosteringText")
-            Me.columnBogførDato = MyBase.Columns("BogførDato")
-            Me.columnPosteringType = MyBase.Columns("PosteringType")
-            Me.columnPeriodeFra = MyBase.Columns("PeriodeFra")
-            Me.columnPeriodeTil = MyBase.Columns("PeriodeTil")
-            Me.columnBeloeb = MyBase.Columns("Beloeb")
-            Me.columnBetalerNr = MyBase.Columns("BetalerNr")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnBilagNummer = New Global.System.Data.DataColumn("BilagNummer", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBilagNummer)
-            Me.columnBetaler = New Global.System.Data.DataColumn("Betaler", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBetaler)
-            Me.columnBetalerAdr1 = New Global.System.Data.DataColumn("BetalerAdr1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBetalerAdr1)
-            Me.columnBetalerAdr2 = New Global.System.Data.DataColumn("BetalerAdr2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBetalerAdr2)
-            Me.columnBetalerPostNr = New Global.System.Data.DataColumn("BetalerPostNr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBetalerPostNr)
-            Me.columnBetalerBy = New Global.System.Data.DataColumn("BetalerBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBetalerBy)
-            Me.columnForfaldsdato = New Global.System.Data.DataColumn("Forfaldsdato", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnForfaldsdato)
-            Me.columnNyder = New Global.System.Data.DataColumn("Nyder", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNyder)
-            Me.columnLangPosteringText = New Global.System.Data.DataColumn("LangPosteringText", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLangPosteringText)
-            Me.columnBogførDato = New Global.System.Data.DataColumn("BogførDato", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBogførDato)
-            Me.columnPosteringType = New Global.System.Data.DataColumn("PosteringType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPosteringType)
-            Me.columnPeriodeFra = New Global.System.Data.DataColumn("PeriodeFra", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPeriodeFra)
-            Me.columnPeriodeTil = New Global.System.Data.DataColumn("PeriodeTil", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPeriodeTil)
-            Me.columnBeloeb = New Global.System.Data.DataColumn("Beloeb", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBeloeb)
-            Me.columnBetalerNr = New Global.System.Data.DataColumn("BetalerNr", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBetalerNr)
-            Me.columnPosteringType.AllowDBNull = false
-            Me.columnBeloeb.ReadOnly = true
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New FaktListRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(FaktListRow)
-        End Function
-
-    End Class
-
-    Partial Public Class FaktListRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableFaktList As FaktListDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableFaktList = CType(Me.Table,FaktListDataTable)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _

@@ -3,33 +3,7 @@ Option Explicit On
 
 Partial Public Class dsOpkrevning
 
-    Public Delegate Sub FakturaerRowChangeEventHandler(ByVal sender As Object, ByVal e As FakturaerRowChangeEvent)
-
-    Public Class FakturaerRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As FakturaerRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As FakturaerRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As FakturaerRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
+    Public Delegate Sub FakturaerRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.IxdeRix.RowChangeEvent(Of FakturaerRow))
 
     Partial Public Class FakturaerDataTable
         Inherits Global.System.Data.TypedTableBase(Of FakturaerRow)
@@ -185,191 +159,36 @@ Partial Public Class dsOpkrevning
 
     End Class
 
-    <Global.System.Serializable()>  _
-    Partial Public Class System_PBSDataTable
-        Inherits Global.System.Data.TypedTableBase(Of System_PBSRow)
-        Private columnSE_Nummer As Global.System.Data.DataColumn
-        Private columnLicensNavn As Global.System.Data.DataColumn
-        Private columnPBS_Nummer As Global.System.Data.DataColumn
-        Private columnPBS_DelSystem As Global.System.Data.DataColumn
-        Private columnPBS_DebitorGruppe As Global.System.Data.DataColumn
-        Private columnRegNr As Global.System.Data.DataColumn
-        Private columnKontoNr As Global.System.Data.DataColumn
+    '''<summary>The association's SE number and name with the department's PBS agreement and bank account.</summary>
+    Public Class System_PBSDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "System_PBS"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("System_PBS", "SE_Nummer", GetType(String), "LicensNavn", GetType(String), _
+                       "PBS_Nummer", GetType(String), "PBS_DelSystem", GetType(String), _
+                       "PBS_DebitorGruppe", GetType(String), "RegNr", GetType(String), _
+                       "KontoNr", GetType(String))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
+            Me.New()
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnSE_Nummer = MyBase.Columns("SE_Nummer")
-            Me.columnLicensNavn = MyBase.Columns("LicensNavn")
-            Me.columnPBS_Nummer = MyBase.Columns("PBS_Nummer")
-            Me.columnPBS_DelSystem = MyBase.Columns("PBS_DelSystem")
-            Me.columnPBS_DebitorGruppe = MyBase.Columns("PBS_DebitorGruppe")
-            Me.columnRegNr = MyBase.Columns("RegNr")
-            Me.columnKontoNr = MyBase.Columns("KontoNr")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnSE_Nummer = New Global.System.Data.DataColumn("SE_Nummer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSE_Nummer)
-            Me.columnLicensNavn = New Global.System.Data.DataColumn("LicensNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLicensNavn)
-            Me.columnPBS_Nummer = New Global.System.Data.DataColumn("PBS_Nummer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPBS_Nummer)
-            Me.columnPBS_DelSystem = New Global.System.Data.DataColumn("PBS_DelSystem", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPBS_DelSystem)
-            Me.columnPBS_DebitorGruppe = New Global.System.Data.DataColumn("PBS_DebitorGruppe", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPBS_DebitorGruppe)
-            Me.columnRegNr = New Global.System.Data.DataColumn("RegNr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnRegNr)
-            Me.columnKontoNr = New Global.System.Data.DataColumn("KontoNr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKontoNr)
-            Me.columnSE_Nummer.MaxLength = 8
-            Me.columnLicensNavn.MaxLength = 50
-            Me.columnPBS_Nummer.MaxLength = 8
-            Me.columnPBS_DelSystem.MaxLength = 3
-            Me.columnPBS_DebitorGruppe.MaxLength = 5
-            Me.columnRegNr.MaxLength = 4
-            Me.columnKontoNr.MaxLength = 10
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New System_PBSRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(System_PBSRow)
-        End Function
-
     End Class
 
-    Partial Public Class System_PBSRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableSystem_PBS As System_PBSDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableSystem_PBS = CType(Me.Table,System_PBSDataTable)
-        End Sub
-
-    End Class
-
-    <Global.System.Serializable()>  _
-    Partial Public Class BetalerDataTable
-        Inherits Global.System.Data.TypedTableBase(Of BetalerRow)
-        Private columnMedlemIdent As Global.System.Data.DataColumn
-        Private columnMedlemNummer As Global.System.Data.DataColumn
-        Private columnMedlemNavn As Global.System.Data.DataColumn
-        Private columnMedlemAdresse As Global.System.Data.DataColumn
-        Private columnMedlemStednavn As Global.System.Data.DataColumn
-        Private columnMedlemPostnr As Global.System.Data.DataColumn
-        Private columnEmail As Global.System.Data.DataColumn
+    '''<summary>One payer (member).</summary>
+    Public Class BetalerDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "Betaler"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("Betaler", "MedlemIdent", GetType(Integer), "MedlemNummer", GetType(Integer), _
+                       "MedlemNavn", GetType(String), "MedlemAdresse", GetType(String), _
+                       "MedlemStednavn", GetType(String), "MedlemPostnr", GetType(String), _
+                       "Email", GetType(String))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
+            Me.New()
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnMedlemIdent = MyBase.Columns("MedlemIdent")
-            Me.columnMedlemNummer = MyBase.Columns("MedlemNummer")
-            Me.columnMedlemNavn = MyBase.Columns("MedlemNavn")
-            Me.columnMedlemAdresse = MyBase.Columns("MedlemAdresse")
-            Me.columnMedlemStednavn = MyBase.Columns("MedlemStednavn")
-            Me.columnMedlemPostnr = MyBase.Columns("MedlemPostnr")
-            Me.columnEmail = MyBase.Columns("Email")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnMedlemIdent = New Global.System.Data.DataColumn("MedlemIdent", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMedlemIdent)
-            Me.columnMedlemNummer = New Global.System.Data.DataColumn("MedlemNummer", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMedlemNummer)
-            Me.columnMedlemNavn = New Global.System.Data.DataColumn("MedlemNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMedlemNavn)
-            Me.columnMedlemAdresse = New Global.System.Data.DataColumn("MedlemAdresse", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMedlemAdresse)
-            Me.columnMedlemStednavn = New Global.System.Data.DataColumn("MedlemStednavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMedlemStednavn)
-            Me.columnMedlemPostnr = New Global.System.Data.DataColumn("MedlemPostnr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMedlemPostnr)
-            Me.columnEmail = New Global.System.Data.DataColumn("Email", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmail)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnMedlemIdent}, true))
-            Me.columnMedlemIdent.AutoIncrement = true
-            Me.columnMedlemIdent.AutoIncrementSeed = -1
-            Me.columnMedlemIdent.AutoIncrementStep = -1
-            Me.columnMedlemIdent.AllowDBNull = false
-            Me.columnMedlemIdent.ReadOnly = true
-            Me.columnMedlemIdent.Unique = true
-            Me.columnMedlemNavn.MaxLength = 40
-            Me.columnMedlemAdresse.MaxLength = 40
-            Me.columnMedlemStednavn.MaxLength = 40
-            Me.columnMedlemPostnr.MaxLength = 4
-            Me.columnEmail.MaxLength = 100
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New BetalerRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(BetalerRow)
-        End Function
-
-    End Class
-
-    Partial Public Class BetalerRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableBetaler As BetalerDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableBetaler = CType(Me.Table,BetalerDataTable)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -447,409 +266,87 @@ Partial Public Class dsOpkrevning
 
     End Class
 
-    <Global.System.Serializable()>  _
-    Partial Public Class System_eMailDataTable
-        Inherits Global.System.Data.TypedTableBase(Of System_eMailRow)
-        Private columneMail_From As Global.System.Data.DataColumn
-        Private columneMail_FromName As Global.System.Data.DataColumn
-        Private columneMailCCAdresse As Global.System.Data.DataColumn
-        Private columneMailBccAdresse As Global.System.Data.DataColumn
-        Private columneMail_ReplyTo As Global.System.Data.DataColumn
-        Private columneMail_ReplyToName As Global.System.Data.DataColumn
-        Private columneMailOpkrTxt As Global.System.Data.DataColumn
-        Private columnRykkerMailFolgeText As Global.System.Data.DataColumn
-        Private columnKontoudtogMailFolgeText As Global.System.Data.DataColumn
+    '''<summary>The department's mail setup and follow-up texts.</summary>
+    Public Class System_eMailDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "System_eMail"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("System_eMail", "eMail_From", GetType(String), "eMail_FromName", GetType(String), _
+                       "eMailCCAdresse", GetType(String), "eMailBccAdresse", GetType(String), _
+                       "eMail_ReplyTo", GetType(String), "eMail_ReplyToName", GetType(String), _
+                       "eMailOpkrTxt", GetType(String), "RykkerMailFolgeText", GetType(String), _
+                       "KontoudtogMailFolgeText", GetType(String))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
+            Me.New()
         End Sub
-
-        Friend Sub InitVars()
-            Me.columneMail_From = MyBase.Columns("eMail_From")
-            Me.columneMail_FromName = MyBase.Columns("eMail_FromName")
-            Me.columneMailCCAdresse = MyBase.Columns("eMailCCAdresse")
-            Me.columneMailBccAdresse = MyBase.Columns("eMailBccAdresse")
-            Me.columneMail_ReplyTo = MyBase.Columns("eMail_ReplyTo")
-            Me.columneMail_ReplyToName = MyBase.Columns("eMail_ReplyToName")
-            Me.columneMailOpkrTxt = MyBase.Columns("eMailOpkrTxt")
-            Me.columnRykkerMailFolgeText = MyBase.Columns("RykkerMailFolgeText")
-            Me.columnKontoudtogMailFolgeText = MyBase.Columns("KontoudtogMailFolgeText")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columneMail_From = New Global.System.Data.DataColumn("eMail_From", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columneMail_From)
-            Me.columneMail_FromName = New Global.System.Data.DataColumn("eMail_FromName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columneMail_FromName)
-            Me.columneMailCCAdresse = New Global.System.Data.DataColumn("eMailCCAdresse", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columneMailCCAdresse)
-            Me.columneMailBccAdresse = New Global.System.Data.DataColumn("eMailBccAdresse", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columneMailBccAdresse)
-            Me.columneMail_ReplyTo = New Global.System.Data.DataColumn("eMail_ReplyTo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columneMail_ReplyTo)
-            Me.columneMail_ReplyToName = New Global.System.Data.DataColumn("eMail_ReplyToName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columneMail_ReplyToName)
-            Me.columneMailOpkrTxt = New Global.System.Data.DataColumn("eMailOpkrTxt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columneMailOpkrTxt)
-            Me.columnRykkerMailFolgeText = New Global.System.Data.DataColumn("RykkerMailFolgeText", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnRykkerMailFolgeText)
-            Me.columnKontoudtogMailFolgeText = New Global.System.Data.DataColumn("KontoudtogMailFolgeText", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKontoudtogMailFolgeText)
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New System_eMailRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(System_eMailRow)
-        End Function
-
     End Class
 
-    Partial Public Class System_eMailRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableSystem_eMail As System_eMailDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableSystem_eMail = CType(Me.Table,System_eMailDataTable)
-        End Sub
-
-    End Class
-
-    <Global.System.Serializable()>  _
-    Partial Public Class BankDataTable
-        Inherits Global.System.Data.TypedTableBase(Of BankRow)
-        Private columnBankNavn As Global.System.Data.DataColumn
-        Private columnRegNr As Global.System.Data.DataColumn
-        Private columnKontoNr As Global.System.Data.DataColumn
+    '''<summary>The department's bank.</summary>
+    Public Class BankDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "Bank"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("Bank", "BankNavn", GetType(String), "RegNr", GetType(String), _
+                       "KontoNr", GetType(String))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
+            Me.New()
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnBankNavn = MyBase.Columns("BankNavn")
-            Me.columnRegNr = MyBase.Columns("RegNr")
-            Me.columnKontoNr = MyBase.Columns("KontoNr")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnBankNavn = New Global.System.Data.DataColumn("BankNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBankNavn)
-            Me.columnRegNr = New Global.System.Data.DataColumn("RegNr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnRegNr)
-            Me.columnKontoNr = New Global.System.Data.DataColumn("KontoNr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKontoNr)
-            Me.columnBankNavn.MaxLength = 50
-            Me.columnRegNr.MaxLength = 4
-            Me.columnKontoNr.MaxLength = 10
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New BankRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(BankRow)
-        End Function
-
     End Class
 
-    Partial Public Class BankRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableBank As BankDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableBank = CType(Me.Table,BankDataTable)
-        End Sub
-
-    End Class
-
-    <Global.System.Serializable()>  _
-    Partial Public Class GebyrDataTable
-        Inherits Global.System.Data.TypedTableBase(Of GebyrRow)
-        Private columnGebyr As Global.System.Data.DataColumn
+    '''<summary>The fee for one collection medium.</summary>
+    Public Class GebyrDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "Gebyr"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("Gebyr", "Gebyr", GetType(Decimal))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
+            Me.New()
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnGebyr = MyBase.Columns("Gebyr")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnGebyr = New Global.System.Data.DataColumn("Gebyr", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnGebyr)
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New GebyrRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(GebyrRow)
-        End Function
-
     End Class
 
-    Partial Public Class GebyrRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableGebyr As GebyrDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableGebyr = CType(Me.Table,GebyrDataTable)
-        End Sub
-
-    End Class
-
-    <Global.System.Serializable()>  _
-    Partial Public Class GebyrKontoDataTable
-        Inherits Global.System.Data.TypedTableBase(Of GebyrKontoRow)
-        Private columnPortoKonto As Global.System.Data.DataColumn
+    '''<summary>The account fees are booked on.</summary>
+    Public Class GebyrKontoDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "GebyrKonto"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("GebyrKonto", "PortoKonto", GetType(Integer))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
+            Me.New()
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnPortoKonto = MyBase.Columns("PortoKonto")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnPortoKonto = New Global.System.Data.DataColumn("PortoKonto", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPortoKonto)
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New GebyrKontoRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(GebyrKontoRow)
-        End Function
-
     End Class
 
-    Partial Public Class GebyrKontoRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableGebyrKonto As GebyrKontoDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableGebyrKonto = CType(Me.Table,GebyrKontoDataTable)
-        End Sub
-
-    End Class
-
-    <Global.System.Serializable()>  _
-    Partial Public Class GebyrTekstDataTable
-        Inherits Global.System.Data.TypedTableBase(Of GebyrTekstRow)
-        Private columnPortoText As Global.System.Data.DataColumn
+    '''<summary>The text of the fee line.</summary>
+    Public Class GebyrTekstDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "GebyrTekst"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("GebyrTekst", "PortoText", GetType(String))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
+            Me.New()
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnPortoText = MyBase.Columns("PortoText")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnPortoText = New Global.System.Data.DataColumn("PortoText", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPortoText)
-            Me.columnPortoText.MaxLength = 25
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New GebyrTekstRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(GebyrTekstRow)
-        End Function
-
     End Class
 
-    Partial Public Class GebyrTekstRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableGebyrTekst As GebyrTekstDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableGebyrTekst = CType(Me.Table,GebyrTekstDataTable)
-        End Sub
-
-    End Class
-
-    <Global.System.Serializable()>  _
-    Partial Public Class MedieDataTable
-        Inherits Global.System.Data.TypedTableBase(Of MedieRow)
-        Private columnOpkrevningsMetode As Global.System.Data.DataColumn
+    '''<summary>A member's collection method.</summary>
+    Public Class MedieDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "Medie"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("Medie", "OpkrevningsMetode", GetType(Short))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
+            Me.New()
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnOpkrevningsMetode = MyBase.Columns("OpkrevningsMetode")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnOpkrevningsMetode = New Global.System.Data.DataColumn("OpkrevningsMetode", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnOpkrevningsMetode)
-            Me.columnOpkrevningsMetode.AllowDBNull = false
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New MedieRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(MedieRow)
-        End Function
-
-    End Class
-
-    Partial Public Class MedieRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableMedie As MedieDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableMedie = CType(Me.Table,MedieDataTable)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _

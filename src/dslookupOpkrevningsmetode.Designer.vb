@@ -61,56 +61,14 @@ Partial Public Class dslookupOpkrevningsmetode
         End If
     End Sub
 
-    <Global.System.Serializable()>  _
-    Partial Public Class SystemOpkrevningsMetodeDataTable
-        Inherits Global.System.Data.TypedTableBase(Of SystemOpkrevningsMetodeRow)
-        Private columnOpkrevningsmetode As Global.System.Data.DataColumn
-        Private columnOpkrevningsMetodeText As Global.System.Data.DataColumn
+    '''<summary>The collection methods (0 none, 1 paper, 2 mail, 3 PBS).</summary>
+    Public Class SystemOpkrevningsMetodeDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "SystemOpkrevningsMetode"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("SystemOpkrevningsMetode", "Opkrevningsmetode", GetType(Short), _
+                       "OpkrevningsMetodeText", GetType(String))
         End Sub
-
-        Friend Sub InitVars()
-            Me.columnOpkrevningsmetode = MyBase.Columns("Opkrevningsmetode")
-            Me.columnOpkrevningsMetodeText = MyBase.Columns("OpkrevningsMetodeText")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnOpkrevningsmetode = New Global.System.Data.DataColumn("Opkrevningsmetode", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnOpkrevningsmetode)
-            Me.columnOpkrevningsMetodeText = New Global.System.Data.DataColumn("OpkrevningsMetodeText", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnOpkrevningsMetodeText)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnOpkrevningsmetode}, true))
-            Me.columnOpkrevningsmetode.AllowDBNull = false
-            Me.columnOpkrevningsmetode.Unique = true
-            Me.columnOpkrevningsMetodeText.MaxLength = 50
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New SystemOpkrevningsMetodeRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(SystemOpkrevningsMetodeRow)
-        End Function
-
-    End Class
-
-    Partial Public Class SystemOpkrevningsMetodeRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableSystemOpkrevningsMetode As SystemOpkrevningsMetodeDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableSystemOpkrevningsMetode = CType(Me.Table,SystemOpkrevningsMetodeDataTable)
-        End Sub
-
     End Class
 End Class
 
