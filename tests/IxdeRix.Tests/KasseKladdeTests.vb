@@ -4,12 +4,12 @@ Imports Microsoft.Reporting.WinForms
 ''' <summary>Issue 13: the cash journal (vouchers, invoice drafts, payments).</summary>
 Public Class KasseKladdeTests
 
-    ''' <summary>Department 1 (25 % VAT, invoice counter 100), fiscal year 1 = 2026 with debtors 1000,
-    ''' bank 2000, membership fees 3000 (automatic VAT), sales VAT 4000, purchase VAT 4100, debtor
-    ''' payments 2100 as KontoIdent 1 to 6, and member 1 (number 7, Ann).</summary>
     ''' <summary>The texts of the message boxes shown since Klub(), each answered Yes.</summary>
     Private Meddelelser As List(Of String)
 
+    ''' <summary>Department 1 (25 % VAT, invoice counter 100), fiscal year 1 = 2026 with debtors 1000,
+    ''' bank 2000, membership fees 3000 (automatic VAT), sales VAT 4000, purchase VAT 4100, debtor
+    ''' payments 2100 as KontoIdent 1 to 6, and member 1 (number 7, Ann).</summary>
     Private Sub Klub()
         Meddelelser = UiHelper.AnswerMessageBoxes(DialogResult.Yes)
         TestDb.NewCustomerDb()
