@@ -97,535 +97,74 @@ Partial Public Class dslookupKonti
         End If
     End Sub
 
-    Partial Public Class KontoPlanNummerDataTable
-        Inherits Global.System.Data.TypedTableBase(Of KontoPlanNummerRow)
-        Private columnKontoIdent As Global.System.Data.DataColumn
-        Private columnKontoNummer As Global.System.Data.DataColumn
-        Private columnKontoNavn As Global.System.Data.DataColumn
-        Private columnDriftFinans As Global.System.Data.DataColumn
-        Private columnAutoAfloftMoms As Global.System.Data.DataColumn
+    Public Class KontoPlanNummerDataTable
+        Inherits SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "KontoPlanNummer"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("KontoPlanNummer", "KontoIdent", GetType(Integer), "KontoNummer", GetType(Integer), "KontoNavn", GetType(String), "DriftFinans", GetType(Short), "AutoAfloftMoms", GetType(Boolean))
         End Sub
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New KontoPlanNummerDataTable()
-        End Function
-
-        Friend Sub InitVars()
-            Me.columnKontoIdent = MyBase.Columns("KontoIdent")
-            Me.columnKontoNummer = MyBase.Columns("KontoNummer")
-            Me.columnKontoNavn = MyBase.Columns("KontoNavn")
-            Me.columnDriftFinans = MyBase.Columns("DriftFinans")
-            Me.columnAutoAfloftMoms = MyBase.Columns("AutoAfloftMoms")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnKontoIdent = New Global.System.Data.DataColumn("KontoIdent", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKontoIdent)
-            Me.columnKontoNummer = New Global.System.Data.DataColumn("KontoNummer", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKontoNummer)
-            Me.columnKontoNavn = New Global.System.Data.DataColumn("KontoNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKontoNavn)
-            Me.columnDriftFinans = New Global.System.Data.DataColumn("DriftFinans", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDriftFinans)
-            Me.columnAutoAfloftMoms = New Global.System.Data.DataColumn("AutoAfloftMoms", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAutoAfloftMoms)
-            Me.columnKontoIdent.AllowDBNull = false
-            Me.columnKontoNavn.MaxLength = 50
-            Me.columnDriftFinans.AllowDBNull = false
-            Me.columnAutoAfloftMoms.AllowDBNull = false
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New KontoPlanNummerRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(KontoPlanNummerRow)
-        End Function
-
     End Class
 
-    Partial Public Class KontoPlanNummerRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableKontoPlanNummer As KontoPlanNummerDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableKontoPlanNummer = CType(Me.Table,KontoPlanNummerDataTable)
-        End Sub
-
-    End Class
-
-    Partial Public Class KontoPlanNavnDataTable
-        Inherits Global.System.Data.TypedTableBase(Of KontoPlanNavnRow)
-        Private columnKontoIdent As Global.System.Data.DataColumn
-        Private columnKontoNummer As Global.System.Data.DataColumn
-        Private columnKontoNavn As Global.System.Data.DataColumn
-        Private columnDriftFinans As Global.System.Data.DataColumn
-        Private columnAutoAfloftMoms As Global.System.Data.DataColumn
+    Public Class KontoPlanNavnDataTable
+        Inherits SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "KontoPlanNavn"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("KontoPlanNavn", "KontoIdent", GetType(Integer), "KontoNummer", GetType(Integer), "KontoNavn", GetType(String), "DriftFinans", GetType(Short), "AutoAfloftMoms", GetType(Boolean))
         End Sub
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New KontoPlanNavnDataTable()
-        End Function
-
-        Friend Sub InitVars()
-            Me.columnKontoIdent = MyBase.Columns("KontoIdent")
-            Me.columnKontoNummer = MyBase.Columns("KontoNummer")
-            Me.columnKontoNavn = MyBase.Columns("KontoNavn")
-            Me.columnDriftFinans = MyBase.Columns("DriftFinans")
-            Me.columnAutoAfloftMoms = MyBase.Columns("AutoAfloftMoms")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnKontoIdent = New Global.System.Data.DataColumn("KontoIdent", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKontoIdent)
-            Me.columnKontoNummer = New Global.System.Data.DataColumn("KontoNummer", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKontoNummer)
-            Me.columnKontoNavn = New Global.System.Data.DataColumn("KontoNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKontoNavn)
-            Me.columnDriftFinans = New Global.System.Data.DataColumn("DriftFinans", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDriftFinans)
-            Me.columnAutoAfloftMoms = New Global.System.Data.DataColumn("AutoAfloftMoms", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAutoAfloftMoms)
-            Me.columnKontoIdent.AllowDBNull = false
-            Me.columnKontoNavn.MaxLength = 50
-            Me.columnDriftFinans.AllowDBNull = false
-            Me.columnAutoAfloftMoms.AllowDBNull = false
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New KontoPlanNavnRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(KontoPlanNavnRow)
-        End Function
-
     End Class
 
-    Partial Public Class KontoPlanNavnRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableKontoPlanNavn As KontoPlanNavnDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableKontoPlanNavn = CType(Me.Table,KontoPlanNavnDataTable)
-        End Sub
-
-    End Class
-
-    Partial Public Class KontoPlanDataTable
-        Inherits Global.System.Data.TypedTableBase(Of KontoPlanRow)
-        Private columnKontoIdent As Global.System.Data.DataColumn
-        Private columnKontoNummer As Global.System.Data.DataColumn
-        Private columnKontoNavn As Global.System.Data.DataColumn
+    Public Class KontoPlanDataTable
+        Inherits SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "KontoPlan"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("KontoPlan", "KontoIdent", GetType(Integer), "KontoNummer", GetType(Integer), "KontoNavn", GetType(String))
         End Sub
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New KontoPlanDataTable()
-        End Function
-
-        Friend Sub InitVars()
-            Me.columnKontoIdent = MyBase.Columns("KontoIdent")
-            Me.columnKontoNummer = MyBase.Columns("KontoNummer")
-            Me.columnKontoNavn = MyBase.Columns("KontoNavn")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnKontoIdent = New Global.System.Data.DataColumn("KontoIdent", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKontoIdent)
-            Me.columnKontoNummer = New Global.System.Data.DataColumn("KontoNummer", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKontoNummer)
-            Me.columnKontoNavn = New Global.System.Data.DataColumn("KontoNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKontoNavn)
-            Me.columnKontoIdent.AllowDBNull = false
-            Me.columnKontoNavn.MaxLength = 50
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New KontoPlanRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(KontoPlanRow)
-        End Function
-
-    End Class
-
-    Partial Public Class KontoPlanRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableKontoPlan As KontoPlanDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableKontoPlan = CType(Me.Table,KontoPlanDataTable)
-        End Sub
-
     End Class
 End Class
 
 Namespace dslookupKontiTableAdapters
 
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true),  _
-     Global.System.ComponentModel.DataObjectAttribute(true)>  _
     Partial Public Class KontoPlanNummerTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits InitAdapterBase
 
-        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
-
-        Private _clearBeforeFill As Boolean
-
-        Public Sub New()
-            MyBase.New
-            Me.ClearBeforeFill = true
-        End Sub
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me.InitAdapter
-                End If
-                Return Me._adapter
-            End Get
-        End Property
-
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me.InitConnection
-                End If
-                Return Me._connection
-            End Get
-            Set
-                Me._connection = value
-                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
-                    Me.Adapter.InsertCommand.Connection = value
-                End If
-                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
-                    Me.Adapter.DeleteCommand.Connection = value
-                End If
-                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
-                    Me.Adapter.UpdateCommand.Connection = value
-                End If
-                Dim i As Integer = 0
-                Do While (i < Me.CommandCollection.Length)
-                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
-                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
-                    End If
-                    i = (i + 1)
-                Loop
-            End Set
-        End Property
-
-        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
-            Get
-                If (Me._commandCollection Is Nothing) Then
-                    Me.InitCommandCollection
-                End If
-                Return Me._commandCollection
-            End Get
-        End Property
-
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
-
-        Private Sub InitAdapter()
-            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "KontoPlanNummer"
-            tableMapping.ColumnMappings.Add("KontoIdent", "KontoIdent")
-            tableMapping.ColumnMappings.Add("KontoNummer", "KontoNummer")
-            tableMapping.ColumnMappings.Add("KontoNavn", "KontoNavn")
-            tableMapping.ColumnMappings.Add("DriftFinans", "DriftFinans")
-            tableMapping.ColumnMappings.Add("AutoAfloftMoms", "AutoAfloftMoms")
-            Me._adapter.TableMappings.Add(tableMapping)
-        End Sub
-
-        Private Sub InitConnection()
-            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = Global.IxdeRix.My.MySettings.Default.Conn
-        End Sub
-
-        Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
-            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT KontoIdent, KontoNummer, KontoNavn, DriftFinans, AutoAfloftMoms"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM KontoPlan"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE (ArsRegnskab = @ArsRegnskab) AND (DriftFinans > @DriftFinans)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY KontoNummer"
-            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ArsRegnskab", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DriftFinans", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DriftFinans", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-        End Sub
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoIdent, KontoNummer, KontoNavn, DriftFinans, AutoAfloftMoms FROM KontoPlan WHERE (ArsRegnskab = @ArsRegnskab) AND (DriftFinans > @DriftFinans) ORDER BY KontoNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 4)
+            adapter.SelectCommand.Parameters.Add("@DriftFinans", Global.System.Data.SqlDbType.SmallInt, 2)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dslookupKonti.KontoPlanNummerDataTable, ByVal ArsRegnskab As Integer, ByVal DriftFinans As Short) As Integer
-            Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Me.Adapter.SelectCommand.Parameters(0).Value = CType(ArsRegnskab,Integer)
-            Me.Adapter.SelectCommand.Parameters(1).Value = CType(DriftFinans,Short)
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            Return returnValue
+            Return Me.FillBy(dataTable, ArsRegnskab, DriftFinans)
         End Function
     End Class
 
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true),  _
-     Global.System.ComponentModel.DataObjectAttribute(true)>  _
     Partial Public Class KontoPlanNavnTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits InitAdapterBase
 
-        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
-
-        Private _clearBeforeFill As Boolean
-
-        Public Sub New()
-            MyBase.New
-            Me.ClearBeforeFill = true
-        End Sub
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me.InitAdapter
-                End If
-                Return Me._adapter
-            End Get
-        End Property
-
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me.InitConnection
-                End If
-                Return Me._connection
-            End Get
-            Set
-                Me._connection = value
-                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
-                    Me.Adapter.InsertCommand.Connection = value
-                End If
-                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
-                    Me.Adapter.DeleteCommand.Connection = value
-                End If
-                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
-                    Me.Adapter.UpdateCommand.Connection = value
-                End If
-                Dim i As Integer = 0
-                Do While (i < Me.CommandCollection.Length)
-                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
-                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
-                    End If
-                    i = (i + 1)
-                Loop
-            End Set
-        End Property
-
-        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
-            Get
-                If (Me._commandCollection Is Nothing) Then
-                    Me.InitCommandCollection
-                End If
-                Return Me._commandCollection
-            End Get
-        End Property
-
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
-
-        Private Sub InitAdapter()
-            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "KontoPlanNavn"
-            tableMapping.ColumnMappings.Add("KontoIdent", "KontoIdent")
-            tableMapping.ColumnMappings.Add("KontoNummer", "KontoNummer")
-            tableMapping.ColumnMappings.Add("KontoNavn", "KontoNavn")
-            tableMapping.ColumnMappings.Add("DriftFinans", "DriftFinans")
-            tableMapping.ColumnMappings.Add("AutoAfloftMoms", "AutoAfloftMoms")
-            Me._adapter.TableMappings.Add(tableMapping)
-        End Sub
-
-        Private Sub InitConnection()
-            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = Global.IxdeRix.My.MySettings.Default.Conn
-        End Sub
-
-        Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
-            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT KontoIdent, KontoNummer, KontoNavn, DriftFinans, AutoAfloftMoms"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM KontoPlan"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE (ArsRegnskab = @ArsRegnskab) AND (DriftFinans > @DriftFinans)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY KontoNavn"
-            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ArsRegnskab", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DriftFinans", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DriftFinans", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-        End Sub
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoIdent, KontoNummer, KontoNavn, DriftFinans, AutoAfloftMoms FROM KontoPlan WHERE (ArsRegnskab = @ArsRegnskab) AND (DriftFinans > @DriftFinans) ORDER BY KontoNavn", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 4)
+            adapter.SelectCommand.Parameters.Add("@DriftFinans", Global.System.Data.SqlDbType.SmallInt, 2)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dslookupKonti.KontoPlanNavnDataTable, ByVal ArsRegnskab As Integer, ByVal DriftFinans As Short) As Integer
-            Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Me.Adapter.SelectCommand.Parameters(0).Value = CType(ArsRegnskab,Integer)
-            Me.Adapter.SelectCommand.Parameters(1).Value = CType(DriftFinans,Short)
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            Return returnValue
+            Return Me.FillBy(dataTable, ArsRegnskab, DriftFinans)
         End Function
     End Class
 
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true),  _
-     Global.System.ComponentModel.DataObjectAttribute(true)>  _
     Partial Public Class KontoPlanTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits InitAdapterBase
 
-        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
-
-        Private _clearBeforeFill As Boolean
-
-        Public Sub New()
-            MyBase.New
-            Me.ClearBeforeFill = true
-        End Sub
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me.InitAdapter
-                End If
-                Return Me._adapter
-            End Get
-        End Property
-
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me.InitConnection
-                End If
-                Return Me._connection
-            End Get
-            Set
-                Me._connection = value
-                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
-                    Me.Adapter.InsertCommand.Connection = value
-                End If
-                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
-                    Me.Adapter.DeleteCommand.Connection = value
-                End If
-                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
-                    Me.Adapter.UpdateCommand.Connection = value
-                End If
-                Dim i As Integer = 0
-                Do While (i < Me.CommandCollection.Length)
-                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
-                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
-                    End If
-                    i = (i + 1)
-                Loop
-            End Set
-        End Property
-
-        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
-            Get
-                If (Me._commandCollection Is Nothing) Then
-                    Me.InitCommandCollection
-                End If
-                Return Me._commandCollection
-            End Get
-        End Property
-
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
-
-        Private Sub InitAdapter()
-            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "KontoPlan"
-            tableMapping.ColumnMappings.Add("KontoIdent", "KontoIdent")
-            tableMapping.ColumnMappings.Add("KontoNummer", "KontoNummer")
-            tableMapping.ColumnMappings.Add("KontoNavn", "KontoNavn")
-            Me._adapter.TableMappings.Add(tableMapping)
-        End Sub
-
-        Private Sub InitConnection()
-            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = Global.IxdeRix.My.MySettings.Default.Conn
-        End Sub
-
-        Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
-            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT KontoIdent, KontoNummer, KontoNavn"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM KontoPlan"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE (ArsRegnskab = @ArsRegnskab)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY KontoNummer"
-            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ArsRegnskab", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-        End Sub
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoIdent, KontoNummer, KontoNavn FROM KontoPlan WHERE (ArsRegnskab = @ArsRegnskab) ORDER BY KontoNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int, 4)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dslookupKonti.KontoPlanDataTable, ByVal ArsRegnskab As Integer) As Integer
-            Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Me.Adapter.SelectCommand.Parameters(0).Value = CType(ArsRegnskab,Integer)
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            Return returnValue
+            Return Me.FillBy(dataTable, ArsRegnskab)
         End Function
     End Class
 

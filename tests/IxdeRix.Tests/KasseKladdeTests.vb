@@ -45,7 +45,7 @@ Public Class KasseKladdeTests
         Using f As New Posteringliste
             f.Show()
             Dim text = Tekst(f.ReportViewer1.LocalReport)
-            Assert.Equal(1, f.dsKasseKladde.PosteringOversigt.Count)
+            Assert.Equal(1, f.dsKasseKladde.PosteringOversigt.Rows.Count)
             Assert.Equal(0D, CDec(f.dsKasseKladde.PosteringOversigt.Rows(0)("Balance")))
             Assert.Contains("12", text)
         End Using
