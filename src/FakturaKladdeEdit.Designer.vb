@@ -362,7 +362,7 @@ Partial Class FakturaKladdeEdit
         'MedlemmerBindingSource
         '
         Me.MedlemmerBindingSource.DataMember = "Medlemmer"
-        Me.MedlemmerBindingSource.DataSource = Me.DslookupMedlemBindingSource
+        Me.MedlemmerBindingSource.DataSource = Me.DslookupMedlem
         '
         'DslookupMedlemBindingSource
         '
