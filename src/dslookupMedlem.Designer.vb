@@ -210,8 +210,12 @@ Namespace dslookupMedlemTableAdapters
     Partial Public Class SkyldigeMedlemmerTableAdapter
         Inherits InitAdapterBase
 
+        '''<summary>The members whose posted lines on the debtor account up to @Dato, in the department,
+        '''leave them owing; shared by the three owing-member lists.</summary>
+        Friend Const Skyldige As String = " FROM Medlemmer INNER JOIN (SELECT Posteringer.BetalerMedlemIdent FROM Posteringer INNER JOIN ArsRegnskab ON Posteringer.ArsRegnskab = ArsRegnskab.ArsRegnskabIdent WHERE (Posteringer.Konto = @DebitorKonto) AND (Posteringer.[BogførDato] <= @Dato) AND (ArsRegnskab.AfdelingID = @AfdelingID) GROUP BY Posteringer.BetalerMedlemIdent HAVING (SUM(Posteringer.Debet - Posteringer.Kredit) > 0)) AS Saldi ON Medlemmer.MedlemIdent = Saldi.BetalerMedlemIdent"
+
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Medlemmer.MedlemIdent, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn FROM Medlemmer INNER JOIN (SELECT Posteringer.BetalerMedlemIdent FROM Posteringer INNER JOIN ArsRegnskab ON Posteringer.ArsRegnskab = ArsRegnskab.ArsRegnskabIdent WHERE (Posteringer.Konto = @DebitorKonto) AND (Posteringer.[BogførDato] <= @Dato) AND (ArsRegnskab.AfdelingID = @AfdelingID) GROUP BY Posteringer.BetalerMedlemIdent HAVING (SUM(Posteringer.Debet - Posteringer.Kredit) > 0)) AS Saldi ON Medlemmer.MedlemIdent = Saldi.BetalerMedlemIdent ORDER BY Medlemmer.MedlemNummer", Me.Connection)
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Medlemmer.MedlemIdent, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn" & SkyldigeMedlemmerTableAdapter.Skyldige & " ORDER BY Medlemmer.MedlemNummer", Me.Connection)
             adapter.SelectCommand.Parameters.Add("@Dato", Global.System.Data.SqlDbType.SmallDateTime, 0)
             adapter.SelectCommand.Parameters.Add("@DebitorKonto", Global.System.Data.SqlDbType.Int, 4)
             adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int, 4)
@@ -227,7 +231,7 @@ Namespace dslookupMedlemTableAdapters
         Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Medlemmer.MedlemIdent, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn FROM Medlemmer INNER JOIN (SELECT Posteringer.BetalerMedlemIdent FROM Posteringer INNER JOIN ArsRegnskab ON Posteringer.ArsRegnskab = ArsRegnskab.ArsRegnskabIdent WHERE (Posteringer.Konto = @DebitorKonto) AND (Posteringer.[BogførDato] <= @Dato) AND (ArsRegnskab.AfdelingID = @AfdelingID) GROUP BY Posteringer.BetalerMedlemIdent HAVING (SUM(Posteringer.Debet - Posteringer.Kredit) > 0)) AS Saldi ON Medlemmer.MedlemIdent = Saldi.BetalerMedlemIdent ORDER BY Medlemmer.MedlemNavn", Me.Connection)
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Medlemmer.MedlemIdent, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn" & SkyldigeMedlemmerTableAdapter.Skyldige & " ORDER BY Medlemmer.MedlemNavn", Me.Connection)
             adapter.SelectCommand.Parameters.Add("@Dato", Global.System.Data.SqlDbType.SmallDateTime, 0)
             adapter.SelectCommand.Parameters.Add("@DebitorKonto", Global.System.Data.SqlDbType.Int, 4)
             adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int, 4)
@@ -243,7 +247,7 @@ Namespace dslookupMedlemTableAdapters
         Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Medlemmer.MedlemIdent, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, Medlemmer.MedlemAdresse FROM Medlemmer INNER JOIN (SELECT Posteringer.BetalerMedlemIdent FROM Posteringer INNER JOIN ArsRegnskab ON Posteringer.ArsRegnskab = ArsRegnskab.ArsRegnskabIdent WHERE (Posteringer.Konto = @DebitorKonto) AND (Posteringer.[BogførDato] <= @Dato) AND (ArsRegnskab.AfdelingID = @AfdelingID) GROUP BY Posteringer.BetalerMedlemIdent HAVING (SUM(Posteringer.Debet - Posteringer.Kredit) > 0)) AS Saldi ON Medlemmer.MedlemIdent = Saldi.BetalerMedlemIdent ORDER BY Medlemmer.MedlemAdresse", Me.Connection)
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Medlemmer.MedlemIdent, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, Medlemmer.MedlemAdresse" & SkyldigeMedlemmerTableAdapter.Skyldige & " ORDER BY Medlemmer.MedlemAdresse", Me.Connection)
             adapter.SelectCommand.Parameters.Add("@Dato", Global.System.Data.SqlDbType.SmallDateTime, 0)
             adapter.SelectCommand.Parameters.Add("@DebitorKonto", Global.System.Data.SqlDbType.Int, 4)
             adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int, 4)
