@@ -79,4 +79,40 @@ Public Class KasseKladdeTests
         End Using
     End Sub
 
+    ' Rules the lists rest on
+    <Fact>
+    Public Sub Invoice_drafts_are_summed_per_payer_of_the_department()
+        Klub()
+        TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn) VALUES ('Anden')")
+        TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn) VALUES (2, 'Anden')")
+        Linie("L", 3, 100, 0, betaler:=1, kMoms:=25)
+        Linie("L", 3, 40, 0, betaler:=1)
+        Linie("L", 3, 70, 0, betaler:=1, bogfoert:=#3/1/2026#)
+        Linie("L", 3, 99, 0, betaler:=1)
+        TestDb.Exec("UPDATE Posteringer SET ArsRegnskab = 2 WHERE Kredit = 99")
+        Dim t As New dsKasseKladde.FakturaKladdeOversigtDataTable
+        Dim ta As New dsKasseKladdeTableAdapters.FakturaKladdeOversigtTableAdapter
+        ta.Connection.ConnectionString = evtaNor.Settings.rdConnStr
+        ta.Fill(t, 1)
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal(7, t.Rows(0)("MedlemNummer"))
+        Assert.Equal(165D, CDec(t.Rows(0)("Total")))
+    End Sub
+
+    <Fact>
+    Public Sub Owing_members_are_those_whose_posted_debtor_lines_leave_a_debt_by_the_date()
+        Klub()
+        TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn) VALUES (8, 'Bo'), (9, 'Cy')")
+        Linie("F", 1, 0, 375, bilag:=100, bogfoert:=#3/1/2026#, betaler:=1)
+        Linie("F", 1, 0, 200, bilag:=101, bogfoert:=#3/1/2026#, betaler:=2)
+        Linie("I", 1, 200, 0, bogfoert:=#3/2/2026#, betaler:=2)
+        Linie("F", 1, 0, 50, bilag:=102, bogfoert:=#4/1/2026#, betaler:=3)
+        Dim t As New dslookupMedlem.SkyldigeMedlemmerDataTable
+        Dim ta As New dslookupMedlemTableAdapters.SkyldigeMedlemmerTableAdapter
+        ta.Connection.ConnectionString = evtaNor.Settings.rdConnStr
+        ta.Fill(t, #3/15/2026#, 1, 1)
+        Assert.Equal(1, t.Rows.Count)
+        Assert.NotNull(t.FindByMedlemIdent(1))
+    End Sub
+
 End Class
