@@ -20,4 +20,9 @@ Friend Module TableAdapterCommands
         Return cmd
     End Function
 
+    ''' <summary>"[a] = @a, [b] = @b ..." for the columns given as "a, b ...".</summary>
+    Friend Function SetList(ByVal felter As String) As String
+        Return String.Join(", ", felter.Split(","c).Select(Function(c) "[" & c.Trim() & "] = @" & c.Trim()))
+    End Function
+
 End Module

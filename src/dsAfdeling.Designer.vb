@@ -66,45 +66,22 @@ Namespace dsAfdelingTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class AfdelingTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.IxdeRix.InitAdapterBase
 
         Private Const Felter As String = dsAfdeling_EditTableAdapters.AfdelingTableAdapter.Felter & ", TlfSted1, Tlf1, TlfSted2, Tlf2, BrevHoved1, BrevHoved2, BrevHoved3, BrevHoved4, " & _
             "RykkerMailFolgeText, Gebyr1, Gebyr2, Gebyr3, Gebyr4"
 
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Public Property ClearBeforeFill() As Boolean = true
-
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Dim sel As String = "SELECT AfdelingID, " & Felter & " FROM Afdeling WHERE (AfdelingID = "
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter(sel & "@AfdelingID)", Me.Connection)
-                    Me._adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int)
-                    Me._adapter.UpdateCommand = RowCommand(Me.Connection, "UPDATE [Afdeling] SET " & dsAfdeling_EditTableAdapters.AfdelingTableAdapter.SetList(Felter) & _
-                        " WHERE ([AfdelingID] = @Original_AfdelingID);" & vbCrLf & sel & "@Original_AfdelingID)", New dsAfdeling().Afdeling)
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim sel As String = "SELECT AfdelingID, " & Felter & " FROM Afdeling WHERE (AfdelingID = "
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter(sel & "@AfdelingID)", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int)
+            adapter.UpdateCommand = RowCommand(Me.Connection, "UPDATE [Afdeling] SET " & SetList(Felter) & " WHERE ([AfdelingID] = @Original_AfdelingID);" & vbCrLf & _
+                sel & "@Original_AfdelingID)", New dsAfdeling().Afdeling)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable, ByVal AfdelingID As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = AfdelingID
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable, AfdelingID)
         End Function
 
         Public Overloads Overridable Function Update(ByVal dataTable As Global.System.Data.DataTable) As Integer
@@ -129,37 +106,14 @@ Namespace dsAfdelingTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class PapirFakturaerTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Public Property ClearBeforeFill() As Boolean = true
-
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT FIK_ID, Betegnelse FROM System_Girokort ORDER BY FIK_ID", Me.Connection)
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return New Global.System.Data.SqlClient.SqlDataAdapter("SELECT FIK_ID, Betegnelse FROM System_Girokort ORDER BY FIK_ID", Me.Connection)
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable) As Integer
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable)
         End Function
     End Class
 
@@ -167,39 +121,17 @@ Namespace dsAfdelingTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class KontiRykkerGebyrTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Public Property ClearBeforeFill() As Boolean = true
-
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoIdent, CONVERT(nvarchar(10), KontoNummer) + ' ' + KontoNavn AS Konto FROM KontoPlan WHERE (ArsRegnskab = @ArsRegnskabID) AND (DriftFinans = 1) ORDER BY KontoNummer", Me.Connection)
-                    Me._adapter.SelectCommand.Parameters.Add("@ArsRegnskabID", Global.System.Data.SqlDbType.Int)
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoIdent, CONVERT(nvarchar(10), KontoNummer) + ' ' + KontoNavn AS Konto FROM KontoPlan " & _
+                "WHERE (ArsRegnskab = @ArsRegnskabID) AND (DriftFinans = 1) ORDER BY KontoNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskabID", Global.System.Data.SqlDbType.Int)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable, ByVal ArsRegnskabID As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = ArsRegnskabID
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable, ArsRegnskabID)
         End Function
     End Class
 
@@ -207,37 +139,14 @@ Namespace dsAfdelingTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class GebyrerTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Public Property ClearBeforeFill() As Boolean = true
-
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT AfdelingID, Gebyr1, Gebyr2, Gebyr3, Gebyr4 FROM Afdeling", Me.Connection)
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return New Global.System.Data.SqlClient.SqlDataAdapter("SELECT AfdelingID, Gebyr1, Gebyr2, Gebyr3, Gebyr4 FROM Afdeling", Me.Connection)
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable) As Integer
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable)
         End Function
     End Class
 

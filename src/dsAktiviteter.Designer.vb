@@ -9,39 +9,29 @@ Option Explicit On
 Partial Public Class dsAktiviteter
     Inherits Global.System.Data.DataSet
 
-    Private tableAktiviteter As AktiviteterDataTable
-
     Public Sub New()
         MyBase.New
         Me.DataSetName = "dsAktiviteter"
-        Me.tableAktiviteter = New AktiviteterDataTable()
-        MyBase.Tables.Add(Me.tableAktiviteter)
+        MyBase.Tables.Add(New AktiviteterDataTable())
     End Sub
 
     Public ReadOnly Property Aktiviteter() As AktiviteterDataTable
         Get
-            Return Me.tableAktiviteter
+            Return CType(MyBase.Tables("Aktiviteter"), AktiviteterDataTable)
         End Get
     End Property
 
     Public Class AktiviteterDataTable
-        Inherits Global.System.Data.DataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New("Aktiviteter")
-            With Me.Columns.Add("AktivitetID", GetType(Integer))
+            MyBase.New("Aktiviteter", "AktivitetID", GetType(Integer), "AktivitetNavn", GetType(String))
+            ' A new activity gets a temporary id until the insert refreshes it with the real one.
+            With Me.Columns("AktivitetID")
                 .AutoIncrement = true
                 .AutoIncrementSeed = -1
                 .AutoIncrementStep = -1
-                .AllowDBNull = false
-                .ReadOnly = true
             End With
-            Me.Columns.Add("AktivitetNavn", GetType(String)).MaxLength = 50
-            Me.PrimaryKey = New Global.System.Data.DataColumn() {Me.Columns("AktivitetID")}
         End Sub
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New AktiviteterDataTable()
-        End Function
     End Class
 End Class

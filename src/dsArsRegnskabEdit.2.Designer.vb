@@ -162,31 +162,6 @@ Partial Public Class dsArsRegnskabEdit
         End Property
     End Class
 
-    Public Class SourceRegnskabDataTable
-        Inherits Global.System.Data.DataTable
-
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "SourceRegnskab"
-            Me.Columns.Add("ArsRegnskabIdent", GetType(Integer))
-            Me.Columns.Add("ArsRegnskabNavn", GetType(String))
-            Me.Columns.Add("FraDato", GetType(Date))
-            Me.Columns.Add("Tildato", GetType(Date))
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-        End Sub
-
-        Friend Sub InitVars()
-        End Sub
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New SourceRegnskabDataTable()
-        End Function
-    End Class
-
     Public Class SourceFasteKontiDataTable
         Inherits Global.System.Data.TypedTableBase(Of SourceFasteKontiRow)
 
@@ -208,14 +183,6 @@ Partial Public Class dsArsRegnskabEdit
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New SourceFasteKontiDataTable()
         End Function
-
-        Public Function NewSourceFasteKontiRow() As SourceFasteKontiRow
-            Return CType(Me.NewRow, SourceFasteKontiRow)
-        End Function
-
-        Public Sub AddSourceFasteKontiRow(ByVal row As SourceFasteKontiRow)
-            Me.Rows.Add(row)
-        End Sub
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New SourceFasteKontiRow(builder)
@@ -318,57 +285,42 @@ Partial Public Class dsArsRegnskabEdit
         End Property
     End Class
 
-    Public Class BudgetDataTable
-        Inherits Global.System.Data.DataTable
+    Public Class SourceRegnskabDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "Budget"
-            Me.Columns.Add("KontoPlanIdent", GetType(Integer))
-            Me.Columns.Add("KontoIdent", GetType(Integer))
-            Me.Columns.Add("KontoNummer", GetType(Integer))
-            Me.Columns.Add("KontoNavn", GetType(String))
-            Me.Columns.Add("BudgetKredit", GetType(Decimal))
-            Me.Columns.Add("SidsteResultat", GetType(Decimal))
+            MyBase.New("SourceRegnskab", "ArsRegnskabIdent", GetType(Integer), "ArsRegnskabNavn", GetType(String), "FraDato", GetType(Date), "Tildato", GetType(Date))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
+            Me.New()
+        End Sub
+    End Class
+
+    Public Class BudgetDataTable
+        Inherits Global.IxdeRix.SimpleDataTable
+
+        Public Sub New()
+            MyBase.New("Budget", "KontoPlanIdent", GetType(Integer), "KontoIdent", GetType(Integer), "KontoNummer", GetType(Integer), "KontoNavn", GetType(String), _
+                "BudgetKredit", GetType(Decimal), "SidsteResultat", GetType(Decimal))
         End Sub
 
-        Friend Sub InitVars()
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
         End Sub
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New BudgetDataTable()
-        End Function
     End Class
 
     Public Class PrimoSaldiDataTable
-        Inherits Global.System.Data.DataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "PrimoSaldi"
-            Me.Columns.Add("KontoPlanIdent", GetType(Integer))
-            Me.Columns.Add("KontoIdent", GetType(Integer))
-            Me.Columns.Add("KontoNummer", GetType(Integer))
-            Me.Columns.Add("KontoNavn", GetType(String))
-            Me.Columns.Add("PrimoSaldo", GetType(Decimal))
+            MyBase.New("PrimoSaldi", "KontoPlanIdent", GetType(Integer), "KontoIdent", GetType(Integer), "KontoNummer", GetType(Integer), "KontoNavn", GetType(String), _
+                "PrimoSaldo", GetType(Decimal))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
+            Me.New()
         End Sub
-
-        Friend Sub InitVars()
-        End Sub
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New PrimoSaldiDataTable()
-        End Function
     End Class
 End Class
 
@@ -378,45 +330,23 @@ Namespace dsArsRegnskabEditTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class ArsRegnskabTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Public Property ClearBeforeFill() As Boolean = true
-
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT ArsRegnskabIdent, AfdelingID, ArsRegnskabNavn, FraDato, Tildato, Parent, Afsluttet, MomsPct FROM ArsRegnskab WHERE (ArsRegnskabIdent = @Ident)", Me.Connection)
-                    Me._adapter.SelectCommand.Parameters.Add("@Ident", Global.System.Data.SqlDbType.Int)
-                    Dim t As New dsArsRegnskabEdit.ArsRegnskabDataTable()
-                    Dim sel As String = "SELECT ArsRegnskabIdent, AfdelingID, ArsRegnskabNavn, FraDato, Tildato, Parent, Afsluttet, MomsPct FROM ArsRegnskab WHERE (ArsRegnskabIdent = "
-                    Me._adapter.InsertCommand = RowCommand(Me.Connection, "INSERT INTO [ArsRegnskab] ([AfdelingID], [ArsRegnskabNavn], [FraDato], [Tildato], [Parent], [Afsluttet], [MomsPct]) " & _
-                        "VALUES (@AfdelingID, @ArsRegnskabNavn, @FraDato, @Tildato, @Parent, @Afsluttet, @MomsPct);" & vbCrLf & sel & "SCOPE_IDENTITY())", t)
-                    Me._adapter.UpdateCommand = RowCommand(Me.Connection, "UPDATE [ArsRegnskab] SET [AfdelingID] = @AfdelingID, [ArsRegnskabNavn] = @ArsRegnskabNavn, [FraDato] = @FraDato, " & _
-                        "[Tildato] = @Tildato, [Parent] = @Parent, [Afsluttet] = @Afsluttet, [MomsPct] = @MomsPct WHERE ([ArsRegnskabIdent] = @Original_ArsRegnskabIdent);" & vbCrLf & sel & "@Original_ArsRegnskabIdent)", t)
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim t As New dsArsRegnskabEdit.ArsRegnskabDataTable()
+            Dim sel As String = "SELECT ArsRegnskabIdent, AfdelingID, ArsRegnskabNavn, FraDato, Tildato, Parent, Afsluttet, MomsPct FROM ArsRegnskab WHERE (ArsRegnskabIdent = "
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter(sel & "@Ident)", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@Ident", Global.System.Data.SqlDbType.Int)
+            adapter.InsertCommand = RowCommand(Me.Connection, "INSERT INTO [ArsRegnskab] ([AfdelingID], [ArsRegnskabNavn], [FraDato], [Tildato], [Parent], [Afsluttet], [MomsPct]) " & _
+                "VALUES (@AfdelingID, @ArsRegnskabNavn, @FraDato, @Tildato, @Parent, @Afsluttet, @MomsPct);" & vbCrLf & sel & "SCOPE_IDENTITY())", t)
+            adapter.UpdateCommand = RowCommand(Me.Connection, "UPDATE [ArsRegnskab] SET [AfdelingID] = @AfdelingID, [ArsRegnskabNavn] = @ArsRegnskabNavn, [FraDato] = @FraDato, " & _
+                "[Tildato] = @Tildato, [Parent] = @Parent, [Afsluttet] = @Afsluttet, [MomsPct] = @MomsPct WHERE ([ArsRegnskabIdent] = @Original_ArsRegnskabIdent);" & vbCrLf & _
+                sel & "@Original_ArsRegnskabIdent)", t)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsArsRegnskabEdit.ArsRegnskabDataTable, ByVal Ident As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = Ident
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable, Ident)
         End Function
 
         Public Overloads Overridable Function Update(ByVal dataTable As dsArsRegnskabEdit.ArsRegnskabDataTable) As Integer
@@ -443,39 +373,16 @@ Namespace dsArsRegnskabEditTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class SourceRegnskabTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Public Property ClearBeforeFill() As Boolean = true
-
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT ArsRegnskabIdent, ArsRegnskabNavn, FraDato, Tildato FROM ArsRegnskab WHERE (AfdelingID = @AfdelingID) ORDER BY FraDato", Me.Connection)
-                    Me._adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int)
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT ArsRegnskabIdent, ArsRegnskabNavn, FraDato, Tildato FROM ArsRegnskab WHERE (AfdelingID = @AfdelingID) ORDER BY FraDato", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsArsRegnskabEdit.SourceRegnskabDataTable, ByVal AfdelingID As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = AfdelingID
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable, AfdelingID)
         End Function
     End Class
 
@@ -483,37 +390,14 @@ Namespace dsArsRegnskabEditTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class SourceFasteKontiTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Public Property ClearBeforeFill() As Boolean = true
-
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT FastKontoID, FastKontoNavn FROM KontoPlanFastKonto ORDER BY FastKontoID", Me.Connection)
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return New Global.System.Data.SqlClient.SqlDataAdapter("SELECT FastKontoID, FastKontoNavn FROM KontoPlanFastKonto ORDER BY FastKontoID", Me.Connection)
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsArsRegnskabEdit.SourceFasteKontiDataTable) As Integer
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable)
         End Function
     End Class
 
@@ -521,32 +405,14 @@ Namespace dsArsRegnskabEditTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class TargetFasteKontiTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Public Property ClearBeforeFill() As Boolean = true
-
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT ArsRegnskab, FastKonto, KontoIdent FROM KontoPlanFastKontoOpsatning", Me.Connection)
-                    Me._adapter.InsertCommand = RowCommand(Me.Connection, "INSERT INTO [KontoPlanFastKontoOpsatning] ([ArsRegnskab], [FastKonto], [KontoIdent]) VALUES (@ArsRegnskab, @FastKonto, @KontoIdent)", New dsArsRegnskabEdit.TargetFasteKontiDataTable())
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT ArsRegnskab, FastKonto, KontoIdent FROM KontoPlanFastKontoOpsatning", Me.Connection)
+            adapter.InsertCommand = RowCommand(Me.Connection, "INSERT INTO [KontoPlanFastKontoOpsatning] ([ArsRegnskab], [FastKonto], [KontoIdent]) VALUES (@ArsRegnskab, @FastKonto, @KontoIdent)", _
+                New dsArsRegnskabEdit.TargetFasteKontiDataTable())
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Update(ByVal dataTable As dsArsRegnskabEdit.TargetFasteKontiDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
@@ -557,42 +423,19 @@ Namespace dsArsRegnskabEditTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class BudgetTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Public Property ClearBeforeFill() As Boolean = true
-
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlan.KontoPlanIdent, KontoPlan.KontoIdent, KontoPlan.KontoNummer, KontoPlan.KontoNavn, KontoPlan.BudgetKredit," & vbCrLf & _
-                        "(SELECT ISNULL(SUM(Posteringer.Kredit - Posteringer.Debet), 0) FROM Posteringer INNER JOIN ArsRegnskab ON Posteringer.ArsRegnskab = ArsRegnskab.Parent" & vbCrLf & _
-                        "WHERE (ArsRegnskab.ArsRegnskabIdent = KontoPlan.ArsRegnskab) AND (Posteringer.Konto = KontoPlan.KontoIdent) AND (Posteringer.BogførDato IS NOT NULL)) AS SidsteResultat" & vbCrLf & _
-                        "FROM KontoPlan WHERE (KontoPlan.ArsRegnskab = @ArsRegnskab) AND (KontoPlan.DriftFinans = 1) ORDER BY KontoPlan.KontoNummer", Me.Connection)
-                    Me._adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int)
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlan.KontoPlanIdent, KontoPlan.KontoIdent, KontoPlan.KontoNummer, KontoPlan.KontoNavn, KontoPlan.BudgetKredit," & vbCrLf & _
+                "(SELECT ISNULL(SUM(Posteringer.Kredit - Posteringer.Debet), 0) FROM Posteringer INNER JOIN ArsRegnskab ON Posteringer.ArsRegnskab = ArsRegnskab.Parent" & vbCrLf & _
+                "WHERE (ArsRegnskab.ArsRegnskabIdent = KontoPlan.ArsRegnskab) AND (Posteringer.Konto = KontoPlan.KontoIdent) AND (Posteringer.BogførDato IS NOT NULL)) AS SidsteResultat" & vbCrLf & _
+                "FROM KontoPlan WHERE (KontoPlan.ArsRegnskab = @ArsRegnskab) AND (KontoPlan.DriftFinans = 1) ORDER BY KontoPlan.KontoNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsArsRegnskabEdit.BudgetDataTable, ByVal ArsRegnskab As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = ArsRegnskab
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable, ArsRegnskab)
         End Function
     End Class
 
@@ -600,39 +443,17 @@ Namespace dsArsRegnskabEditTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class PrimoSaldiTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Public Property ClearBeforeFill() As Boolean = true
-
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlanIdent, KontoIdent, KontoNummer, KontoNavn, PrimoSaldo FROM KontoPlan WHERE (ArsRegnskab = @ArsRegnskab) AND (DriftFinans = 2) ORDER BY KontoNummer", Me.Connection)
-                    Me._adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int)
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlanIdent, KontoIdent, KontoNummer, KontoNavn, PrimoSaldo FROM KontoPlan " & _
+                "WHERE (ArsRegnskab = @ArsRegnskab) AND (DriftFinans = 2) ORDER BY KontoNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsArsRegnskabEdit.PrimoSaldiDataTable, ByVal ArsRegnskab As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = ArsRegnskab
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable, ArsRegnskab)
         End Function
     End Class
 

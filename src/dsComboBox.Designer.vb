@@ -9,58 +9,24 @@ Option Explicit On
 Partial Public Class dsComboBox
     Inherits Global.System.Data.DataSet
 
-    Private tableKonti_Afdeling As Konti_AfdelingDataTable
-
-    Private tableArsRegnskab_Afdeling As ArsRegnskab_AfdelingDataTable
-
     Public Sub New()
         MyBase.New
         Me.DataSetName = "dsComboBox"
-        Me.tableKonti_Afdeling = New Konti_AfdelingDataTable()
-        MyBase.Tables.Add(Me.tableKonti_Afdeling)
-        Me.tableArsRegnskab_Afdeling = New ArsRegnskab_AfdelingDataTable()
-        MyBase.Tables.Add(Me.tableArsRegnskab_Afdeling)
+        MyBase.Tables.Add(New Global.IxdeRix.SimpleDataTable("Konti_Afdeling", "KontoIdent", GetType(Integer), "Konto", GetType(String)))
+        MyBase.Tables.Add(New Global.IxdeRix.SimpleDataTable("ArsRegnskab_Afdeling", "ArsRegnskabIdent", GetType(Integer), "ArsRegnskabNavn", GetType(String)))
     End Sub
 
-    Public ReadOnly Property Konti_Afdeling() As Konti_AfdelingDataTable
+    Public ReadOnly Property Konti_Afdeling() As Global.System.Data.DataTable
         Get
-            Return Me.tableKonti_Afdeling
+            Return MyBase.Tables("Konti_Afdeling")
         End Get
     End Property
 
-    Public ReadOnly Property ArsRegnskab_Afdeling() As ArsRegnskab_AfdelingDataTable
+    Public ReadOnly Property ArsRegnskab_Afdeling() As Global.System.Data.DataTable
         Get
-            Return Me.tableArsRegnskab_Afdeling
+            Return MyBase.Tables("ArsRegnskab_Afdeling")
         End Get
     End Property
-
-    Public Class Konti_AfdelingDataTable
-        Inherits Global.System.Data.DataTable
-
-        Public Sub New()
-            MyBase.New("Konti_Afdeling")
-            Me.Columns.Add("KontoIdent", GetType(Integer))
-            Me.Columns.Add("Konto", GetType(String))
-        End Sub
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New Konti_AfdelingDataTable()
-        End Function
-    End Class
-
-    Public Class ArsRegnskab_AfdelingDataTable
-        Inherits Global.System.Data.DataTable
-
-        Public Sub New()
-            MyBase.New("ArsRegnskab_Afdeling")
-            Me.Columns.Add("ArsRegnskabIdent", GetType(Integer))
-            Me.Columns.Add("ArsRegnskabNavn", GetType(String))
-        End Sub
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New ArsRegnskab_AfdelingDataTable()
-        End Function
-    End Class
 End Class
 
 Namespace dsComboBoxTableAdapters
@@ -69,83 +35,36 @@ Namespace dsComboBoxTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class Konti_AfdelingTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlan.KontoIdent, CONVERT(nvarchar(10), KontoPlan.KontoNummer) + ' ' + KontoPlan.KontoNavn AS Konto" & vbCrLf & _
+                "FROM KontoPlan INNER JOIN ArsRegnskab ON KontoPlan.ArsRegnskab = ArsRegnskab.ArsRegnskabIdent" & vbCrLf & _
+                "WHERE (ArsRegnskab.AfdelingID = @AfdelingID) AND (KontoPlan.ArsRegnskab = @RegnskabID) AND (KontoPlan.DriftFinans <> 0)" & vbCrLf & _
+                "ORDER BY KontoPlan.KontoNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int)
+            adapter.SelectCommand.Parameters.Add("@RegnskabID", Global.System.Data.SqlDbType.Int)
+            Return adapter
+        End Function
 
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Public Property ClearBeforeFill() As Boolean = true
-
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlan.KontoIdent, CONVERT(nvarchar(10), KontoPlan.KontoNummer) + ' ' + KontoPlan.KontoNavn AS Konto" & vbCrLf & _
-                        "FROM KontoPlan INNER JOIN ArsRegnskab ON KontoPlan.ArsRegnskab = ArsRegnskab.ArsRegnskabIdent" & vbCrLf & _
-                        "WHERE (ArsRegnskab.AfdelingID = @AfdelingID) AND (KontoPlan.ArsRegnskab = @RegnskabID) AND (KontoPlan.DriftFinans <> 0)" & vbCrLf & _
-                        "ORDER BY KontoPlan.KontoNummer", Me.Connection)
-                    Me._adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int)
-                    Me._adapter.SelectCommand.Parameters.Add("@RegnskabID", Global.System.Data.SqlDbType.Int)
-                End If
-                Return Me._adapter
-            End Get
-        End Property
-
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsComboBox.Konti_AfdelingDataTable, ByVal AfdelingID As Integer, ByVal RegnskabID As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = AfdelingID
-            Me.Adapter.SelectCommand.Parameters(1).Value = RegnskabID
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+        Public Overloads Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable, ByVal AfdelingID As Integer, ByVal RegnskabID As Integer) As Integer
+            Return Me.FillBy(dataTable, AfdelingID, RegnskabID)
         End Function
     End Class
 
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class ArsRegnskab_AfdelingTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT ArsRegnskabIdent, ArsRegnskabNavn FROM ArsRegnskab WHERE (AfdelingID = @AfdelingID) ORDER BY FraDato", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int)
+            Return adapter
+        End Function
 
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Public Property ClearBeforeFill() As Boolean = true
-
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT ArsRegnskabIdent, ArsRegnskabNavn FROM ArsRegnskab WHERE (AfdelingID = @AfdelingID) ORDER BY FraDato", Me.Connection)
-                    Me._adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int)
-                End If
-                Return Me._adapter
-            End Get
-        End Property
-
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsComboBox.ArsRegnskab_AfdelingDataTable, ByVal AfdelingID As Integer) As Integer
-            Me.Adapter.SelectCommand.Parameters(0).Value = AfdelingID
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+        Public Overloads Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable, ByVal AfdelingID As Integer) As Integer
+            Return Me.FillBy(dataTable, AfdelingID)
         End Function
     End Class
 End Namespace

@@ -9,40 +9,24 @@ Option Explicit On
 Partial Public Class dslookupKommuner
     Inherits Global.System.Data.DataSet
 
-    Private tableKommuner As KommunerDataTable
-
     Public Sub New()
         MyBase.New
         Me.DataSetName = "dslookupKommuner"
-        Me.tableKommuner = New KommunerDataTable()
-        MyBase.Tables.Add(Me.tableKommuner)
+        MyBase.Tables.Add(New KommunerDataTable())
     End Sub
 
     Public ReadOnly Property Kommuner() As KommunerDataTable
         Get
-            Return Me.tableKommuner
+            Return CType(MyBase.Tables("Kommuner"), KommunerDataTable)
         End Get
     End Property
 
     Public Class KommunerDataTable
-        Inherits Global.System.Data.DataTable
+        Inherits Global.IxdeRix.SimpleDataTable
 
         Public Sub New()
-            MyBase.New("Kommuner")
-            With Me.Columns.Add("KommuneNavn", GetType(String))
-                .AllowDBNull = false
-                .MaxLength = 36
-            End With
-            With Me.Columns.Add("KommuneNummer", GetType(String))
-                .AllowDBNull = false
-                .MaxLength = 3
-            End With
-            Me.PrimaryKey = New Global.System.Data.DataColumn() {Me.Columns("KommuneNummer")}
+            MyBase.New("Kommuner", "KommuneNavn", GetType(String), "KommuneNummer", GetType(String))
         End Sub
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New KommunerDataTable()
-        End Function
     End Class
 End Class
 
@@ -51,41 +35,19 @@ Namespace dslookupKommunerTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class KommunerTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
-        Public Property ClearBeforeFill() As Boolean = true
-
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me._connection = New Global.System.Data.SqlClient.SqlConnection(Global.IxdeRix.My.MySettings.Default.Conn)
-                End If
-                Return Me._connection
-            End Get
-        End Property
-
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Dim t As New dslookupKommuner.KommunerDataTable()
-                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KommuneNavn, KommuneNummer FROM Kommuner ORDER BY KommuneNummer", Me.Connection)
-                    Me._adapter.InsertCommand = RowCommand(Me.Connection, "INSERT INTO [Kommuner] ([KommuneNavn], [KommuneNummer]) VALUES (@KommuneNavn, @KommuneNummer)", t)
-                    Me._adapter.UpdateCommand = RowCommand(Me.Connection, "UPDATE [Kommuner] SET [KommuneNavn] = @KommuneNavn, [KommuneNummer] = @KommuneNummer WHERE ([KommuneNummer] = @Original_KommuneNummer)", t)
-                    Me._adapter.DeleteCommand = RowCommand(Me.Connection, "DELETE FROM [Kommuner] WHERE ([KommuneNummer] = @Original_KommuneNummer)", t)
-                End If
-                Return Me._adapter
-            End Get
-        End Property
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim t As New dslookupKommuner.KommunerDataTable()
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KommuneNavn, KommuneNummer FROM Kommuner ORDER BY KommuneNummer", Me.Connection)
+            adapter.InsertCommand = RowCommand(Me.Connection, "INSERT INTO [Kommuner] ([KommuneNavn], [KommuneNummer]) VALUES (@KommuneNavn, @KommuneNummer)", t)
+            adapter.UpdateCommand = RowCommand(Me.Connection, "UPDATE [Kommuner] SET [KommuneNavn] = @KommuneNavn, [KommuneNummer] = @KommuneNummer WHERE ([KommuneNummer] = @Original_KommuneNummer)", t)
+            adapter.DeleteCommand = RowCommand(Me.Connection, "DELETE FROM [Kommuner] WHERE ([KommuneNummer] = @Original_KommuneNummer)", t)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dslookupKommuner.KommunerDataTable) As Integer
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me.FillBy(dataTable)
         End Function
 
         Public Overloads Overridable Function Update(ByVal dataTable As dslookupKommuner.KommunerDataTable) As Integer
