@@ -64,9 +64,11 @@ Partial Class Medlem
     Private Sub Medlem_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Every adapter uses the customer database of the login before the first Fill.
         For Each adapter As InitAdapterBase In New InitAdapterBase() {ViewMedlemTableAdapter, ViewMedlemAftalerTableAdapter, ViewMedlemAktiviteterTableAdapter,
-                PosteringerTableAdapter, SaldiTableAdapter, ViewStatistikAldersGrupperTableAdapter, TilskudKrevetKontoTableAdapter, MedlCheckTableAdapter}
+                PosteringerTableAdapter, SaldiTableAdapter, MedlCheckTableAdapter}
             adapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         Next
+        ViewStatistikAldersGrupperTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
+        TilskudKrevetKontoTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         ' Mono's BindingSource drops a relation given as DataMember while the form is being built: set
         ' them again (on .NET this changes nothing).
         ViewMedlemviewMedlemAftalerBindingSource.DataMember = "viewMedlem_viewMedlemAftaler"
