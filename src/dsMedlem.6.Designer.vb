@@ -14,10 +14,6 @@ Partial Public Class dsMedlem
 
         Public Event SystemOpkrevningsMetodeRowDeleted As SystemOpkrevningsMetodeRowChangeEventHandler
 
-        Public Overloads Sub AddSystemOpkrevningsMetodeRow(ByVal row As SystemOpkrevningsMetodeRow)
-            Me.Rows.Add(row)
-        End Sub
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As SystemOpkrevningsMetodeDataTable = CType(MyBase.Clone, SystemOpkrevningsMetodeDataTable)
             cln.InitVars()
@@ -40,10 +36,6 @@ Partial Public Class dsMedlem
             Me.columnOpkrevningsMetodeText = New Global.System.Data.DataColumn("OpkrevningsMetodeText", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOpkrevningsMetodeText)
         End Sub
-
-        Public Function NewSystemOpkrevningsMetodeRow() As SystemOpkrevningsMetodeRow
-            Return CType(Me.NewRow, SystemOpkrevningsMetodeRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New SystemOpkrevningsMetodeRow(builder)
@@ -71,10 +63,6 @@ Partial Public Class dsMedlem
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             RaiseEvent SystemOpkrevningsMetodeRowDeleting(Me, New SystemOpkrevningsMetodeRowChangeEvent(CType(e.Row, SystemOpkrevningsMetodeRow), e.Action))
-        End Sub
-
-        Public Sub RemoveSystemOpkrevningsMetodeRow(ByVal row As SystemOpkrevningsMetodeRow)
-            Me.Rows.Remove(row)
         End Sub
     End Class
 
