@@ -3,7 +3,7 @@ Imports System.Net
 Imports System.Net.Sockets
 
 ''' <summary>Issue 7: the Medlem window and its dialogs.</summary>
-Public Class MedlemTests
+Partial Public Class MedlemTests
 
     ' A club behind the login: department 1, fiscal year 1 with debtor account 100, the association row.
     Private Sub Klub()
