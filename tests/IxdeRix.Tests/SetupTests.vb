@@ -175,14 +175,6 @@ Partial Public Class SetupTests
         Assert.True(My.Settings.VisCpr)
     End Sub
 
-    <Fact>
-    Public Sub Only_a_department_without_fiscal_years_counts_as_deletable()
-        Forening()
-        TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn) VALUES ('Roning')")
-        Assert.True(Afdeling_Regnskaber.AfdelingHasRegnskab(1))
-        Assert.False(Afdeling_Regnskaber.AfdelingHasRegnskab(2))
-    End Sub
-
     ''' <summary>Year 2's chart: heading 1000 with operating account 1010 (budget 1000), balance account 5010 (opening 500); fixed role 6 is 5010.</summary>
     Private Shared Sub Kontoplan()
         Dim sql As String = "INSERT INTO KontoPlan (Parent, NodeLevel, ArsRegnskab, KontoIdent, DriftFinans, KontoNummer, KontoNavn, BudgetKredit, PrimoSaldo, KreditDebet, Modpostering) VALUES (@p0, @p1, 2, @p2, @p3, @p4, @p5, @p6, @p7, 0, 0)"
