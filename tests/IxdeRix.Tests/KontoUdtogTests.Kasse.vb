@@ -2,7 +2,8 @@ Imports System.IO
 
 ''' <summary>Issue 10 in the Medlem window, the jobs that book through the cash journal: the
 ''' reminder with its fee, the fee's reversal, an invoice draft and a credit note
-''' (src/Medlem.Kontoudtog.Kasse.vb). Out of the test build until that file is in the program's.</summary>
+''' (src/Medlem.Kontoudtog.Kasse.vb). Out of the test build until that file is in the program's: it
+''' waits for FakturaKladdeEdit and KreditNota.</summary>
 Partial Public Class KontoUdtogTests
 
     ''' <summary>Department 1's reminder fee: 50 on account 5.</summary>

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>Issue 10 in the Medlem window: the statement, the reminder view and the vouchers
-''' (src/Medlem.Kontoudtog.vb). Out of the test build until the Medlem window is in the program's.</summary>
+''' (src/Medlem.Kontoudtog.vb).</summary>
 Partial Public Class KontoUdtogTests
 
     ''' <summary>The Medlem window on member 1 and its account tab (a button clicks only when shown);
