@@ -85,6 +85,28 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(#3/5/2026#, t.Rows(1)("PeriodeFra"))
     End Sub
 
+    ' Job 2 (edit)
+    <Fact>
+    Public Sub Edited_voucher_is_read_back_and_a_line_taken_up_for_change()
+        Klub()
+        Linie("P", 3, 100, 0, bilag:=4, tmpBilag:=7, fra:=#3/5/2026#, kMoms:=25, tekst:="Kontingent")
+        Linie("P", 2, 0, 125, bilag:=4, tmpBilag:=7, fra:=#3/5/2026#)
+        Using f = Kladde()
+            UiHelper.OnDialog(Of Postering_edit)(
+                Sub(p)
+                    Assert.Equal("4", p.tbBilagNummer.Text)
+                    Assert.Equal(#3/5/2026#, p.dtpBogforDato.Value.Date)
+                    p.KasseKladdeDataGridView.Rows(0).Selected = True
+                    Kald(p, "RedigerPostering")
+                    Assert.Equal("Kontingent", p.tbPosteringsTekst.Text)
+                    Assert.Equal(3, p.ComboBoxKontoNr.SelectedValue)
+                    p.btnLuk.PerformClick()
+                End Sub)
+            f.btnRedigerPostering.PerformClick()
+        End Using
+        Assert.Equal(1, TestDb.Scalar("SELECT COUNT(*) FROM Posteringer"))
+    End Sub
+
     ' Job 3
     <Fact>
     Public Sub Voucher_is_deleted_and_marks_set_and_cleared()
@@ -172,26 +194,30 @@ Partial Public Class KasseKladdeTests
 
     ' Job 8
     <Fact>
-    Public Sub Manual_draft_adds_and_deletes_free_lines()
+    Public Sub Manual_draft_adds_cash_sales_and_free_lines_and_deletes_a_line()
         Klub()
+        TestDb.Exec("UPDATE Afdeling SET Gebyr1 = 25")
+        TestDb.Exec("UPDATE Medlemmer SET OpkrevningsMetode = 1")
+        TestDb.Exec("INSERT INTO Katalog (YdelseNavn, YdelsePris, YdelseMoms, FakturaTextKort, FakturaTextLang, Abonnement, KontoIdent, AfdelingID) VALUES ('Hø', 50, 12.5, 'Hø', 'Hø', 0, 3, 1)")
         Using f As New FakturaKladdeEdit With {.parmMedlemIdent = 1}
             f.Show()
+            Assert.Contains("25,00", f.Label8.Text)
+            f.cbKasseSalg.SelectedValue = 1
+            f.AntalEnheder.Value = 3
+            f.btnTilfojKasseSalg.PerformClick()
+            Dim salg = Linjer("PosteringType = 'L'")
+            Assert.Equal("3 x Hø", salg.Rows(0)("KortPosteringText"))
+            Assert.Equal(37.5D, CDec(salg.Rows(0)("KreditMoms")))
             f.tbFakturaTekst.Text = "Trøje"
             f.cbKonto.SelectedValue = 3
             f.tbBelob.Text = "200"
             f.tbMoms.Text = "50"
             f.btnTilfojFakturaLinie.PerformClick()
-            f.tbFakturaTekst.Text = "Hue"
-            f.cbKonto.SelectedValue = 3
-            f.tbBelob.Text = "80"
-            f.tbMoms.Text = "20"
-            f.btnTilfojFakturaLinie.PerformClick()
             Assert.Equal(2, f.PosteringerDataGridView.Rows.Count)
-            f.PosteringerDataGridView.Rows(1).Selected = True
+            f.PosteringerDataGridView.Rows(0).Selected = True
             f.btnSletFakturaLinie.PerformClick()
             Assert.Equal(1, f.PosteringerDataGridView.Rows.Count)
         End Using
-        UiHelper.StopWatching()
         Dim t = Linjer("PosteringType = 'L'")
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal(1, t.Rows(0)("BetalerMedlemIdent"))
