@@ -5,85 +5,31 @@ Partial Public Class dsKasseKladdePosteringEdit
     Public Delegate Sub PosteringerRowChangeEventHandler(ByVal sender As Object, ByVal e As PosteringerRowChangeEvent)
 
     Public Class PosteringerRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As PosteringerRow
-
-        Private eventAction As Global.System.Data.DataRowAction
+        Inherits Global.IxdeRix.RowChangeEvent(Of PosteringerRow)
 
         Public Sub New(ByVal row As PosteringerRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
-
-        Public ReadOnly Property Row() As PosteringerRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Public Delegate Sub lookupKreditDebetRowChangeEventHandler(ByVal sender As Object, ByVal e As lookupKreditDebetRowChangeEvent)
 
     Public Class lookupKreditDebetRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As lookupKreditDebetRow
-
-        Private eventAction As Global.System.Data.DataRowAction
+        Inherits Global.IxdeRix.RowChangeEvent(Of lookupKreditDebetRow)
 
         Public Sub New(ByVal row As lookupKreditDebetRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
-
-        Public ReadOnly Property Row() As lookupKreditDebetRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Public Delegate Sub DebitorerRowChangeEventHandler(ByVal sender As Object, ByVal e As DebitorerRowChangeEvent)
 
     Public Class DebitorerRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As DebitorerRow
-
-        Private eventAction As Global.System.Data.DataRowAction
+        Inherits Global.IxdeRix.RowChangeEvent(Of DebitorerRow)
 
         Public Sub New(ByVal row As DebitorerRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
-
-        Public ReadOnly Property Row() As DebitorerRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class PosteringerRow
@@ -376,82 +322,15 @@ Partial Public Class dsKasseKladdePosteringEdit
         End Sub
     End Class
 
-    Partial Public Class KreditorerDataTable
-        Inherits Global.System.Data.TypedTableBase(Of KreditorerRow)
-        Private columnKreditorIdent As Global.System.Data.DataColumn
-        Private columnKreditorNummer As Global.System.Data.DataColumn
-        Private columnKreditorNavn As Global.System.Data.DataColumn
+    Public Class KreditorerDataTable
+        Inherits SimpleDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "Kreditorer"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+            MyBase.New("Kreditorer", "KreditorIdent", GetType(Integer), "KreditorNummer", GetType(String), "KreditorNavn", GetType(String))
         End Sub
 
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New KreditorerDataTable()
-        End Function
-
-        Friend Sub InitVars()
-            Me.columnKreditorIdent = MyBase.Columns("KreditorIdent")
-            Me.columnKreditorNummer = MyBase.Columns("KreditorNummer")
-            Me.columnKreditorNavn = MyBase.Columns("KreditorNavn")
-        End Sub
-
-        Private Sub InitClass()
-            Me.columnKreditorIdent = New Global.System.Data.DataColumn("KreditorIdent", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKreditorIdent)
-            Me.columnKreditorNummer = New Global.System.Data.DataColumn("KreditorNummer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKreditorNummer)
-            Me.columnKreditorNavn = New Global.System.Data.DataColumn("KreditorNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKreditorNavn)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnKreditorIdent}, true))
-            Me.columnKreditorIdent.AutoIncrement = true
-            Me.columnKreditorIdent.AutoIncrementSeed = -1
-            Me.columnKreditorIdent.AutoIncrementStep = -1
-            Me.columnKreditorIdent.AllowDBNull = false
-            Me.columnKreditorIdent.ReadOnly = true
-            Me.columnKreditorIdent.Unique = true
-            Me.columnKreditorNummer.MaxLength = 50
-            Me.columnKreditorNavn.MaxLength = 50
-        End Sub
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New KreditorerRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(KreditorerRow)
-        End Function
-
-    End Class
-
-    Partial Public Class KreditorerRow
-        Inherits Global.System.Data.DataRow
-
-        Private tableKreditorer As KreditorerDataTable
-
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableKreditorer = CType(Me.Table,KreditorerDataTable)
+            Me.New()
         End Sub
     End Class
 
