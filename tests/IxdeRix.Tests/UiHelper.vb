@@ -41,12 +41,13 @@ Public Module UiHelper
         Return texts
     End Function
 
-    ''' <summary>Runs the action once on the next visible dialog of type T.</summary>
+    ''' <summary>Runs the action once on the next visible dialog of type T that opens after this call.</summary>
     Public Sub OnDialog(Of T As Form)(ByVal action As Action(Of T))
         Dim done As Boolean = False
+        Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList()
         Watch(Sub()
                   If done Then Exit Sub
-                  Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                  Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible AndAlso Not before.Contains(x))
                   If f IsNot Nothing Then
                       done = True
                       action(f)
