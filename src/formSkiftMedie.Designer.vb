@@ -31,8 +31,8 @@ Partial Class formSkiftMedie
         Me.DsOpkrevning = New IxdeRix.dsOpkrevning()
         Me.OpkrevMedieComboBox = New System.Windows.Forms.ComboBox()
         Me.SystemOpkrevningsMetodeBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DslookupOpkrevningsmetode = New IxdeRix.dslookupOpkrevningsmetode()
-        Me.SystemOpkrevningsMetodeTableAdapter = New IxdeRix.dslookupOpkrevningsmetodeTableAdapters.SystemOpkrevningsMetodeTableAdapter()
+        Me.DslookupOpkrevningsmetode = New IxdeRix.dsMedlem()
+        Me.SystemOpkrevningsMetodeTableAdapter = New IxdeRix.dsMedlemTableAdapters.SystemOpkrevningsMetodeTableAdapter()
         Me.SkiftMedieTableAdapter = New IxdeRix.dsOpkrevningTableAdapters.SkiftMedieTableAdapter()
         Me.TableAdapterManager = New IxdeRix.dsOpkrevningTableAdapters.TableAdapterManager()
         OpkrevMedieLabel = New System.Windows.Forms.Label()
@@ -161,7 +161,7 @@ Partial Class formSkiftMedie
     Friend WithEvents LangPosteringTextLabel2 As System.Windows.Forms.Label
     Friend WithEvents TableAdapterManager As IxdeRix.dsOpkrevningTableAdapters.TableAdapterManager
     Friend WithEvents OpkrevMedieComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents DslookupOpkrevningsmetode As IxdeRix.dslookupOpkrevningsmetode
+    Friend WithEvents DslookupOpkrevningsmetode As IxdeRix.dsMedlem
     Friend WithEvents SystemOpkrevningsMetodeBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents SystemOpkrevningsMetodeTableAdapter As IxdeRix.dslookupOpkrevningsmetodeTableAdapters.SystemOpkrevningsMetodeTableAdapter
+    Friend WithEvents SystemOpkrevningsMetodeTableAdapter As IxdeRix.dsMedlemTableAdapters.SystemOpkrevningsMetodeTableAdapter
 End Class

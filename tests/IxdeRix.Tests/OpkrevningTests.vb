@@ -4,7 +4,7 @@ Imports System.Net.Sockets
 Imports System.Text
 
 ''' <summary>Issue 11: collecting invoices on paper, by mail and through PBS, showing an invoice,
-''' changing an invoice's medium.</summary>
+''' changing an invoice's medium, credit notes and PBS notices.</summary>
 Public Class OpkrevningTests
 
     ''' <summary>Association, department 1 with its invoice, mail and PBS setup, fiscal year 1 and
@@ -186,6 +186,56 @@ Public Class OpkrevningTests
         Assert.Equal(3, CInt(Head(id)("OpkrevMedie")))
     End Sub
 
+    <Fact>
+    Public Sub Credit_note_copies_the_invoice_with_the_next_invoice_number()
+        Seed()
+        Faktura(7, 1)
+        TestDb.Exec("UPDATE Afdeling SET FakturaNummer = 20")
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        Using f As New KreditNota With {.FakturaNummer = 7}
+            f.Show()
+            f.DateTimePickerBogfoerDato.Value = Today
+            f.ButtonGem.PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        UiHelper.StopWatching()
+        Assert.Empty(texts)
+        Dim k = TestDb.Table("SELECT PosteringType, Kredit, Debet, MedlemIdent FROM Posteringer WHERE BilagNummer = 20 ORDER BY PosteringType")
+        Assert.Equal(New String() {"K", "L"}, k.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("PosteringType"))).ToArray())
+        Assert.Equal(250D, CDec(k.Rows(0)("Kredit")))
+        Assert.Equal(250D, CDec(k.Rows(1)("Debet")))
+        Assert.Equal(21, CInt(TestDb.Scalar("SELECT FakturaNummer FROM Afdeling")))
+    End Sub
+
+    <Fact>
+    Public Sub Reversed_pbs_payment_is_booked_back_and_deleted_notices_are_saved_on_close()
+        Seed()
+        TestDb.Exec("INSERT INTO KontoPlanFastKontoOpsatning (ArsRegnskab, FastKonto, KontoIdent) VALUES (1, 1, 11), (1, 3, 13)")
+        TestDb.Exec("INSERT INTO PBS_Advis (AfdelingID, AdvisType, PeriodeTil, AdvisText, MedlemIdent, Debet) VALUES (1, 4, @p0, 'Tilbageført betaling', 1, 250), (1, 2, @p0, 'Afvist betaling', 1, 100)", Today)
+        Using f As New formPbsAdvis
+            f.Show()
+            For Each type In {4, 2}
+                f.PBS_AdvisDataGridView.ClearSelection()
+                f.PBS_AdvisDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("colAdvisType").Value) = type).Selected = True
+                If type = 4 Then
+                    Assert.True(f.ButtonDanPostering.Enabled)
+                    f.ButtonDanPostering.PerformClick()
+                Else
+                    Assert.False(f.ButtonDanPostering.Enabled)
+                    f.ButtonSletAdvis.PerformClick()
+                End If
+            Next
+            Assert.Equal(2, CInt(TestDb.Scalar("SELECT COUNT(*) FROM PBS_Advis")))
+            f.Close()
+        End Using
+        Assert.Equal(0, CInt(TestDb.Scalar("SELECT COUNT(*) FROM PBS_Advis")))
+        Dim p = TestDb.Table("SELECT Konto, MedlemIdent, Kredit, Debet FROM Posteringer WHERE PosteringType = 'P' ORDER BY Konto")
+        Assert.Equal(2, p.Rows.Count)
+        Dim line = Function(r As DataRow) String.Format("{0} {1} {2:0} {3:0}", r("Konto"), r("MedlemIdent"), r("Kredit"), r("Debet"))
+        Assert.Equal("11 1 0 250", line(p.Rows(0)))   ' back on the member's debtor account
+        Assert.Equal("13 0 250 0", line(p.Rows(1)))   ' out of the debtor payments account
+    End Sub
+
     ' --- the rules the jobs rest on ---
 
     <Fact>
@@ -229,6 +279,21 @@ Public Class OpkrevningTests
         Assert.Contains("Mail-Fra adresse skal udfyldes", texts.Single())
         Assert.Equal(0, CInt(Head(id)("Markering")))
         Assert.True(IsDBNull(Head(id)("PeriodeFra")))
+    End Sub
+
+    <Fact>
+    Public Sub Credit_note_outside_the_fiscal_year_posts_nothing()
+        Seed()
+        Faktura(7, 1)
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        Using f As New KreditNota With {.FakturaNummer = 7}
+            f.Show()
+            f.DateTimePickerBogfoerDato.Value = New Date(Today.Year - 1, 12, 31)
+            f.ButtonGem.PerformClick()
+        End Using
+        UiHelper.StopWatching()
+        Assert.StartsWith("Bogføringsdato er ikke inden for", texts.Single())
+        Assert.Equal(2, CInt(TestDb.Scalar("SELECT COUNT(*) FROM Posteringer")))
     End Sub
 
     <Fact>
