@@ -125,6 +125,19 @@ Public Class formIxdeRix
             frmSetup.Activate()
         End If
     End Sub
+    Private Sub KontoplanToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KontoplanToolStripMenuItem.Click
+        ' The chart of accounts of the current fiscal year.
+        If frmKontoplan Is Nothing Then
+            frmKontoplan = New KontoPlan
+            frmKontoplan.parmKontoPlanArsRegnskab = My.Settings.currRegnskab
+            frmKontoplan.MdiParent = Me
+            frmKontoplan.WindowState = FormWindowState.Maximized
+            frmKontoplan.Show()
+        Else
+            frmKontoplan.WindowState = FormWindowState.Maximized
+            frmKontoplan.Activate()
+        End If
+    End Sub
     Private Sub AfdelingerToolStripMenuItem_Click(sender As Object, e As EventArgs)
         Dim frmAfdelinger As New formSetupAfdeling
         frmAfdelinger.ShowDialog()
