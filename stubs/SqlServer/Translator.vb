@@ -555,9 +555,15 @@ Public Class Translator
         Dim pg = MapType(tn, targs, False)
         If SchemaMode Then
             Dim cat = If(tn = "smallmoney", "money", tn)
-            If Array.IndexOf({"bit", "tinyint", "money", "bigint"}, cat) >= 0 Then
+            If Array.IndexOf({"bit", "tinyint", "smallint", "money", "bigint"}, cat) >= 0 Then
                 Dim old As String = Nothing
-                If Not Sch.Cats.TryGetValue(lname, old) OrElse cat = "bit" Then Sch.Cats(lname) = cat
+                If Not Sch.Cats.TryGetValue(lname, old) Then
+                    Sch.Cats(lname) = cat
+                ElseIf old <> cat Then
+                    ' One name, different short types in different tables (Flag is bit in PBS_Advis and
+                    ' smallint in Posteringer): a plain smallint reads right in both.
+                    Sch.Cats(lname) = "smallint"
+                End If
             End If
             If pg.StartsWith("numeric(") AndAlso Not Sch.Scales.ContainsKey(lname) Then
                 Sch.Scales(lname) = Integer.Parse(pg.Substring(pg.IndexOf(","c) + 1).TrimEnd(")"c), CultureInfo.InvariantCulture)
