@@ -61,6 +61,16 @@ Partial Class Medlem
         setFilter()
     End Sub
 
+    Public Sub New()
+        InitializeComponent()
+        ' Mono's BindingSource drops a relation given as DataMember while the form is being built: set
+        ' them again before Show makes the handles and checks the bindings (on .NET this changes nothing).
+        ViewMedlemviewMedlemAftalerBindingSource.DataMember = "viewMedlem_viewMedlemAftaler"
+        ViewMedlemdsviewMedlemAktiviteterBindingSource.DataMember = "viewMedlem_dsviewMedlemAktiviteter"
+        ViewMedlemPosteringerBindingSource.DataMember = "viewMedlem_Posteringer"
+        ViewMedlemSaldiBindingSource.DataMember = "viewMedlem_Saldi"
+    End Sub
+
     Private Sub Medlem_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Every adapter uses the customer database of the login before the first Fill.
         For Each adapter As InitAdapterBase In New InitAdapterBase() {ViewMedlemTableAdapter, ViewMedlemAftalerTableAdapter, ViewMedlemAktiviteterTableAdapter,
@@ -69,12 +79,6 @@ Partial Class Medlem
         Next
         ViewStatistikAldersGrupperTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         TilskudKrevetKontoTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
-        ' Mono's BindingSource drops a relation given as DataMember while the form is being built: set
-        ' them again (on .NET this changes nothing).
-        ViewMedlemviewMedlemAftalerBindingSource.DataMember = "viewMedlem_viewMedlemAftaler"
-        ViewMedlemdsviewMedlemAktiviteterBindingSource.DataMember = "viewMedlem_dsviewMedlemAktiviteter"
-        ViewMedlemPosteringerBindingSource.DataMember = "viewMedlem_Posteringer"
-        ViewMedlemSaldiBindingSource.DataMember = "viewMedlem_Saldi"
         Me.ViewStatistikAldersGrupperTableAdapter.Fill(Me.DsStatistik.viewStatistikAldersGrupper)
         ' The account shows the last KontoVisDage days up to today.
         PeriodeSlutDateTimePicker.Value = Today

@@ -25,10 +25,13 @@ Partial Public Class MedlemTests
         TestDb.Exec("INSERT INTO Posteringer (ArsRegnskab, Konto, MedlemIdent, PosteringType, BilagNummer, BogførDato, Debet) VALUES (1, 100, @p0, 'F', 7, @p1, @p2)", medlem, Today, debet)
     End Sub
 
-    ' Opens the window and raises Activated, as a window manager does when it comes to the front (Xvfb runs none).
+    ' Opens the window from the main window's Medlem menu item and raises Activated, as a window manager
+    ' does when it comes to the front (Xvfb runs none). The main window closes with it.
     Private Function Vindue(Optional ByVal valgt As Integer = 0) As Medlem
-        Dim w As New Medlem
-        w.Show()
+        Dim hoved As formIxdeRix = TestDb.MainWindow()
+        hoved.MedlemToolStripMenuItem.PerformClick()
+        Dim w As Medlem = hoved.MdiChildren.OfType(Of Medlem).Single()
+        AddHandler w.FormClosed, Sub() hoved.Close()
         GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(w, {EventArgs.Empty})
         Application.DoEvents()
         If valgt <> 0 Then w.ViewMedlemBindingSource.Position = w.ViewMedlemBindingSource.Find("MedlemIdent", valgt)

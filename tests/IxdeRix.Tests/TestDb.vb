@@ -83,6 +83,18 @@ Public Module TestDb
         My.Settings.currRegnskab = regnskab
     End Sub
 
+    ''' <summary>The main window as the program opens it behind the login: a login catalog holds the
+    ''' settings that BehindLogin and the test set, and the login dialog is answered as passed.</summary>
+    Public Function MainWindow() As formIxdeRix
+        NewLoginDb()
+        LoginExec("INSERT INTO UserSettings (UserID, currAfdeling, currRegnskab, smtpServer, smtpPort, mailUsr, mailPwd, useCredentials, useSSL) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)",
+                  My.Settings.UserID, My.Settings.currAfdeling, My.Settings.currRegnskab, My.Settings.smtpServer, My.Settings.smtpPort, My.Settings.smtpUser, My.Settings.smtpPwd, My.Settings.smtpUseAuth, My.Settings.smtpSSL)
+        UiHelper.OnDialog(Of formLogin)(Sub(f) f.DialogResult = DialogResult.OK)
+        Dim w As New formIxdeRix
+        w.Show()
+        Return w
+    End Function
+
     Private Function Command(ByVal conn As SqlConnection, ByVal sql As String, ByVal args() As Object) As SqlCommand
         Dim cmd As New SqlCommand(sql, conn)
         For i As Integer = 0 To args.Length - 1
