@@ -61,6 +61,10 @@ Public Class formMasseUdsendelse
                     ' after each send; otherwise later sends would also go to all earlier
                     ' recipients.
                     eMailMaster.To.Add(New System.Net.Mail.MailAddress(tmpRow.Cells("EmailCol").Value.ToString))
+                    ' Each send reads the attachments to their end: rewound, every recipient gets the whole file.
+                    For Each vedhaeftet As Attachment In eMailMaster.Attachments
+                        vedhaeftet.ContentStream.Position = 0
+                    Next
                     Try
                         smtpMaster.Send(eMailMaster)
                     Catch ex As SmtpException

@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 
 ''' <summary>Issue 7: the Medlem window and its dialogs.</summary>
 Partial Public Class MedlemTests
@@ -310,29 +308,16 @@ Partial Public Class MedlemTests
     End Sub
 
     <Fact>
-    Public Sub Mass_mail_sends_one_mail_each_and_counts_failures()
+    Public Sub Mass_mail_sends_one_mail_each_with_the_attachment_and_counts_failures()
         Klub()
         Dim a = Medlem(1, "Anna Hansen", #1/1/2020#, email:="anna@example.org")
         Medlem(2, "Bo Berg", #1/1/2020#, email:="ikke en adresse")
-        Dim listener As New TcpListener(IPAddress.Loopback, 0)
-        listener.Start()
-        Dim port As Integer = CType(listener.LocalEndpoint, IPEndPoint).Port
-        listener.Stop()
-        Dim smtp As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-u -m aiosmtpd -n -l 127.0.0.1:" & port) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Medlem(3, "Cai Holm", #1/1/2020#, email:="cai@example.org")
+        Dim maildir As String = Path.Combine(Path.GetTempPath(), "ixderix-mail-" & Guid.NewGuid.ToString("N"))
+        Dim bilag As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".pdf")
+        File.WriteAllText(bilag, "Dagsorden for generalforsamlingen")
+        Dim smtp = KontoUdtogTests.StartSmtp(maildir)
         Try
-            For i As Integer = 1 To 100
-                Try
-                    Using c As New TcpClient("127.0.0.1", port)
-                        Exit For
-                    End Using
-                Catch ex As SocketException
-                    Threading.Thread.Sleep(100)
-                End Try
-            Next
-            My.Settings.smtpServer = "127.0.0.1"
-            My.Settings.smtpPort = port
-            My.Settings.smtpSSL = False
-            My.Settings.smtpUseAuth = False
             Dim w = Vindue(a)
             w.TabControl1.SelectedTab = w.TabPage1
             Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
@@ -340,17 +325,20 @@ Partial Public Class MedlemTests
                                                           f.MailAdresserDataGridView.SelectAll()
                                                           f.TextBoxEmne.Text = "Generalforsamling"
                                                           f.TextBoxMailtekst.Text = "Kom og vær med"
+                                                          f.DsMasseudsendelse.Attatchments.Rows.Add(bilag)
                                                           f.ButtonSendMail.PerformClick()
                                                           f.Close()
                                                       End Sub)
             w.ButtonSendMail.PerformClick()
-            Assert.Equal("Mailen blev sendt til 1 modtagere." & vbLf & "Afsendelse til 1 modtagere fejlede pga fejl i adresse.", texts.Single())
+            Assert.Equal("Mailen blev sendt til 2 modtagere." & vbLf & "Afsendelse til 1 modtagere fejlede pga fejl i adresse.", texts.Single())
             UiHelper.StopWatching()
             w.Close()
         Finally
             smtp.Kill()
         End Try
-        Assert.Contains("anna@example.org", smtp.StandardOutput.ReadToEnd())
+        Dim mails = Directory.GetFiles(Path.Combine(maildir, "new")).Select(Function(m) File.ReadAllText(m)).ToList()
+        Assert.Equal(2, mails.Count)
+        Assert.All(mails, Sub(m) Assert.Contains(Convert.ToBase64String(File.ReadAllBytes(bilag)), m))
     End Sub
 
     ' Rules the jobs rest on.
