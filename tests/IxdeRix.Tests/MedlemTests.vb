@@ -170,12 +170,11 @@ Partial Public Class MedlemTests
         Assert.Equal("&Genindmeld", w.ButtonUdmeld.Text)
         UiHelper.OnDialog(Of FormGenindmeld)(Sub(f)
                                                  Assert.Equal("01-01-2020  -  15-04-2024", f.Label5.Text)
-                                                 f.DateTimePicker1.Value = Today
                                                  f.ButtonOK.PerformClick()
                                              End Sub)
         w.ButtonUdmeld.PerformClick()
         Dim igen = TestDb.Table("SELECT MedlemIndmeldDato, MedlemUdmeldDato FROM Medlemmer").Rows(0)
-        Assert.Equal(Today, CDate(igen("MedlemIndmeldDato")).Date)
+        Assert.Equal(Today, CDate(igen("MedlemIndmeldDato")))
         Assert.True(IsDBNull(igen("MedlemUdmeldDato")))
         UiHelper.StopWatching()
         w.Close()

@@ -182,7 +182,7 @@ CREATE TABLE Medlemmer (
     MedlemFodselsDato smalldatetime NULL,
     MedlemCPR nvarchar(4) NULL,
     MedlemKoen nvarchar(1) NULL,
-    MedlemIndmeldDato smalldatetime NULL,
+    MedlemIndmeldDato date NULL, -- a date: a time of day (FormGenindmeld) would keep the member off that day's lists
     MedlemUdmeldDato smalldatetime NULL,
     [MedlemFunktionInstruktør] bit NULL DEFAULT 0,
     [MedlemFunktionHjælper] bit NULL DEFAULT 0,
