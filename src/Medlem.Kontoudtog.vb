@@ -38,6 +38,22 @@ Partial Class Medlem
         End Try
     End Sub
 
+    Private Sub ButtonMailKontoudtog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMailKontoudtog.Click
+        ' Mails the statement to the member's address whatever the collection method (the designer keeps the button hidden).
+        Try
+            If MedlemGridView.SelectedRows.Count > 0 Then
+                Dim valgt As DataGridViewRow = MedlemGridView.SelectedRows(0)
+                Dim lr As New LocalReport
+                lr.ReportEmbeddedResource = "IxdeRix.KontoUdtog.rdlc"
+                funcKontoUdtog.createKontoUdtog(CInt(valgt.Cells("MedlemIdent").Value), lr)
+                Opkrevning.mailBilag("KontoUdtog", lr, valgt.Cells("MedlemNavn").Value.ToString, valgt.Cells("Email").Value.ToString)
+                MsgBox("Der er sendt Kontoudtog til " & valgt.Cells("MedlemNavn").Value.ToString, MsgBoxStyle.Information, My.Settings.ProgramNavn)
+            End If
+        Catch ex As Exception
+            MessageBox.Show("Medlem:ButtonMailKontoudtog_Click: " & ex.Message, My.Settings.ProgramNavn, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Collection method 2 mails the statement or reminder (BilagType "KontoUdtog" or "Rykker") to the
     ''' chosen member's address and confirms it; any other method prints it.

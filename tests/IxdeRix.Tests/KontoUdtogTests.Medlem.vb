@@ -4,17 +4,12 @@ Imports System.IO
 ''' (src/Medlem.Kontoudtog.vb).</summary>
 Partial Public Class KontoUdtogTests
 
-    ''' <summary>The Medlem window on member 1 and its account tab (a button clicks only when shown);
-    ''' the postings listed from the beginning of the year.</summary>
+    ''' <summary>The Medlem window on member 1, opened from the main window's menu, and its account tab (a
+    ''' button clicks only when shown); the postings listed from the beginning of the year.</summary>
     Private Function Vindue() As Medlem
-        Dim w As New Medlem
-        w.Show()
-        ' Xvfb runs no window manager to raise Activated, which fills the window.
-        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(w, {EventArgs.Empty})
-        Application.DoEvents()
+        Dim w = MedlemTests.Vindue(1)
         w.TabControl1.SelectedTab = w.tabKonto
         w.PeriodeStartDateTimePicker.Value = New Date(Today.Year, 1, 1)
-        w.ViewMedlemBindingSource.Position = w.ViewMedlemBindingSource.Find("MedlemIdent", 1)
         Return w
     End Function
 
@@ -56,9 +51,14 @@ Partial Public Class KontoUdtogTests
             w = Vindue()
             Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
             w.btnUdskrivKontoUdtog.PerformClick()
+            ' Send mail, hidden by the designer, mails it too.
+            w.ButtonMailKontoudtog.Visible = True
+            w.ButtonMailKontoudtog.PerformClick()
             UiHelper.StopWatching()
-            Assert.Equal("Der er sendt Kontoudtog til Ole Hansen", texts.Single())
-            Assert.Contains("Kontoudtog.pdf", File.ReadAllText(Directory.GetFiles(Path.Combine(maildir, "new")).Single()))
+            Assert.Equal({"Der er sendt Kontoudtog til Ole Hansen", "Der er sendt Kontoudtog til Ole Hansen"}, texts)
+            Dim mails = Directory.GetFiles(Path.Combine(maildir, "new"))
+            Assert.Equal(2, mails.Length)
+            Assert.All(mails, Sub(m) Assert.Contains("Kontoudtog.pdf", File.ReadAllText(m)))
             w.Close()
         Finally
             smtp.Kill()

@@ -25,7 +25,7 @@ Partial Public Class MedlemTests
 
     ' Opens the window from the main window's Medlem menu item and raises Activated, as a window manager
     ' does when it comes to the front (Xvfb runs none). The main window closes with it.
-    Private Function Vindue(Optional ByVal valgt As Integer = 0) As Medlem
+    Friend Shared Function Vindue(Optional ByVal valgt As Integer = 0) As Medlem
         Dim hoved As formIxdeRix = TestDb.MainWindow()
         hoved.MedlemToolStripMenuItem.PerformClick()
         Dim w As Medlem = hoved.MdiChildren.OfType(Of Medlem).Single()
