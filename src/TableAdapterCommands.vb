@@ -2,8 +2,8 @@ Imports System.Data.SqlClient
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' The insert, update and delete commands of the table adapters written for the Setup window's data
-''' sets: each @name in the statement is bound to the table's column of that name (@Original_name to
+''' The insert, update and delete commands of the table adapters written on InitAdapterBase: each
+''' @name in the statement is bound to the table's column of that name (@Original_name to
 ''' the value as loaded), typed from the column.
 ''' </summary>
 Friend Module TableAdapterCommands

@@ -240,7 +240,7 @@ Namespace dsKontoKortTableAdapters
     '''<summary>The queries of the account card. Operating accounts count credit less debit, balance
     '''accounts debit less credit (Fortegn); every posting of the fiscal year counts, dated up to the end.</summary>
     Public MustInherit Class KontoKortAdapterBase
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
 
         Protected Overridable ReadOnly Property Fortegn() As String
             Get
@@ -248,26 +248,35 @@ Namespace dsKontoKortTableAdapters
             End Get
         End Property
 
-        Protected Function FillPosteringer(ByVal dataTable As Global.System.Data.DataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Start As Date, ByVal Slut As Date) As Integer
-            Return Me.FillBy(dataTable, "SELECT BogførDato, BilagNummer, LangPosteringText, " & Me.Fortegn & " AS Beloeb, PosteringType FROM Posteringer " &
-                "WHERE (Konto = @Konto) AND (ArsRegnskab = @Regnskab) AND (BogførDato BETWEEN @Start AND @Slut) ORDER BY BogførDato, PosteringIdent",
-                "@Konto", Konto, "@Regnskab", Regnskab, "@Start", Start, "@Slut", Slut)
+        Protected Function PosteringerAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT BogførDato, BilagNummer, LangPosteringText, " & Me.Fortegn & " AS Beloeb, PosteringType FROM Posteringer " &
+                "WHERE (Konto = @Konto) AND (ArsRegnskab = @Regnskab) AND (BogførDato BETWEEN @Start AND @Slut) ORDER BY BogførDato, PosteringIdent", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@Konto", Global.System.Data.SqlDbType.Int)
+            adapter.SelectCommand.Parameters.Add("@Regnskab", Global.System.Data.SqlDbType.Int)
+            adapter.SelectCommand.Parameters.Add("@Start", Global.System.Data.SqlDbType.DateTime)
+            adapter.SelectCommand.Parameters.Add("@Slut", Global.System.Data.SqlDbType.DateTime)
+            Return adapter
         End Function
 
-        '''<summary>The balance of the postings dated before Dato (Til = False) or up to and including it: always one row.</summary>
-        Protected Function FillSaldo(ByVal dataTable As Global.System.Data.DataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Dato As Date, ByVal Til As Boolean) As Integer
-            Return Me.FillBy(dataTable, "SELECT ISNULL(SUM(" & Me.Fortegn & "), 0) AS Saldo FROM Posteringer " &
-                "WHERE (Konto = @Konto) AND (ArsRegnskab = @Regnskab) AND (BogførDato " & If(Til, "<=", "<") & " @Dato)",
-                "@Konto", Konto, "@Regnskab", Regnskab, "@Dato", Dato)
+        '''<summary>The balance of the postings dated before @Dato (Til = False) or up to and including it: always one row.</summary>
+        Protected Function SaldoAdapter(ByVal Til As Boolean) As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT ISNULL(SUM(" & Me.Fortegn & "), 0) AS Saldo FROM Posteringer " &
+                "WHERE (Konto = @Konto) AND (ArsRegnskab = @Regnskab) AND (BogførDato " & If(Til, "<=", "<") & " @Dato)", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@Konto", Global.System.Data.SqlDbType.Int)
+            adapter.SelectCommand.Parameters.Add("@Regnskab", Global.System.Data.SqlDbType.Int)
+            adapter.SelectCommand.Parameters.Add("@Dato", Global.System.Data.SqlDbType.DateTime)
+            Return adapter
         End Function
 
-        '''<summary>The lines of voucher (or invoice) BilagNummer of the given posting types.</summary>
-        Protected Function FillBilag(ByVal dataTable As Global.System.Data.DataTable, ByVal BilagNummer As Integer, ByVal Regnskab As Integer, ByVal Typer As String) As Integer
-            Return Me.FillBy(dataTable, "SELECT KontoPlan.KontoNummer, KontoPlan.KontoNavn, Posteringer.LangPosteringText, Posteringer.Debet, Posteringer.Kredit " &
+        '''<summary>The lines of voucher (or invoice) @BilagNummer of the given posting types.</summary>
+        Protected Function BilagAdapter(ByVal Typer As String) As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlan.KontoNummer, KontoPlan.KontoNavn, Posteringer.LangPosteringText, Posteringer.Debet, Posteringer.Kredit " &
                 "FROM Posteringer LEFT OUTER JOIN KontoPlan ON Posteringer.Konto = KontoPlan.KontoIdent AND Posteringer.ArsRegnskab = KontoPlan.ArsRegnskab " &
                 "WHERE (Posteringer.BilagNummer = @BilagNummer) AND (Posteringer.ArsRegnskab = @Regnskab) AND (Posteringer.PosteringType IN (" & Typer & ")) " &
-                "ORDER BY Posteringer.PosteringIdent",
-                "@BilagNummer", BilagNummer, "@Regnskab", Regnskab)
+                "ORDER BY Posteringer.PosteringIdent", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@BilagNummer", Global.System.Data.SqlDbType.Int)
+            adapter.SelectCommand.Parameters.Add("@Regnskab", Global.System.Data.SqlDbType.Int)
+            Return adapter
         End Function
     End Class
 
@@ -284,74 +293,112 @@ Namespace dsKontoKortTableAdapters
     Public Class PosteringerTableAdapter
         Inherits KontoKortAdapterBase
 
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return Me.PosteringerAdapter()
+        End Function
+
         Public Overloads Overridable Function Fill(ByVal dataTable As dsKontoKort.PosteringerDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Start As Date, ByVal Slut As Date) As Integer
-            Return Me.FillPosteringer(dataTable, Konto, Regnskab, Start, Slut)
+            Return Me.FillBy(dataTable, Konto, Regnskab, Start, Slut)
         End Function
     End Class
 
     Public Class PosteringerFinansTableAdapter
         Inherits KontoKortFinansAdapterBase
 
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return Me.PosteringerAdapter()
+        End Function
+
         Public Overloads Overridable Function Fill(ByVal dataTable As dsKontoKort.PosteringerFinansDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Start As Date, ByVal Slut As Date) As Integer
-            Return Me.FillPosteringer(dataTable, Konto, Regnskab, Start, Slut)
+            Return Me.FillBy(dataTable, Konto, Regnskab, Start, Slut)
         End Function
     End Class
 
     Public Class StartSaldoTableAdapter
         Inherits KontoKortAdapterBase
 
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return Me.SaldoAdapter(False)
+        End Function
+
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.IxdeRix.SimpleDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Start As Date) As Integer
-            Return Me.FillSaldo(dataTable, Konto, Regnskab, Start, False)
+            Return Me.FillBy(dataTable, Konto, Regnskab, Start)
         End Function
     End Class
 
     Public Class SlutSaldoTableAdapter
         Inherits KontoKortAdapterBase
 
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return Me.SaldoAdapter(True)
+        End Function
+
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.IxdeRix.SimpleDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Slut As Date) As Integer
-            Return Me.FillSaldo(dataTable, Konto, Regnskab, Slut, True)
+            Return Me.FillBy(dataTable, Konto, Regnskab, Slut)
         End Function
     End Class
 
     Public Class StartSaldoFinansTableAdapter
         Inherits KontoKortFinansAdapterBase
 
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return Me.SaldoAdapter(False)
+        End Function
+
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.IxdeRix.SimpleDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Start As Date) As Integer
-            Return Me.FillSaldo(dataTable, Konto, Regnskab, Start, False)
+            Return Me.FillBy(dataTable, Konto, Regnskab, Start)
         End Function
     End Class
 
     Public Class SlutSaldoFinansTableAdapter
         Inherits KontoKortFinansAdapterBase
 
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return Me.SaldoAdapter(True)
+        End Function
+
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.IxdeRix.SimpleDataTable, ByVal Konto As Integer, ByVal Regnskab As Integer, ByVal Slut As Date) As Integer
-            Return Me.FillSaldo(dataTable, Konto, Regnskab, Slut, True)
+            Return Me.FillBy(dataTable, Konto, Regnskab, Slut)
         End Function
     End Class
 
     '''<summary>The account's opening balance in the fiscal year (0 when it has none).</summary>
     Public Class PrimoSaldoTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT ISNULL(SUM(PrimoSaldo), 0) AS Primo FROM KontoPlan WHERE (ArsRegnskab = @Regnskab) AND (KontoIdent = @Konto)", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@Regnskab", Global.System.Data.SqlDbType.Int)
+            adapter.SelectCommand.Parameters.Add("@Konto", Global.System.Data.SqlDbType.Int)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As Global.IxdeRix.SimpleDataTable, ByVal Regnskab As Integer, ByVal Konto As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT ISNULL(SUM(PrimoSaldo), 0) AS Primo FROM KontoPlan WHERE (ArsRegnskab = @Regnskab) AND (KontoIdent = @Konto)",
-                "@Regnskab", Regnskab, "@Konto", Konto)
+            Return Me.FillBy(dataTable, Regnskab, Konto)
         End Function
     End Class
 
     Public Class BilagTableAdapter
         Inherits KontoKortAdapterBase
 
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return Me.BilagAdapter("'P', 'I', 'U', 'G'")
+        End Function
+
         Public Overloads Overridable Function Fill(ByVal dataTable As dsKontoKort.BilagDataTable, ByVal BilagNummer As Integer, ByVal Regnskab As Integer) As Integer
-            Return Me.FillBilag(dataTable, BilagNummer, Regnskab, "'P', 'I', 'U', 'G'")
+            Return Me.FillBy(dataTable, BilagNummer, Regnskab)
         End Function
     End Class
 
     Public Class FakturaTableAdapter
         Inherits KontoKortAdapterBase
 
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return Me.BilagAdapter("'F', 'L', 'K'")
+        End Function
+
         Public Overloads Overridable Function Fill(ByVal dataTable As dsKontoKort.FakturaDataTable, ByVal BilagNummer As Integer, ByVal Regnskab As Integer) As Integer
-            Return Me.FillBilag(dataTable, BilagNummer, Regnskab, "'F', 'L', 'K'")
+            Return Me.FillBy(dataTable, BilagNummer, Regnskab)
         End Function
     End Class
 End Namespace

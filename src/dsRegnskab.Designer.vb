@@ -394,23 +394,33 @@ Namespace dsRegnskabTableAdapters
 
     '''<summary>The accounts of a fiscal year, by type (operating, balance) and number, each with its heading.</summary>
     Public Class KontoplanHierakiskTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskab.KontoplanHierakiskDataTable, ByVal ArsRegnskab As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT KontoPlan.KontoPlanIdent, KontoPlan.Parent, KontoPlan.KontoIdent, KontoPlan.KontoNummer, KontoPlan.KontoNavn, " &
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlan.KontoPlanIdent, KontoPlan.Parent, KontoPlan.KontoIdent, KontoPlan.KontoNummer, KontoPlan.KontoNavn, " &
                 "KontoPlan.DriftFinans, Overskrift.KontoNavn AS Overskrift, 0 AS Debet, 0 AS Kredit " &
                 "FROM KontoPlan LEFT OUTER JOIN KontoPlan AS Overskrift ON KontoPlan.Parent = Overskrift.KontoPlanIdent " &
-                "WHERE (KontoPlan.ArsRegnskab = @ArsRegnskab) AND (KontoPlan.DriftFinans <> 0) ORDER BY KontoPlan.DriftFinans, KontoPlan.KontoNummer",
-                "@ArsRegnskab", ArsRegnskab)
+                "WHERE (KontoPlan.ArsRegnskab = @ArsRegnskab) AND (KontoPlan.DriftFinans <> 0) ORDER BY KontoPlan.DriftFinans, KontoPlan.KontoNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int)
+            Return adapter
+        End Function
+
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskab.KontoplanHierakiskDataTable, ByVal ArsRegnskab As Integer) As Integer
+            Return Me.FillBy(dataTable, ArsRegnskab)
         End Function
     End Class
 
     Public Class ArsRegnskabHovedtalTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Konto, SUM(Debet) AS Debet, SUM(Kredit) AS Kredit FROM Posteringer WHERE (ArsRegnskab = @ArsRegnskab) GROUP BY Konto", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskab.ArsRegnskabHovedtalDataTable, ByVal ArsRegnskab As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT Konto, SUM(Debet) AS Debet, SUM(Kredit) AS Kredit FROM Posteringer WHERE (ArsRegnskab = @ArsRegnskab) GROUP BY Konto",
-                "@ArsRegnskab", ArsRegnskab)
+            Return Me.FillBy(dataTable, ArsRegnskab)
         End Function
     End Class
 
@@ -421,24 +431,42 @@ Namespace dsRegnskabTableAdapters
 
     '''<summary>Declared by DriftRegnskabRapport's designer only: no query of its own.</summary>
     Public Class AarsRegnskabDriftTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return New Global.System.Data.SqlClient.SqlDataAdapter()
+        End Function
     End Class
 
     Public Class DriftResultatTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT ISNULL(SUM(Posteringer.Kredit - Posteringer.Debet), 0) AS Resultat " &
+                "FROM Posteringer INNER JOIN KontoPlan ON Posteringer.Konto = KontoPlan.KontoIdent AND Posteringer.ArsRegnskab = KontoPlan.ArsRegnskab " &
+                "WHERE (Posteringer.ArsRegnskab = @ArsRegnskab) AND (KontoPlan.DriftFinans = 1)", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskab.DriftResultatDataTable, ByVal ArsRegnskab As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT ISNULL(SUM(Posteringer.Kredit - Posteringer.Debet), 0) AS Resultat " &
-                "FROM Posteringer INNER JOIN KontoPlan ON Posteringer.Konto = KontoPlan.KontoIdent AND Posteringer.ArsRegnskab = KontoPlan.ArsRegnskab " &
-                "WHERE (Posteringer.ArsRegnskab = @ArsRegnskab) AND (KontoPlan.DriftFinans = 1)",
-                "@ArsRegnskab", ArsRegnskab)
+            Return Me.FillBy(dataTable, ArsRegnskab)
         End Function
     End Class
 
     '''<summary>Inserts postings (the row is refreshed with its new PosteringIdent) and deletes a year's special
     '''postings on an account.</summary>
     Public Class PosteringEditTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim t As New dsRegnskab.PosteringEditDataTable()
+            Dim names = (From c As Global.System.Data.DataColumn In t.Columns Where c.ColumnName <> "PosteringIdent" Select c.ColumnName).ToArray()
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter()
+            adapter.InsertCommand = RowCommand(Me.Connection, "INSERT INTO Posteringer ([" & String.Join("], [", names) & "]) VALUES (@" & String.Join(", @", names) & ");" &
+                Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SELECT PosteringIdent, [" & String.Join("], [", names) & "] FROM Posteringer WHERE (PosteringIdent = SCOPE_IDENTITY())", t)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function qDeleteResultat(ByVal Regnskab As Integer, ByVal Konto As Integer, ByVal swSpecial As String) As Integer
             Return RegnskabTables.Execute(Me.Connection, "DELETE FROM Posteringer WHERE (ArsRegnskab = @Regnskab) AND (Konto = @Konto) AND (swSpecial = @swSpecial)",
@@ -446,10 +474,7 @@ Namespace dsRegnskabTableAdapters
         End Function
 
         Public Overloads Overridable Function Update(ByVal dataTable As dsRegnskab.PosteringEditDataTable) As Integer
-            Dim names = (From c As Global.System.Data.DataColumn In dataTable.Columns Where c.ColumnName <> "PosteringIdent" Select c.ColumnName).ToArray()
-            Return Me.UpdateBy(dataTable, "INSERT INTO Posteringer ([" & String.Join("], [", names) & "]) VALUES (@" & String.Join(", @", names) & ");" &
-                Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SELECT PosteringIdent, [" & String.Join("], [", names) & "] FROM Posteringer WHERE (PosteringIdent = SCOPE_IDENTITY())",
-                Nothing, Nothing, "PosteringIdent")
+            Return Me.Adapter.Update(dataTable)
         End Function
     End Class
 End Namespace

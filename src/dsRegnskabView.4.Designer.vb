@@ -333,59 +333,78 @@ Namespace dsRegnskabViewTableAdapters
 
     '''<summary>Each member's balance on the debtor account at a date, over every fiscal year of the department.</summary>
     Public Class DebitorerTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.DebitorerDataTable, ByVal Dato As Date, ByVal DebitorKonto As Integer, ByVal AfdelingID As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT Medlemmer.MedlemIdent, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, SUM(Posteringer.Debet - Posteringer.Kredit) AS Saldo, " &
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Medlemmer.MedlemIdent, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, SUM(Posteringer.Debet - Posteringer.Kredit) AS Saldo, " &
                 "Medlemmer.MedlemUdmeldDato, Medlemmer.Email, Medlemmer.OpkrevningsMetode " &
                 "FROM Posteringer INNER JOIN Medlemmer ON Posteringer.BetalerMedlemIdent = Medlemmer.MedlemIdent " &
                 "INNER JOIN ArsRegnskab ON Posteringer.ArsRegnskab = ArsRegnskab.ArsRegnskabIdent " &
                 "WHERE (Posteringer.BogførDato <= @Dato) AND (Posteringer.Konto = @DebitorKonto) AND (ArsRegnskab.AfdelingID = @AfdelingID) " &
                 "GROUP BY Medlemmer.MedlemIdent, Medlemmer.MedlemNummer, Medlemmer.MedlemNavn, Medlemmer.MedlemUdmeldDato, Medlemmer.Email, Medlemmer.OpkrevningsMetode " &
-                "HAVING (SUM(Posteringer.Debet - Posteringer.Kredit) <> 0) ORDER BY Medlemmer.MedlemNummer",
-                "@Dato", Dato, "@DebitorKonto", DebitorKonto, "@AfdelingID", AfdelingID)
+                "HAVING (SUM(Posteringer.Debet - Posteringer.Kredit) <> 0) ORDER BY Medlemmer.MedlemNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@Dato", Global.System.Data.SqlDbType.DateTime)
+            adapter.SelectCommand.Parameters.Add("@DebitorKonto", Global.System.Data.SqlDbType.Int)
+            adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int)
+            Return adapter
+        End Function
+
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.DebitorerDataTable, ByVal Dato As Date, ByVal DebitorKonto As Integer, ByVal AfdelingID As Integer) As Integer
+            Return Me.FillBy(dataTable, Dato, DebitorKonto, AfdelingID)
         End Function
     End Class
 
     '''<summary>Each creditor's balance (credit less debit) over every fiscal year of the department.</summary>
     Public Class KreditorerTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.KreditorerDataTable, ByVal AfdelingID As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT Kreditorer.KreditorNummer, Kreditorer.KreditorNavn, SUM(Posteringer.Kredit - Posteringer.Debet) AS Saldo " &
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Kreditorer.KreditorNummer, Kreditorer.KreditorNavn, SUM(Posteringer.Kredit - Posteringer.Debet) AS Saldo " &
                 "FROM Kreditorer INNER JOIN Posteringer ON Kreditorer.KreditorIdent = Posteringer.KreditorIdent " &
                 "INNER JOIN ArsRegnskab ON Posteringer.ArsRegnskab = ArsRegnskab.ArsRegnskabIdent " &
                 "WHERE (ArsRegnskab.AfdelingID = @AfdelingID) GROUP BY Kreditorer.KreditorNummer, Kreditorer.KreditorNavn " &
-                "HAVING (SUM(Posteringer.Kredit - Posteringer.Debet) <> 0) ORDER BY Kreditorer.KreditorNummer",
-                "@AfdelingID", AfdelingID)
+                "HAVING (SUM(Posteringer.Kredit - Posteringer.Debet) <> 0) ORDER BY Kreditorer.KreditorNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int)
+            Return adapter
+        End Function
+
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.KreditorerDataTable, ByVal AfdelingID As Integer) As Integer
+            Return Me.FillBy(dataTable, AfdelingID)
         End Function
     End Class
 
     '''<summary>The invoices (F) and credit notes (K) booked in the period, with the payer; PeriodeFra holds the
     '''date an invoice was collected and PeriodeTil its due date.</summary>
     Public Class FakturaerTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.FakturaerDataTable, ByVal ArsRegnskab As Integer, ByVal Fra As Date, ByVal Til As Date) As Integer
-            Return Me.FillBy(dataTable, "SELECT Posteringer.PosteringIdent, CONVERT(nvarchar(10), Medlemmer.MedlemNummer) AS MedlemNummer, Posteringer.PosteringType, " &
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Posteringer.PosteringIdent, CONVERT(nvarchar(10), Medlemmer.MedlemNummer) AS MedlemNummer, Posteringer.PosteringType, " &
                 "Medlemmer.MedlemNavn, Posteringer.BogførDato, Posteringer.LangPosteringText, Posteringer.Debet - Posteringer.Kredit AS FakturaBelob, " &
                 "Posteringer.PeriodeFra AS OpkrevetDato, Posteringer.PeriodeTil AS ForfaldsDato, CONVERT(nvarchar(10), Posteringer.BilagNummer) AS BilagNummer, " &
                 "SystemOpkrevningsMetode.OpkrevningsMetodeText, Posteringer.OpkrevMedie " &
                 "FROM Posteringer LEFT OUTER JOIN Medlemmer ON Posteringer.BetalerMedlemIdent = Medlemmer.MedlemIdent " &
                 "LEFT OUTER JOIN SystemOpkrevningsMetode ON Posteringer.OpkrevMedie = SystemOpkrevningsMetode.Opkrevningsmetode " &
                 "WHERE (Posteringer.ArsRegnskab = @ArsRegnskab) AND (Posteringer.PosteringType IN ('F', 'K')) AND (Posteringer.BogførDato BETWEEN @Fra AND @Til) " &
-                "ORDER BY Posteringer.BilagNummer",
-                "@ArsRegnskab", ArsRegnskab, "@Fra", Fra, "@Til", Til)
+                "ORDER BY Posteringer.BilagNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int)
+            adapter.SelectCommand.Parameters.Add("@Fra", Global.System.Data.SqlDbType.DateTime)
+            adapter.SelectCommand.Parameters.Add("@Til", Global.System.Data.SqlDbType.DateTime)
+            Return adapter
+        End Function
+
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.FakturaerDataTable, ByVal ArsRegnskab As Integer, ByVal Fra As Date, ByVal Til As Date) As Integer
+            Return Me.FillBy(dataTable, ArsRegnskab, Fra, Til)
         End Function
     End Class
 
     '''<summary>The balance accounts: primo = the account's opening balance plus the postings from PrimoFra to
     '''PrimoTil (debit less credit), the debits and credits from Fra to Til, and ultimo.</summary>
     Public Class FinansRapportTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.FinansRapportDataTable, ByVal ArsRegnskab As Integer, ByVal PrimoFra As Date, ByVal PrimoTil As Date, ByVal Fra As Date, ByVal Til As Date) As Integer
-            Return Me.FillBy(dataTable, "SELECT KontoPlan.KontoNummer, KontoPlan.KontoNavn, KontoPlan.KontoIdent, KontoPlan.ArsRegnskab AS ArsRegnskabIdent, KontoPlan.Parent, " &
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlan.KontoNummer, KontoPlan.KontoNavn, KontoPlan.KontoIdent, KontoPlan.ArsRegnskab AS ArsRegnskabIdent, KontoPlan.Parent, " &
                 "ISNULL(KontoPlan.PrimoSaldo, 0) + ISNULL(Primo.Saldo, 0) AS Primosaldo, ISNULL(Periode.Debet, 0) AS Aktiver, ISNULL(Periode.Kredit, 0) AS Passiver, " &
                 "ISNULL(KontoPlan.PrimoSaldo, 0) + ISNULL(Primo.Saldo, 0) + ISNULL(Periode.Debet, 0) - ISNULL(Periode.Kredit, 0) AS UltimoSaldo, " &
                 "KontoPlanGruppeKonto.GruppeKontoNummer, KontoPlanGruppeKonto.GruppeKontoNavn, KontoPlanSamleKonto.SamleKontoNummer, KontoPlanSamleKonto.SamleKontoNavn " &
@@ -395,8 +414,17 @@ Namespace dsRegnskabViewTableAdapters
                 "WHERE (ArsRegnskab = @ArsRegnskab) AND (BogførDato BETWEEN @Fra AND @Til) GROUP BY Konto) AS Periode ON KontoPlan.KontoIdent = Periode.Konto " &
                 "LEFT OUTER JOIN KontoPlanGruppeKonto ON KontoPlan.GruppeKonto = KontoPlanGruppeKonto.GruppeKontoIdent " &
                 "LEFT OUTER JOIN KontoPlanSamleKonto ON KontoPlan.SamleKonto = KontoPlanSamleKonto.SamleKontoIdent " &
-                "WHERE (KontoPlan.ArsRegnskab = @ArsRegnskab) AND (KontoPlan.DriftFinans = 2) ORDER BY KontoPlan.KontoNummer",
-                "@ArsRegnskab", ArsRegnskab, "@PrimoFra", PrimoFra, "@PrimoTil", PrimoTil, "@Fra", Fra, "@Til", Til)
+                "WHERE (KontoPlan.ArsRegnskab = @ArsRegnskab) AND (KontoPlan.DriftFinans = 2) ORDER BY KontoPlan.KontoNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int)
+            adapter.SelectCommand.Parameters.Add("@PrimoFra", Global.System.Data.SqlDbType.DateTime)
+            adapter.SelectCommand.Parameters.Add("@PrimoTil", Global.System.Data.SqlDbType.DateTime)
+            adapter.SelectCommand.Parameters.Add("@Fra", Global.System.Data.SqlDbType.DateTime)
+            adapter.SelectCommand.Parameters.Add("@Til", Global.System.Data.SqlDbType.DateTime)
+            Return adapter
+        End Function
+
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.FinansRapportDataTable, ByVal ArsRegnskab As Integer, ByVal PrimoFra As Date, ByVal PrimoTil As Date, ByVal Fra As Date, ByVal Til As Date) As Integer
+            Return Me.FillBy(dataTable, ArsRegnskab, PrimoFra, PrimoTil, Fra, Til)
         End Function
 
         '''<summary>Stamps a posting as collected on Dato without collecting it.</summary>
@@ -408,10 +436,10 @@ Namespace dsRegnskabViewTableAdapters
     '''<summary>The operating accounts: this period's credits (Indtægt), debits (Udgift) and result, the budgets
     '''of the fiscal year, its parent and its child, and the parent year's result.</summary>
     Public Class DriftRapportTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.DriftRapportDataTable, ByVal ArsRegnskab As Integer, ByVal Fra As Date, ByVal Til As Date) As Integer
-            Return Me.FillBy(dataTable, "SELECT KontoPlan.KontoNummer, KontoPlan.KontoNavn, Sidste.BudgetKredit AS LastBudget, ISNULL(SidsteRes.Resultat, 0) AS LastResultat, " &
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT KontoPlan.KontoNummer, KontoPlan.KontoNavn, Sidste.BudgetKredit AS LastBudget, ISNULL(SidsteRes.Resultat, 0) AS LastResultat, " &
                 "KontoPlan.BudgetKredit AS DetteBudget, ISNULL(Periode.Kredit, 0) AS Indtægt, ISNULL(Periode.Debet, 0) AS Udgift, " &
                 "ISNULL(Periode.Kredit, 0) - ISNULL(Periode.Debet, 0) AS DetteResultat, Naeste.BudgetKredit AS NextBudget, " &
                 "KontoPlan.ArsRegnskab AS ArsRegnskabIdent, KontoPlan.KontoIdent, KontoPlan.Parent " &
@@ -423,8 +451,15 @@ Namespace dsRegnskabViewTableAdapters
                 "ON SidsteRes.ArsRegnskab = ArsRegnskab.Parent AND SidsteRes.Konto = KontoPlan.KontoIdent " &
                 "LEFT OUTER JOIN ArsRegnskab AS NaesteAar ON NaesteAar.Parent = KontoPlan.ArsRegnskab " &
                 "LEFT OUTER JOIN KontoPlan AS Naeste ON Naeste.ArsRegnskab = NaesteAar.ArsRegnskabIdent AND Naeste.KontoIdent = KontoPlan.KontoIdent " &
-                "WHERE (KontoPlan.ArsRegnskab = @ArsRegnskab) AND (KontoPlan.DriftFinans = 1) ORDER BY KontoPlan.KontoNummer",
-                "@ArsRegnskab", ArsRegnskab, "@Fra", Fra, "@Til", Til)
+                "WHERE (KontoPlan.ArsRegnskab = @ArsRegnskab) AND (KontoPlan.DriftFinans = 1) ORDER BY KontoPlan.KontoNummer", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@ArsRegnskab", Global.System.Data.SqlDbType.Int)
+            adapter.SelectCommand.Parameters.Add("@Fra", Global.System.Data.SqlDbType.DateTime)
+            adapter.SelectCommand.Parameters.Add("@Til", Global.System.Data.SqlDbType.DateTime)
+            Return adapter
+        End Function
+
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsRegnskabView.DriftRapportDataTable, ByVal ArsRegnskab As Integer, ByVal Fra As Date, ByVal Til As Date) As Integer
+            Return Me.FillBy(dataTable, ArsRegnskab, Fra, Til)
         End Function
     End Class
 End Namespace

@@ -5,36 +5,52 @@ Namespace dsStatistikTableAdapters
 
     Partial Public Class viewStatistikAldersGrupperTableAdapter
 
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Tekst FROM viewStatistikAldersGrupper ORDER BY FraAlder", Me.Connection)
+        End Function
+
         Public Overloads Overridable Function Fill(ByVal dataTable As dsStatistik.viewStatistikAldersGrupperDataTable) As Integer
-            Return Me.FillBy(dataTable, "SELECT Tekst FROM viewStatistikAldersGrupper ORDER BY FraAlder")
+            Return Me.FillBy(dataTable)
         End Function
     End Class
 
     '''<summary>The age band that an age falls in.</summary>
     Public Class getAldersGruppeTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Tekst FROM StatistikAldersGrupper WHERE (FraAlder <= @Alder) AND (TilAlder >= @Alder) ORDER BY FraAlder", Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@Alder", Global.System.Data.SqlDbType.Int)
+            Return adapter
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsStatistik.getAldersGruppeDataTable, ByVal Alder As Integer) As Integer
-            Return Me.FillBy(dataTable, "SELECT Tekst FROM StatistikAldersGrupper WHERE (FraAlder <= @Alder) AND (TilAlder >= @Alder) ORDER BY FraAlder", "@Alder", Alder)
+            Return Me.FillBy(dataTable, Alder)
         End Function
     End Class
 
     '''<summary>The age bands, lowest first; Update writes back the edited, added and deleted bands.</summary>
     Public Class EditStatistikAldersGrupperTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
 
         Private Const Felter As String = "SELECT AldersGruppeID, FraAlder, TilAlder, Tekst FROM StatistikAldersGrupper "
 
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Dim t As New dsStatistik.EditStatistikAldersGrupperDataTable()
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter(Felter & "ORDER BY FraAlder", Me.Connection)
+            adapter.InsertCommand = RowCommand(Me.Connection, "INSERT INTO [StatistikAldersGrupper] ([FraAlder], [TilAlder], [Tekst]) VALUES (@FraAlder, @TilAlder, @Tekst); " &
+                Felter & "WHERE (AldersGruppeID = SCOPE_IDENTITY())", t)
+            adapter.UpdateCommand = RowCommand(Me.Connection, "UPDATE [StatistikAldersGrupper] SET [FraAlder] = @FraAlder, [TilAlder] = @TilAlder, [Tekst] = @Tekst WHERE ([AldersGruppeID] = @Original_AldersGruppeID)", t)
+            adapter.DeleteCommand = RowCommand(Me.Connection, "DELETE FROM [StatistikAldersGrupper] WHERE ([AldersGruppeID] = @Original_AldersGruppeID)", t)
+            Return adapter
+        End Function
+
         Public Overloads Overridable Function Fill(ByVal dataTable As dsStatistik.EditStatistikAldersGrupperDataTable) As Integer
-            Return Me.FillBy(dataTable, Felter & "ORDER BY FraAlder")
+            Return Me.FillBy(dataTable)
         End Function
 
         Public Overloads Overridable Function Update(ByVal dataTable As dsStatistik.EditStatistikAldersGrupperDataTable) As Integer
-            Return Me.UpdateBy(dataTable,
-                "INSERT INTO [StatistikAldersGrupper] ([FraAlder], [TilAlder], [Tekst]) VALUES (@FraAlder, @TilAlder, @Tekst); " &
-                Felter & "WHERE (AldersGruppeID = SCOPE_IDENTITY())",
-                "UPDATE [StatistikAldersGrupper] SET [FraAlder] = @FraAlder, [TilAlder] = @TilAlder, [Tekst] = @Tekst WHERE ([AldersGruppeID] = @Original_AldersGruppeID)",
-                "DELETE FROM [StatistikAldersGrupper] WHERE ([AldersGruppeID] = @Original_AldersGruppeID)", "AldersGruppeID")
+            Return Me.Adapter.Update(dataTable)
         End Function
     End Class
 
@@ -48,14 +64,14 @@ Namespace dsStatistikTableAdapters
     '''are given. The columns are the table's own; AldersGruppe is left to the forms.
     '''</summary>
     Public MustInherit Class TilskudTableAdapter
-        Inherits Global.IxdeRix.TableAdapterBase
+        Inherits Global.IxdeRix.InitAdapterBase
 
-        Protected Function FillTilskud(ByVal dataTable As Global.System.Data.DataTable, ByVal periode As Boolean, ByVal Dato As Date, ByVal NaesteAar As Date, ByVal KrevetMaaneder As Integer,
-                                       ByVal KrevetPosteringer As String, ByVal PosteringerKonto As Integer, ByVal AarStart As Date) As Integer
+        '''<summary>The query for the table's columns; FillBy takes Dato, NaesteAar, KrevetMaaneder, KrevetPosteringer, PosteringerKonto, AarStart.</summary>
+        Protected Function TilskudAdapter(ByVal dataTable As Global.System.Data.DataTable, ByVal periode As Boolean) As Global.System.Data.SqlClient.SqlDataAdapter
             Dim aktivitet As Boolean = dataTable.Columns.Contains("AktivitetNavn")
             Dim kolonner As String = String.Join(", ", From c As Global.System.Data.DataColumn In dataTable.Columns Where c.ColumnName <> "AldersGruppe" Select "[" & c.ColumnName & "]")
             Dim sidsteDag As String = If(periode, "DATEADD(day, -1, CASE WHEN M.MedlemUdmeldDato IS NULL OR M.MedlemUdmeldDato > @NaesteAar THEN @NaesteAar ELSE M.MedlemUdmeldDato END)", "@Dato")
-            Return Me.FillBy(dataTable, "SELECT " & kolonner & " FROM (SELECT M.*, " &
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT " & kolonner & " FROM (SELECT M.*, " &
                 "DATEDIFF(year, M.MedlemFodselsDato, @Dato) - CASE WHEN DATEADD(year, DATEDIFF(year, M.MedlemFodselsDato, @Dato), M.MedlemFodselsDato) > @Dato THEN 1 ELSE 0 END AS Alder, " &
                 "DATEDIFF(month, CASE WHEN M.MedlemIndmeldDato > @AarStart THEN M.MedlemIndmeldDato ELSE @AarStart END, " & sidsteDag & ") + 1 AS IndmeldteMaaneder, " &
                 "(SELECT COUNT(*) FROM Posteringer WHERE (Posteringer.MedlemIdent = M.MedlemIdent) AND (Posteringer.Konto = @PosteringerKonto) " &
@@ -64,28 +80,42 @@ Namespace dsStatistikTableAdapters
                     "INNER JOIN Aktiviteter ON Aktiviteter.AktivitetID = MedlemAktiviteter.AktivitetID", " FROM viewStatistikMedlemmer AS M") &
                 If(periode, " WHERE (M.MedlemIndmeldDato < @NaesteAar) AND (M.MedlemUdmeldDato IS NULL OR M.MedlemUdmeldDato > @AarStart)",
                     " WHERE (M.MedlemIndmeldDato <= @Dato) AND (M.MedlemUdmeldDato IS NULL OR M.MedlemUdmeldDato > @Dato)") &
-                ") AS T WHERE (IndmeldteMaaneder >= @KrevetMaaneder) AND ([AntalOpkrævninger] >= CONVERT(int, @KrevetPosteringer)) ORDER BY MedlemNummer" & If(aktivitet, ", AktivitetNavn", ""),
-                "@Dato", Dato, "@NaesteAar", NaesteAar, "@KrevetMaaneder", KrevetMaaneder, "@KrevetPosteringer", KrevetPosteringer, "@PosteringerKonto", PosteringerKonto, "@AarStart", AarStart)
+                ") AS T WHERE (IndmeldteMaaneder >= @KrevetMaaneder) AND ([AntalOpkrævninger] >= CONVERT(int, @KrevetPosteringer)) ORDER BY MedlemNummer" & If(aktivitet, ", AktivitetNavn", ""), Me.Connection)
+            adapter.SelectCommand.Parameters.Add("@Dato", Global.System.Data.SqlDbType.DateTime)
+            adapter.SelectCommand.Parameters.Add("@NaesteAar", Global.System.Data.SqlDbType.DateTime)
+            adapter.SelectCommand.Parameters.Add("@KrevetMaaneder", Global.System.Data.SqlDbType.Int)
+            adapter.SelectCommand.Parameters.Add("@KrevetPosteringer", Global.System.Data.SqlDbType.NVarChar)
+            adapter.SelectCommand.Parameters.Add("@PosteringerKonto", Global.System.Data.SqlDbType.Int)
+            adapter.SelectCommand.Parameters.Add("@AarStart", Global.System.Data.SqlDbType.DateTime)
+            Return adapter
         End Function
     End Class
 
     '''<summary>Counts on a date: Fill(table, Dato, next 1 January, months, postings, account, this 1 January).</summary>
-    Public MustInherit Class TilskudDatoTableAdapter(Of TTable As Global.System.Data.DataTable)
+    Public MustInherit Class TilskudDatoTableAdapter(Of TTable As {Global.System.Data.DataTable, New})
         Inherits TilskudTableAdapter
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return Me.TilskudAdapter(New TTable(), False)
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As TTable, ByVal Dato As Date, ByVal NaesteAar As Date, ByVal KrevetMaaneder As Integer,
                                                    ByVal KrevetPosteringer As String, ByVal PosteringerKonto As Integer, ByVal AarStart As Date) As Integer
-            Return Me.FillTilskud(dataTable, False, Dato, NaesteAar, KrevetMaaneder, KrevetPosteringer, PosteringerKonto, AarStart)
+            Return Me.FillBy(dataTable, Dato, NaesteAar, KrevetMaaneder, KrevetPosteringer, PosteringerKonto, AarStart)
         End Function
     End Class
 
     '''<summary>Counts for the year: Fill(table, Dato, next 1 January, months, postings, this 1 January, account).</summary>
-    Public MustInherit Class TilskudPeriodeTableAdapter(Of TTable As Global.System.Data.DataTable)
+    Public MustInherit Class TilskudPeriodeTableAdapter(Of TTable As {Global.System.Data.DataTable, New})
         Inherits TilskudTableAdapter
+
+        Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Return Me.TilskudAdapter(New TTable(), True)
+        End Function
 
         Public Overloads Overridable Function Fill(ByVal dataTable As TTable, ByVal Dato As Date, ByVal NaesteAar As Date, ByVal KrevetMaaneder As Integer,
                                                    ByVal KrevetPosteringer As String, ByVal AarStart As Date, ByVal PosteringerKonto As Integer) As Integer
-            Return Me.FillTilskud(dataTable, True, Dato, NaesteAar, KrevetMaaneder, KrevetPosteringer, PosteringerKonto, AarStart)
+            Return Me.FillBy(dataTable, Dato, NaesteAar, KrevetMaaneder, KrevetPosteringer, PosteringerKonto, AarStart)
         End Function
     End Class
 
