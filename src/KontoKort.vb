@@ -29,6 +29,11 @@ Public Class KontoKort
         PrimoSaldoTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         BilagTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         FakturaTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
+        ' Mono's BindingSource drops a DataMember given on another BindingSource while the form is being
+        ' built: set it again and bind the grid anew (on .NET this changes nothing).
+        BilagViewBindingSource.DataMember = "BilagView"
+        BilagGridView.DataSource = Nothing
+        BilagGridView.DataSource = BilagViewBindingSource
         lbKonto.Text = funcKontoPlan.getKontoNummer(Konto, Regnskab) & " " & funcKontoPlan.getKontoNavn(Konto, Regnskab)
         ' A fixed format keeps the label, the report parameter and the file name the same
         ' regardless of regional settings.

@@ -6,7 +6,7 @@ Partial Public Class KasseKladdeTests
 
     ''' <summary>Runs a handler that the test cannot reach by a click: Activated (no window manager
     ''' under Xvfb), Leave, and buttons the designer hides.</summary>
-    Private Shared Sub Kald(ByVal target As Object, ByVal handler As String)
+    Friend Shared Sub Kald(ByVal target As Object, ByVal handler As String)
         target.GetType.GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {target, EventArgs.Empty})
     End Sub
 

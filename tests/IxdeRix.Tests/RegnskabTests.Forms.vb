@@ -123,6 +123,26 @@ Partial Public Class RegnskabTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub Account_card_from_the_main_window_lists_the_lines_of_the_selected_invoice()
+        Seed()
+        Dim w = TestDb.MainWindow(1, 1)
+        w.RegnskabToolStripMenuItem.PerformClick()
+        Dim f = w.MdiChildren.OfType(Of Regnskab).Single()
+        KasseKladdeTests.Kald(f, "Regnskab_Activated")
+        f.DriftRegnskabDataGridView.Rows(0).Selected = True   ' Kontingent
+        Dim lines As Object() = Nothing
+        UiHelper.OnDialog(Of KontoKort)(Sub(k)
+                                            k.KontoKortDataGridView.Rows(1).Selected = True   ' invoice 101
+                                            lines = k.BilagGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value).ToArray()
+                                            k.Close()
+                                        End Sub)
+        f.btnVisKontoKortDrift.PerformClick()
+        UiHelper.StopWatching()
+        Assert.Equal(New Object() {"Debitorer", "Kontingent"}, lines)
+        w.Close()
+    End Sub
+
     ' Rules the jobs rest on.
 
     <Fact>

@@ -83,6 +83,21 @@ Public Module TestDb
         My.Settings.currRegnskab = regnskab
     End Sub
 
+    ''' <summary>The main window as the program opens it, on the customer catalog made before: a user (1)
+    ''' whose settings name the department and year, behind the login that the test answers.</summary>
+    Public Function MainWindow(ByVal afdeling As Integer, ByVal regnskab As Integer) As formIxdeRix
+        NewLoginDb()
+        LoginExec("INSERT INTO [User] (UserNavn, Password, CustID) VALUES ('ann', 'pw', 'T1')")
+        LoginExec("INSERT INTO UserSettings (UserID, currAfdeling, currRegnskab, smtpServer, smtpPort, mailUsr, mailPwd) VALUES (1, @p0, @p1, '127.0.0.1', 25, '', '')", afdeling, regnskab)
+        UiHelper.OnDialog(Of formLogin)(Sub(f)
+                                            My.Settings.UserID = 1
+                                            f.DialogResult = DialogResult.OK
+                                        End Sub)
+        Dim w As New formIxdeRix
+        w.Show()
+        Return w
+    End Function
+
     Private Function Command(ByVal conn As SqlConnection, ByVal sql As String, ByVal args() As Object) As SqlCommand
         Dim cmd As New SqlCommand(sql, conn)
         For i As Integer = 0 To args.Length - 1
