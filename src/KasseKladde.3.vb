@@ -338,6 +338,10 @@ Partial Public Class KasseKladde
                 ' number combo's handler.
                 ComboBoxMedlemNummer.SelectedValue = CType(DslookupMedlem.SkyldigeMedlemmer.FindByMedlemIdent(CType(tbl.Rows(0)("MedlemIdent"), Integer))("MedlemIdent"), Integer)
                 TextBoxMedlemNummerSoeg.Text = ""
+                ' Under Mono the invoice box keeps the focus that its Leave takes back after a number
+                ' that finds no member, and as the focus moves on it searches that number again and
+                ' clears the member found here: the member number replaces the invoice search.
+                TextBoxFakturaNummerSoeg.Text = ""
                 tbIndbetalingBelob.Focus()
             Else
                 Console.Beep()

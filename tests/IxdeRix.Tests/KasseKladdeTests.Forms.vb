@@ -269,6 +269,30 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(#3/10/2026#, t.Rows(0)("PeriodeFra"))
     End Sub
 
+    ' Issue 19: a member number typed after a refused payment (no member for a credit note's number)
+    <Fact>
+    Public Sub After_a_refused_payment_a_member_number_selects_the_member_and_its_balance()
+        Klub()
+        TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn) VALUES (8, 'Bo')")
+        Linie("F", 1, 0, 375, bilag:=100, bogfoert:=#3/1/2026#, betaler:=1)
+        Linie("F", 1, 0, 200, bilag:=101, bogfoert:=#3/1/2026#, betaler:=2)
+        Linie("K", 1, 50, 0, bilag:=102, bogfoert:=#3/2/2026#, betaler:=1)
+        Dim w = TestDb.MainWindow(1, 1)
+        w.KassekladdeToolStripMenuItem.PerformClick()
+        Dim f = w.MdiChildren.OfType(Of KasseKladde).Single()
+        Kald(f, "KasseKladde_Activated")
+        f.TabControl1.SelectedIndex = 2
+        f.TextBoxFakturaNummerSoeg.Text = "102"
+        Kald(f, "TextBoxFakturaNummerSoeg_Leave")
+        f.btnRegistrerIndbetaling.PerformClick()
+        f.TextBoxMedlemNummerSoeg.Text = "8"
+        Kald(f, "TextBoxMedlemNummerSoeg_Leave")
+        Assert.Contains("Medlem skal angives.", Meddelelser)
+        Assert.Equal({"8", "Bo", "200,00"}, {f.ComboBoxMedlemNummer.Text, f.ComboBoxMedlemNavn.Text, f.tbIndbetalingBelob.Text})
+        w.Close()
+        UiHelper.StopWatching()
+    End Sub
+
     ' Job 13 and 14
     <Fact>
     Public Sub Payments_are_marked_deleted_and_posted_under_one_voucher()
