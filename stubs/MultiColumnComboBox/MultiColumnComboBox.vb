@@ -35,6 +35,8 @@ Namespace Edneeis.Controls
         Private _showColumnHeader As Boolean
         ' Column widths in pixels as last laid out (fitted ones measured when the list drops down).
         Private _widths As Integer() = New Integer() {}
+        ' True while SelectedValue is being set (see AllowSelection).
+        Private _settingValue As Boolean
 
         Public Sub New()
             DrawMode = DrawMode.OwnerDrawFixed
@@ -132,6 +134,31 @@ Namespace Edneeis.Controls
                 If value AndAlso DrawMode = DrawMode.OwnerDrawFixed Then DrawMode = DrawMode.OwnerDrawVariable
                 Invalidate()
             End Set
+        End Property
+
+        ''' <summary>As ComboBox's. A value that no item holds (DBNull.Value, say) leaves nothing
+        ''' selected, as the control does on .NET: Mono's ComboBox, told to select nothing, moves its
+        ''' list's position to the first item, and that move selected the first item again.</summary>
+        <Bindable(True), Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Shadows Property SelectedValue As Object
+            Get
+                Return MyBase.SelectedValue
+            End Get
+            Set(value As Object)
+                _settingValue = True
+                Try
+                    MyBase.SelectedValue = value
+                Finally
+                    _settingValue = False
+                End Try
+            End Set
+        End Property
+
+        ''' <summary>The position change that setting SelectedValue makes selects nothing more.</summary>
+        Protected Overrides ReadOnly Property AllowSelection As Boolean
+            Get
+                Return Not _settingValue AndAlso MyBase.AllowSelection
+            End Get
         End Property
 
         <DefaultValue(GetType(Border3DStyle), "Flat")>

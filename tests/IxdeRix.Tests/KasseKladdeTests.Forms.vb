@@ -224,6 +224,32 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(200D, CDec(t.Rows(0)("Kredit")))
     End Sub
 
+    ' Issue 19: a new invoice draft starts without an account, so a line without one is refused
+    <Fact>
+    Public Sub New_invoice_draft_starts_without_an_account_and_refuses_a_line_without_one()
+        Klub()
+        Dim w = TestDb.MainWindow(1, 1)
+        w.KassekladdeToolStripMenuItem.PerformClick()
+        Dim f = w.MdiChildren.OfType(Of KasseKladde).Single()
+        Kald(f, "KasseKladde_Activated")
+        f.TabControl1.SelectedIndex = 1
+        Dim konto As Object = 0
+        UiHelper.OnDialog(Of FakturaKladdeEdit)(Sub(d)
+                                                    konto = d.cbKonto.SelectedValue
+                                                    d.FakturaMedlem.SelectedValue = 1
+                                                    d.tbFakturaTekst.Text = "Trøje"
+                                                    d.tbBelob.Text = "200"
+                                                    d.btnTilfojFakturaLinie.PerformClick()
+                                                    d.btnLuk.PerformClick()
+                                                End Sub)
+        f.btnNyFakturaKladde.PerformClick()
+        UiHelper.StopWatching()
+        Assert.Null(konto)
+        Assert.Contains("Konto skal angives.", Meddelelser)
+        Assert.Equal(0, Linjer("PosteringType = 'L'").Rows.Count)
+        w.Close()
+    End Sub
+
     ' Job 9
     <Fact>
     Public Sub Posting_drafts_makes_invoices_and_credit_notes()
