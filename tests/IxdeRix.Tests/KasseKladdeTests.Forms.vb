@@ -6,7 +6,7 @@ Partial Public Class KasseKladdeTests
 
     ''' <summary>Runs a handler that the test cannot reach by a click: Activated (no window manager
     ''' under Xvfb), Leave, and buttons the designer hides.</summary>
-    Private Shared Sub Kald(ByVal target As Object, ByVal handler As String)
+    Friend Shared Sub Kald(ByVal target As Object, ByVal handler As String)
         target.GetType.GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {target, EventArgs.Empty})
     End Sub
 
@@ -224,6 +224,32 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(200D, CDec(t.Rows(0)("Kredit")))
     End Sub
 
+    ' Issue 19: a new invoice draft starts without an account, so a line without one is refused
+    <Fact>
+    Public Sub New_invoice_draft_starts_without_an_account_and_refuses_a_line_without_one()
+        Klub()
+        Dim w = TestDb.MainWindow()
+        w.KassekladdeToolStripMenuItem.PerformClick()
+        Dim f = w.MdiChildren.OfType(Of KasseKladde).Single()
+        Kald(f, "KasseKladde_Activated")
+        f.TabControl1.SelectedIndex = 1
+        Dim konto As Object = 0
+        UiHelper.OnDialog(Of FakturaKladdeEdit)(Sub(d)
+                                                    konto = d.cbKonto.SelectedValue
+                                                    d.FakturaMedlem.SelectedValue = 1
+                                                    d.tbFakturaTekst.Text = "Trøje"
+                                                    d.tbBelob.Text = "200"
+                                                    d.btnTilfojFakturaLinie.PerformClick()
+                                                    d.btnLuk.PerformClick()
+                                                End Sub)
+        f.btnNyFakturaKladde.PerformClick()
+        UiHelper.StopWatching()
+        Assert.Null(konto)
+        Assert.Contains("Konto skal angives.", Meddelelser)
+        Assert.Equal(0, Linjer("PosteringType = 'L'").Rows.Count)
+        w.Close()
+    End Sub
+
     ' Job 9
     <Fact>
     Public Sub Posting_drafts_makes_invoices_and_credit_notes()
@@ -267,6 +293,30 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(1, t.Rows(0)("BetalerMedlemIdent"))
         Assert.Equal(375D, CDec(t.Rows(0)("Kredit")))
         Assert.Equal(#3/10/2026#, t.Rows(0)("PeriodeFra"))
+    End Sub
+
+    ' Issue 19: a member number typed after a refused payment (no member for a credit note's number)
+    <Fact>
+    Public Sub After_a_refused_payment_a_member_number_selects_the_member_and_its_balance()
+        Klub()
+        TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn) VALUES (8, 'Bo')")
+        Linie("F", 1, 0, 375, bilag:=100, bogfoert:=#3/1/2026#, betaler:=1)
+        Linie("F", 1, 0, 200, bilag:=101, bogfoert:=#3/1/2026#, betaler:=2)
+        Linie("K", 1, 50, 0, bilag:=102, bogfoert:=#3/2/2026#, betaler:=1)
+        Dim w = TestDb.MainWindow()
+        w.KassekladdeToolStripMenuItem.PerformClick()
+        Dim f = w.MdiChildren.OfType(Of KasseKladde).Single()
+        Kald(f, "KasseKladde_Activated")
+        f.TabControl1.SelectedIndex = 2
+        f.TextBoxFakturaNummerSoeg.Text = "102"
+        Kald(f, "TextBoxFakturaNummerSoeg_Leave")
+        f.btnRegistrerIndbetaling.PerformClick()
+        f.TextBoxMedlemNummerSoeg.Text = "8"
+        Kald(f, "TextBoxMedlemNummerSoeg_Leave")
+        Assert.Contains("Medlem skal angives.", Meddelelser)
+        Assert.Equal({"8", "Bo", "200,00"}, {f.ComboBoxMedlemNummer.Text, f.ComboBoxMedlemNavn.Text, f.tbIndbetalingBelob.Text})
+        w.Close()
+        UiHelper.StopWatching()
     End Sub
 
     ' Job 13 and 14
