@@ -1,5 +1,6 @@
 '''<summary>
-'''The services (Katalog) of one department, by name, for the agreement forms' service list.
+'''The subscriptions (Katalog, Abonnement = 1) of one department, by name, for the agreement forms'
+'''service list.
 '''</summary>
 <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true)>  _
@@ -38,7 +39,7 @@ Namespace dslookupYdelseTableAdapters
         Inherits InitAdapterBase
         
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT YdelseIdent, YdelseNavn FROM Katalog WHERE (AfdelingID = @AfdelingID) ORDER BY YdelseNavn", Me.Connection)
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT YdelseIdent, YdelseNavn FROM Katalog WHERE (AfdelingID = @AfdelingID) AND (Abonnement = 1) ORDER BY YdelseNavn", Me.Connection)
             adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int, 4, "AfdelingID")
             Return adapter
         End Function

@@ -1,12 +1,12 @@
 ''' <summary>Issue 8: a member's agreements (Aftaler) through AftaleEdit, FormStopAftale and funcAftaler.</summary>
 Public Class AftaleTests
 
-    ''' <summary>Department 1 with service 1 (Kontingent) and service 2 of department 2; members 1 (Ann)
-    ''' and 2 (Bo); agreement 1: Ann on Kontingent from 1 Feb 2026, collected to 1 May 2026, with a
-    ''' one-off 50 + 12,50 VAT.</summary>
+    ''' <summary>Department 1 with subscription 1 (Kontingent) and cash sale 3 (T-shirt), subscription 2
+    ''' of department 2; members 1 (Ann) and 2 (Bo); agreement 1: Ann on Kontingent from 1 Feb 2026,
+    ''' collected to 1 May 2026, with a one-off 50 + 12,50 VAT.</summary>
     Private Sub Klub()
         TestDb.NewCustomerDb()
-        TestDb.Exec("INSERT INTO Katalog (YdelseNavn, AfdelingID) VALUES ('Kontingent', 1), ('Andet', 2)")
+        TestDb.Exec("INSERT INTO Katalog (YdelseNavn, AfdelingID, Abonnement) VALUES ('Kontingent', 1, 1), ('Andet', 2, 1), ('T-shirt', 1, 0)")
         TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn, MedlemAdresse) VALUES (7, 'Ann', 'Vej 1'), (8, 'Bo', 'Vej 2')")
         TestDb.Exec("INSERT INTO Aftaler (MedlemIdent, YdelseIdent, StartDato, [OpkrævetTilDato], EngangsBetaling, EngangsMoms) VALUES (1, 1, @p0, @p1, 50, 12.5)", #2/1/2026#, #5/1/2026#)
         TestDb.BehindLogin(1, 1)
@@ -131,7 +131,7 @@ Public Class AftaleTests
     ' Rules the jobs rest on
 
     <Fact>
-    Public Sub Lists_hold_the_departments_services_and_the_members_not_resigned_before_today()
+    Public Sub Lists_hold_the_departments_subscriptions_and_the_members_not_resigned_before_today()
         Klub()
         TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn, MedlemUdmeldDato) VALUES (9, 'Udmeldt', @p0)", Today.AddDays(-1))
         VisAftale(1, 0, 1, 0, Sub(f)
