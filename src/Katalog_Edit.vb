@@ -122,8 +122,11 @@ Public Class Katalog_Edit
             ' When any other period is chosen, the payment-free value is reset to 0.
             BetalingsFriComboBox.SelectedValue = 0
             ' The box is disabled and never validated, and Mono's EndEdit does not read the
-            ' controls: write the 0 to the row here.
-            BetalingsFriComboBox.DataBindings("SelectedValue").WriteValue()
+            ' controls: write the 0 to the row here. Mono matches SelectedValue only to a smallint
+            ' of the lookup, so the Integer 0 may leave the box empty: the row gets the 0 itself,
+            ' and the box shows it from the row.
+            CType(KatalogBindingSource.Current, DataRowView)("BetalingsFri") = 0
+            BetalingsFriComboBox.DataBindings("SelectedValue").ReadValue()
         End If
     End Sub
 
