@@ -33,8 +33,9 @@ Partial Public Class dsAftaleEdit
             Me.Columns.Add("YdelseIdent", GetType(Integer)).AllowDBNull = false
             Me.Columns.Add("StartDato", GetType(Date))
             Me.Columns.Add("SlutDato", GetType(Date))
-            Me.Columns.Add("EngangsBetaling", GetType(Decimal))
-            Me.Columns.Add("EngangsMoms", GetType(Decimal))
+            ' A new agreement has no one-off amount or VAT (0) until one is typed: billing reads them as numbers.
+            Me.Columns.Add("EngangsBetaling", GetType(Decimal)).DefaultValue = 0D
+            Me.Columns.Add("EngangsMoms", GetType(Decimal)).DefaultValue = 0D
             Me.Columns.Add("Bemærkning", GetType(String)).MaxLength = 255
             Me.Columns.Add("OpkrævetTilDato", GetType(Date))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {columnAftaleident}, true))
