@@ -2,7 +2,11 @@ Public Class Aktiviteter
     Private Sub Aktiviteter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set before Fill so loading uses the configured database.
         Me.AktiviteterTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
+        ' Mono's grid answers the Fill's reset while it holds only its new row and adds a pending row
+        ' to the list, which then hides the rows: fill with the grid unbound and bind it anew.
+        DataGridView1.DataSource = Nothing
         Me.AktiviteterTableAdapter.Fill(Me.DsAktiviteter.Aktiviteter)
+        DataGridView1.DataSource = AktiviteterBindingSource
 
     End Sub
 

@@ -9,7 +9,11 @@ Public Class formSetupPostBy
     Private Sub formSetupPostBy_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Must precede Fill so the data comes from the configured database.
         PostbyTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
+        ' Mono's grid answers the Fill's reset while it holds only its new row and adds a pending row
+        ' to the list, which then hides the rows: fill with the grid unbound and bind it anew.
+        PostbyDataGridView.DataSource = Nothing
         Me.PostbyTableAdapter.Fill(DsSetupPostBy.Postby)
+        PostbyDataGridView.DataSource = PostbyBindingSource
 
     End Sub
 

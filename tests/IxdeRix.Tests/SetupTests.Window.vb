@@ -8,6 +8,31 @@ Partial Public Class SetupTests
         Return f
     End Function
 
+    ''' <summary>The Setup window as the user opens it: the main window behind the login, then its Opsætning menu item.</summary>
+    Private Shared Function FraMenu() As Setup
+        Dim w = TestDb.MainWindow()
+        w.OpsætningToolStripMenuItem.PerformClick()
+        Return w.MdiChildren.OfType(Of Setup).Single()
+    End Function
+
+    ''' <summary>Notes the grid's rows (column c), renames the first in the grid, deletes the second, adds one with the values, saves.</summary>
+    Private Shared Sub RetGrid(ByVal g As DataGridView, ByVal c As Integer, ByVal navn As String, ByVal gem As Button, ByVal vist As List(Of String), ByVal ParamArray ny() As Object)
+        vist.Add(String.Join("/", g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(c).Value)))
+        g.CurrentCell = g.Rows(0).Cells(c)
+        g.BeginEdit(False)
+        g.EditingControl.Text = navn
+        g.EndEdit()
+        Dim bs = CType(g.DataSource, BindingSource)
+        bs.RemoveAt(1)
+        Dim n = CType(bs.AddNew(), DataRowView)
+        For i As Integer = 0 To ny.Length - 1 Step 2
+            n(CStr(ny(i))) = ny(i + 1)
+        Next
+        n.EndEdit()
+        gem.PerformClick()
+        g.FindForm().Close()
+    End Sub
+
     ''' <summary>Notes the title of the next dialog of type T and closes it unsaved.</summary>
     Private Shared Sub Lukket(Of T As Form)(ByVal aabnet As List(Of String))
         UiHelper.OnDialog(Of T)(Sub(d)
@@ -84,6 +109,27 @@ Partial Public Class SetupTests
         Assert.Equal("6/2", aabnet.Last())
         Assert.Equal("kasserer@roklubben.dk", TestDb.Scalar("SELECT eMail_From FROM Afdeling WHERE AfdelingID = 1"))
         Assert.Equal("kasserer@roklubben.dk", f.EMail_FromLabel1.Text)
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
+    Public Sub Municipalities_postcodes_and_activities_show_their_rows_and_save_what_is_added_renamed_and_deleted()
+        Forening()
+        TestDb.Exec("INSERT INTO Kommuner (KommuneNummer, KommuneNavn) VALUES ('265', 'Roskilde'), ('350', 'Lejre')")
+        TestDb.Exec("INSERT INTO Postby (Postnummer, [By]) VALUES ('4320', 'Lejre')")
+        TestDb.Exec("INSERT INTO Aktiviteter (AktivitetNavn) VALUES ('Roning'), ('Kajak')")
+        Dim f = FraMenu()
+        Dim vist As New List(Of String)
+        UiHelper.OnDialog(Of formSetupKommuner)(Sub(d) RetGrid(d.KommunerDataGridView, 1, "Roskilde K", d.ButtonGem, vist, "KommuneNummer", "101", "KommuneNavn", "København"))
+        Klik(f.ButtonKommuner)
+        UiHelper.OnDialog(Of formSetupPostBy)(Sub(d) RetGrid(d.PostbyDataGridView, 1, "Roskilde C", d.ButtonGem, vist, "Postnummer", "2000", "By", "Frederiksberg"))
+        Klik(f.ButtonPostnumre)
+        UiHelper.OnDialog(Of Aktiviteter)(Sub(d) RetGrid(d.DataGridView1, 1, "Ro", d.btnGem, vist, "AktivitetNavn", "Sejl"))
+        Klik(f.ButtonAktiviteter)
+        Assert.Equal({"Roskilde/Lejre", "Roskilde/Lejre", "Kajak/Roning"}, vist)
+        Dim gemt = From sql In {"SELECT KommuneNavn FROM Kommuner", "SELECT [By] FROM Postby", "SELECT AktivitetNavn FROM Aktiviteter"}
+                   Select String.Join("/", TestDb.Table(sql & " ORDER BY 1").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal({"København/Roskilde K", "Frederiksberg/Roskilde C", "Ro/Sejl"}, gemt)
         UiHelper.StopWatching()
     End Sub
 
