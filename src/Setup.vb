@@ -64,7 +64,9 @@ Partial Public Class Setup
         AfdelingListeBindingSource.Position = AfdelingListeBindingSource.Find("AfdelingID", My.Settings.currAfdeling)
 
         ' The same applies to the fiscal year: a missing id gives -1 from Find.
-        ArsRegnskabListeBindingSource.Position = ArsRegnskabListeBindingSource.Find("ArsRegnskabIdent", My.Settings.currRegnskab)
+        ' Mono does not move the year grid through ArsRegnskabListeBindingSource, which is chained onto
+        ' the grid's own source: position the grid's source.
+        FKArsRegnskabAfdelingBindingSource.Position = FKArsRegnskabAfdelingBindingSource.Find("ArsRegnskabIdent", My.Settings.currRegnskab)
 
         ' DBNull.ToString returns an empty string, so the first test already catches a null logo.
         ' The second test never decides the outcome.

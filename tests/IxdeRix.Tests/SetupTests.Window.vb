@@ -134,6 +134,17 @@ Partial Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub Setup_from_the_menu_selects_the_current_year_and_shows_its_balances_and_budget()
+        Forening()
+        Kontoplan()
+        Dim f = FraMenu()
+        Assert.Equal("2026", f.ArsRegnskabListeDataGridView.CurrentRow.Cells("colArsRegnskabNavn").Value)
+        Assert.Equal({"5010"}, Celler(f.PrimoKontiDataGridView, "DataGridViewTextBoxColumn11"))
+        Assert.Equal(1000D, CDec(f.BudgetDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn22").Value))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
     Public Sub Setup_deletes_a_department_only_when_it_has_no_fiscal_years()
         Forening()
         TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn) VALUES ('Roning')")
