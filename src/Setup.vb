@@ -101,6 +101,12 @@ Partial Public Class Setup
         RykkerGebyrKontoBindingSource.Filter = "AfdelingID = " & valgtAfdeling()
     End Sub
 
+    Private Sub AfdelingListeDataGridView_RowLeave(sender As Object, e As DataGridViewCellEventArgs) Handles AfdelingListeDataGridView.RowLeave
+        ' Mono keeps the year position when the next department's list comes in, and a shorter list
+        ' then throws (CurrencyManager.Current, DataGridView.MoveCurrentCell): start on its first year.
+        FKArsRegnskabAfdelingBindingSource.Position = 0
+    End Sub
+
     Private Sub ArsRegnskabListeDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles ArsRegnskabListeDataGridView.SelectionChanged
         ' The selected year's opening balances and budget; none when the department has no year.
         If valgtRegnskab() = 0 Then

@@ -145,6 +145,21 @@ Partial Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub Clicking_a_department_with_one_year_while_the_second_year_is_selected_shows_that_departments_year_and_details()
+        Forening()
+        TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn, Gebyr1) VALUES ('Roning', 40)")
+        TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn, FraDato, Tildato) VALUES (2, 'R2025', @p0, @p1)", #1/1/2025#, #12/31/2025#)
+        Dim f = FraMenu()
+        Dim g = f.AfdelingListeDataGridView
+        f.ArsRegnskabListeDataGridView.CurrentCell = f.ArsRegnskabListeDataGridView.Rows(1).Cells("colArsRegnskabNavn")
+        g.CurrentCell = g.Rows(f.AfdelingListeBindingSource.Find("AfdelingID", 2)).Cells("colAfdelingNavn")
+        Application.DoEvents()
+        Assert.Equal({"R2025"}, Celler(f.ArsRegnskabListeDataGridView, "colArsRegnskabNavn"))
+        Assert.Equal(40D, CDec(f.Gebyr1Label1.Text))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
     Public Sub Setup_deletes_a_department_only_when_it_has_no_fiscal_years()
         Forening()
         TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn) VALUES ('Roning')")
