@@ -28,6 +28,9 @@ Public Class Regnskab_Edit
         ' none. Checking the box runs CheckedChanged, which fills the list.
         If Not IsDBNull(DsArsRegnskabEdit.ArsRegnskab.Rows(0).Item("Parent")) AndAlso CInt(DsArsRegnskabEdit.ArsRegnskab.Rows(0).Item("Parent")) > 0 Then
             cbKopierKontoplan.Checked = True
+            ' Mono's combo box does not take the bound Parent again once CheckedChanged has filled its
+            ' list, and SelectedValue stays Nothing: read the binding again.
+            ParentComboBox.DataBindings(0).ReadValue()
         End If
 
         ' Set window header

@@ -211,6 +211,22 @@ Partial Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub A_year_with_a_parent_is_saved_from_the_year_editor_on_the_first_Gem()
+        Forening()
+        Dim f = FraMenu()
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        UiHelper.OnDialog(Of Regnskab_Edit)(Sub(d)
+                                                Skriv(d.ArsRegnskabNavnTextBox, "2026 ny")
+                                                d.btnGem.PerformClick()
+                                                If d.Visible Then d.Close()
+                                            End Sub)
+        Klik(f.ButtonRedigerRegnskab)
+        Assert.Empty(texts)
+        Assert.Equal({"2026 ny", "1"}, TestDb.Table("SELECT ArsRegnskabNavn, Parent FROM ArsRegnskab WHERE ArsRegnskabIdent = 2").Rows(0).ItemArray.Select(Function(v) v.ToString()))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
     Public Sub A_closed_year_keeps_its_dates_and_VAT_and_a_year_with_postings_outside_its_dates_is_refused()
         Forening()
         TestDb.Exec("UPDATE ArsRegnskab SET Afsluttet = 1 WHERE ArsRegnskabIdent = 1")
