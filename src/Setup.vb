@@ -119,42 +119,52 @@ Partial Public Class Setup
     End Sub
 
     Private Sub ButtonRedigerStamData_Click(sender As Object, e As EventArgs) Handles ButtonRedigerStamData.Click
-        If New formSetupForening().ShowDialog() = DialogResult.OK Then Setup_Load(sender, e)
+        ' Each dialog is disposed when it closes: under Mono one left to the finalizer ended the program
+        ' (a GDI+ ArgumentException from Regnskab_Edit's finalizer).
+        Using frm As New formSetupForening
+            If frm.ShowDialog() = DialogResult.OK Then Setup_Load(sender, e)
+        End Using
     End Sub
 
     Private Sub ButtonKommuner_Click(sender As Object, e As EventArgs) Handles ButtonKommuner.Click
-        Dim frm As New formSetupKommuner
-        frm.ShowDialog()
+        Using frm As New formSetupKommuner
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub ButtonPostnumre_Click(sender As Object, e As EventArgs) Handles ButtonPostnumre.Click
-        If New formSetupPostBy().ShowDialog() = DialogResult.OK Then StamDataTableAdapter.Fill(DsSetup.StamData)
+        Using frm As New formSetupPostBy
+            If frm.ShowDialog() = DialogResult.OK Then StamDataTableAdapter.Fill(DsSetup.StamData)
+        End Using
     End Sub
 
     Private Sub ButtonAktiviteter_Click(sender As Object, e As EventArgs) Handles ButtonAktiviteter.Click
-        Dim frm As New Aktiviteter
-        frm.ShowDialog()
+        Using frm As New Aktiviteter
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub ButtonNyAfdeling_Click(sender As Object, e As EventArgs) Handles ButtonNyAfdeling.Click
-        Dim frm As New Afdeling_Edit
-        frm.parmAfdelingID = 0
-        If frm.ShowDialog() = DialogResult.OK Then AfdelingListeTableAdapter.Fill(DsSetup.AfdelingListe)
+        Using frm As New Afdeling_Edit
+            frm.parmAfdelingID = 0
+            If frm.ShowDialog() = DialogResult.OK Then AfdelingListeTableAdapter.Fill(DsSetup.AfdelingListe)
+        End Using
     End Sub
 
     Private Sub ButtonRedigerAfdeling_Click(sender As Object, e As EventArgs) Handles ButtonRedigerAfdeling.Click, AfdelingListeDataGridView.DoubleClick
         If valgtAfdeling() = 0 Then Exit Sub
-        Dim frm As New formSetupAfdeling
-        frm.formSetupAfdelingAfdelingID = valgtAfdeling()
-        frm.formSetupAfdelingRegnskabID = valgtRegnskab()
-        ' The dialog's tabs come in the same order as the detail tabs here.
-        frm.tabPageIndex = TabControl3.SelectedIndex
-        If frm.ShowDialog() = DialogResult.OK Then
-            Dim id As Integer = valgtAfdeling()
-            AfdelingListeTableAdapter.Fill(DsSetup.AfdelingListe)
-            RykkerGebyrKontoTableAdapter.Fill(DsSetup.RykkerGebyrKonto)
-            AfdelingListeBindingSource.Position = AfdelingListeBindingSource.Find("AfdelingID", id)
-        End If
+        Using frm As New formSetupAfdeling
+            frm.formSetupAfdelingAfdelingID = valgtAfdeling()
+            frm.formSetupAfdelingRegnskabID = valgtRegnskab()
+            ' The dialog's tabs come in the same order as the detail tabs here.
+            frm.tabPageIndex = TabControl3.SelectedIndex
+            If frm.ShowDialog() = DialogResult.OK Then
+                Dim id As Integer = valgtAfdeling()
+                AfdelingListeTableAdapter.Fill(DsSetup.AfdelingListe)
+                RykkerGebyrKontoTableAdapter.Fill(DsSetup.RykkerGebyrKonto)
+                AfdelingListeBindingSource.Position = AfdelingListeBindingSource.Find("AfdelingID", id)
+            End If
+        End Using
     End Sub
 
     Private Sub ButtonSletAfdeling_Click(sender As Object, e As EventArgs) Handles ButtonSletAfdeling.Click
@@ -174,16 +184,18 @@ Partial Public Class Setup
 
     Private Sub ButtonNyRegnskab_Click(sender As Object, e As EventArgs) Handles ButtonNyRegnskab.Click
         If valgtAfdeling() = 0 Then Exit Sub
-        Dim frm As New Regnskab_Opret
-        frm.parmAfdelingID = valgtAfdeling()
-        If frm.ShowDialog() = DialogResult.OK Then ArsRegnskabListeTableAdapter.Fill(DsSetup.ArsRegnskabListe)
+        Using frm As New Regnskab_Opret
+            frm.parmAfdelingID = valgtAfdeling()
+            If frm.ShowDialog() = DialogResult.OK Then ArsRegnskabListeTableAdapter.Fill(DsSetup.ArsRegnskabListe)
+        End Using
     End Sub
 
     Private Sub ButtonRedigerRegnskab_Click(sender As Object, e As EventArgs) Handles ButtonRedigerRegnskab.Click, ArsRegnskabListeDataGridView.DoubleClick
         If valgtRegnskab() = 0 Then Exit Sub
-        Dim frm As New Regnskab_Edit
-        frm.parmRegnskab = valgtRegnskab()
-        If frm.ShowDialog() = DialogResult.OK Then ArsRegnskabListeTableAdapter.Fill(DsSetup.ArsRegnskabListe)
+        Using frm As New Regnskab_Edit
+            frm.parmRegnskab = valgtRegnskab()
+            If frm.ShowDialog() = DialogResult.OK Then ArsRegnskabListeTableAdapter.Fill(DsSetup.ArsRegnskabListe)
+        End Using
     End Sub
 
     Private Sub ButtonSletRegnskab_Click(sender As Object, e As EventArgs) Handles ButtonSletRegnskab.Click
@@ -202,9 +214,10 @@ Partial Public Class Setup
 
     Private Sub ButtonKontoPlan_Click(sender As Object, e As EventArgs) Handles ButtonKontoPlan.Click
         If valgtRegnskab() = 0 Then Exit Sub
-        Dim frm As New KontoPlan
-        frm.parmKontoPlanArsRegnskab = valgtRegnskab()
-        frm.ShowDialog()
+        Using frm As New KontoPlan
+            frm.parmKontoPlanArsRegnskab = valgtRegnskab()
+            frm.ShowDialog()
+        End Using
         ArsRegnskabListeDataGridView_SelectionChanged(sender, e)
     End Sub
 
@@ -215,16 +228,19 @@ Partial Public Class Setup
 
     Private Sub ButtonBudget_Click(sender As Object, e As EventArgs) Handles ButtonBudget.Click
         If valgtRegnskab() = 0 Then Exit Sub
-        Dim frm As New formBudget
-        frm.Regnskab = valgtRegnskab()
-        If frm.ShowDialog() = DialogResult.OK Then ArsRegnskabListeDataGridView_SelectionChanged(sender, e)
+        Using frm As New formBudget
+            frm.Regnskab = valgtRegnskab()
+            If frm.ShowDialog() = DialogResult.OK Then ArsRegnskabListeDataGridView_SelectionChanged(sender, e)
+        End Using
     End Sub
 
     Private Sub ButtonSkiftRegnskab_Click(sender As Object, e As EventArgs) Handles ButtonSkiftRegnskab.Click
-        If New Afdeling().ShowDialog() = DialogResult.OK Then
-            TextBoxcurrAfdeling.Text = funcForening.getAfdelingNavn(My.Settings.currAfdeling)
-            TextBoxcurrRegnskab.Text = funcArsRegnskab.getRegnskabNavn(My.Settings.currRegnskab)
-        End If
+        Using frm As New Afdeling
+            If frm.ShowDialog() = DialogResult.OK Then
+                TextBoxcurrAfdeling.Text = funcForening.getAfdelingNavn(My.Settings.currAfdeling)
+                TextBoxcurrRegnskab.Text = funcArsRegnskab.getRegnskabNavn(My.Settings.currRegnskab)
+            End If
+        End Using
     End Sub
 
 End Class

@@ -227,6 +227,24 @@ Partial Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub The_dialogs_that_the_Setup_window_opens_are_disposed_when_they_close()
+        Forening()
+        Kontoplan()
+        Dim f = FraMenu()
+        Dim aabnet As New List(Of Form)
+        For Each b In {f.ButtonRedigerStamData, f.ButtonKommuner, f.ButtonPostnumre, f.ButtonAktiviteter, f.ButtonNyAfdeling, f.ButtonRedigerAfdeling, f.ButtonNyRegnskab, f.ButtonRedigerRegnskab, f.ButtonKontoPlan, f.ButtonBudget, f.ButtonSkiftRegnskab}
+            UiHelper.OnDialog(Of Form)(Sub(d)
+                                           aabnet.Add(d)
+                                           d.Close()
+                                       End Sub)
+            Klik(b)
+        Next
+        Assert.Equal(11, aabnet.Count)
+        Assert.All(aabnet, Sub(d) Assert.True(d.IsDisposed, d.Name))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
     Public Sub A_closed_year_keeps_its_dates_and_VAT_and_a_year_with_postings_outside_its_dates_is_refused()
         Forening()
         TestDb.Exec("UPDATE ArsRegnskab SET Afsluttet = 1 WHERE ArsRegnskabIdent = 1")
