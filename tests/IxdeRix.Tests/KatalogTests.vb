@@ -9,6 +9,7 @@ Public Class KatalogTests
     Private Function Seed() As Integer
         TestDb.NewCustomerDb()
         TestDb.BehindLogin(1, 1)
+        TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn) VALUES (1, '2026')")
         TestDb.Exec("INSERT INTO KontoPlan (Parent, NodeLevel, ArsRegnskab, KontoIdent, DriftFinans, KontoNummer, KontoNavn) VALUES (0, 1, 1, 10, 1, 1010, 'Kontingent')")
         TestDb.Exec("INSERT INTO KontoPlan (Parent, NodeLevel, ArsRegnskab, KontoIdent, DriftFinans, KontoNummer, KontoNavn) VALUES (0, 1, 1, 20, 2, 5010, 'Bank')")
         Dim sql As String = "INSERT INTO Katalog (YdelseNavn, YdelsePris, YdelseMoms, PrisPeriode, ForudBetaling, FakturaTextKort, FakturaTextLang, BetalingsFri, Abonnement, KontoIdent, AfdelingID) " &

@@ -245,6 +245,19 @@ Partial Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub Deleting_a_year_from_the_Setup_window_deletes_its_chart_of_accounts()
+        Forening()
+        Kontoplan()
+        TestDb.Exec("INSERT INTO KontoPlan (Parent, NodeLevel, ArsRegnskab, KontoIdent, DriftFinans, KontoNummer, KontoNavn) VALUES (0, 0, 1, 1, 1, 1010, 'Kontingent')")
+        Dim f = FraMenu()
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.Yes)
+        Klik(f.ButtonSletRegnskab)
+        Assert.Equal({"Slet regnskabet 2026 med kontoplan?"}, texts)
+        Assert.Equal({0, 1}, {Antal("SELECT COUNT(*) FROM KontoPlan WHERE ArsRegnskab = 2"), Antal("SELECT COUNT(*) FROM KontoPlan WHERE ArsRegnskab = 1")})
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
     Public Sub A_closed_year_keeps_its_dates_and_VAT_and_a_year_with_postings_outside_its_dates_is_refused()
         Forening()
         TestDb.Exec("UPDATE ArsRegnskab SET Afsluttet = 1 WHERE ArsRegnskabIdent = 1")

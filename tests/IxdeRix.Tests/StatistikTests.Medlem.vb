@@ -4,6 +4,7 @@ Partial Public Class StatistikTests
     <Fact>
     Public Sub Medlem_window_opens_the_counts_and_the_age_groups_with_its_choices()
         Klub()
+        TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn) VALUES (1, '2026')")
         TestDb.Exec("INSERT INTO KontoPlan (Parent, NodeLevel, ArsRegnskab, KontoIdent, DriftFinans, KontoNummer, KontoNavn) VALUES (0, 1, 1, 300, 1, 1010, 'Kontingent')")
         Dim w As New Medlem
         w.Show()

@@ -117,11 +117,12 @@ CREATE TABLE ArsRegnskab (
 )
 GO
 
+-- A year's chart of accounts goes with the year (Afdeling_Regnskaber.SletRegnskab: "Slet regnskabet ... med kontoplan?").
 CREATE TABLE KontoPlan (
     KontoPlanIdent int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     Parent int NOT NULL,
     NodeLevel smallint NOT NULL,
-    ArsRegnskab int NOT NULL,
+    ArsRegnskab int NOT NULL REFERENCES ArsRegnskab (ArsRegnskabIdent) ON DELETE CASCADE,
     KontoIdent int NOT NULL,
     GruppeKonto int NULL,
     SamleKonto int NULL,
