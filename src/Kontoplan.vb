@@ -100,7 +100,9 @@ Public Class KontoPlan
                     Me.gbKontoDetaljer.Enabled = True
                     ' Setting Checked raises DriftFinans_Changed, which writes DriftFinans back to
                     ' the row and enables budget or opening balance to match.
-                    If CInt(Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position)("DriftFinans")) = 1 Then
+                    ' The binding source's current row: after a delete its position skips the deleted
+                    ' row, which Rows still holds.
+                    If CInt(CType(KontoPlanBindingSource.Current, DataRowView).Row("DriftFinans")) = 1 Then
                         Me.RadioButtonDrift.Checked = True
                     Else
                         Me.RadioButtonFinans.Checked = True
@@ -157,32 +159,32 @@ Public Class KontoPlan
 
     Private Sub btnSletNode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSletNode.Click
 
-        If CInt(Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position)("DriftFinans")) = 0 Then
-            If MessageBox.Show("Vil du slette overskrift " & Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position)("KontoNummer").ToString() & " - " & _
-                               Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position)("KontoNavn").ToString() & " ?", _
+        If CInt(CType(KontoPlanBindingSource.Current, DataRowView).Row("DriftFinans")) = 0 Then
+            If MessageBox.Show("Vil du slette overskrift " & CType(KontoPlanBindingSource.Current, DataRowView).Row("KontoNummer").ToString() & " - " & _
+                               CType(KontoPlanBindingSource.Current, DataRowView).Row("KontoNavn").ToString() & " ?", _
                                evtaNor.Settings.constPROGRAMNAVN, MessageBoxButtons.YesNo, _
                                MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 ' Delete only marks the row; the database delete happens at the next
                 ' KontoPlanTableAdapter.Update, on Deactivate or close.
-                Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position).Delete()
+                CType(KontoPlanBindingSource.Current, DataRowView).Row.Delete()
                 TreeView1.SelectedNode.Remove()
             End If
         Else
             ' Accounts are checked for postings by KontoIdent. Headings are deleted without this
             ' check.
-            If KontoHasPosteringer(CLng(Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position)("KontoIdent"))) Then
+            If KontoHasPosteringer(CLng(CType(KontoPlanBindingSource.Current, DataRowView).Row("KontoIdent"))) Then
                 MessageBox.Show("Der er registreret posteringer på konto " & vbLf & _
-                                 Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position)("KontoNummer").ToString() & " - " & _
-                                 Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position)("KontoNavn").ToString() & vbLf & _
+                                 CType(KontoPlanBindingSource.Current, DataRowView).Row("KontoNummer").ToString() & " - " & _
+                                 CType(KontoPlanBindingSource.Current, DataRowView).Row("KontoNavn").ToString() & vbLf & _
                                "kontoen kan ikke slettes", _
                                evtaNor.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, _
                                MessageBoxIcon.Information)
             Else
-                If MessageBox.Show("Vil du slette konto " & Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position)("KontoNummer").ToString() & " - " & _
-                                   Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position)("KontoNavn").ToString() & " ?", _
+                If MessageBox.Show("Vil du slette konto " & CType(KontoPlanBindingSource.Current, DataRowView).Row("KontoNummer").ToString() & " - " & _
+                                   CType(KontoPlanBindingSource.Current, DataRowView).Row("KontoNavn").ToString() & " ?", _
                                    evtaNor.Settings.constPROGRAMNAVN, MessageBoxButtons.YesNo, _
                                    MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                    Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position).Delete()
+                    CType(KontoPlanBindingSource.Current, DataRowView).Row.Delete()
                     TreeView1.SelectedNode.Remove()
                 End If
             End If
@@ -315,13 +317,13 @@ Public Class KontoPlan
             Me.tbPrimoSaldo.Enabled = False
             Me.AutoAfloftMomsCheckBox.Enabled = True
             ' 1 marks a Drift account: budget and automatic VAT apply, opening balance does not.
-            Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position)("DriftFinans") = 1
+            CType(KontoPlanBindingSource.Current, DataRowView).Row("DriftFinans") = 1
         Else
             Me.tbBudget.Enabled = False
             Me.tbPrimoSaldo.Enabled = True
             Me.AutoAfloftMomsCheckBox.Enabled = False
             ' 2 marks a Finans account: only the opening balance is editable.
-            Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position)("DriftFinans") = 2
+            CType(KontoPlanBindingSource.Current, DataRowView).Row("DriftFinans") = 2
         End If
     End Sub
 
@@ -349,7 +351,7 @@ Public Class KontoPlan
 
             KontoPlanBindingSource.Position = KontoPlanBindingSource.Find("KontoPlanIdent", DraggedNode.ImageIndex)
             ' Only the dragged row's Parent changes here; it is saved with the next Update.
-            Me.KontoPlanKonto.KontoPlan.Rows(KontoPlanBindingSource.Position)("Parent") = TargetNode.ImageIndex
+            CType(KontoPlanBindingSource.Current, DataRowView).Row("Parent") = TargetNode.ImageIndex
             DraggedNode.Remove()
             TargetNode.Nodes.Add(DraggedNode)
             TargetNode.Expand()

@@ -258,6 +258,29 @@ Partial Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub After_deleting_an_account_the_chart_editor_shows_and_changes_the_selected_account()
+        Forening()
+        Kontoplan()
+        Dim f = FraMenu()
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.Yes)
+        Dim finans As Boolean
+        UiHelper.OnDialog(Of KontoPlan)(Sub(d)
+                                            Dim root = d.TreeView1.Nodes(0)
+                                            d.TreeView1.SelectedNode = root.Nodes(0).Nodes(0)
+                                            d.btnSletNode.PerformClick()
+                                            d.TreeView1.SelectedNode = root.Nodes(1)
+                                            finans = d.RadioButtonFinans.Checked
+                                            d.RadioButtonDrift.Checked = True
+                                            d.btnClose.PerformClick()
+                                        End Sub)
+        Klik(f.ButtonKontoPlan)
+        Assert.Equal({"Vil du slette konto 1010 - Kontingent ?"}, texts)
+        Assert.True(finans)
+        Assert.Equal({"1000/0", "5010/1"}, TestDb.Table("SELECT KontoNummer, DriftFinans FROM KontoPlan WHERE ArsRegnskab = 2 ORDER BY 1").Rows.Cast(Of DataRow).Select(Function(r) r(0) & "/" & r(1)))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
     Public Sub A_closed_year_keeps_its_dates_and_VAT_and_a_year_with_postings_outside_its_dates_is_refused()
         Forening()
         TestDb.Exec("UPDATE ArsRegnskab SET Afsluttet = 1 WHERE ArsRegnskabIdent = 1")
