@@ -8,6 +8,31 @@ Partial Public Class SetupTests
         Return f
     End Function
 
+    ''' <summary>The Setup window as the user opens it: the main window behind the login, then its Opsætning menu item.</summary>
+    Private Shared Function FraMenu() As Setup
+        Dim w = TestDb.MainWindow()
+        w.OpsætningToolStripMenuItem.PerformClick()
+        Return w.MdiChildren.OfType(Of Setup).Single()
+    End Function
+
+    ''' <summary>Notes the grid's rows (column c), renames the first in the grid, deletes the second, adds one with the values, saves.</summary>
+    Private Shared Sub RetGrid(ByVal g As DataGridView, ByVal c As Integer, ByVal navn As String, ByVal gem As Button, ByVal vist As List(Of String), ByVal ParamArray ny() As Object)
+        vist.Add(String.Join("/", g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(c).Value)))
+        g.CurrentCell = g.Rows(0).Cells(c)
+        g.BeginEdit(False)
+        g.EditingControl.Text = navn
+        g.EndEdit()
+        Dim bs = CType(g.DataSource, BindingSource)
+        bs.RemoveAt(1)
+        Dim n = CType(bs.AddNew(), DataRowView)
+        For i As Integer = 0 To ny.Length - 1 Step 2
+            n(CStr(ny(i))) = ny(i + 1)
+        Next
+        n.EndEdit()
+        gem.PerformClick()
+        g.FindForm().Close()
+    End Sub
+
     ''' <summary>Notes the title of the next dialog of type T and closes it unsaved.</summary>
     Private Shared Sub Lukket(Of T As Form)(ByVal aabnet As List(Of String))
         UiHelper.OnDialog(Of T)(Sub(d)
@@ -88,6 +113,53 @@ Partial Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub Municipalities_postcodes_and_activities_show_their_rows_and_save_what_is_added_renamed_and_deleted()
+        Forening()
+        TestDb.Exec("INSERT INTO Kommuner (KommuneNummer, KommuneNavn) VALUES ('265', 'Roskilde'), ('350', 'Lejre')")
+        TestDb.Exec("INSERT INTO Postby (Postnummer, [By]) VALUES ('4320', 'Lejre')")
+        TestDb.Exec("INSERT INTO Aktiviteter (AktivitetNavn) VALUES ('Roning'), ('Kajak')")
+        Dim f = FraMenu()
+        Dim vist As New List(Of String)
+        UiHelper.OnDialog(Of formSetupKommuner)(Sub(d) RetGrid(d.KommunerDataGridView, 1, "Roskilde K", d.ButtonGem, vist, "KommuneNummer", "101", "KommuneNavn", "København"))
+        Klik(f.ButtonKommuner)
+        UiHelper.OnDialog(Of formSetupPostBy)(Sub(d) RetGrid(d.PostbyDataGridView, 1, "Roskilde C", d.ButtonGem, vist, "Postnummer", "2000", "By", "Frederiksberg"))
+        Klik(f.ButtonPostnumre)
+        UiHelper.OnDialog(Of Aktiviteter)(Sub(d) RetGrid(d.DataGridView1, 1, "Ro", d.btnGem, vist, "AktivitetNavn", "Sejl"))
+        Klik(f.ButtonAktiviteter)
+        Assert.Equal({"Roskilde/Lejre", "Roskilde/Lejre", "Kajak/Roning"}, vist)
+        Dim gemt = From sql In {"SELECT KommuneNavn FROM Kommuner", "SELECT [By] FROM Postby", "SELECT AktivitetNavn FROM Aktiviteter"}
+                   Select String.Join("/", TestDb.Table(sql & " ORDER BY 1").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal({"København/Roskilde K", "Frederiksberg/Roskilde C", "Ro/Sejl"}, gemt)
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
+    Public Sub Setup_from_the_menu_selects_the_current_year_and_shows_its_balances_and_budget()
+        Forening()
+        Kontoplan()
+        Dim f = FraMenu()
+        Assert.Equal("2026", f.ArsRegnskabListeDataGridView.CurrentRow.Cells("colArsRegnskabNavn").Value)
+        Assert.Equal({"5010"}, Celler(f.PrimoKontiDataGridView, "DataGridViewTextBoxColumn11"))
+        Assert.Equal(1000D, CDec(f.BudgetDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn22").Value))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
+    Public Sub Clicking_a_department_with_one_year_while_the_second_year_is_selected_shows_that_departments_year_and_details()
+        Forening()
+        TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn, Gebyr1) VALUES ('Roning', 40)")
+        TestDb.Exec("INSERT INTO ArsRegnskab (AfdelingID, ArsRegnskabNavn, FraDato, Tildato) VALUES (2, 'R2025', @p0, @p1)", #1/1/2025#, #12/31/2025#)
+        Dim f = FraMenu()
+        Dim g = f.AfdelingListeDataGridView
+        f.ArsRegnskabListeDataGridView.CurrentCell = f.ArsRegnskabListeDataGridView.Rows(1).Cells("colArsRegnskabNavn")
+        g.CurrentCell = g.Rows(f.AfdelingListeBindingSource.Find("AfdelingID", 2)).Cells("colAfdelingNavn")
+        Application.DoEvents()
+        Assert.Equal({"R2025"}, Celler(f.ArsRegnskabListeDataGridView, "colArsRegnskabNavn"))
+        Assert.Equal(40D, CDec(f.Gebyr1Label1.Text))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
     Public Sub Setup_deletes_a_department_only_when_it_has_no_fiscal_years()
         Forening()
         TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn) VALUES ('Roning')")
@@ -135,6 +207,76 @@ Partial Public Class SetupTests
         Klik(f.ButtonSletRegnskab)
         Assert.Equal({"2025", "2026"}, Celler(f.ArsRegnskabListeDataGridView, "colArsRegnskabNavn"))
         Assert.Equal(0, Antal("SELECT COUNT(*) FROM KontoPlanFastKontoOpsatning WHERE ArsRegnskab = 3"))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
+    Public Sub A_year_with_a_parent_is_saved_from_the_year_editor_on_the_first_Gem()
+        Forening()
+        Dim f = FraMenu()
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        UiHelper.OnDialog(Of Regnskab_Edit)(Sub(d)
+                                                Skriv(d.ArsRegnskabNavnTextBox, "2026 ny")
+                                                d.btnGem.PerformClick()
+                                                If d.Visible Then d.Close()
+                                            End Sub)
+        Klik(f.ButtonRedigerRegnskab)
+        Assert.Empty(texts)
+        Assert.Equal({"2026 ny", "1"}, TestDb.Table("SELECT ArsRegnskabNavn, Parent FROM ArsRegnskab WHERE ArsRegnskabIdent = 2").Rows(0).ItemArray.Select(Function(v) v.ToString()))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
+    Public Sub The_dialogs_that_the_Setup_window_opens_are_disposed_when_they_close()
+        Forening()
+        Kontoplan()
+        Dim f = FraMenu()
+        Dim aabnet As New List(Of Form)
+        For Each b In {f.ButtonRedigerStamData, f.ButtonKommuner, f.ButtonPostnumre, f.ButtonAktiviteter, f.ButtonNyAfdeling, f.ButtonRedigerAfdeling, f.ButtonNyRegnskab, f.ButtonRedigerRegnskab, f.ButtonKontoPlan, f.ButtonBudget, f.ButtonSkiftRegnskab}
+            UiHelper.OnDialog(Of Form)(Sub(d)
+                                           aabnet.Add(d)
+                                           d.Close()
+                                       End Sub)
+            Klik(b)
+        Next
+        Assert.Equal(11, aabnet.Count)
+        Assert.All(aabnet, Sub(d) Assert.True(d.IsDisposed, d.Name))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
+    Public Sub Deleting_a_year_from_the_Setup_window_deletes_its_chart_of_accounts()
+        Forening()
+        Kontoplan()
+        TestDb.Exec("INSERT INTO KontoPlan (Parent, NodeLevel, ArsRegnskab, KontoIdent, DriftFinans, KontoNummer, KontoNavn) VALUES (0, 0, 1, 1, 1, 1010, 'Kontingent')")
+        Dim f = FraMenu()
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.Yes)
+        Klik(f.ButtonSletRegnskab)
+        Assert.Equal({"Slet regnskabet 2026 med kontoplan?"}, texts)
+        Assert.Equal({0, 1}, {Antal("SELECT COUNT(*) FROM KontoPlan WHERE ArsRegnskab = 2"), Antal("SELECT COUNT(*) FROM KontoPlan WHERE ArsRegnskab = 1")})
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
+    Public Sub After_deleting_an_account_the_chart_editor_shows_and_changes_the_selected_account()
+        Forening()
+        Kontoplan()
+        Dim f = FraMenu()
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.Yes)
+        Dim finans As Boolean
+        UiHelper.OnDialog(Of KontoPlan)(Sub(d)
+                                            Dim root = d.TreeView1.Nodes(0)
+                                            d.TreeView1.SelectedNode = root.Nodes(0).Nodes(0)
+                                            d.btnSletNode.PerformClick()
+                                            d.TreeView1.SelectedNode = root.Nodes(1)
+                                            finans = d.RadioButtonFinans.Checked
+                                            d.RadioButtonDrift.Checked = True
+                                            d.btnClose.PerformClick()
+                                        End Sub)
+        Klik(f.ButtonKontoPlan)
+        Assert.Equal({"Vil du slette konto 1010 - Kontingent ?"}, texts)
+        Assert.True(finans)
+        Assert.Equal({"1000/0", "5010/1"}, TestDb.Table("SELECT KontoNummer, DriftFinans FROM KontoPlan WHERE ArsRegnskab = 2 ORDER BY 1").Rows.Cast(Of DataRow).Select(Function(r) r(0) & "/" & r(1)))
         UiHelper.StopWatching()
     End Sub
 
