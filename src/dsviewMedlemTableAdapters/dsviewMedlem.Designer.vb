@@ -59,16 +59,16 @@ Namespace dsviewMedlemTableAdapters
         End Function
     End Class
 
-    '''<summary>Each member's balance on the department's debtor accounts, booked up to and including Dato.</summary>
+    '''<summary>Each member's balance on the department's debtor accounts, booked up to and including Dato (0 without postings).</summary>
     Public Class SaldiTableAdapter
         Inherits InitAdapterBase
 
         Protected Overrides Function InitAdapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Posteringer.MedlemIdent, SUM(ISNULL(Posteringer.Debet, 0) - ISNULL(Posteringer.Kredit, 0)) AS Saldo " &
+            Dim adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT Medlemmer.MedlemIdent, ISNULL(Saldi.Saldo, 0) AS Saldo FROM Medlemmer LEFT JOIN (SELECT Posteringer.MedlemIdent, SUM(ISNULL(Posteringer.Debet, 0) - ISNULL(Posteringer.Kredit, 0)) AS Saldo " &
                 "FROM Posteringer INNER JOIN KontoPlanFastKontoOpsatning ON KontoPlanFastKontoOpsatning.ArsRegnskab = Posteringer.ArsRegnskab " &
                 "AND KontoPlanFastKontoOpsatning.KontoIdent = Posteringer.Konto AND KontoPlanFastKontoOpsatning.FastKonto = 1 " &
                 "INNER JOIN ArsRegnskab ON ArsRegnskab.ArsRegnskabIdent = Posteringer.ArsRegnskab " &
-                "WHERE (Posteringer.BogførDato <= @Dato) AND (ArsRegnskab.AfdelingID = @AfdelingID) GROUP BY Posteringer.MedlemIdent", Me.Connection)
+                "WHERE (Posteringer.BogførDato <= @Dato) AND (ArsRegnskab.AfdelingID = @AfdelingID) GROUP BY Posteringer.MedlemIdent) AS Saldi ON Saldi.MedlemIdent = Medlemmer.MedlemIdent", Me.Connection)
             adapter.SelectCommand.Parameters.Add("@Dato", Global.System.Data.SqlDbType.SmallDateTime, 4)
             adapter.SelectCommand.Parameters.Add("@AfdelingID", Global.System.Data.SqlDbType.Int, 4)
             Return adapter

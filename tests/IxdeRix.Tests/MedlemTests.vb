@@ -75,6 +75,7 @@ Partial Public Class MedlemTests
         Assert.Equal(2, w.MedlemGridView.Rows.Count)
         w.MedlemNavnFilter.Text = "berg"
         Assert.Equal("Bo Berg", w.MedlemNavnTextBox.Text)
+        Assert.Equal(0D, CDec(w.TextBox1.Text))
         w.MedlemNavnFilter.Text = ""
         w.MedlemNrFilter.Text = "1"
         Assert.Equal(1, w.MedlemGridView.Rows.Count)
@@ -85,7 +86,7 @@ Partial Public Class MedlemTests
         Assert.False(w.MedlCheck2TekstLabel1.Visible)
         w.PeriodeSlutDateTimePicker.Value = Today.AddDays(-1)
         Assert.Equal(0, w.DataGridView1.Rows.Count)
-        Assert.Equal(0, w.DsviewMedlem.Saldi.Rows.Count)
+        Assert.Equal(0D, CDec(w.TextBox1.Text))
         w.Close()
     End Sub
 
