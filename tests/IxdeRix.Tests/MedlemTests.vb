@@ -120,15 +120,19 @@ Partial Public Class MedlemTests
         Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
         Dim b = Medlem(2, "Bo Berg", #1/1/2020#)
         Dim w = Vindue(b)
+        Dim vist As String = Nothing
         UiHelper.OnDialog(Of MedlemEdit)(Sub(f)
+                                             vist = f.MedlemNavnTextBox.Text & ", " & f.MedlemAdresseTextBox.Text
                                              Udfyld(f.MedlemNavnTextBox, "Text", "Bo Berg-Hansen")
                                              f.CheckBoxFakturerHosAnden.Checked = True
                                              Udfyld(f.ComboBoxFakturaMedlem, "SelectedValue", a)
                                              f.btnGem.PerformClick()
                                          End Sub)
         w.btnRedgider.PerformClick()
-        Dim rettet = TestDb.Table("SELECT MedlemNavn, FakturaMedlemIdent, OpkrevningsMetode FROM Medlemmer WHERE MedlemIdent = @p0", b).Rows(0)
+        Assert.Equal("Bo Berg, Bo Bergvej 2", vist)
+        Dim rettet = TestDb.Table("SELECT MedlemNavn, MedlemAdresse, FakturaMedlemIdent, OpkrevningsMetode FROM Medlemmer WHERE MedlemIdent = @p0", b).Rows(0)
         Assert.Equal("Bo Berg-Hansen", rettet("MedlemNavn"))
+        Assert.Equal("Bo Bergvej 2", rettet("MedlemAdresse"))
         Assert.Equal(a, CInt(rettet("FakturaMedlemIdent")))
         Assert.Equal(0, CInt(rettet("OpkrevningsMetode")))
         Assert.Equal("Anna Hansen", w.FakturaMedlemTextBox.Text)
