@@ -198,23 +198,25 @@ Partial Public Class MedlemTests
         TestDb.Exec("INSERT INTO MedlemAktiviteter (MedlemID, AktivitetID) VALUES (@p0, 1), (@p0, 2)", a)
         Dim w = Vindue(a)
         Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        Dim vist As String = Nothing
         UiHelper.OnDialog(Of MedlemAktiviteter)(Sub(f)
-                                                    ' The second link changed into the first in the grid.
                                                     Dim g = f.DataGridView1
-                                                    g.CurrentCell = g.Rows(1).Cells(1)
-                                                    g.BeginEdit(False)
-                                                    g.CurrentCell.Value = 1
-                                                    g.EndEdit()
-                                                    g.CurrentCell = g.Rows(0).Cells(1)
-                                                    Dim links = f.FKMedlemAktiviteterMedlemmerBindingSource
-                                                    links.CancelEdit()
-                                                    links.RemoveAt(0)
-                                                    Dim ny = CType(links.AddNew(), DataRowView)
-                                                    ny("AktivitetID") = 3
-                                                    ny.EndEdit()
+                                                    vist = String.Join(", ", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).FormattedValue)))
+                                                    ' As a user picks and deletes: Løb in the new row, Svømning changed into Roning (refused), Roning's row deleted.
+                                                    For Each valg In {New Integer() {g.NewRowIndex, 3}, New Integer() {1, 1}}
+                                                        g.CurrentCell = g.Rows(valg(0)).Cells(1)
+                                                        g.BeginEdit(False)
+                                                        Dim liste = CType(g.EditingControl, ComboBox)
+                                                        liste.SelectedValue = valg(1)
+                                                        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(liste, {EventArgs.Empty})
+                                                    Next
+                                                    g.ClearSelection()
+                                                    g.Rows(0).Selected = True
+                                                    GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {Keys.Delete})
                                                     f.btnGem.PerformClick()
                                                 End Sub)
         w.btnRedigerAktiviteter.PerformClick()
+        Assert.Equal("Roning, Svømning, ", vist)
         Assert.Contains("Medlemmet er allerede knyttet til aktiviteten.", texts)
         Assert.Equal({2, 3}, TestDb.Table("SELECT AktivitetID FROM MedlemAktiviteter ORDER BY AktivitetID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
         Assert.Equal(2, w.DataGridView3.Rows.Count)
