@@ -10,6 +10,11 @@ Public Class FormEditAldersGruppering
       'Remove last row
       DsStatistik.EditStatistikAldersGrupper.Last.Delete()
     End If
+    ' Mono's grid, bound while the list was empty, has begun an empty band as its new row and shows
+    ' none of the filled ones: drop that band and bind the grid anew (on .NET this changes nothing).
+    EditStatistikAldersGrupperBindingSource.CancelEdit()
+    EditStatistikAldersGrupperDataGridView.DataSource = Nothing
+    EditStatistikAldersGrupperDataGridView.DataSource = EditStatistikAldersGrupperBindingSource
   End Sub
 
   Private Sub ButtonGem_Click(sender As Object, e As EventArgs) Handles ButtonGem.Click

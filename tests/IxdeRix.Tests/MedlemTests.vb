@@ -225,6 +225,29 @@ Partial Public Class MedlemTests
     End Sub
 
     <Fact>
+    Public Sub Age_groups_show_and_are_saved_with_the_open_band_last()
+        Klub()
+        Dim w = Vindue()
+        w.TabControl1.SelectedTab = w.TabPage1
+        Dim vist As String = Nothing
+        UiHelper.OnDialog(Of FormEditAldersGruppering)(Sub(f)
+                                                           Dim g = f.EditStatistikAldersGrupperDataGridView
+                                                           vist = String.Join(" ", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).FormattedValue)))
+                                                           g.CurrentCell = g.Rows(2).Cells(0)
+                                                           g.BeginEdit(True)
+                                                           g.EditingControl.Text = "29"
+                                                           g.EndEdit()
+                                                           f.ButtonGem.PerformClick()
+                                                       End Sub)
+        w.ButtonRedigerAldersGruppering.PerformClick()
+        Assert.Equal("12 17 24 59 ", vist)
+        Assert.Equal({"  - 12", "13 - 17", "18 - 29", "30 - 59", "60 -   "}, TestDb.Table("SELECT Tekst FROM StatistikAldersGrupper ORDER BY FraAlder").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+        Assert.Equal("  - 12", w.DsStatistik.viewStatistikAldersGrupper.Rows(0)("Tekst"))
+        UiHelper.StopWatching()
+        w.Close()
+    End Sub
+
+    <Fact>
     Public Sub Membership_card_for_the_member_and_for_all()
         Klub()
         Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)

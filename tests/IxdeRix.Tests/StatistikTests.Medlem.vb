@@ -2,7 +2,7 @@
 Partial Public Class StatistikTests
 
     <Fact>
-    Public Sub Medlem_window_opens_the_counts_and_the_age_groups_with_its_choices()
+    Public Sub Medlem_window_opens_the_counts_with_its_choices()
         Klub()
         TestDb.Exec("INSERT INTO KontoPlan (Parent, NodeLevel, ArsRegnskab, KontoIdent, DriftFinans, KontoNummer, KontoNavn) VALUES (0, 1, 1, 300, 1, 1010, 'Kontingent')")
         Dim w As New Medlem
@@ -40,14 +40,6 @@ Partial Public Class StatistikTests
                                                           End Sub)
         w.ButtonSpecialForbundOpgorelse.PerformClick()
         Assert.Equal({"1", "2", "3", "4"}, viste)
-        UiHelper.OnDialog(Of FormEditAldersGruppering)(Sub(f)
-                                                           ' Drop the empty row that Mono's grid starts on a list bound while empty.
-                                                           f.EditStatistikAldersGrupperBindingSource.CancelEdit()
-                                                           CType(f.EditStatistikAldersGrupperBindingSource(0), DataRowView)("TilAlder") = 9
-                                                           f.ButtonGem.PerformClick()
-                                                       End Sub)
-        w.ButtonRedigerAldersGruppering.PerformClick()
-        Assert.Equal("  - 9", CStr(w.DsStatistik.viewStatistikAldersGrupper.Rows(0)("Tekst")))
         UiHelper.StopWatching()
         w.Close()
     End Sub
