@@ -608,9 +608,9 @@ Partial Class MedlemEdit
         'MedlCheck1CheckBox
         '
         Me.MedlCheck1CheckBox.AutoSize = True
-        ' Bound through Checked: Mono's binding does not turn a Boolean into a CheckState, and the bindings after it
-        ' would not be pushed (as Katalog_Edit's prepaid box).
-        Me.MedlCheck1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MedlemmerBindingSource, "MedlCheck1", True))
+        ' Bound through Checked, a NULL flag shown unchecked: Mono's binding does not turn a Boolean into a
+        ' CheckState, and the bindings after it would not be pushed (as Katalog_Edit's prepaid box).
+        Me.MedlCheck1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MedlemmerBindingSource, "MedlCheck1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MedlCheck1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MedlCheckBindingSource, "MedlCheck1Tekst", True))
         Me.MedlCheck1CheckBox.Location = New System.Drawing.Point(82, 207)
         Me.MedlCheck1CheckBox.Name = "MedlCheck1CheckBox"
@@ -627,7 +627,7 @@ Partial Class MedlemEdit
         'MedlCheck2CheckBox
         '
         Me.MedlCheck2CheckBox.AutoSize = True
-        Me.MedlCheck2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MedlemmerBindingSource, "MedlCheck2", True))
+        Me.MedlCheck2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MedlemmerBindingSource, "MedlCheck2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MedlCheck2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MedlCheckBindingSource, "MedlCheck2Tekst", True))
         Me.MedlCheck2CheckBox.Location = New System.Drawing.Point(82, 231)
         Me.MedlCheck2CheckBox.Name = "MedlCheck2CheckBox"

@@ -119,6 +119,7 @@ Partial Public Class MedlemTests
         Klub()
         Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
         Dim b = Medlem(2, "Bo Berg", #1/1/2020#)
+        TestDb.Exec("UPDATE Medlemmer SET MedlCheck1 = NULL, MedlCheck2 = NULL") ' as the nullable flags may be
         Dim w = Vindue(b)
         Dim vist As String = Nothing
         UiHelper.OnDialog(Of MedlemEdit)(Sub(f)
