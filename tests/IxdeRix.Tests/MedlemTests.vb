@@ -73,6 +73,7 @@ Partial Public Class MedlemTests
         Assert.Equal(2, w.MedlemGridView.Rows.Count)
         w.MedlemNavnFilter.Text = "berg"
         Assert.Equal("Bo Berg", w.MedlemNavnTextBox.Text)
+        Assert.Equal(0D, CDec(w.TextBox1.Text))
         w.MedlemNavnFilter.Text = ""
         w.MedlemNrFilter.Text = "1"
         Assert.Equal(1, w.MedlemGridView.Rows.Count)
@@ -83,7 +84,7 @@ Partial Public Class MedlemTests
         Assert.False(w.MedlCheck2TekstLabel1.Visible)
         w.PeriodeSlutDateTimePicker.Value = Today.AddDays(-1)
         Assert.Equal(0, w.DataGridView1.Rows.Count)
-        Assert.Equal(0, w.DsviewMedlem.Saldi.Rows.Count)
+        Assert.Equal(0D, CDec(w.TextBox1.Text))
         w.Close()
     End Sub
 
@@ -116,16 +117,21 @@ Partial Public Class MedlemTests
         Klub()
         Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
         Dim b = Medlem(2, "Bo Berg", #1/1/2020#)
+        TestDb.Exec("UPDATE Medlemmer SET MedlCheck1 = NULL, MedlCheck2 = NULL") ' as the nullable flags may be
         Dim w = Vindue(b)
+        Dim vist As String = Nothing
         UiHelper.OnDialog(Of MedlemEdit)(Sub(f)
+                                             vist = f.MedlemNavnTextBox.Text & ", " & f.MedlemAdresseTextBox.Text
                                              Udfyld(f.MedlemNavnTextBox, "Text", "Bo Berg-Hansen")
                                              f.CheckBoxFakturerHosAnden.Checked = True
                                              Udfyld(f.ComboBoxFakturaMedlem, "SelectedValue", a)
                                              f.btnGem.PerformClick()
                                          End Sub)
         w.btnRedgider.PerformClick()
-        Dim rettet = TestDb.Table("SELECT MedlemNavn, FakturaMedlemIdent, OpkrevningsMetode FROM Medlemmer WHERE MedlemIdent = @p0", b).Rows(0)
+        Assert.Equal("Bo Berg, Bo Bergvej 2", vist)
+        Dim rettet = TestDb.Table("SELECT MedlemNavn, MedlemAdresse, FakturaMedlemIdent, OpkrevningsMetode FROM Medlemmer WHERE MedlemIdent = @p0", b).Rows(0)
         Assert.Equal("Bo Berg-Hansen", rettet("MedlemNavn"))
+        Assert.Equal("Bo Bergvej 2", rettet("MedlemAdresse"))
         Assert.Equal(a, CInt(rettet("FakturaMedlemIdent")))
         Assert.Equal(0, CInt(rettet("OpkrevningsMetode")))
         Assert.Equal("Anna Hansen", w.FakturaMedlemTextBox.Text)
@@ -190,26 +196,51 @@ Partial Public Class MedlemTests
         TestDb.Exec("INSERT INTO MedlemAktiviteter (MedlemID, AktivitetID) VALUES (@p0, 1), (@p0, 2)", a)
         Dim w = Vindue(a)
         Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        Dim vist As String = Nothing
         UiHelper.OnDialog(Of MedlemAktiviteter)(Sub(f)
-                                                    ' The second link changed into the first in the grid.
                                                     Dim g = f.DataGridView1
-                                                    g.CurrentCell = g.Rows(1).Cells(1)
-                                                    g.BeginEdit(False)
-                                                    g.CurrentCell.Value = 1
-                                                    g.EndEdit()
-                                                    g.CurrentCell = g.Rows(0).Cells(1)
-                                                    Dim links = f.FKMedlemAktiviteterMedlemmerBindingSource
-                                                    links.CancelEdit()
-                                                    links.RemoveAt(0)
-                                                    Dim ny = CType(links.AddNew(), DataRowView)
-                                                    ny("AktivitetID") = 3
-                                                    ny.EndEdit()
+                                                    vist = String.Join(", ", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).FormattedValue)))
+                                                    ' As a user picks and deletes: Løb in the new row, Svømning changed into Roning (refused), Roning's row deleted.
+                                                    For Each valg In {New Integer() {g.NewRowIndex, 3}, New Integer() {1, 1}}
+                                                        g.CurrentCell = g.Rows(valg(0)).Cells(1)
+                                                        g.BeginEdit(False)
+                                                        Dim liste = CType(g.EditingControl, ComboBox)
+                                                        liste.SelectedValue = valg(1)
+                                                        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(liste, {EventArgs.Empty})
+                                                    Next
+                                                    g.ClearSelection()
+                                                    g.Rows(0).Selected = True
+                                                    GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {Keys.Delete})
                                                     f.btnGem.PerformClick()
                                                 End Sub)
         w.btnRedigerAktiviteter.PerformClick()
+        Assert.Equal("Roning, Svømning, ", vist)
         Assert.Contains("Medlemmet er allerede knyttet til aktiviteten.", texts)
         Assert.Equal({2, 3}, TestDb.Table("SELECT AktivitetID FROM MedlemAktiviteter ORDER BY AktivitetID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
         Assert.Equal(2, w.DataGridView3.Rows.Count)
+        UiHelper.StopWatching()
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Age_groups_show_and_are_saved_with_the_open_band_last()
+        Klub()
+        Dim w = Vindue()
+        w.TabControl1.SelectedTab = w.TabPage1
+        Dim vist As String = Nothing
+        UiHelper.OnDialog(Of FormEditAldersGruppering)(Sub(f)
+                                                           Dim g = f.EditStatistikAldersGrupperDataGridView
+                                                           vist = String.Join(" ", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).FormattedValue)))
+                                                           g.CurrentCell = g.Rows(2).Cells(0)
+                                                           g.BeginEdit(True)
+                                                           g.EditingControl.Text = "29"
+                                                           g.EndEdit()
+                                                           f.ButtonGem.PerformClick()
+                                                       End Sub)
+        w.ButtonRedigerAldersGruppering.PerformClick()
+        Assert.Equal("12 17 24 59 ", vist)
+        Assert.Equal({"  - 12", "13 - 17", "18 - 29", "30 - 59", "60 -   "}, TestDb.Table("SELECT Tekst FROM StatistikAldersGrupper ORDER BY FraAlder").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+        Assert.Equal("  - 12", w.DsStatistik.viewStatistikAldersGrupper.Rows(0)("Tekst"))
         UiHelper.StopWatching()
         w.Close()
     End Sub
