@@ -60,6 +60,10 @@ Public Module TestDb
 
     ''' <summary>A fresh customer catalog; every connection the program reads points at it.</summary>
     Public Function NewCustomerDb() As String
+        ' Mono's libgdiplus can corrupt its heap when the finalizer thread frees an earlier test's fonts
+        ' while this thread draws: they are finalized here, before the next test opens its windows.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Dim conn As String = ConnectionString("t" & Guid.NewGuid.ToString("N").Substring(0, 12))
         evtaNor.Settings.rdConnStr = conn
         For Each name As String In New String() {"Conn", "stdConn", "Testconn", "_62632667ConnectionString"}
