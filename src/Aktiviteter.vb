@@ -7,6 +7,7 @@ Public Class Aktiviteter
         DataGridView1.DataSource = Nothing
         Me.AktiviteterTableAdapter.Fill(Me.DsAktiviteter.Aktiviteter)
         DataGridView1.DataSource = AktiviteterBindingSource
+        GridNyRaekke.Tilmeld(DataGridView1, AktiviteterBindingSource)
 
     End Sub
 

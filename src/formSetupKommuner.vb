@@ -8,6 +8,7 @@ Public Class formSetupKommuner
         KommunerDataGridView.DataSource = Nothing
         KommunerTableAdapter.Fill(DslookupKommuner.Kommuner)
         KommunerDataGridView.DataSource = KommunerBindingSource
+        GridNyRaekke.Tilmeld(KommunerDataGridView, KommunerBindingSource)
     End Sub
 
     Private Sub ButtonGem_Click(sender As Object, e As EventArgs) Handles ButtonGem.Click

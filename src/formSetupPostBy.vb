@@ -14,6 +14,7 @@ Public Class formSetupPostBy
         PostbyDataGridView.DataSource = Nothing
         Me.PostbyTableAdapter.Fill(DsSetupPostBy.Postby)
         PostbyDataGridView.DataSource = PostbyBindingSource
+        GridNyRaekke.Tilmeld(PostbyDataGridView, PostbyBindingSource)
 
     End Sub
 

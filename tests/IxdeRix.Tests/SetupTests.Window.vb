@@ -15,7 +15,7 @@ Partial Public Class SetupTests
         Return w.MdiChildren.OfType(Of Setup).Single()
     End Function
 
-    ''' <summary>Notes the grid's rows (column c), renames the first in the grid, deletes the second, adds one with the values, saves.</summary>
+    ''' <summary>Notes the grid's rows (column c), renames the first in the grid, deletes the second, types a row into the grid's new-row line as a user does (column, value, ...), saves.</summary>
     Private Shared Sub RetGrid(ByVal g As DataGridView, ByVal c As Integer, ByVal navn As String, ByVal gem As Button, ByVal vist As List(Of String), ByVal ParamArray ny() As Object)
         vist.Add(String.Join("/", g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(c).Value)))
         g.CurrentCell = g.Rows(0).Cells(c)
@@ -24,11 +24,15 @@ Partial Public Class SetupTests
         g.EndEdit()
         Dim bs = CType(g.DataSource, BindingSource)
         bs.RemoveAt(1)
-        Dim n = CType(bs.AddNew(), DataRowView)
+        Dim rk = g.NewRowIndex
         For i As Integer = 0 To ny.Length - 1 Step 2
-            n(CStr(ny(i))) = ny(i + 1)
+            Dim navnet = CStr(ny(i))
+            g.CurrentCell = g(g.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.DataPropertyName = navnet).Index, rk)
+            Application.DoEvents()
+            g.BeginEdit(True)
+            g.EditingControl.Text = CStr(ny(i + 1))
         Next
-        n.EndEdit()
+        g.CurrentCell = g(c, 0)
         gem.PerformClick()
         g.FindForm().Close()
     End Sub
