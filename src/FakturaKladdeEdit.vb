@@ -35,6 +35,7 @@ Public Class FakturaKladdeEdit
         ' The grid's member column resolves names from MedlemmerAlle, so lines still show a name
         ' when a member is missing from this Today-dependent picker list.
         Me.MedlemmerTableAdapter.Fill(Me.DslookupMedlem.Medlemmer, Today)
+        GridKombo.Tilmeld(Me.PosteringerDataGridView)
         Me.KatalogTableAdapter.Fill(Me.KatalogKassesalg.Katalog, My.Settings.currAfdeling, My.Settings.currRegnskab)
 
         Me.KontoPlanNummerTableAdapter.Fill(Me.DslookupKonti.KontoPlanNummer, My.Settings.currRegnskab, 0)

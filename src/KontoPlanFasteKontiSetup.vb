@@ -37,6 +37,7 @@ Public Class KontoPlanFasteKontiSetup
             Me.FasteKontiTableAdapter.Fill(Me.KontoPlanFasteKonti.FasteKonti)
             Me.KontoPlanTableAdapter.Fill(Me.KontoPlanFasteKonti.KontoPlan, parmArsRegnskab)
             Me.FasteKontiSetupTableAdapter.Fill(Me.KontoPlanFasteKonti.FasteKontiSetup, parmArsRegnskab)
+            GridKombo.Tilmeld(Me.FasteKontiDataGridView)
 
         Catch ex As Exception
             MessageBox.Show("KontoPlanFasteKontiSetup_Load:" & ex.Message, My.Settings.ProgramNavn, MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -35,32 +35,8 @@ Public Class MedlemAktiviteter
         Me.FKMedlemAktiviteterMedlemmerBindingSource.DataMember = "FK_MedlemAktiviteter_Medlemmer"
         DataGridView1.DataSource = Nothing
         DataGridView1.DataSource = FKMedlemAktiviteterMedlemmerBindingSource
-    End Sub
-
-    ' Mono's combo cell shows the id and cannot turn a picked name back into it (it does not look in its
-    ' DataSource): the name is shown here, and a pick is written to the link itself (on .NET the cell
-    ' does both, and this writes the same value).
-    Private Sub DataGridView1_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
-        If e.ColumnIndex = AktivitetIDDataGridViewTextBoxColumn.Index AndAlso TypeOf e.Value Is Integer Then
-            e.Value = AktiviteterBindingSource(AktiviteterBindingSource.Find("AktivitetID", e.Value))("AktivitetNavn")
-            e.FormattingApplied = True
-        End If
-    End Sub
-
-    Private Sub DataGridView1_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
-        RemoveHandler CType(e.Control, ComboBox).SelectionChangeCommitted, AddressOf aktivitetValgt
-        AddHandler CType(e.Control, ComboBox).SelectionChangeCommitted, AddressOf aktivitetValgt
-    End Sub
-
-    Private Sub aktivitetValgt(sender As Object, e As EventArgs)
-        Try
-            CType(FKMedlemAktiviteterMedlemmerBindingSource.Current, DataRowView)("AktivitetID") = CType(sender, ComboBox).SelectedValue
-            FKMedlemAktiviteterMedlemmerBindingSource.EndEdit()
-        Catch ex As ConstraintException
-            FKMedlemAktiviteterMedlemmerBindingSource.CancelEdit()
-            DataGridView1_DataError(DataGridView1, Nothing)
-        End Try
-        DataGridView1.CancelEdit()
+        GridNyRaekke.Tilmeld(DataGridView1, FKMedlemAktiviteterMedlemmerBindingSource)
+        GridKombo.Tilmeld(DataGridView1, AddressOf DataGridView1_DataError)
     End Sub
 
     ''' <summary>

@@ -27,6 +27,7 @@ Public Class MedlemOpkrevningOversigt
 
         ' Filled last so both lookup tables are loaded when the combo columns bind.
         Me.MedlemmerTableAdapter.Fill(Me.DsMedlemOpkrevningOversigt.Medlemmer, Today)
+        GridKombo.Tilmeld(Me.MedlemmerDataGridView)
 
     End Sub
 End Class

@@ -69,6 +69,7 @@ Public Class Postering_edit
 
         'Generel Kontoplan
         KontoPlanTableAdapter.Fill(DslookupKonti.KontoPlan, My.MySettings.Default.currRegnskab)
+        GridKombo.Tilmeld(KasseKladdeDataGridView)
 
         'Posteringer
         If tmpBilagNummer > 0 Then

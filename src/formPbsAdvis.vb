@@ -20,6 +20,7 @@ Public Class formPbsAdvis
         ' Member lookup feeds the Medlem column, which shows MedlemNavn for each notice's
         ' MedlemIdent.
         MedlemmerAlleTableAdapter.Fill(DslookupMedlem.MedlemmerAlle)
+        GridKombo.Tilmeld(PBS_AdvisDataGridView)
 
     End Sub
 

@@ -91,11 +91,13 @@ Partial Public Class KasseKladdeTests
         Klub()
         Linie("P", 3, 100, 0, bilag:=4, tmpBilag:=7, fra:=#3/5/2026#, kMoms:=25, tekst:="Kontingent")
         Linie("P", 2, 0, 125, bilag:=4, tmpBilag:=7, fra:=#3/5/2026#)
+        Dim vist As String = Nothing
         Using f = Kladde()
             UiHelper.OnDialog(Of Postering_edit)(
                 Sub(p)
                     Assert.Equal("4", p.tbBilagNummer.Text)
                     Assert.Equal(#3/5/2026#, p.dtpBogforDato.Value.Date)
+                    vist = p.KasseKladdeDataGridView(p.KontoNummer.Index, 0).FormattedValue & " " & p.KasseKladdeDataGridView(p.KontoNavn.Index, 0).FormattedValue
                     p.KasseKladdeDataGridView.Rows(0).Selected = True
                     Kald(p, "RedigerPostering")
                     Assert.Equal("Kontingent", p.tbPosteringsTekst.Text)
@@ -104,6 +106,7 @@ Partial Public Class KasseKladdeTests
                 End Sub)
             f.btnRedigerPostering.PerformClick()
         End Using
+        Assert.Equal("3000 Kontingent", vist)
         Assert.Equal(1, TestDb.Scalar("SELECT COUNT(*) FROM Posteringer"))
     End Sub
 
@@ -214,6 +217,7 @@ Partial Public Class KasseKladdeTests
             f.tbMoms.Text = "50"
             f.btnTilfojFakturaLinie.PerformClick()
             Assert.Equal(2, f.PosteringerDataGridView.Rows.Count)
+            Assert.Equal("Ann", f.PosteringerDataGridView(f.DataGridViewTextBoxColumn4.Index, 0).FormattedValue)
             f.PosteringerDataGridView.Rows(0).Selected = True
             f.btnSletFakturaLinie.PerformClick()
             Assert.Equal(1, f.PosteringerDataGridView.Rows.Count)

@@ -98,15 +98,17 @@ Partial Public Class KontoPlanTests
         TestDb.BehindLogin(1, y)
         Dim f As New KontoPlan With {.parmKontoPlanArsRegnskab = y}
         f.Show()
-        Dim choices As Integer = -1
+        Dim choices As Integer = -1, vist As String = Nothing
         UiHelper.OnDialog(Of KontoPlanFasteKontiSetup)(Sub(d)
                                                            choices = d.KontoPlanFasteKonti.KontoPlan.Rows.Count
-                                                           d.FasteKontiDataGridView.Rows(3).Cells(1).Value = 12
+                                                           UiHelper.Vaelg(d.FasteKontiDataGridView, 3, 1, 12)
+                                                           vist = d.FasteKontiDataGridView(0, 3).FormattedValue & " | " & d.FasteKontiDataGridView(1, 3).FormattedValue
                                                            d.btnGem.PerformClick()
                                                        End Sub)
         f.btnRedigerFastKonto.PerformClick()
 
         Assert.Equal(1, choices)
+        Assert.Equal("Købsmoms | Bank", vist)
         Assert.Equal(12, FastKontoOpslag.getDebetMomsKonto(y))
         Assert.Equal(0, FastKontoOpslag.getKreditMomsKonto(y))
         Assert.Equal("Bank", f.FasteKontiDataGridView.Rows(3).Cells(2).Value)

@@ -190,7 +190,7 @@ Partial Public Class MedlemTests
     Public Sub Activities_are_linked_and_a_duplicate_is_refused()
         Klub()
         Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
-        For Each navn In {"Roning", "Svømning", "Løb"}
+        For Each navn In {"Roning", "Svømning", "Løb", "Cykling"}
             TestDb.Exec("INSERT INTO Aktiviteter (AktivitetNavn) VALUES (@p0)", navn)
         Next
         TestDb.Exec("INSERT INTO MedlemAktiviteter (MedlemID, AktivitetID) VALUES (@p0, 1), (@p0, 2)", a)
@@ -200,13 +200,10 @@ Partial Public Class MedlemTests
         UiHelper.OnDialog(Of MedlemAktiviteter)(Sub(f)
                                                     Dim g = f.DataGridView1
                                                     vist = String.Join(", ", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).FormattedValue)))
-                                                    ' As a user picks and deletes: Løb in the new row, Svømning changed into Roning (refused), Roning's row deleted.
-                                                    For Each valg In {New Integer() {g.NewRowIndex, 3}, New Integer() {1, 1}}
-                                                        g.CurrentCell = g.Rows(valg(0)).Cells(1)
-                                                        g.BeginEdit(False)
-                                                        Dim liste = CType(g.EditingControl, ComboBox)
-                                                        liste.SelectedValue = valg(1)
-                                                        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(liste, {EventArgs.Empty})
+                                                    ' As a user picks (row -1: the new-row line), clicks (0) and deletes: Løb and Cykling there with a click on the
+                                                    ' first row between, Roning there (refused) and a click on the line, Svømning changed into Roning (refused), Roning's row deleted.
+                                                    For Each valg In {New Integer() {-1, 3}, New Integer() {0, 0}, New Integer() {-1, 4}, New Integer() {-1, 1}, New Integer() {-1, 0}, New Integer() {1, 1}}
+                                                        If valg(1) = 0 Then g.CurrentCell = g(1, If(valg(0) < 0, g.NewRowIndex, valg(0))) Else UiHelper.Vaelg(g, valg(0), 1, valg(1))
                                                     Next
                                                     g.ClearSelection()
                                                     g.Rows(0).Selected = True
@@ -215,9 +212,9 @@ Partial Public Class MedlemTests
                                                 End Sub)
         w.btnRedigerAktiviteter.PerformClick()
         Assert.Equal("Roning, Svømning, ", vist)
-        Assert.Contains("Medlemmet er allerede knyttet til aktiviteten.", texts)
-        Assert.Equal({2, 3}, TestDb.Table("SELECT AktivitetID FROM MedlemAktiviteter ORDER BY AktivitetID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
-        Assert.Equal(2, w.DataGridView3.Rows.Count)
+        Assert.Equal({"Medlemmet er allerede knyttet til aktiviteten.", "Medlemmet er allerede knyttet til aktiviteten."}, texts)
+        Assert.Equal({2, 3, 4}, TestDb.Table("SELECT AktivitetID FROM MedlemAktiviteter ORDER BY AktivitetID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
+        Assert.Equal(3, w.DataGridView3.Rows.Count)
         UiHelper.StopWatching()
         w.Close()
     End Sub
@@ -324,14 +321,16 @@ Partial Public Class MedlemTests
         Medlem(2, "Bo Berg", #1/1/2020#, #1/1/2021#)
         Dim w = Vindue(a)
         w.TabControl1.SelectedTab = w.TabPage1
-        Dim antal As Integer
+        Dim antal As Integer, vist As String = Nothing
         UiHelper.OnDialog(Of MedlemOpkrevningOversigt)(Sub(f)
                                                            antal = f.MedlemmerDataGridView.Rows.Count
+                                                           vist = f.MedlemmerDataGridView(f.DataGridViewTextBoxColumn6.Index, 0).FormattedValue & "/" & f.MedlemmerDataGridView(f.DataGridViewTextBoxColumn2.Index, 0).FormattedValue
                                                            f.DsMedlemOpkrevningOversigt.Medlemmer.Rows(0)("OpkrevningsMetode") = CShort(3)
                                                            f.Close()
                                                        End Sub)
         w.ButtonVisOpkrOversigt.PerformClick()
         Assert.Equal(1, antal)
+        Assert.Equal("Faktura/", vist)
         Assert.Equal(3, CInt(TestDb.Scalar("SELECT OpkrevningsMetode FROM Medlemmer WHERE MedlemIdent = @p0", a)))
         UiHelper.StopWatching()
         w.Close()

@@ -214,6 +214,7 @@ Public Class OpkrevningTests
         TestDb.Exec("INSERT INTO PBS_Advis (AfdelingID, AdvisType, PeriodeTil, AdvisText, MedlemIdent, Debet) VALUES (1, 4, @p0, 'Tilbageført betaling', 1, 250), (1, 2, @p0, 'Afvist betaling', 1, 100)", Today)
         Using f As New formPbsAdvis
             f.Show()
+            Assert.Equal("Ole Hansen", f.PBS_AdvisDataGridView(f.DataGridViewTextBoxColumn12.Index, 0).FormattedValue)
             For Each type In {4, 2}
                 f.PBS_AdvisDataGridView.ClearSelection()
                 f.PBS_AdvisDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("colAdvisType").Value) = type).Selected = True

@@ -41,6 +41,16 @@ Public Module UiHelper
         Return texts
     End Function
 
+    ''' <summary>Picks the value in a grid's combo cell (row -1: the new-row line) as a user does: the cell, a key, the item in its list.</summary>
+    Public Sub Vaelg(ByVal g As DataGridView, ByVal raekke As Integer, ByVal kolonne As Integer, ByVal vaerdi As Object)
+        g.CurrentCell = g(kolonne, If(raekke < 0, g.NewRowIndex, raekke))
+        Application.DoEvents()
+        g.BeginEdit(False)
+        Dim liste = CType(g.EditingControl, ComboBox)
+        liste.SelectedValue = vaerdi
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(liste, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Runs the action once on the next visible dialog of type T that opens after this call.</summary>
     Public Sub OnDialog(Of T As Form)(ByVal action As Action(Of T))
         Dim done As Boolean = False
