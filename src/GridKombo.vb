@@ -39,12 +39,19 @@ Public Module GridKombo
                 raekke.CancelEdit()
                 fejl(grid, New DataGridViewDataErrorEventArgs(fout, celle.ColumnIndex, celle.RowIndex, DataGridViewDataErrorContexts.Commit))
             End Sub
+        ' Mono's list reports only a pick made with the mouse: one made with the keys is taken as the cell is left with Enter or Tab.
+        Dim tast As PreviewKeyDownEventHandler =
+            Sub(sender As Object, e As PreviewKeyDownEventArgs)
+                If (e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.Tab) AndAlso CType(sender, ComboBox).SelectedValue IsNot Nothing Then valgt(sender, e)
+            End Sub
         AddHandler grid.EditingControlShowing,
             Sub(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
                 Dim liste = TryCast(e.Control, ComboBox)
                 If liste Is Nothing Then Return
                 RemoveHandler liste.SelectionChangeCommitted, valgt
                 AddHandler liste.SelectionChangeCommitted, valgt
+                RemoveHandler liste.PreviewKeyDown, tast
+                AddHandler liste.PreviewKeyDown, tast
             End Sub
     End Sub
 

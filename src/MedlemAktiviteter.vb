@@ -31,9 +31,10 @@ Public Class MedlemAktiviteter
         ' through the relation.
         Me.MedlemmerTableAdapter.Fill(Me.DsMedlemAktiviteter.Medlemmer, parmMedlemID)
         ' Mono's BindingSource drops a relation given as DataMember while the form is being built: set it
-        ' again and bind the grid anew (on .NET this changes nothing).
-        Me.FKMedlemAktiviteterMedlemmerBindingSource.DataMember = "FK_MedlemAktiviteter_Medlemmer"
+        ' again, with the grid unbound (a member without links left it on a row it no longer has), and bind
+        ' the grid anew (on .NET this changes nothing).
         DataGridView1.DataSource = Nothing
+        Me.FKMedlemAktiviteterMedlemmerBindingSource.DataMember = "FK_MedlemAktiviteter_Medlemmer"
         DataGridView1.DataSource = FKMedlemAktiviteterMedlemmerBindingSource
         GridNyRaekke.Tilmeld(DataGridView1, FKMedlemAktiviteterMedlemmerBindingSource)
         GridKombo.Tilmeld(DataGridView1, AddressOf DataGridView1_DataError)

@@ -91,29 +91,43 @@ Partial Public Class KontoPlanTests
     <Fact>
     Public Sub Fixed_accounts_are_chosen_from_the_chart_editor()
         TestDb.NewCustomerDb()
+        TestDb.Exec("INSERT INTO System (LicensIdent, LicensNavn) VALUES ('T1', 'Roklubben')")
+        TestDb.Exec("INSERT INTO Afdeling (AfdelingNavn) VALUES ('Kajak')")
         Dim y = NewYear("2026")
         AddKonto(y, 0, 0, 1000, "Indtægter", 0)
         AddKonto(y, 0, 12, 5000, "Bank", 2)
+        AddKonto(y, 0, 13, 5100, "Kasse", 2)
         MapFasteKonti(y)
         TestDb.BehindLogin(1, y)
-        Dim f As New KontoPlan With {.parmKontoPlanArsRegnskab = y}
-        f.Show()
-        Dim choices As Integer = -1, vist As String = Nothing
-        UiHelper.OnDialog(Of KontoPlanFasteKontiSetup)(Sub(d)
-                                                           choices = d.KontoPlanFasteKonti.KontoPlan.Rows.Count
-                                                           UiHelper.Vaelg(d.FasteKontiDataGridView, 3, 1, 12)
-                                                           vist = d.FasteKontiDataGridView(0, 3).FormattedValue & " | " & d.FasteKontiDataGridView(1, 3).FormattedValue
-                                                           d.btnGem.PerformClick()
-                                                       End Sub)
-        f.btnRedigerFastKonto.PerformClick()
+        Dim w = TestDb.MainWindow()
+        w.OpsætningToolStripMenuItem.PerformClick()
+        Dim s = w.MdiChildren.OfType(Of Setup).Single()
+        Dim choices As Integer = -1, vist As String = Nothing, gemt As String = Nothing
+        ' Setup's Kontoplan button, the chart's Rediger button; Bank picked with the mouse, Kasse with the keys and Tab.
+        UiHelper.OnDialog(Of KontoPlan)(Sub(f)
+                                            UiHelper.OnDialog(Of KontoPlanFasteKontiSetup)(Sub(d)
+                                                                                               Dim g = d.FasteKontiDataGridView
+                                                                                               choices = d.KontoPlanFasteKonti.KontoPlan.Rows.Count
+                                                                                               UiHelper.Vaelg(g, 3, 1, 12)
+                                                                                               UiHelper.Vaelg(g, 4, 1, 13, Keys.Tab)
+                                                                                               vist = g(0, 3).FormattedValue & " | " & g(1, 3).FormattedValue & " | " & g(1, 4).FormattedValue
+                                                                                               d.btnGem.PerformClick()
+                                                                                           End Sub)
+                                            f.btnRedigerFastKonto.PerformClick()
+                                            gemt = f.FasteKontiDataGridView.Rows(3).Cells(2).Value & "/" & f.FasteKontiDataGridView.Rows(4).Cells(2).Value
+                                            f.Close()
+                                        End Sub)
+        ' Mono clicks no button on a tab page that is not showing.
+        CType(s.TabRegnskaber.Parent, TabControl).SelectedTab = s.TabRegnskaber
+        s.ButtonKontoPlan.PerformClick()
 
-        Assert.Equal(1, choices)
-        Assert.Equal("Købsmoms | Bank", vist)
+        Assert.Equal(2, choices)
+        Assert.Equal("Købsmoms | Bank | Kasse", vist)
         Assert.Equal(12, FastKontoOpslag.getDebetMomsKonto(y))
-        Assert.Equal(0, FastKontoOpslag.getKreditMomsKonto(y))
-        Assert.Equal("Bank", f.FasteKontiDataGridView.Rows(3).Cells(2).Value)
+        Assert.Equal(13, FastKontoOpslag.getKreditMomsKonto(y))
+        Assert.Equal("Bank/Kasse", gemt)
         UiHelper.StopWatching()
-        f.Dispose()
+        w.Close()
     End Sub
 
     <Fact>

@@ -189,7 +189,7 @@ Partial Public Class MedlemTests
     <Fact>
     Public Sub Activities_are_linked_and_a_duplicate_is_refused()
         Klub()
-        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
+        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#), b = Medlem(2, "Bo Berg", #1/1/2020#)
         For Each navn In {"Roning", "Svømning", "Løb", "Cykling"}
             TestDb.Exec("INSERT INTO Aktiviteter (AktivitetNavn) VALUES (@p0)", navn)
         Next
@@ -215,6 +215,14 @@ Partial Public Class MedlemTests
         Assert.Equal({"Medlemmet er allerede knyttet til aktiviteten.", "Medlemmet er allerede knyttet til aktiviteten."}, texts)
         Assert.Equal({2, 3, 4}, TestDb.Table("SELECT AktivitetID FROM MedlemAktiviteter ORDER BY AktivitetID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
         Assert.Equal(3, w.DataGridView3.Rows.Count)
+        ' A member without activities: Løb picked with the keys and Enter in the new-row line.
+        w.ViewMedlemBindingSource.Position = w.ViewMedlemBindingSource.Find("MedlemIdent", b)
+        UiHelper.OnDialog(Of MedlemAktiviteter)(Sub(f)
+                                                    UiHelper.Vaelg(f.DataGridView1, -1, 1, 3, Keys.Enter)
+                                                    f.btnGem.PerformClick()
+                                                End Sub)
+        w.btnRedigerAktiviteter.PerformClick()
+        Assert.Equal(3, CInt(TestDb.Scalar("SELECT AktivitetID FROM MedlemAktiviteter WHERE MedlemID = @p0", b)))
         UiHelper.StopWatching()
         w.Close()
     End Sub

@@ -41,14 +41,19 @@ Public Module UiHelper
         Return texts
     End Function
 
-    ''' <summary>Picks the value in a grid's combo cell (row -1: the new-row line) as a user does: the cell, a key, the item in its list.</summary>
-    Public Sub Vaelg(ByVal g As DataGridView, ByVal raekke As Integer, ByVal kolonne As Integer, ByVal vaerdi As Object)
+    ''' <summary>Picks the value in a grid's combo cell (row -1: the new-row line) as a user does: the cell, a key, the item in its
+    ''' list with the mouse, or with the keys and then the key given (Enter, Tab).</summary>
+    Public Sub Vaelg(ByVal g As DataGridView, ByVal raekke As Integer, ByVal kolonne As Integer, ByVal vaerdi As Object, Optional ByVal tast As Keys = Keys.None)
         g.CurrentCell = g(kolonne, If(raekke < 0, g.NewRowIndex, raekke))
         Application.DoEvents()
         g.BeginEdit(False)
         Dim liste = CType(g.EditingControl, ComboBox)
         liste.SelectedValue = vaerdi
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(liste, {EventArgs.Empty})
+        If tast <> Keys.None Then
+            GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(liste, {New PreviewKeyDownEventArgs(tast)})
+        Else
+            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(liste, {EventArgs.Empty})
+        End If
     End Sub
 
     ''' <summary>Runs the action once on the next visible dialog of type T that opens after this call.</summary>
