@@ -305,9 +305,7 @@ Partial Public Class KasseKladde
                 tbIndbetalingBelob.Focus()
             Else
                 Console.Beep()
-                ComboBoxMedlemNummer.SelectedIndex = -1
-                ComboBoxMedlemNavn.SelectedIndex = -1
-                cbIndbetalingMedlemAdresse.SelectedIndex = -1
+                MedlemBokseTomme()
                 TextBoxFakturaNummerSoeg.SelectionStart = 0
                 TextBoxFakturaNummerSoeg.SelectionLength = TextBoxFakturaNummerSoeg.Text.Length
                 tbIndbetalingBelob.Text = ""
@@ -345,9 +343,7 @@ Partial Public Class KasseKladde
                 tbIndbetalingBelob.Focus()
             Else
                 Console.Beep()
-                ComboBoxMedlemNummer.SelectedIndex = -1
-                ComboBoxMedlemNavn.SelectedIndex = -1
-                cbIndbetalingMedlemAdresse.SelectedIndex = -1
+                MedlemBokseTomme()
                 TextBoxMedlemNummerSoeg.SelectionStart = 0
                 TextBoxMedlemNummerSoeg.SelectionLength = TextBoxMedlemNummerSoeg.Text.Length
                 tbIndbetalingBelob.Text = ""
@@ -374,6 +370,19 @@ Partial Public Class KasseKladde
             ComboBoxMedlemNummer.SelectedValue = cbIndbetalingMedlemAdresse.SelectedValue
         End If
     End Sub
+    ' Under Mono, SelectedIndex = -1 on a combo bound to a list moves it to the list's first member (the
+    ' list's position cannot be -1), and the number combo's handler proposes that member's balance; only a
+    ' second -1 clears it. The three member boxes are cleared twice, and with them that proposal.
+    Private Sub MedlemBokseTomme()
+        For i As Integer = 1 To 2
+            ComboBoxMedlemNummer.SelectedIndex = -1
+            ComboBoxMedlemNavn.SelectedIndex = -1
+            cbIndbetalingMedlemAdresse.SelectedIndex = -1
+        Next
+        tbIndbetalingBelob.Text = ""
+        tbDebitorSaldo.Text = ""
+    End Sub
+
     ''' <summary>
     ''' Uses SelectedIndexChanged, so both user selections and selections made from code refresh the
     ''' name, the balance and the proposed amount.

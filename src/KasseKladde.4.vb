@@ -86,9 +86,7 @@ Partial Public Class KasseKladde
 
             ' Clearing all three member boxes makes the member check stop the next payment until a
             ' member is chosen again.
-            ComboBoxMedlemNummer.SelectedIndex = -1
-            ComboBoxMedlemNavn.SelectedIndex = -1
-            CType(cbIndbetalingMedlemAdresse, ComboBox).SelectedIndex = -1
+            MedlemBokseTomme()
 
             tbIndbetalingBelob.Text = ""
             tbDebitorSaldo.Text = ""
@@ -125,9 +123,7 @@ Partial Public Class KasseKladde
                 ' The voucher number is reloaded every time this tab is selected.
                 TextBoxBilagNr.Text = funcKasseKladde.getBilagNummer().ToString
 
-                ComboBoxMedlemNummer.SelectedIndex = -1
-                ComboBoxMedlemNavn.SelectedIndex = -1
-                CType(cbIndbetalingMedlemAdresse, ComboBox).SelectedIndex = -1
+                MedlemBokseTomme()
 
                 TextBoxFakturaNummerSoeg.Focus()
             Case 3 'Udbetaling

@@ -56,9 +56,7 @@ Partial Public Class KasseKladde
                 TextBoxBilagNr.Text = funcKasseKladde.getBilagNummer().ToString
 
                 'nulstil koteringsalg
-                ComboBoxMedlemNummer.SelectedIndex = -1
-                ComboBoxMedlemNavn.SelectedIndex = -1
-                cbIndbetalingMedlemAdresse.SelectedIndex = -1
+                MedlemBokseTomme()
                 TextBoxFakturaNummerSoeg.Focus()
             Case 3
             Case 4

@@ -319,6 +319,38 @@ Partial Public Class KasseKladdeTests
         UiHelper.StopWatching()
     End Sub
 
+    ' Issue 25: after a payment, a search that finds nothing and on activation, no member stays chosen
+    <Fact>
+    Public Sub After_a_payment_a_failed_search_or_activation_no_member_is_chosen_until_one_is_typed()
+        Klub()
+        TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn, MedlemAdresse) VALUES (8, 'Bo', 'Vej 2')")
+        Linie("F", 1, 0, 375, bilag:=100, bogfoert:=#3/1/2026#, betaler:=1)
+        Linie("F", 1, 0, 200, bilag:=101, bogfoert:=#3/1/2026#, betaler:=2)
+        Dim w = TestDb.MainWindow()
+        w.KassekladdeToolStripMenuItem.PerformClick()
+        Dim f = w.MdiChildren.OfType(Of KasseKladde).Single()
+        Kald(f, "KasseKladde_Activated")
+        f.TabControl1.SelectedIndex = 2
+        Dim boks = Function() String.Join("|", f.ComboBoxMedlemNummer.Text, f.ComboBoxMedlemNavn.Text, f.cbIndbetalingMedlemAdresse.Text, f.tbIndbetalingBelob.Text)
+        For Each efter In {"btnRegistrerIndbetaling", "TextBoxFakturaNummerSoeg_Leave", "TextBoxMedlemNummerSoeg_Leave", "KasseKladde_Activated"}
+            f.TextBoxMedlemNummerSoeg.Text = "8"
+            Kald(f, "TextBoxMedlemNummerSoeg_Leave")
+            f.TextBoxFakturaNummerSoeg.Text = "999"
+            f.TextBoxMedlemNummerSoeg.Text = "999"
+            If efter.StartsWith("btn") Then f.btnRegistrerIndbetaling.PerformClick() Else Kald(f, efter)
+            Assert.Equal("|||", boks())
+        Next
+        f.tbIndbetalingBelob.Text = "20,00"
+        f.btnRegistrerIndbetaling.PerformClick()
+        Assert.Contains("Medlem skal angives.", Meddelelser)
+        f.TextBoxMedlemNummerSoeg.Text = "7"
+        Kald(f, "TextBoxMedlemNummerSoeg_Leave")
+        Assert.Equal("7|Ann||375,00", boks())
+        Assert.Equal(1, Linjer("PosteringType = 'I'").Rows.Count)
+        w.Close()
+        UiHelper.StopWatching()
+    End Sub
+
     ' Job 13 and 14
     <Fact>
     Public Sub Payments_are_marked_deleted_and_posted_under_one_voucher()
