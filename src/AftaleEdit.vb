@@ -51,6 +51,10 @@ Public Class AftaleEdit
                     ' The row is added only after its fields are set. From here it is Rows(0),
                     ' which btnGem relies on.
                     Me.DsAftaleEdit.Aftaler.AddAftalerRow(dr) ' Tilføj ny række til datasættet.
+                    ' Under Mono the box bound to no service (0) chooses none but still shows the first
+                    ' subscription, which filling the list chose: its name is cleared (on .NET the box is
+                    ' empty already).
+                    If Me.parmYdelseIdent = 0 Then Me.cbYdelse.Text = ""
                 Case 2 'Redigér
                     Me.AftalerTableAdapter.Fill(Me.DsAftaleEdit.Aftaler, parmAftaleIdent)
                     Me.Text = "Redigér aftale"

@@ -30,6 +30,7 @@ Partial Public Class MedlemTests
 
         UiHelper.OnDialog(Of AftaleEdit)(Sub(f)
                                              Assert.Equal(1S, f.Funktion)
+                                             Assert.Equal("", f.cbYdelse.Text)
                                              f.cbYdelse.SelectedValue = 2
                                              f.btnGem.Focus()
                                              f.btnGem.PerformClick()
