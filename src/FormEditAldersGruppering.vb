@@ -15,6 +15,8 @@ Public Class FormEditAldersGruppering
     EditStatistikAldersGrupperBindingSource.CancelEdit()
     EditStatistikAldersGrupperDataGridView.DataSource = Nothing
     EditStatistikAldersGrupperDataGridView.DataSource = EditStatistikAldersGrupperBindingSource
+    ' Mono's new-row line loses the band typed into it and leaves an empty one: see GridNyRaekke.
+    GridNyRaekke.Tilmeld(EditStatistikAldersGrupperDataGridView, EditStatistikAldersGrupperBindingSource)
   End Sub
 
   Private Sub ButtonGem_Click(sender As Object, e As EventArgs) Handles ButtonGem.Click

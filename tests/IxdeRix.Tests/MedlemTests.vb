@@ -223,7 +223,7 @@ Partial Public Class MedlemTests
     End Sub
 
     <Fact>
-    Public Sub Age_groups_show_and_are_saved_with_the_open_band_last()
+    Public Sub Age_groups_show_and_a_band_typed_into_the_new_row_line_is_saved_before_the_open_band()
         Klub()
         Dim w = Vindue()
         w.TabControl1.SelectedTab = w.TabPage1
@@ -235,11 +235,16 @@ Partial Public Class MedlemTests
                                                            g.BeginEdit(True)
                                                            g.EditingControl.Text = "29"
                                                            g.EndEdit()
+                                                           g.CurrentCell = g(0, g.NewRowIndex)
+                                                           Application.DoEvents()
+                                                           g.BeginEdit(True)
+                                                           g.EditingControl.Text = "69"
+                                                           g.CurrentCell = g(0, 0)
                                                            f.ButtonGem.PerformClick()
                                                        End Sub)
         w.ButtonRedigerAldersGruppering.PerformClick()
         Assert.Equal("12 17 24 59 ", vist)
-        Assert.Equal({"  - 12", "13 - 17", "18 - 29", "30 - 59", "60 -   "}, TestDb.Table("SELECT Tekst FROM StatistikAldersGrupper ORDER BY FraAlder").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+        Assert.Equal({"  - 12", "13 - 17", "18 - 29", "30 - 59", "60 - 69", "70 -   "}, TestDb.Table("SELECT Tekst FROM StatistikAldersGrupper ORDER BY FraAlder").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
         Assert.Equal("  - 12", w.DsStatistik.viewStatistikAldersGrupper.Rows(0)("Tekst"))
         UiHelper.StopWatching()
         w.Close()
