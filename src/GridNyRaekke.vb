@@ -8,6 +8,7 @@ Public Module GridNyRaekke
     ' Here the new-row line adds its row only when the user types into it, and each cell edit is
     ' committed at once, quietly (Mono's DataView reports a committed new row as added a second time).
     Public Sub Tilmeld(ByVal grid As DataGridView, ByVal kilde As BindingSource)
+        Dim afvist As Object = Nothing
         AddHandler grid.CellEnter,
             Sub(sender As Object, e As DataGridViewCellEventArgs)
                 If grid.Rows(e.RowIndex).DataBoundItem IsNot Nothing Then Return
@@ -33,15 +34,24 @@ Public Module GridNyRaekke
             End Sub
         AddHandler grid.RowLeave,
             Sub(sender As Object, e As DataGridViewCellEventArgs)
-                ' A row begun there and left without a value (Escape) is dropped, as on .NET.
+                ' A row begun there and left without a value (Escape) is dropped, as on .NET. One whose value
+                ' the table refused stays to be mended: Mono raises RowLeave on every move, Tab too.
                 Dim raekke = TryCast(grid.Rows(e.RowIndex).DataBoundItem, DataRowView)
-                If raekke IsNot Nothing AndAlso raekke.IsNew Then kilde.CancelEdit()
+                If raekke IsNot Nothing AndAlso raekke.IsNew AndAlso raekke IsNot afvist Then kilde.CancelEdit()
             End Sub
         AddHandler grid.CellEndEdit,
             Sub()
                 kilde.RaiseListChangedEvents = False
-                kilde.EndEdit()
-                kilde.RaiseListChangedEvents = True
+                ' A value the table refuses (a key already there) is shown, as .NET's grid shows it, and the
+                ' grid goes on with the list's change events raised again.
+                Try
+                    kilde.EndEdit()
+                Catch ex As Exception
+                    afvist = kilde.Current
+                    MessageBox.Show(ex.Message, My.Settings.ProgramNavn, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Finally
+                    kilde.RaiseListChangedEvents = True
+                End Try
             End Sub
     End Sub
 

@@ -138,6 +138,36 @@ Partial Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub A_postcode_already_there_shows_the_constraint_and_the_grid_takes_the_corrected_row()
+        Forening()
+        Dim f = FraMenu()
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        Dim hoerer As Boolean
+        UiHelper.OnDialog(Of formSetupPostBy)(Sub(d)
+                                                  ' 4000 is there already: Tab shows why; back to it, 4320, Tab, then the town.
+                                                  Dim g = d.PostbyDataGridView
+                                                  Dim rk = g.NewRowIndex
+                                                  For Each v In {"4000", "4320", "Lejre"}
+                                                      g.CurrentCell = g(If(v = "Lejre", 1, 0), rk)
+                                                      Application.DoEvents()
+                                                      g.BeginEdit(True)
+                                                      g.EditingControl.Text = v
+                                                      g.CurrentCell = g(1, rk)
+                                                      If v = "4000" Then hoerer = d.PostbyBindingSource.RaiseListChangedEvents
+                                                  Next
+                                                  g.CurrentCell = g(0, 0)
+                                                  d.ButtonGem.PerformClick()
+                                                  d.Close()
+                                              End Sub)
+        Klik(f.ButtonPostnumre)
+        Assert.Equal(1, texts.Count)
+        Assert.Contains("Postnummer", texts(0))
+        Assert.True(hoerer)
+        Assert.Equal("4000 Roskilde/4320 Lejre", String.Join("/", TestDb.Table("SELECT Postnummer, [By] FROM Postby ORDER BY 1").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1))))
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
     Public Sub Setup_from_the_menu_selects_the_current_year_and_shows_its_balances_and_budget()
         Forening()
         Kontoplan()
