@@ -84,6 +84,39 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub An_error_that_no_window_catches_is_shown_and_the_program_goes_on()
+        Klub(1)
+        TestDb.Exec("INSERT INTO Kommuner (KommuneNummer, KommuneNavn) VALUES ('265', 'Roskilde')")
+        Dim w = BagLogin()
+        w.OpsætningToolStripMenuItem.PerformClick()
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        Dim aaben As Boolean
+        UiHelper.OnDialog(Of formSetupKommuner)(Sub(d)
+                                                    ' A number and no name: the database refuses the row, and Gem does not catch that.
+                                                    Dim g = d.KommunerDataGridView
+                                                    g.CurrentCell = g(g.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.DataPropertyName = "KommuneNummer").Index, g.NewRowIndex)
+                                                    Application.DoEvents()
+                                                    g.BeginEdit(True)
+                                                    g.EditingControl.Text = "101"
+                                                    g.CurrentCell = g(0, 0)
+                                                    ' A click's error goes from the message loop to Application.OnThreadException.
+                                                    Try
+                                                        d.ButtonGem.PerformClick()
+                                                    Catch ex As Exception
+                                                        Application.OnThreadException(ex)
+                                                    End Try
+                                                    aaben = d.Visible
+                                                    d.Close()
+                                                End Sub)
+        w.MdiChildren.OfType(Of Setup).Single().ButtonKommuner.PerformClick()
+        Assert.True(aaben)
+        Assert.Contains(texts, Function(t) t.ToLower().Contains("kommunenavn"))
+        Assert.False(w.IsDisposed)
+        w.Close()
+        UiHelper.StopWatching()
+    End Sub
+
+    <Fact>
     Public Sub About_box_and_Afslut_store_the_logout_and_the_settings()
         Klub(1)
         Dim w = BagLogin()
