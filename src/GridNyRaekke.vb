@@ -31,6 +31,8 @@ Public Module GridNyRaekke
                 kilde.AddNew()
                 grid.CurrentCell = grid(e.ColumnIndex, e.RowIndex)
                 grid.BeginEdit(True)
+                ' Mono leaves the focus with the grid, which would take the next keys (a list's arrows) as its own.
+                grid.EditingControl.Focus()
             End Sub
         AddHandler grid.RowLeave,
             Sub(sender As Object, e As DataGridViewCellEventArgs)

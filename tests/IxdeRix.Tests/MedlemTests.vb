@@ -215,13 +215,15 @@ Partial Public Class MedlemTests
         Assert.Equal({"Medlemmet er allerede knyttet til aktiviteten.", "Medlemmet er allerede knyttet til aktiviteten."}, texts)
         Assert.Equal({2, 3, 4}, TestDb.Table("SELECT AktivitetID FROM MedlemAktiviteter ORDER BY AktivitetID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
         Assert.Equal(3, w.DataGridView3.Rows.Count)
-        ' A member without activities: Løb picked with the keys and Enter in the new-row line.
+        ' A member without activities: Løb picked with the keys and Enter in the new-row line, the keys going to its list.
+        Dim fokus As Boolean
         w.ViewMedlemBindingSource.Position = w.ViewMedlemBindingSource.Find("MedlemIdent", b)
         UiHelper.OnDialog(Of MedlemAktiviteter)(Sub(f)
-                                                    UiHelper.Vaelg(f.DataGridView1, -1, 1, 3, Keys.Enter)
+                                                    fokus = UiHelper.Vaelg(f.DataGridView1, -1, 1, 3, Keys.Enter)
                                                     f.btnGem.PerformClick()
                                                 End Sub)
         w.btnRedigerAktiviteter.PerformClick()
+        Assert.True(fokus)
         Assert.Equal(3, CInt(TestDb.Scalar("SELECT AktivitetID FROM MedlemAktiviteter WHERE MedlemID = @p0", b)))
         UiHelper.StopWatching()
         w.Close()

@@ -42,19 +42,20 @@ Public Module UiHelper
     End Function
 
     ''' <summary>Picks the value in a grid's combo cell (row -1: the new-row line) as a user does: the cell, a key, the item in its
-    ''' list with the mouse, or with the keys and then the key given (Enter, Tab).</summary>
-    Public Sub Vaelg(ByVal g As DataGridView, ByVal raekke As Integer, ByVal kolonne As Integer, ByVal vaerdi As Object, Optional ByVal tast As Keys = Keys.None)
+    ''' list with the mouse, or with the keys and then the key given (Enter, Tab). True when the list had the focus, as keys need.</summary>
+    Public Function Vaelg(ByVal g As DataGridView, ByVal raekke As Integer, ByVal kolonne As Integer, ByVal vaerdi As Object, Optional ByVal tast As Keys = Keys.None) As Boolean
         g.CurrentCell = g(kolonne, If(raekke < 0, g.NewRowIndex, raekke))
         Application.DoEvents()
         g.BeginEdit(False)
-        Dim liste = CType(g.EditingControl, ComboBox)
+        Dim liste = CType(g.EditingControl, ComboBox), fokus = liste.Focused
         liste.SelectedValue = vaerdi
         If tast <> Keys.None Then
             GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(liste, {New PreviewKeyDownEventArgs(tast)})
         Else
             GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(liste, {EventArgs.Empty})
         End If
-    End Sub
+        Return fokus
+    End Function
 
     ''' <summary>Runs the action once on the next visible dialog of type T that opens after this call.</summary>
     Public Sub OnDialog(Of T As Form)(ByVal action As Action(Of T))
