@@ -299,33 +299,9 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(#3/10/2026#, t.Rows(0)("PeriodeFra"))
     End Sub
 
-    ' Issue 19: a member number typed after a refused payment (no member for a credit note's number)
-    <Fact>
-    Public Sub After_a_refused_payment_a_member_number_selects_the_member_and_its_balance()
-        Klub()
-        TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn) VALUES (8, 'Bo')")
-        Linie("F", 1, 0, 375, bilag:=100, bogfoert:=#3/1/2026#, betaler:=1)
-        Linie("F", 1, 0, 200, bilag:=101, bogfoert:=#3/1/2026#, betaler:=2)
-        Linie("K", 1, 50, 0, bilag:=102, bogfoert:=#3/2/2026#, betaler:=1)
-        Dim w = TestDb.MainWindow()
-        w.KassekladdeToolStripMenuItem.PerformClick()
-        Dim f = w.MdiChildren.OfType(Of KasseKladde).Single()
-        Kald(f, "KasseKladde_Activated")
-        f.TabControl1.SelectedIndex = 2
-        f.TextBoxFakturaNummerSoeg.Text = "102"
-        Kald(f, "TextBoxFakturaNummerSoeg_Leave")
-        f.btnRegistrerIndbetaling.PerformClick()
-        f.TextBoxMedlemNummerSoeg.Text = "8"
-        Kald(f, "TextBoxMedlemNummerSoeg_Leave")
-        Assert.Contains("Medlem skal angives.", Meddelelser)
-        Assert.Equal({"8", "Bo", "200,00"}, {f.ComboBoxMedlemNummer.Text, f.ComboBoxMedlemNavn.Text, f.tbIndbetalingBelob.Text})
-        w.Close()
-        UiHelper.StopWatching()
-    End Sub
-
-    ' Issue 25: after a payment, a search that finds nothing and on activation, no member stays chosen
-    <Fact>
-    Public Sub After_a_payment_a_failed_search_or_activation_no_member_is_chosen_until_one_is_typed()
+    ''' <summary>The payment tab as the user opens it from the main window; members 7 Ann and 8 Bo owe 375 and 200 on
+    ''' invoices 100 and 101. Closing the window closes the main window.</summary>
+    Private Function Indbetalinger() As KasseKladde
         Klub()
         TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn, MedlemAdresse) VALUES (8, 'Bo', 'Vej 2')")
         Linie("F", 1, 0, 375, bilag:=100, bogfoert:=#3/1/2026#, betaler:=1)
@@ -333,8 +309,32 @@ Partial Public Class KasseKladdeTests
         Dim w = TestDb.MainWindow()
         w.KassekladdeToolStripMenuItem.PerformClick()
         Dim f = w.MdiChildren.OfType(Of KasseKladde).Single()
+        AddHandler f.FormClosed, Sub() w.Close()
         Kald(f, "KasseKladde_Activated")
         f.TabControl1.SelectedIndex = 2
+        Return f
+    End Function
+
+    ' Issue 19: a member number typed after a refused payment (no member for a credit note's number)
+    <Fact>
+    Public Sub After_a_refused_payment_a_member_number_selects_the_member_and_its_balance()
+        Dim f = Indbetalinger()
+        Linie("K", 1, 50, 0, bilag:=102, bogfoert:=#3/2/2026#, betaler:=1)
+        f.TextBoxFakturaNummerSoeg.Text = "102"
+        Kald(f, "TextBoxFakturaNummerSoeg_Leave")
+        f.btnRegistrerIndbetaling.PerformClick()
+        f.TextBoxMedlemNummerSoeg.Text = "8"
+        Kald(f, "TextBoxMedlemNummerSoeg_Leave")
+        Assert.Contains("Medlem skal angives.", Meddelelser)
+        Assert.Equal({"8", "Bo", "200,00"}, {f.ComboBoxMedlemNummer.Text, f.ComboBoxMedlemNavn.Text, f.tbIndbetalingBelob.Text})
+        f.Close()
+        UiHelper.StopWatching()
+    End Sub
+
+    ' Issue 25: after a payment, a search that finds nothing and on activation, no member stays chosen
+    <Fact>
+    Public Sub After_a_payment_a_failed_search_or_activation_no_member_is_chosen_until_one_is_typed()
+        Dim f = Indbetalinger()
         Dim boks = Function() String.Join("|", f.ComboBoxMedlemNummer.Text, f.ComboBoxMedlemNavn.Text, f.cbIndbetalingMedlemAdresse.Text, f.tbIndbetalingBelob.Text)
         For Each efter In {"btnRegistrerIndbetaling", "TextBoxFakturaNummerSoeg_Leave", "TextBoxMedlemNummerSoeg_Leave", "KasseKladde_Activated"}
             f.TextBoxMedlemNummerSoeg.Text = "8"
@@ -351,7 +351,7 @@ Partial Public Class KasseKladdeTests
         Kald(f, "TextBoxMedlemNummerSoeg_Leave")
         Assert.Equal("7|Ann||375,00", boks())
         Assert.Equal(1, Linjer("PosteringType = 'I'").Rows.Count)
-        w.Close()
+        f.Close()
         UiHelper.StopWatching()
     End Sub
 
