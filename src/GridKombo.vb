@@ -20,24 +20,24 @@ Public Module GridKombo
                 Dim celle = grid.CurrentCell
                 Dim raekke = CType(celle.OwningRow.DataBoundItem, DataRowView)
                 Dim kilde = CType(grid.DataSource, BindingSource)
-                Dim fout As Exception = Nothing
+                Dim afvisning As Exception = Nothing
                 ' Committed quietly, as GridNyRaekke does (Mono's DataView reports a committed new row as added a second time).
                 kilde.RaiseListChangedEvents = False
                 Try
                     raekke(celle.OwningColumn.DataPropertyName) = CType(sender, ComboBox).SelectedValue
                     raekke.EndEdit()
                 Catch ex As Exception When fejl IsNot Nothing
-                    fout = ex
+                    afvisning = ex
                 Finally
                     kilde.RaiseListChangedEvents = True
                 End Try
                 ' Mono's CancelEdit leaves the focus in the hidden list, where the grid's keys would go.
                 grid.CancelEdit()
                 grid.Focus()
-                If fout Is Nothing Then Return
+                If afvisning Is Nothing Then Return
                 ' Taken back only now that the grid has left the cell: a refused new row is dropped from the grid too.
                 raekke.CancelEdit()
-                fejl(grid, New DataGridViewDataErrorEventArgs(fout, celle.ColumnIndex, celle.RowIndex, DataGridViewDataErrorContexts.Commit))
+                fejl(grid, New DataGridViewDataErrorEventArgs(afvisning, celle.ColumnIndex, celle.RowIndex, DataGridViewDataErrorContexts.Commit))
             End Sub
         ' Mono's list reports only a pick made with the mouse: one made with the keys is taken as the cell is left with Enter or Tab.
         Dim tast As PreviewKeyDownEventHandler =
