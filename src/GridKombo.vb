@@ -20,12 +20,16 @@ Public Module GridKombo
                 Dim celle = grid.CurrentCell
                 Dim raekke = CType(celle.OwningRow.DataBoundItem, DataRowView)
                 Dim kilde = CType(grid.DataSource, BindingSource)
+                Dim vaerdi = CType(sender, ComboBox).SelectedValue
                 Dim afvisning As Exception = Nothing
                 ' Committed quietly, as GridNyRaekke does (Mono's DataView reports a committed new row as added a second time).
                 kilde.RaiseListChangedEvents = False
                 Try
-                    raekke(celle.OwningColumn.DataPropertyName) = CType(sender, ComboBox).SelectedValue
-                    raekke.EndEdit()
+                    ' Left without a pick (or with the same one), the cell keeps its value.
+                    If vaerdi IsNot Nothing AndAlso Not vaerdi.Equals(celle.Value) Then
+                        raekke(celle.OwningColumn.DataPropertyName) = vaerdi
+                        raekke.EndEdit()
+                    End If
                 Catch ex As Exception When fejl IsNot Nothing
                     afvisning = ex
                 Finally
@@ -34,15 +38,33 @@ Public Module GridKombo
                 ' Mono's CancelEdit leaves the focus in the hidden list, where the grid's keys would go.
                 grid.CancelEdit()
                 grid.Focus()
-                If afvisning Is Nothing Then Return
+                ' A new row left without a value is dropped, as on .NET, before the grid or a Gem commits it.
+                If afvisning Is Nothing AndAlso Not (raekke.IsNew AndAlso IsDBNull(raekke(celle.OwningColumn.DataPropertyName))) Then Return
                 ' Taken back only now that the grid has left the cell: a refused new row is dropped from the grid too.
                 raekke.CancelEdit()
-                fejl(grid, New DataGridViewDataErrorEventArgs(afvisning, celle.ColumnIndex, celle.RowIndex, DataGridViewDataErrorContexts.Commit))
+                If afvisning IsNot Nothing Then fejl(grid, New DataGridViewDataErrorEventArgs(afvisning, celle.ColumnIndex, celle.RowIndex, DataGridViewDataErrorContexts.Commit))
             End Sub
-        ' Mono's list reports only a pick made with the mouse: one made with the keys is taken as the cell is left with Enter or Tab.
+        ' Mono moves a list bound to a source to its first item on the first SelectedIndex = -1 (see KasseKladde's
+        ' MedlemBokseTomme): only a second one clears it.
+        Dim ryd = Sub(liste As ComboBox)
+                      liste.SelectedIndex = -1
+                      liste.SelectedIndex = -1
+                  End Sub
+        ' Mono's list reports only a pick made with the mouse: one made with the keys is taken as the cell is left with Enter
+        ' or Tab. Mono's grid cannot commit the list's name itself: an edit left with Escape, a click elsewhere or Gem ends here too.
         Dim tast As PreviewKeyDownEventHandler =
             Sub(sender As Object, e As PreviewKeyDownEventArgs)
-                If (e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.Tab) AndAlso CType(sender, ComboBox).SelectedValue IsNot Nothing Then valgt(sender, e)
+                If e.KeyCode = Keys.Escape Then ryd(CType(sender, ComboBox))
+                If e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.Tab OrElse e.KeyCode = Keys.Escape Then valgt(sender, e)
+            End Sub
+        Dim forladt As EventHandler =
+            Sub(sender As Object, e As EventArgs)
+                If grid.IsCurrentCellInEditMode Then valgt(sender, e)
+            End Sub
+        ' Mono leaves the focus with the grid, which would take the list's keys as its own: the list takes it once shown.
+        Dim vist As EventHandler =
+            Sub(sender As Object, e As EventArgs)
+                If CType(sender, ComboBox).Visible Then CType(sender, ComboBox).Focus()
             End Sub
         AddHandler grid.EditingControlShowing,
             Sub(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
@@ -52,6 +74,12 @@ Public Module GridKombo
                 AddHandler liste.SelectionChangeCommitted, valgt
                 RemoveHandler liste.PreviewKeyDown, tast
                 AddHandler liste.PreviewKeyDown, tast
+                RemoveHandler liste.Leave, forladt
+                AddHandler liste.Leave, forladt
+                RemoveHandler liste.VisibleChanged, vist
+                AddHandler liste.VisibleChanged, vist
+                ' Mono's list opens on its source's current item (the first, or the last pick): it opens on the cell's value.
+                If IsDBNull(If(grid.CurrentCell.Value, DBNull.Value)) Then ryd(liste) Else liste.SelectedValue = grid.CurrentCell.Value
             End Sub
     End Sub
 

@@ -24,15 +24,18 @@ Public Module GridNyRaekke
         AddHandler grid.CellBeginEdit,
             Sub(sender As Object, e As DataGridViewCellCancelEventArgs)
                 If grid.Rows(e.RowIndex).DataBoundItem IsNot Nothing Then Return
-                ' A click on the line only selects it; a key adds the row and edits its cell.
+                ' A click on the line only selects it; a key adds the row and edits its cell. A click on a combo cell
+                ' adds the row too and opens the cell's list, as on .NET (Mono opens it only for an edit of its own).
                 e.Cancel = True
-                If Control.MouseButtons <> MouseButtons.None Then Return
+                Dim klik = Control.MouseButtons <> MouseButtons.None
+                If klik AndAlso Not TypeOf grid.Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then Return
                 kilde.ResetAllowNew()
                 kilde.AddNew()
                 grid.CurrentCell = grid(e.ColumnIndex, e.RowIndex)
                 grid.BeginEdit(True)
                 ' Mono leaves the focus with the grid, which would take the next keys (a list's arrows) as its own.
                 grid.EditingControl.Focus()
+                If klik Then CType(grid.EditingControl, ComboBox).DroppedDown = True
             End Sub
         AddHandler grid.RowLeave,
             Sub(sender As Object, e As DataGridViewCellEventArgs)

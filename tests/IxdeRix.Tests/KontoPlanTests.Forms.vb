@@ -103,13 +103,15 @@ Partial Public Class KontoPlanTests
         w.OpsætningToolStripMenuItem.PerformClick()
         Dim s = w.MdiChildren.OfType(Of Setup).Single()
         Dim choices As Integer = -1, vist As String = Nothing, gemt As String = Nothing
-        ' Setup's Kontoplan button, the chart's Rediger button; Bank picked with the mouse, Kasse with the keys and Tab.
+        ' Setup's Kontoplan button, the chart's Rediger button; Bank picked with the mouse, Kasse with the keys and Tab,
+        ' then Bank's list opened and left with Enter without a pick (Mono's list opened on the last pick, Kasse).
         UiHelper.OnDialog(Of KontoPlan)(Sub(f)
                                             UiHelper.OnDialog(Of KontoPlanFasteKontiSetup)(Sub(d)
                                                                                                Dim g = d.FasteKontiDataGridView
                                                                                                choices = d.KontoPlanFasteKonti.KontoPlan.Rows.Count
                                                                                                UiHelper.Vaelg(g, 3, 1, 12)
                                                                                                UiHelper.Vaelg(g, 4, 1, 13, Keys.Tab)
+                                                                                               UiHelper.Vaelg(g, 3, 1, Nothing, Keys.Enter)
                                                                                                vist = g(0, 3).FormattedValue & " | " & g(1, 3).FormattedValue & " | " & g(1, 4).FormattedValue
                                                                                                d.btnGem.PerformClick()
                                                                                            End Sub)

@@ -215,16 +215,51 @@ Partial Public Class MedlemTests
         Assert.Equal({"Medlemmet er allerede knyttet til aktiviteten.", "Medlemmet er allerede knyttet til aktiviteten."}, texts)
         Assert.Equal({2, 3, 4}, TestDb.Table("SELECT AktivitetID FROM MedlemAktiviteter ORDER BY AktivitetID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
         Assert.Equal(3, w.DataGridView3.Rows.Count)
-        ' A member without activities: Løb picked with the keys and Enter in the new-row line, the keys going to its list.
+        ' A member without activities: Løb picked with the keys and Enter in the new-row line, then changed into Cykling with the
+        ' keys and Tab in its row, the keys going to the list each time.
         Dim fokus As Boolean
         w.ViewMedlemBindingSource.Position = w.ViewMedlemBindingSource.Find("MedlemIdent", b)
         UiHelper.OnDialog(Of MedlemAktiviteter)(Sub(f)
-                                                    fokus = UiHelper.Vaelg(f.DataGridView1, -1, 1, 3, Keys.Enter)
+                                                    fokus = UiHelper.Vaelg(f.DataGridView1, -1, 1, 3, Keys.Enter) And UiHelper.Vaelg(f.DataGridView1, 0, 1, 4, Keys.Tab)
                                                     f.btnGem.PerformClick()
                                                 End Sub)
         w.btnRedigerAktiviteter.PerformClick()
         Assert.True(fokus)
-        Assert.Equal(3, CInt(TestDb.Scalar("SELECT AktivitetID FROM MedlemAktiviteter WHERE MedlemID = @p0", b)))
+        Assert.Equal(4, CInt(TestDb.Scalar("SELECT AktivitetID FROM MedlemAktiviteter WHERE MedlemID = @p0", b)))
+        UiHelper.StopWatching()
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub An_activity_is_added_with_the_mouse_alone_and_a_line_begun_without_a_pick_is_dropped_at_Gem()
+        Klub()
+        Dim a = Medlem(1, "Anna Hansen", #1/1/2020#)
+        For Each navn In {"Roning", "Svømning", "Løb"}
+            TestDb.Exec("INSERT INTO Aktiviteter (AktivitetNavn) VALUES (@p0)", navn)
+        Next
+        Dim w = Vindue(a)
+        Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        Dim aaben As Boolean
+        ' Two clicks on the new-row line's cell open its list and a click on its first item picks Løb; then F2 on the new line and a click on Gem.
+        UiHelper.OnDialog(Of MedlemAktiviteter)(Sub(f)
+                                                    Dim g = f.DataGridView1
+                                                    Dim celle = g.GetCellDisplayRectangle(1, g.NewRowIndex, False)
+                                                    Dim midt As New Drawing.Point(celle.X + celle.Width \ 2, celle.Y + celle.Height \ 2)
+                                                    UiHelper.Klik(g, midt)
+                                                    UiHelper.Klik(g, midt)
+                                                    Dim liste = TryCast(g.EditingControl, ComboBox)
+                                                    aaben = liste IsNot Nothing AndAlso liste.DroppedDown
+                                                    If Not aaben Then f.Close() : Return
+                                                    UiHelper.Klik(liste, New Drawing.Point(20, liste.Height + liste.ItemHeight \ 2))
+                                                    g.CurrentCell = g(1, g.NewRowIndex)
+                                                    g.BeginEdit(True)
+                                                    UiHelper.Klik(f.btnGem, New Drawing.Point(5, 5))
+                                                    If f.Visible Then f.Close()
+                                                End Sub)
+        w.btnRedigerAktiviteter.PerformClick()
+        Assert.True(aaben)
+        Assert.Empty(texts)
+        Assert.Equal(3, CInt(TestDb.Scalar("SELECT AktivitetID FROM MedlemAktiviteter WHERE MedlemID = @p0", a)))
         UiHelper.StopWatching()
         w.Close()
     End Sub

@@ -42,13 +42,14 @@ Public Module UiHelper
     End Function
 
     ''' <summary>Picks the value in a grid's combo cell (row -1: the new-row line) as a user does: the cell, a key, the item in its
-    ''' list with the mouse, or with the keys and then the key given (Enter, Tab). True when the list had the focus, as keys need.</summary>
+    ''' list with the mouse, or with the keys and then the key given (Enter, Tab); Nothing picks none. True when the list had the
+    ''' focus, as keys need.</summary>
     Public Function Vaelg(ByVal g As DataGridView, ByVal raekke As Integer, ByVal kolonne As Integer, ByVal vaerdi As Object, Optional ByVal tast As Keys = Keys.None) As Boolean
         g.CurrentCell = g(kolonne, If(raekke < 0, g.NewRowIndex, raekke))
         Application.DoEvents()
         g.BeginEdit(False)
         Dim liste = CType(g.EditingControl, ComboBox), fokus = liste.Focused
-        liste.SelectedValue = vaerdi
+        If vaerdi IsNot Nothing Then liste.SelectedValue = vaerdi
         If tast <> Keys.None Then
             GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(liste, {New PreviewKeyDownEventArgs(tast)})
         Else
@@ -56,6 +57,17 @@ Public Module UiHelper
         End If
         Return fokus
     End Function
+
+    ''' <summary>Clicks the point of the control as a user does, with the X server's pointer (xdotool), and lets the program take it.</summary>
+    Public Sub Klik(ByVal c As Control, ByVal p As Drawing.Point)
+        p = c.PointToScreen(p)
+        Process.Start("xdotool", String.Format("mousemove --sync {0} {1} click 1", p.X, p.Y)).WaitForExit()
+        Dim slut = Now.AddMilliseconds(400)
+        While Now < slut
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
 
     ''' <summary>Runs the action once on the next visible dialog of type T that opens after this call.</summary>
     Public Sub OnDialog(Of T As Form)(ByVal action As Action(Of T))
