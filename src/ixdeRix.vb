@@ -66,8 +66,11 @@ Public Class formIxdeRix
             frmMedlem = New Medlem
             frmMedlem.soegMedlem = 0
             frmMedlem.MdiParent = Me
-            frmMedlem.WindowState = FormWindowState.Maximized
+            ' Shown before it is maximised, here and in the items below: Mono raises Activated when a child not yet
+            ' shown is maximised, before its Load has set the connections that its Activated handler fills with,
+            ' and then no more when the child is brought back from the menu once one of its controls had the focus.
             frmMedlem.Show()
+            frmMedlem.WindowState = FormWindowState.Maximized
         Else
             frmMedlem.WindowState = FormWindowState.Maximized
             frmMedlem.Activate()
@@ -78,8 +81,8 @@ Public Class formIxdeRix
         If frmKatalog Is Nothing Then
             frmKatalog = New Katalog
             frmKatalog.MdiParent = Me
-            frmKatalog.WindowState = FormWindowState.Maximized
             frmKatalog.Show()
+            frmKatalog.WindowState = FormWindowState.Maximized
         Else
             frmKatalog.WindowState = FormWindowState.Maximized
             frmKatalog.Activate()
@@ -92,8 +95,8 @@ Public Class formIxdeRix
         If frmRegnskab Is Nothing Then
             frmRegnskab = New Regnskab
             frmRegnskab.MdiParent = Me
-            frmRegnskab.WindowState = FormWindowState.Maximized
             frmRegnskab.Show()
+            frmRegnskab.WindowState = FormWindowState.Maximized
         Else
             frmRegnskab.WindowState = FormWindowState.Maximized
             frmRegnskab.Activate()
@@ -105,8 +108,8 @@ Public Class formIxdeRix
         If frmKasseKladde Is Nothing Then
             frmKasseKladde = New KasseKladde
             frmKasseKladde.MdiParent = Me
-            frmKasseKladde.WindowState = FormWindowState.Maximized
             frmKasseKladde.Show()
+            frmKasseKladde.WindowState = FormWindowState.Maximized
         Else
             frmKasseKladde.WindowState = FormWindowState.Maximized
             frmKasseKladde.Activate()
@@ -118,8 +121,8 @@ Public Class formIxdeRix
         If frmSetup Is Nothing Then
             frmSetup = New Setup
             frmSetup.MdiParent = Me
-            frmSetup.WindowState = FormWindowState.Maximized
             frmSetup.Show()
+            frmSetup.WindowState = FormWindowState.Maximized
         Else
             frmSetup.WindowState = FormWindowState.Maximized
             frmSetup.Activate()
@@ -131,8 +134,8 @@ Public Class formIxdeRix
             frmKontoplan = New KontoPlan
             frmKontoplan.parmKontoPlanArsRegnskab = My.Settings.currRegnskab
             frmKontoplan.MdiParent = Me
-            frmKontoplan.WindowState = FormWindowState.Maximized
             frmKontoplan.Show()
+            frmKontoplan.WindowState = FormWindowState.Maximized
         Else
             frmKontoplan.WindowState = FormWindowState.Maximized
             frmKontoplan.Activate()

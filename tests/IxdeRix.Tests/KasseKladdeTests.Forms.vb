@@ -355,6 +355,32 @@ Partial Public Class KasseKladdeTests
         UiHelper.StopWatching()
     End Sub
 
+    ' Issue 29: a window fills its lists from the login's catalog when it first opens, and refills them when brought back from
+    ' the menu, also when one of its controls had the focus
+    <Fact>
+    Public Sub Invoices_booked_are_offered_for_payment_when_the_journal_is_brought_back_from_the_menu()
+        Klub()
+        Linie("L", 3, 300, 0, betaler:=1, kMoms:=75)
+        Dim w = TestDb.MainWindow()
+        ' As in the program, the adapters' own setting names another catalog than the login's.
+        My.Settings.Item("Conn") = TestDb.ConnectionString("andet")
+        w.KassekladdeToolStripMenuItem.PerformClick()
+        Dim f = w.MdiChildren.OfType(Of KasseKladde).Single()
+        ' Choosing the tab gives the tab control the focus, as a click on it does.
+        f.TabControl1.SelectedIndex = 1
+        f.FakturaBogforDato.Value = #3/5/2026#
+        f.btnMarkerAlleFakturKladder.PerformClick()
+        f.btnFakturaKladdeBogfor.PerformClick()
+        w.RegnskabToolStripMenuItem.PerformClick()
+        w.KassekladdeToolStripMenuItem.PerformClick()
+        f.TabControl1.SelectedIndex = 2
+        f.TextBoxFakturaNummerSoeg.Text = "100"
+        Kald(f, "TextBoxFakturaNummerSoeg_Leave")
+        Assert.Equal({"7", "375,00"}, {f.ComboBoxMedlemNummer.Text, f.tbIndbetalingBelob.Text})
+        w.Close()
+        UiHelper.StopWatching()
+    End Sub
+
     ' Job 13 and 14
     <Fact>
     Public Sub Payments_are_marked_deleted_and_posted_under_one_voucher()
