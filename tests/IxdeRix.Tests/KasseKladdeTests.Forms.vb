@@ -378,7 +378,6 @@ Partial Public Class KasseKladdeTests
         Kald(f, "TextBoxFakturaNummerSoeg_Leave")
         Assert.Equal({"7", "375,00"}, {f.ComboBoxMedlemNummer.Text, f.tbIndbetalingBelob.Text})
         w.Close()
-        UiHelper.StopWatching()
     End Sub
 
     ' Job 13 and 14
