@@ -16,6 +16,13 @@ Partial Class Medlem
         Me.ViewMedlemTableAdapter.Fill(Me.DsviewMedlem.viewMedlem)
         Me.ViewMedlemAktiviteterTableAdapter.Fill(Me.DsviewMedlem.viewMedlemAktiviteter)
         Me.SaldiTableAdapter.Fill(Me.DsviewMedlem.Saldi, Me.PeriodeSlutDateTimePicker.Value, My.Settings.currAfdeling)
+        ' Mono's grid binds its columns only when it binds, and before the members are filled the lists of their
+        ' activities, agreements and postings have no columns yet: bind the three grids again.
+        For Each g As DataGridView In {DataGridView3, gwAftaler, DataGridView1}
+            Dim kilde As Object = g.DataSource
+            g.DataSource = Nothing
+            g.DataSource = kilde
+        Next
         ' A value of zero or less means no member is being searched, and the position is left as
         ' the fill set it.
         If soegMedlem > 0 Then

@@ -69,11 +69,16 @@ Public Class formIxdeRix
             ' Shown before it is maximised, here and in the items below: Mono raises Activated when a child not yet
             ' shown is maximised, before its Load has set the connections that its Activated handler fills with,
             ' and then no more when the child is brought back from the menu once one of its controls had the focus.
+            ' With a binding context of its own, here and below: under Mono a child shown after another takes the main
+            ' window's without telling its controls, whose lists and grids then never bind to their sources.
+            frmMedlem.BindingContext = New BindingContext
             frmMedlem.Show()
             frmMedlem.WindowState = FormWindowState.Maximized
         Else
-            frmMedlem.WindowState = FormWindowState.Maximized
+            ' Activated before it is maximised, here and below: Mono shows a child at its normal size once another is
+            ' maximised, and maximises it again only as it comes to the front (maximised first, it kept that size).
             frmMedlem.Activate()
+            frmMedlem.WindowState = FormWindowState.Maximized
         End If
     End Sub
 
@@ -81,11 +86,12 @@ Public Class formIxdeRix
         If frmKatalog Is Nothing Then
             frmKatalog = New Katalog
             frmKatalog.MdiParent = Me
+            frmKatalog.BindingContext = New BindingContext
             frmKatalog.Show()
             frmKatalog.WindowState = FormWindowState.Maximized
         Else
-            frmKatalog.WindowState = FormWindowState.Maximized
             frmKatalog.Activate()
+            frmKatalog.WindowState = FormWindowState.Maximized
         End If
     End Sub
     Private Sub RegnskabToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RegnskabToolStripMenuItem.Click
@@ -95,11 +101,12 @@ Public Class formIxdeRix
         If frmRegnskab Is Nothing Then
             frmRegnskab = New Regnskab
             frmRegnskab.MdiParent = Me
+            frmRegnskab.BindingContext = New BindingContext
             frmRegnskab.Show()
             frmRegnskab.WindowState = FormWindowState.Maximized
         Else
-            frmRegnskab.WindowState = FormWindowState.Maximized
             frmRegnskab.Activate()
+            frmRegnskab.WindowState = FormWindowState.Maximized
         End If
         Me.Cursor = Cursors.Default
     End Sub
@@ -108,11 +115,12 @@ Public Class formIxdeRix
         If frmKasseKladde Is Nothing Then
             frmKasseKladde = New KasseKladde
             frmKasseKladde.MdiParent = Me
+            frmKasseKladde.BindingContext = New BindingContext
             frmKasseKladde.Show()
             frmKasseKladde.WindowState = FormWindowState.Maximized
         Else
-            frmKasseKladde.WindowState = FormWindowState.Maximized
             frmKasseKladde.Activate()
+            frmKasseKladde.WindowState = FormWindowState.Maximized
         End If
         Me.Cursor = Cursors.Default
     End Sub
@@ -121,11 +129,12 @@ Public Class formIxdeRix
         If frmSetup Is Nothing Then
             frmSetup = New Setup
             frmSetup.MdiParent = Me
+            frmSetup.BindingContext = New BindingContext
             frmSetup.Show()
             frmSetup.WindowState = FormWindowState.Maximized
         Else
-            frmSetup.WindowState = FormWindowState.Maximized
             frmSetup.Activate()
+            frmSetup.WindowState = FormWindowState.Maximized
         End If
     End Sub
     Private Sub KontoplanToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KontoplanToolStripMenuItem.Click
@@ -134,11 +143,12 @@ Public Class formIxdeRix
             frmKontoplan = New KontoPlan
             frmKontoplan.parmKontoPlanArsRegnskab = My.Settings.currRegnskab
             frmKontoplan.MdiParent = Me
+            frmKontoplan.BindingContext = New BindingContext
             frmKontoplan.Show()
             frmKontoplan.WindowState = FormWindowState.Maximized
         Else
-            frmKontoplan.WindowState = FormWindowState.Maximized
             frmKontoplan.Activate()
+            frmKontoplan.WindowState = FormWindowState.Maximized
         End If
     End Sub
     Private Sub AfdelingerToolStripMenuItem_Click(sender As Object, e As EventArgs)

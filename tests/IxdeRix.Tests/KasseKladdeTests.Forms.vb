@@ -299,14 +299,15 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(#3/10/2026#, t.Rows(0)("PeriodeFra"))
     End Sub
 
-    ''' <summary>The payment tab as the user opens it from the main window; members 7 Ann and 8 Bo owe 375 and 200 on
-    ''' invoices 100 and 101. Closing the window closes the main window.</summary>
+    ''' <summary>The payment tab as the user opens it from the main window, after another window (issue 32); members 7 Ann and
+    ''' 8 Bo owe 375 and 200 on invoices 100 and 101. Closing the window closes the main window.</summary>
     Private Function Indbetalinger() As KasseKladde
         Klub()
         TestDb.Exec("INSERT INTO Medlemmer (MedlemNummer, MedlemNavn, MedlemAdresse) VALUES (8, 'Bo', 'Vej 2')")
         Linie("F", 1, 0, 375, bilag:=100, bogfoert:=#3/1/2026#, betaler:=1)
         Linie("F", 1, 0, 200, bilag:=101, bogfoert:=#3/1/2026#, betaler:=2)
         Dim w = TestDb.MainWindow()
+        w.RegnskabToolStripMenuItem.PerformClick()
         w.KassekladdeToolStripMenuItem.PerformClick()
         Dim f = w.MdiChildren.OfType(Of KasseKladde).Single()
         AddHandler f.FormClosed, Sub() w.Close()
@@ -362,6 +363,8 @@ Partial Public Class KasseKladdeTests
         Klub()
         Linie("L", 3, 300, 0, betaler:=1, kMoms:=75)
         Dim w = TestDb.MainWindow()
+        ' The screen's size, as a window manager maximises it (Xvfb runs none).
+        w.Bounds = Screen.PrimaryScreen.Bounds
         ' As in the program, the adapters' own setting names another catalog than the login's.
         My.Settings.Item("Conn") = TestDb.ConnectionString("andet")
         w.KassekladdeToolStripMenuItem.PerformClick()
@@ -377,6 +380,9 @@ Partial Public Class KasseKladdeTests
         f.TextBoxFakturaNummerSoeg.Text = "100"
         Kald(f, "TextBoxFakturaNummerSoeg_Leave")
         Assert.Equal({"7", "375,00"}, {f.ComboBoxMedlemNummer.Text, f.tbIndbetalingBelob.Text})
+        ' Issue 32: brought back, it fills the main window again, and its Registrér takes a click.
+        UiHelper.Klik(f.btnRegistrerIndbetaling, New Drawing.Point(5, 5))
+        Assert.Equal(1, Linjer("PosteringType = 'I'").Rows.Count)
         w.Close()
     End Sub
 

@@ -78,6 +78,8 @@ Partial Public Class MedlemTests
         w.MedlemNrFilter.Text = "1"
         Assert.Equal(1, w.MedlemGridView.Rows.Count)
         Assert.Equal(1, w.DataGridView1.Rows.Count)
+        ' Issue 32: the posting shows in its grid.
+        Assert.Equal(7, CInt(w.DataGridView1(1, 0).Value))
         Assert.Equal(250D, CDec(w.TextBox1.Text))
         Assert.True(w.MedlCheck1TekstLabel1.Visible)
         Assert.Equal("Frivillig", w.MedlCheck1TekstLabel1.Text)
