@@ -393,6 +393,9 @@ Partial Public Class KasseKladde
             ' Initier Bogføringskontrol
             '
             ComboBoxMedlemNavn.SelectedValue = ComboBoxMedlemNummer.SelectedValue
+            ' Under Mono the address box's binding follows only a move of the list's position: the member the
+            ' emptied boxes still stand on (the first) left it empty.
+            cbIndbetalingMedlemAdresse.SelectedValue = ComboBoxMedlemNummer.SelectedValue
             DebitorSaldo = getMedlemKontoSaldo(ComboBoxMedlemNummer.SelectedValue)
             ' The proposed payment is the balance with its sign flipped. Example: a balance of
             ' -250.00 gives an amount of "250.00".

@@ -161,6 +161,15 @@ Namespace Edneeis.Controls
             End Get
         End Property
 
+        ''' <summary>A pick with the keys (arrows, page keys, Home, End, a letter) is committed, as on .NET: Mono's
+        ''' ComboBox raises SelectionChangeCommitted only for a pick with the mouse.</summary>
+        Protected Overrides Function ProcessKeyEventArgs(ByRef m As Message) As Boolean
+            Dim before = SelectedIndex
+            Dim handled = MyBase.ProcessKeyEventArgs(m)
+            If SelectedIndex <> before Then OnSelectionChangeCommitted(EventArgs.Empty)
+            Return handled
+        End Function
+
         <DefaultValue(GetType(Border3DStyle), "Flat")>
         Public Property ColumnHeaderBorderStyle As Border3DStyle = Border3DStyle.Flat
 

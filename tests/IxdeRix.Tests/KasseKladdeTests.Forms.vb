@@ -349,8 +349,25 @@ Partial Public Class KasseKladdeTests
         Assert.Contains("Medlem skal angives.", Meddelelser)
         f.TextBoxMedlemNummerSoeg.Text = "7"
         Kald(f, "TextBoxMedlemNummerSoeg_Leave")
-        Assert.Equal("7|Ann||375,00", boks())
+        Assert.Equal("7|Ann|Vej 1|375,00", boks())
         Assert.Equal(1, Linjer("PosteringType = 'I'").Rows.Count)
+        f.Close()
+        UiHelper.StopWatching()
+    End Sub
+
+    ' Issue 33: the address box shows the member chosen (also the first, which the emptied boxes stand on), and a pick in
+    ' it with the keys chooses that member in all three boxes, with balance and amount
+    <Fact>
+    Public Sub The_address_box_shows_the_member_chosen_and_a_pick_in_it_with_the_keys_chooses_that_member()
+        Dim f = Indbetalinger()
+        Dim boks = Function() String.Join("|", f.ComboBoxMedlemNummer.Text, f.ComboBoxMedlemNavn.Text, f.cbIndbetalingMedlemAdresse.Text, f.tbIndbetalingBelob.Text)
+        f.TextBoxMedlemNummerSoeg.Text = "7"
+        Kald(f, "TextBoxMedlemNummerSoeg_Leave")
+        Assert.Equal("7|Ann|Vej 1|375,00", boks())
+        f.cbIndbetalingMedlemAdresse.Focus()
+        Process.Start("xdotool", "key Down").WaitForExit()
+        For i = 1 To 40 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        Assert.Equal("8|Bo|Vej 2|200,00", boks())
         f.Close()
         UiHelper.StopWatching()
     End Sub
