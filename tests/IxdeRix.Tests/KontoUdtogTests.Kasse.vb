@@ -23,6 +23,10 @@ Partial Public Class KontoUdtogTests
         Gebyr()
         Dim w = Vindue()
         w.cbOpkrevRykkerGebyr.Checked = True
+        ' What earlier tests printed lands first: the printer's queue is empty.
+        Do Until Process.Start(New ProcessStartInfo("lpstat", "-o") With {.RedirectStandardOutput = True, .UseShellExecute = False}).StandardOutput.ReadToEnd() = ""
+            Threading.Thread.Sleep(200)
+        Loop
         Dim foer = PdfFiler()
         w.ButtonUdskrivRykker.PerformClick()
         VentPaaPdf(foer)
@@ -39,6 +43,10 @@ Partial Public Class KontoUdtogTests
         TestDb.Exec("UPDATE ArsRegnskab SET FraDato = @p0, Tildato = @p1 WHERE ArsRegnskabIdent = 1", New Date(Today.Year - 1, 1, 1), New Date(Today.Year - 1, 12, 31))
         Dim w = Vindue()
         w.cbOpkrevRykkerGebyr.Checked = True
+        ' What earlier tests printed lands first: the printer's queue is empty.
+        Do Until Process.Start(New ProcessStartInfo("lpstat", "-o") With {.RedirectStandardOutput = True, .UseShellExecute = False}).StandardOutput.ReadToEnd() = ""
+            Threading.Thread.Sleep(200)
+        Loop
         Dim foer = PdfFiler()
         Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
         w.ButtonUdskrivRykker.PerformClick()
