@@ -358,8 +358,9 @@ Partial Public Class KasseKladde
     ''' <summary>
     ''' Handles SelectionChangeCommitted, which fires only on user selection. Setting this combo
     ''' from code at the number combo's handler therefore does not call back into the number combo.
+    ''' Under Mono it fires only for a pick with the mouse: a pick with the keys is taken as the key is let go.
     ''' </summary>
-    Private Sub ComboBoxMedlemNavn_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxMedlemNavn.SelectionChangeCommitted
+    Private Sub ComboBoxMedlemNavn_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxMedlemNavn.SelectionChangeCommitted, ComboBoxMedlemNavn.KeyUp
         If Not ComboBoxMedlemNavn.SelectedValue Is Nothing Then
             ComboBoxMedlemNummer.SelectedValue = ComboBoxMedlemNavn.SelectedValue
         End If

@@ -357,9 +357,9 @@ Partial Public Class KasseKladdeTests
     End Sub
 
     ' Issue 33: the address box shows the member chosen (also the first, which the emptied boxes stand on), and a pick in
-    ' it with the keys chooses that member in all three boxes, with balance and amount
+    ' it or in the name box with the keys chooses that member in all three boxes, with balance and amount
     <Fact>
-    Public Sub The_address_box_shows_the_member_chosen_and_a_pick_in_it_with_the_keys_chooses_that_member()
+    Public Sub The_address_box_shows_the_member_chosen_and_a_pick_with_the_keys_in_it_or_the_name_box_chooses_that_member()
         Dim f = Indbetalinger()
         Dim boks = Function() String.Join("|", f.ComboBoxMedlemNummer.Text, f.ComboBoxMedlemNavn.Text, f.cbIndbetalingMedlemAdresse.Text, f.tbIndbetalingBelob.Text)
         f.TextBoxMedlemNummerSoeg.Text = "7"
@@ -369,6 +369,10 @@ Partial Public Class KasseKladdeTests
         Process.Start("xdotool", "key Down").WaitForExit()
         For i = 1 To 40 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
         Assert.Equal("8|Bo|Vej 2|200,00", boks())
+        f.ComboBoxMedlemNavn.Focus()
+        Process.Start("xdotool", "key Up").WaitForExit()
+        For i = 1 To 40 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        Assert.Equal("7|Ann|Vej 1|375,00", boks())
         f.Close()
         UiHelper.StopWatching()
     End Sub
