@@ -66,6 +66,16 @@ Public Module GridKombo
             Sub(sender As Object, e As EventArgs)
                 If CType(sender, ComboBox).Visible Then CType(sender, ComboBox).Focus()
             End Sub
+        ' Mono's grid hands Alt+Down (Alt+Up), its key for opening a cell's list, to the list and then takes it as its own
+        ' too: a move to the next row, whose commit of the list's name fails. The form sees the key first: the list opens as with F2.
+        grid.FindForm().KeyPreview = True
+        AddHandler grid.FindForm().KeyDown,
+            Sub(sender As Object, e As KeyEventArgs)
+                Dim celle = TryCast(grid.CurrentCell, DataGridViewComboBoxCell)
+                If Not (grid.Focused AndAlso e.Alt AndAlso (e.KeyCode = Keys.Down OrElse e.KeyCode = Keys.Up) AndAlso celle IsNot Nothing AndAlso Not celle.ReadOnly) Then Return
+                grid.BeginEdit(True)
+                e.Handled = True
+            End Sub
         AddHandler grid.EditingControlShowing,
             Sub(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
                 Dim liste = TryCast(e.Control, ComboBox)
@@ -78,8 +88,10 @@ Public Module GridKombo
                 AddHandler liste.Leave, forladt
                 RemoveHandler liste.VisibleChanged, vist
                 AddHandler liste.VisibleChanged, vist
-                ' Mono's list opens on its source's current item (the first, or the last pick): it opens on the cell's value.
-                If IsDBNull(If(grid.CurrentCell.Value, DBNull.Value)) Then ryd(liste) Else liste.SelectedValue = grid.CurrentCell.Value
+                ' Mono's list opens on its source's current item (the first, or the last pick): it opens on the cell's value,
+                ' or on none for a value no item holds (0 for none), which Mono's SelectedValue clears only once (see ryd).
+                If Not IsDBNull(If(grid.CurrentCell.Value, DBNull.Value)) Then liste.SelectedValue = grid.CurrentCell.Value
+                If Not Equals(liste.SelectedValue, grid.CurrentCell.Value) Then ryd(liste)
             End Sub
     End Sub
 

@@ -104,13 +104,15 @@ Partial Public Class KontoPlanTests
         Dim s = w.MdiChildren.OfType(Of Setup).Single()
         Dim choices As Integer = -1, vist As String = Nothing, gemt As String = Nothing
         ' Setup's Kontoplan button, the chart's Rediger button; Bank picked with the mouse, Kasse with the keys and Tab,
-        ' then Bank's list opened and left with Enter without a pick (Mono's list opened on the last pick, Kasse).
+        ' then Årets resultat's list (0, no account) left with Tab and Bank's with Enter without a pick (Mono's lists
+        ' opened on the first account and on the last pick, Kasse).
         UiHelper.OnDialog(Of KontoPlan)(Sub(f)
                                             UiHelper.OnDialog(Of KontoPlanFasteKontiSetup)(Sub(d)
                                                                                                Dim g = d.FasteKontiDataGridView
                                                                                                choices = d.KontoPlanFasteKonti.KontoPlan.Rows.Count
                                                                                                UiHelper.Vaelg(g, 3, 1, 12)
                                                                                                UiHelper.Vaelg(g, 4, 1, 13, Keys.Tab)
+                                                                                               UiHelper.Vaelg(g, 5, 1, Nothing, Keys.Tab)
                                                                                                UiHelper.Vaelg(g, 3, 1, Nothing, Keys.Enter)
                                                                                                vist = g(0, 3).FormattedValue & " | " & g(1, 3).FormattedValue & " | " & g(1, 4).FormattedValue
                                                                                                d.btnGem.PerformClick()
@@ -127,6 +129,7 @@ Partial Public Class KontoPlanTests
         Assert.Equal("Købsmoms | Bank | Kasse", vist)
         Assert.Equal(12, FastKontoOpslag.getDebetMomsKonto(y))
         Assert.Equal(13, FastKontoOpslag.getKreditMomsKonto(y))
+        Assert.Equal(0, FastKontoOpslag.getResultatKonto(y))
         Assert.Equal("Bank/Kasse", gemt)
         UiHelper.StopWatching()
         w.Close()

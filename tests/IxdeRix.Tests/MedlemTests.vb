@@ -216,15 +216,21 @@ Partial Public Class MedlemTests
         Assert.Equal({2, 3, 4}, TestDb.Table("SELECT AktivitetID FROM MedlemAktiviteter ORDER BY AktivitetID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
         Assert.Equal(3, w.DataGridView3.Rows.Count)
         ' A member without activities: Løb picked with the keys and Enter in the new-row line, then changed into Cykling with the
-        ' keys and Tab in its row, the keys going to the list each time.
-        Dim fokus As Boolean
+        ' keys and Tab in its row, the keys going to the list each time; then a click on the grid and Alt+Down open the row's list.
+        Dim fokus, aaben As Boolean
         w.ViewMedlemBindingSource.Position = w.ViewMedlemBindingSource.Find("MedlemIdent", b)
         UiHelper.OnDialog(Of MedlemAktiviteter)(Sub(f)
-                                                    fokus = UiHelper.Vaelg(f.DataGridView1, -1, 1, 3, Keys.Enter) And UiHelper.Vaelg(f.DataGridView1, 0, 1, 4, Keys.Tab)
+                                                    Dim g = f.DataGridView1
+                                                    fokus = UiHelper.Vaelg(g, -1, 1, 3, Keys.Enter) And UiHelper.Vaelg(g, 0, 1, 4, Keys.Tab)
+                                                    UiHelper.Klik(g, New Drawing.Point(g.Width - 5, g.Height - 5))
+                                                    UiHelper.Xdotool("key alt+Down")
+                                                    aaben = g.CurrentCellAddress.Y = 0 AndAlso g.EditingControl IsNot Nothing AndAlso g.EditingControl.Focused
                                                     f.btnGem.PerformClick()
                                                 End Sub)
         w.btnRedigerAktiviteter.PerformClick()
         Assert.True(fokus)
+        Assert.True(aaben)
+        Assert.Equal(2, texts.Count)
         Assert.Equal(4, CInt(TestDb.Scalar("SELECT AktivitetID FROM MedlemAktiviteter WHERE MedlemID = @p0", b)))
         UiHelper.StopWatching()
         w.Close()

@@ -61,7 +61,12 @@ Public Module UiHelper
     ''' <summary>Clicks the point of the control as a user does, with the X server's pointer (xdotool), and lets the program take it.</summary>
     Public Sub Klik(ByVal c As Control, ByVal p As Drawing.Point)
         p = c.PointToScreen(p)
-        Process.Start("xdotool", String.Format("mousemove --sync {0} {1} click 1", p.X, p.Y)).WaitForExit()
+        Xdotool(String.Format("mousemove --sync {0} {1} click 1", p.X, p.Y))
+    End Sub
+
+    ''' <summary>Runs xdotool (keys as a user presses them: "key alt+Down") and lets the program take what it did.</summary>
+    Public Sub Xdotool(ByVal handling As String)
+        Process.Start("xdotool", handling).WaitForExit()
         Dim slut = Now.AddMilliseconds(400)
         While Now < slut
             Application.DoEvents()
