@@ -366,12 +366,10 @@ Partial Public Class KasseKladdeTests
         Kald(f, "TextBoxMedlemNummerSoeg_Leave")
         Assert.Equal("7|Ann|Vej 1|375,00", boks())
         f.cbIndbetalingMedlemAdresse.Focus()
-        Process.Start("xdotool", "key Down").WaitForExit()
-        For i = 1 To 40 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        UiHelper.Xdotool("key Down")
         Assert.Equal("8|Bo|Vej 2|200,00", boks())
         f.ComboBoxMedlemNavn.Focus()
-        Process.Start("xdotool", "key Up").WaitForExit()
-        For i = 1 To 40 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        UiHelper.Xdotool("key Up")
         Assert.Equal("7|Ann|Vej 1|375,00", boks())
         f.Close()
         UiHelper.StopWatching()

@@ -23,10 +23,6 @@ Partial Public Class KontoUdtogTests
         Gebyr()
         Dim w = Vindue()
         w.cbOpkrevRykkerGebyr.Checked = True
-        ' What earlier tests printed lands first: the printer's queue is empty.
-        Do Until Process.Start(New ProcessStartInfo("lpstat", "-o") With {.RedirectStandardOutput = True, .UseShellExecute = False}).StandardOutput.ReadToEnd() = ""
-            Threading.Thread.Sleep(200)
-        Loop
         Dim foer = PdfFiler()
         w.ButtonUdskrivRykker.PerformClick()
         VentPaaPdf(foer)
