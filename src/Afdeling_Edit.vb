@@ -1,7 +1,10 @@
 Public Class Afdeling_Edit
     Public parmAfdelingID As Integer
+    Private erIndlaest As Boolean
 
     Private Sub Afdeling_Edit_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If erIndlaest Then Return
+        erIndlaest = True
         If parmAfdelingID = 0 Then
             Text = "Opret afdeling"
             Dim nyAfdeling As IxdeRix.dsAfdeling_Edit.AfdelingRow = DsAfdeling_Edit.Afdeling.NewAfdelingRow
