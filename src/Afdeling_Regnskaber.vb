@@ -50,12 +50,15 @@ Module Afdeling_Regnskaber
         cmdFastKonto.Parameters.AddWithValue("@ArsRegnskabID", ArsRegnskabID)
         cmd = New SqlCommand("DELETE FROM ArsRegnskab WHERE ArsRegnskabIdent = @ArsRegnskabID", conn)
         cmd.Parameters.AddWithValue("@ArsRegnskabID", ArsRegnskabID)
-        conn.Open()
-        cmd.ExecuteNonQuery()
-        cmdFastKonto.ExecuteNonQuery()
-        cmdGruppeKonto.ExecuteNonQuery()
-        cmdSamleKonto.ExecuteNonQuery()
-        conn.Close()
+        Try
+            conn.Open()
+            cmd.ExecuteNonQuery()
+            cmdFastKonto.ExecuteNonQuery()
+            cmdGruppeKonto.ExecuteNonQuery()
+            cmdSamleKonto.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
         Return True
     End Function
 End Module
