@@ -51,9 +51,9 @@ Module Dato
     Public Function CalcForfaldsDato(ByVal Dato As Date) As Date
         Dim dtmSluttelig As Date
 
-        dtmSluttelig = DateAdd("m", 1, Dato)
-        ' Example: 15 Jan -> 15 Feb -> minus 14 days -> 1 Feb.
-        dtmSluttelig = DateAdd("d", (Day(Dato) * -1) + 1, dtmSluttelig)
+        dtmSluttelig = DateAdd("d", (Day(Dato) * -1) + 1, Dato)
+        ' Example: 15 Jan -> minus 14 days -> 1 Jan -> 1 Feb.
+        dtmSluttelig = DateAdd("m", 1, dtmSluttelig)
         'Weekday returnerer den følgende DayOfWeek: Sunday = 1, Saturday = 7
         Do While Weekday(dtmSluttelig, FirstDayOfWeek.Sunday) = vbSunday Or Weekday(dtmSluttelig, FirstDayOfWeek.Sunday) = vbSaturday
             dtmSluttelig = DateAdd("d", 1, dtmSluttelig)
@@ -90,15 +90,18 @@ Module Dato
         objCmd.Parameters.Add(prmRegnskab)
         objCmd.Parameters("@ArsRegnskab").Value = CType(Regnskab, Integer)
 
-        objConn.Open()
-        objDR = objCmd.ExecuteReader()
-        If objDR.HasRows Then
-            DatoIRegnskab = True
-        Else
-            DatoIRegnskab = False
-        End If
-        objDR.Close()
-        objConn.Close()
+        Try
+            objConn.Open()
+            objDR = objCmd.ExecuteReader()
+            If objDR.HasRows Then
+                DatoIRegnskab = True
+            Else
+                DatoIRegnskab = False
+            End If
+        Finally
+            If objDR IsNot Nothing Then objDR.Close()
+            objConn.Close()
+        End Try
 
     End Function
 
