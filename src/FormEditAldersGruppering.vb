@@ -22,14 +22,15 @@ Public Class FormEditAldersGruppering
   Private Sub ButtonGem_Click(sender As Object, e As EventArgs) Handles ButtonGem.Click
     Dim FraAlder As Integer = 0
 
-    For i As Integer = 0 To DsStatistik.EditStatistikAldersGrupper.Rows.Count - 1
+    Dim Raekker() As DataRow = DsStatistik.EditStatistikAldersGrupper.Select("", "TilAlder ASC")
+    For i As Integer = 0 To Raekker.Length - 1
       ' Fields of deleted rows cannot be read, and those rows take no part in the chain.
-      If DsStatistik.EditStatistikAldersGrupper.Rows(i).RowState <> DataRowState.Deleted Then
-        DsStatistik.EditStatistikAldersGrupper.Rows(i).Item("FraAlder") = FraAlder
-        DsStatistik.EditStatistikAldersGrupper.Rows(i).Item("Tekst") = (IIf(CInt(DsStatistik.EditStatistikAldersGrupper.Rows(i).Item("FraAlder")) = 0, " ", DsStatistik.EditStatistikAldersGrupper.Rows(i).Item("FraAlder")).ToString & " - " & DsStatistik.EditStatistikAldersGrupper.Rows(i).Item("TilAlder").ToString)
+      If Raekker(i).RowState <> DataRowState.Deleted Then
+        Raekker(i).Item("FraAlder") = FraAlder
+        Raekker(i).Item("Tekst") = (IIf(CInt(Raekker(i).Item("FraAlder")) = 0, " ", Raekker(i).Item("FraAlder")).ToString & " - " & Raekker(i).Item("TilAlder").ToString)
         ' Each band starts one above the previous upper age: TilAlder 17 gives " - 17", then "18 -
         ' 29".
-        FraAlder = CInt(DsStatistik.EditStatistikAldersGrupper.Rows(i).Item("TilAlder")) + 1
+        FraAlder = CInt(Raekker(i).Item("TilAlder")) + 1
       End If
     Next
 
