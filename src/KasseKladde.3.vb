@@ -247,8 +247,8 @@ Partial Public Class KasseKladde
 #Region "Indbetalingskladden"
 
     Private Sub TextBoxFakturaNummerSoeg_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxFakturaNummerSoeg.KeyPress
-        ' Accepts digits, backspace (8), '$' (36), '#' (35) and '.' (46). Anything typed must
-        ' still convert to Integer when the field is left.
+        ' Accepts digits, backspace (8), '$' (36), '#' (35) and '.' (46). Text that does not
+        ' convert to Integer is treated as an unknown number when the field is left.
         If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 _
                                     And Not Asc(e.KeyChar) = 36 _
                                     And Not Asc(e.KeyChar) = 35 _
@@ -282,7 +282,7 @@ Partial Public Class KasseKladde
             ' one they were built with.
             ta.Connection.ConnectionString = rdConnStr
             ' The invoice lookup is limited to the current department.
-            ta.Fill(tbl, CType(TextBoxFakturaNummerSoeg.Text, Integer), My.Settings.currAfdeling)
+            If IsNumeric(TextBoxFakturaNummerSoeg.Text) Then ta.Fill(tbl, CType(TextBoxFakturaNummerSoeg.Text, Integer), My.Settings.currAfdeling)
 
             Dim flag As Integer
             ' A match needs both the invoice lookup to return a row and the member to be in the
@@ -325,7 +325,7 @@ Partial Public Class KasseKladde
             Dim tbl As New dsKasseKladde.getMedlemIdentDataTable
             Dim ta As New dsKasseKladdeTableAdapters.getMedlemIdentTableAdapter
             ta.Connection.ConnectionString = rdConnStr
-            ta.Fill(tbl, CType(TextBoxMedlemNummerSoeg.Text, Integer))
+            If IsNumeric(TextBoxMedlemNummerSoeg.Text) Then ta.Fill(tbl, CType(TextBoxMedlemNummerSoeg.Text, Integer))
 
             Dim flag As Integer
             If tbl.Rows.Count > 0 AndAlso Not DslookupMedlem.SkyldigeMedlemmer.FindByMedlemIdent(CType(tbl.Rows(0)("MedlemIdent"), Integer)) Is Nothing _
