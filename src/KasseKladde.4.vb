@@ -53,10 +53,9 @@ Partial Public Class KasseKladde
             pst.Bogførdato = DBNull.Value
             pst.HestIdent = 0
             pst.AftaleIdent = 0
-            ' Formatting to "dd-MM-yyyy" and parsing back drops the time of day, so PeriodeFra is
-            ' midnight of the chosen date. CDate reads the text by the current culture, so this
-            ' relies on a culture that reads day before month.
-            pst.PeriodeFra = CDate(dtpIndbetalingBogforDato.Value.ToString("dd-MM-yyyy"))
+            ' Taking the date part drops the time of day, so PeriodeFra is
+            ' midnight of the chosen date, whatever the current culture.
+            pst.PeriodeFra = dtpIndbetalingBogforDato.Value.Date
             pst.PeriodeTil = Today
             ' Mid cuts the text to its first 25 characters; shorter text is kept whole.
             pst.KortPosteringText = Mid(tbIndbetalingPosteringsTekst.Text, 1, 25)
@@ -132,9 +131,10 @@ Partial Public Class KasseKladde
     End Sub
 
     Private Sub ButtonVisPosteringListe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonVisPosteringListe.Click
-        Dim frm As New Posteringliste
-        ' Modal; this form waits until the list is closed.
-        frm.ShowDialog()
+        Using frm As New Posteringliste
+            ' Modal; this form waits until the list is closed.
+            frm.ShowDialog()
+        End Using
     End Sub
 
 End Class
