@@ -44,6 +44,7 @@ Public Class Katalog
             KatalogTableAdapter.Fill(DsKatalog.Katalog, My.Settings.currAfdeling, My.Settings.currRegnskab)
             KatalogBindingSource.Position = KatalogBindingSource.Find("YdelseIdent", currPos)
         End If
+        katalogEdit.Dispose()
 
     End Sub
 
@@ -63,6 +64,7 @@ Public Class Katalog
         Catch errOutOfIndex As IndexOutOfRangeException
 
         Catch errExcp As Exception
+            MessageBox.Show(errExcp.Message, "IxdeRix", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
@@ -81,6 +83,7 @@ Public Class Katalog
             KatalogTableAdapter1.Fill(KatalogKassesalg.Katalog, My.Settings.currAfdeling, My.Settings.currRegnskab)
             KatalogBindingSource1.Position = KatalogBindingSource1.Find("YdelseIdent", currPos)
         End If
+        katalogEdit.Dispose()
     End Sub
 
     Private Sub btnkRediger_Click(sender As Object, e As EventArgs) Handles btnkRediger.Click, gwKasseSalg.DoubleClick
@@ -111,6 +114,7 @@ Public Class Katalog
         Catch errOutOfIndex As IndexOutOfRangeException
 
         Catch errExcp As Exception
+            MessageBox.Show(errExcp.Message, "IxdeRix", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
@@ -175,12 +179,13 @@ Public Class Katalog
     End Sub
 
     Private Sub btnNyAftale_Click(sender As Object, e As EventArgs) Handles btnNyAftale.Click
+        If gwYdelse.SelectedRows.Count = 0 Then Exit Sub
         Dim nyAftale = New AftaleEdit
         nyAftale.Funktion = 1
         nyAftale.parmAftaleIdent = 0
         nyAftale.parmMedlemIdent = 0
         ' This needs a selected service row. With MultiSelect off there is at most one, and with
-        ' none Item(0) throws.
+        ' none the handler returns before this point.
         nyAftale.parmYdelseIdent = gwYdelse.SelectedRows.Item(0).Cells("dgwYdelseIdent").Value
         If (nyAftale.ShowDialog = DialogResult.OK) Then
             AftaleMedlemmerTableAdapter.Fill(DsKatalog.AftaleMedlemmer)
@@ -189,6 +194,7 @@ Public Class Katalog
     End Sub
 
     Private Sub ButtonPrintYdelseModtagere_Click(sender As Object, e As EventArgs) Handles ButtonPrintYdelseModtagere.Click
+        If gwYdelse.SelectedRows.Count = 0 Then Exit Sub
 
         Dim lr As New LocalReport
         Dim ds As New dsYdelseModtagere.YdelseModtagereDataTable
@@ -219,6 +225,7 @@ Public Class Katalog
     End Sub
 
     Private Sub PDFbutton_Click(sender As Object, e As EventArgs) Handles PDFbutton.Click
+        If gwYdelse.SelectedRows.Count = 0 Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
         Dim lr As New LocalReport
         Dim ds As New dsYdelseModtagere.YdelseModtagereDataTable
@@ -259,6 +266,7 @@ Public Class Katalog
     End Sub
 
     Private Sub ExcelButton_Click(sender As Object, e As EventArgs) Handles ExcelButton.Click
+        If gwYdelse.SelectedRows.Count = 0 Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
         Dim lr As New LocalReport
         Dim ds As New dsYdelseModtagere.YdelseModtagereDataTable
