@@ -94,6 +94,9 @@ Public Class KreditNota
                              evtaNor.Settings.constPROGRAMNAVN, _
                              MessageBoxButtons.OK, _
                              MessageBoxIcon.Hand)
+                Call setFakturaNummer(wsBilagsNr + 1)
+                Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+                Exit Sub
             End Try
         End Using
 
@@ -157,6 +160,9 @@ Public Class KreditNota
                              evtaNor.Settings.constPROGRAMNAVN, _
                              MessageBoxButtons.OK, _
                              MessageBoxIcon.Hand)
+                Call setFakturaNummer(wsBilagsNr + 1)
+                Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+                Exit Sub
             End Try
         End Using
 
