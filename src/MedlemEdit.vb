@@ -26,10 +26,10 @@ Public Class MedlemEdit
             End If
 
             ' The date pickers have no data binding, so the row is written here before saving. An
-            ' unchecked picker stores DBNull, and the text round trip keeps only the date part.
-            Me.DsMedlem.Medlemmer.Rows(0).Item("MedlemIndmeldDato") = IIf(DateTimePickerIndmeldDato.Checked, CDate(DateTimePickerIndmeldDato.Value.ToString("dd-MM-yyyy")), DBNull.Value)
-            Me.DsMedlem.Medlemmer.Rows(0).Item("MedlemUdmeldDato") = IIf(DateTimePickerUdmeldDato.Checked, CDate(DateTimePickerUdmeldDato.Value.ToString("dd-MM-yyyy")), DBNull.Value)
-            Me.DsMedlem.Medlemmer.Rows(0).Item("MedlemFodselsDato") = IIf(DateTimePickerFodselsDato.Checked, CDate(DateTimePickerFodselsDato.Value.ToString("dd-MM-yyyy")), DBNull.Value)
+            ' unchecked picker stores DBNull, and only the date part is kept.
+            Me.DsMedlem.Medlemmer.Rows(0).Item("MedlemIndmeldDato") = IIf(DateTimePickerIndmeldDato.Checked, DateTimePickerIndmeldDato.Value.Date, DBNull.Value)
+            Me.DsMedlem.Medlemmer.Rows(0).Item("MedlemUdmeldDato") = IIf(DateTimePickerUdmeldDato.Checked, DateTimePickerUdmeldDato.Value.Date, DBNull.Value)
+            Me.DsMedlem.Medlemmer.Rows(0).Item("MedlemFodselsDato") = IIf(DateTimePickerFodselsDato.Checked, DateTimePickerFodselsDato.Value.Date, DBNull.Value)
 
             ' Validate pushes pending control values into the row, including the CPR box, which
             ' updates on validation. EndEdit then commits the row before Update sends it.
