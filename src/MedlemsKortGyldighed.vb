@@ -9,6 +9,7 @@ Public Class MedlemsKortGyldighed
         frmMedlemskort.Gyldighed = TextBoxGyldighed.Text
         ' Modal, so this dialog stays open until the card view closes.
         frmMedlemskort.ShowDialog()
+        frmMedlemskort.Dispose()
         Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
