@@ -186,36 +186,40 @@ Module Opkrevning
             msg.Attachments.Add(attachment)
             msg.BodyEncoding = System.Text.Encoding.UTF8
             msg.IsBodyHtml = True
-            ' An empty or malformed Email makes MailAddress throw. That ends the loop, and
-            ' invoices already sent stay recorded by the call after Send.
-            msg.To.Add(New MailAddress(BetalerTable.Rows(0).Item("Email").ToString, BetalerTable.Rows(0).Item("MedlemNavn").ToString))
-            If Not IsDBNull(eMailTable.Rows(0).Item("eMailCCAdresse")) And eMailTable.Rows(0).Item("eMailCCAdresse").ToString > "" Then
-                msg.CC.Add(New MailAddress(eMailTable.Rows(0).Item("eMailCCAdresse").ToString()))
-            End If
-            If Not IsDBNull(eMailTable.Rows(0).Item("eMailBccAdresse")) And eMailTable.Rows(0).Item("eMailBccAdresse").ToString > "" Then
-                msg.Bcc.Add(New MailAddress(eMailTable.Rows(0).Item("eMailBccAdresse").ToString()))
-            End If
-            If Not IsDBNull(eMailTable.Rows(0).Item("eMail_ReplyTo")) And eMailTable.Rows(0).Item("eMail_ReplyTo").ToString > "" Then
-                msg.ReplyToList.Add(New MailAddress(eMailTable.Rows(0).Item("eMail_ReplyTo").ToString, eMailTable.Rows(0).Item("eMail_ReplyToName").ToString))
-            End If
+            ' An empty or malformed Email makes MailAddress throw. That invoice is counted as
+            ' failed, and invoices already sent stay recorded by the call after Send.
+            Try
+                msg.To.Add(New MailAddress(BetalerTable.Rows(0).Item("Email").ToString, BetalerTable.Rows(0).Item("MedlemNavn").ToString))
+                If Not IsDBNull(eMailTable.Rows(0).Item("eMailCCAdresse")) And eMailTable.Rows(0).Item("eMailCCAdresse").ToString > "" Then
+                    msg.CC.Add(New MailAddress(eMailTable.Rows(0).Item("eMailCCAdresse").ToString()))
+                End If
+                If Not IsDBNull(eMailTable.Rows(0).Item("eMailBccAdresse")) And eMailTable.Rows(0).Item("eMailBccAdresse").ToString > "" Then
+                    msg.Bcc.Add(New MailAddress(eMailTable.Rows(0).Item("eMailBccAdresse").ToString()))
+                End If
+                If Not IsDBNull(eMailTable.Rows(0).Item("eMail_ReplyTo")) And eMailTable.Rows(0).Item("eMail_ReplyTo").ToString > "" Then
+                    msg.ReplyToList.Add(New MailAddress(eMailTable.Rows(0).Item("eMail_ReplyTo").ToString, eMailTable.Rows(0).Item("eMail_ReplyToName").ToString))
+                End If
 
-            msg.Subject = "Faktura " & row.Item("BilagNummer").ToString & "  -  " & msg.Body & SystemPBSTable.Rows(0).Item("LicensNavn").ToString
-            'build msg body
-            msg.Body &= "Hej " & BetalerTable.Rows(0).Item("MedlemNavn").ToString & "<br> <br>"
-            msg.Body &= "<br>"
-            msg.Body &= eMailTable.Rows(0).Item("eMailOpkrTxt").ToString & "<br><br>"
-            msg.Body &= "Med venlig hilsen <br>" & SystemPBSTable.Rows(0).Item("LicensNavn").ToString
-            'set from adresse
-            msg.From = New MailAddress(eMailTable.Rows(0).Item("eMail_From").ToString(), eMailTable.Rows(0).Item("eMail_FromName").ToString())
+                msg.Subject = "Faktura " & row.Item("BilagNummer").ToString & "  -  " & msg.Body & SystemPBSTable.Rows(0).Item("LicensNavn").ToString
+                'build msg body
+                msg.Body &= "Hej " & BetalerTable.Rows(0).Item("MedlemNavn").ToString & "<br> <br>"
+                msg.Body &= "<br>"
+                msg.Body &= eMailTable.Rows(0).Item("eMailOpkrTxt").ToString & "<br><br>"
+                msg.Body &= "Med venlig hilsen <br>" & SystemPBSTable.Rows(0).Item("LicensNavn").ToString
+                'set from adresse
+                msg.From = New MailAddress(eMailTable.Rows(0).Item("eMail_From").ToString(), eMailTable.Rows(0).Item("eMail_FromName").ToString())
 
-            'send mail
-            client.Send(msg)
+                'send mail
+                client.Send(msg)
 
-            ' Recorded straight after each successful Send, so a failure partway leaves exactly
-            ' the sent invoices marked as collected.
-            FakturaTableAdapter.qOpkrevningGennemfoert(Today, row.PosteringIdent)
+                ' Recorded straight after each successful Send, so a failure partway leaves exactly
+                ' the sent invoices marked as collected.
+                FakturaTableAdapter.qOpkrevningGennemfoert(Today, row.PosteringIdent)
 
-            AntalAfsendt += 1
+                AntalAfsendt += 1
+            Catch ex As Exception
+                AntalAfsendtFejl += 1
+            End Try
 
         Next
         Faktura.Dispose()
@@ -295,6 +299,7 @@ Module Opkrevning
         ' 05-03-2024".
         dialog.FileName = SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & " - " & Format(Today, "dd-MM-yyyy")
         dialog.DefaultExt = "txt"
+        Dim Gemt As Boolean = False
         If dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             'nu findes kun path
             Dim i As Int32
@@ -328,136 +333,139 @@ Module Opkrevning
             Dim OpkrevningsFil As StreamWriter
             'wt (open file for writing)
             OpkrevningsFil = New StreamWriter(dialog.FileName, False)
-            If OpkrevningsFil IsNot Nothing Then
+            Try
+                If OpkrevningsFil IsNot Nothing Then
 
-                'start
-                'Opkrævningsfil skal begynde med en start record 'BS002'
-                'Forsyningsvirkesomhedens SE nr
-                'Delsystem
-                'Transartskode
-                'Leverancenummeret skal altid være nul
-                'Fill
-                'Leverancens dato (ddmmåå)
-                'Fill
-                OpkrevningsFil.WriteLine("BS002" & SystemPBSTable.Rows(0).Item("Se_Nummer").ToString & SystemPBSTable.Rows(0).Item("PBS_Delsystem").ToString & "0601" & 0.ToString("D10") & Space(19) & Format(Today, "ddMMyy") & Space(73))
-
-                'Opkrævningsfilen start record skal efterfølges af een opkrævningsstartrecord 'BS012'
-                'PBS-nummeret Debitorens
-                'gruppenummer: opkrævningsaftalenummer
-                'Transartskode 0112 = opkrævning betaling pr. indbetalingskort)
-                'Dagens dato
-                'Registreringsnummer
-                'Kontonummer. Dog max 10 cifre
-                'Auflagstekst
-                'Fill
-                OpkrevningsFil.WriteLine("BS012" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0112" & Space(5) & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & 0.ToString("D15") & Space(4) & Format(Today, "ddMMyyyy") & SystemPBSTable.Rows(0).Item("RegNr").ToString() & SystemPBSTable.Rows(0).Item("KontoNr").ToString() & SystemPBSTable.Rows(0).Item("LicensNavn").ToString & Space((60 - Len(SystemPBSTable.Rows(0).Item("LicensNavn")))))
-                ' Counts BS012 sections. Only one is written, and BS992 reports this count.
-                transCount += 1
-
-                'klargør betaler og fakturalinier
-                Dim BetalerTable As New dsOpkrevning.BetalerDataTable
-                Dim BetalerTableAdapter As New IxdeRix.dsOpkrevningTableAdapters.BetalerTableAdapter
-                BetalerTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
-                Dim FakturaLinierTable As New dsOpkrevning.FakturaLinierDataTable
-                Dim FakturaLinierTableAdapter As New IxdeRix.dsOpkrevningTableAdapters.FakturaLinierTableAdapter
-                FakturaLinierTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
-
-                For Each Row As dsOpkrevning.FakturaerRow In FakturaTable
-                    BetalerTableAdapter.Fill(BetalerTable, Row("BetalerMedlemIdent"))
-                    'Sæt ’BS022’ efterfulgt af PBS nummer, Debitorens gruppenummer, opkrævningsaftale nummer
-                    'Denne post har underkode = 0240
-                    'Bet medlemsnummer + 0 ‘0000000’ + Navn
-                    OpkrevningsFil.WriteLine("BS022" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0240" & 1.ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & CInt(BetalerTable.Rows(0).Item("MedlemNummer")).ToString("D15") & 0.ToString("D9") & BetalerTable.Rows(0).Item("MedlemNavn").ToString & Space(35 - Len(BetalerTable.Rows(0).Item("MedlemNavn").ToString())) & Space(42))
-                    'Sæt ’BS022’ efterfulgt af PBS nummer, Debitorens gruppenummer, opkrævningsaftale nummer
-                    'Denne post har underkode = 0240
-                    'Adresse
+                    'start
+                    'Opkrævningsfil skal begynde med en start record 'BS002'
+                    'Forsyningsvirkesomhedens SE nr
+                    'Delsystem
+                    'Transartskode
+                    'Leverancenummeret skal altid være nul
                     'Fill
-                    OpkrevningsFil.WriteLine("BS022" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0240" & 2.ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & CInt(BetalerTable.Rows(0).Item("MedlemNummer")).ToString("D15") & 0.ToString("D9") & BetalerTable.Rows(0).Item("MedlemAdresse").ToString & Space(35 - Len(BetalerTable.Rows(0).Item("MedlemAdresse").ToString())) & Space(42))
-                    'Sæt ’BS022’ efterfulgt af PBS nummer, Debitorens gruppenummer, opkrævningsaftale nummer
-                    'Denne post har underkode = 0240
-                    'Stedsnavn
+                    'Leverancens dato (ddmmåå)
                     'Fill
-                    OpkrevningsFil.WriteLine("BS022" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0240" & 3.ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & CInt(BetalerTable.Rows(0).Item("MedlemNummer")).ToString("D15") & 0.ToString("D9") & BetalerTable.Rows(0).Item("MedlemStedNavn").ToString & Space(35 - Len(BetalerTable.Rows(0).Item("MedlemStedNavn").ToString())) & Space(42))
+                    OpkrevningsFil.WriteLine("BS002" & SystemPBSTable.Rows(0).Item("Se_Nummer").ToString & SystemPBSTable.Rows(0).Item("PBS_Delsystem").ToString & "0601" & 0.ToString("D10") & Space(19) & Format(Today, "ddMMyy") & Space(73))
 
-                    'Sæt ’BS022’ efterfulgt af PBS nummer, Debitorens gruppenummer, opkrævningsaftale nummer
-                    'Denne post har underkode = 0240
-                    'Postnummer: Betalerens postnummer
+                    'Opkrævningsfilen start record skal efterfølges af een opkrævningsstartrecord 'BS012'
+                    'PBS-nummeret Debitorens
+                    'gruppenummer: opkrævningsaftalenummer
+                    'Transartskode 0112 = opkrævning betaling pr. indbetalingskort)
+                    'Dagens dato
+                    'Registreringsnummer
+                    'Kontonummer. Dog max 10 cifre
+                    'Auflagstekst
                     'Fill
-                    OpkrevningsFil.WriteLine("BS022" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0240" & 9.ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & CInt(BetalerTable.Rows(0).Item("MedlemNummer")).ToString("D15") & 0.ToString("D9") & Space(15) & BetalerTable.Rows(0).Item("MedlemPostNr").ToString & Space(4 - Len(BetalerTable.Rows(0).Item("MedlemPostNr").ToString())) & Space(3) & Space(55))
-                    ' Four BS022 records per payer (sequence numbers 1, 2, 3 and 9). This total
-                    ' goes into BS092 and BS992.
-                    Opkrevning_Count = Opkrevning_Count + 4
-                    ' Reset per payer. Opkrevning_Total keeps the sum for the whole file.
-                    Betaler_Total = 0
-                    ' Starting at 0 means the first line of each payer always gets a "Vedr."
-                    ' header, unless its MedlemNummer is 0.
-                    ForeningsNr = 0
-                    ' Starting at -1 makes the first stored index 0 and the first written sequence
-                    ' number 1.
-                    LinieTo_count = -1
-                    'FIND alle fakturalinier der skal opkræves
-                    FakturaLinierTableAdapter.Fill(FakturaLinierTable, CInt(Row("BilagNummer")))
+                    OpkrevningsFil.WriteLine("BS012" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0112" & Space(5) & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & 0.ToString("D15") & Space(4) & Format(Today, "ddMMyyyy") & SystemPBSTable.Rows(0).Item("RegNr").ToString() & SystemPBSTable.Rows(0).Item("KontoNr").ToString() & SystemPBSTable.Rows(0).Item("LicensNavn").ToString & Space((60 - Len(SystemPBSTable.Rows(0).Item("LicensNavn")))))
+                    ' Counts BS012 sections. Only one is written, and BS992 reports this count.
+                    transCount += 1
 
-                    For Each Linie As dsOpkrevning.FakturaLinierRow In FakturaLinierTable
+                    'klargør betaler og fakturalinier
+                    Dim BetalerTable As New dsOpkrevning.BetalerDataTable
+                    Dim BetalerTableAdapter As New IxdeRix.dsOpkrevningTableAdapters.BetalerTableAdapter
+                    BetalerTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
+                    Dim FakturaLinierTable As New dsOpkrevning.FakturaLinierDataTable
+                    Dim FakturaLinierTableAdapter As New IxdeRix.dsOpkrevningTableAdapters.FakturaLinierTableAdapter
+                    FakturaLinierTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
 
-                        ' A header is written each time MedlemNummer differs from the previous
-                        ' line. Lines for one member stay under one header only if the query
-                        ' returns them in member order.
-                        If CInt(Linie("MedlemNummer")) <> ForeningsNr Then
-                            LinieTo = "Vedr. " & Linie("MedlemNummer").ToString & " " & Linie("MedlemNavn").ToString
+                    For Each Row As dsOpkrevning.FakturaerRow In FakturaTable
+                        BetalerTableAdapter.Fill(BetalerTable, Row("BetalerMedlemIdent"))
+                        'Sæt ’BS022’ efterfulgt af PBS nummer, Debitorens gruppenummer, opkrævningsaftale nummer
+                        'Denne post har underkode = 0240
+                        'Bet medlemsnummer + 0 ‘0000000’ + Navn
+                        OpkrevningsFil.WriteLine("BS022" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0240" & 1.ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & CInt(BetalerTable.Rows(0).Item("MedlemNummer")).ToString("D15") & 0.ToString("D9") & BetalerTable.Rows(0).Item("MedlemNavn").ToString & Space(35 - Len(BetalerTable.Rows(0).Item("MedlemNavn").ToString())) & Space(42))
+                        'Sæt ’BS022’ efterfulgt af PBS nummer, Debitorens gruppenummer, opkrævningsaftale nummer
+                        'Denne post har underkode = 0240
+                        'Adresse
+                        'Fill
+                        OpkrevningsFil.WriteLine("BS022" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0240" & 2.ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & CInt(BetalerTable.Rows(0).Item("MedlemNummer")).ToString("D15") & 0.ToString("D9") & BetalerTable.Rows(0).Item("MedlemAdresse").ToString & Space(35 - Len(BetalerTable.Rows(0).Item("MedlemAdresse").ToString())) & Space(42))
+                        'Sæt ’BS022’ efterfulgt af PBS nummer, Debitorens gruppenummer, opkrævningsaftale nummer
+                        'Denne post har underkode = 0240
+                        'Stedsnavn
+                        'Fill
+                        OpkrevningsFil.WriteLine("BS022" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0240" & 3.ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & CInt(BetalerTable.Rows(0).Item("MedlemNummer")).ToString("D15") & 0.ToString("D9") & BetalerTable.Rows(0).Item("MedlemStedNavn").ToString & Space(35 - Len(BetalerTable.Rows(0).Item("MedlemStedNavn").ToString())) & Space(42))
+
+                        'Sæt ’BS022’ efterfulgt af PBS nummer, Debitorens gruppenummer, opkrævningsaftale nummer
+                        'Denne post har underkode = 0240
+                        'Postnummer: Betalerens postnummer
+                        'Fill
+                        OpkrevningsFil.WriteLine("BS022" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0240" & 9.ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & CInt(BetalerTable.Rows(0).Item("MedlemNummer")).ToString("D15") & 0.ToString("D9") & Space(15) & BetalerTable.Rows(0).Item("MedlemPostNr").ToString & Space(4 - Len(BetalerTable.Rows(0).Item("MedlemPostNr").ToString())) & Space(3) & Space(55))
+                        ' Four BS022 records per payer (sequence numbers 1, 2, 3 and 9). This total
+                        ' goes into BS092 and BS992.
+                        Opkrevning_Count = Opkrevning_Count + 4
+                        ' Reset per payer. Opkrevning_Total keeps the sum for the whole file.
+                        Betaler_Total = 0
+                        ' Starting at 0 means the first line of each payer always gets a "Vedr."
+                        ' header, unless its MedlemNummer is 0.
+                        ForeningsNr = 0
+                        ' Starting at -1 makes the first stored index 0 and the first written sequence
+                        ' number 1.
+                        LinieTo_count = -1
+                        'FIND alle fakturalinier der skal opkræves
+                        FakturaLinierTableAdapter.Fill(FakturaLinierTable, CInt(Row("BilagNummer")))
+
+                        For Each Linie As dsOpkrevning.FakturaLinierRow In FakturaLinierTable
+
+                            ' A header is written each time MedlemNummer differs from the previous
+                            ' line. Lines for one member stay under one header only if the query
+                            ' returns them in member order.
+                            If CInt(Linie("MedlemNummer")) <> ForeningsNr Then
+                                LinieTo = "Vedr. " & Linie("MedlemNummer").ToString & " " & Linie("MedlemNavn").ToString
+                                LinieTo_count += 1
+                                LinieCount += 1
+                                'Fill
+                                Linier(LinieTo_count) = "BS052" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0241" & (LinieTo_count + 1).ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & CInt(BetalerTable.Rows(0).Item("MedlemNummer")).ToString("D15") & 0.ToString("D9") & " " & LinieTo & Space(60 - Len(LinieTo)) & Space(16)
+                                ForeningsNr = CInt(Linie("MedlemNummer"))
+                            End If
+
                             LinieTo_count += 1
                             LinieCount += 1
+                            'Posteringens beskrivelse efterfulgt af beløbet
                             'Fill
+                            KreditTekst = Format(Linie("Kredit"), "#,##0.00")
+                            ' Left-aligns the text and right-aligns the amount within 60 characters.
+                            ' "Kontingent" (10 characters) with an 8-character amount gets 42 spaces
+                            ' between them.
+                            LinieTo = Linie("LangPosteringText").ToString & Space(60 - Len(KreditTekst) - Len(Linie("LangPosteringText"))) & KreditTekst
+
                             Linier(LinieTo_count) = "BS052" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0241" & (LinieTo_count + 1).ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & CInt(BetalerTable.Rows(0).Item("MedlemNummer")).ToString("D15") & 0.ToString("D9") & " " & LinieTo & Space(60 - Len(LinieTo)) & Space(16)
-                            ForeningsNr = CInt(Linie("MedlemNummer"))
-                        End If
+                            ' The lines are buffered rather than written, because the BS042 total must
+                            ' come before them but is only known once all lines are summed.
+                            Betaler_Total += CDec(Linie("Kredit"))
+                        Next
+                        Betaler_Count += 1
+                        Opkrevning_Total += Betaler_Total
 
-                        LinieTo_count += 1
-                        LinieCount += 1
-                        'Posteringens beskrivelse efterfulgt af beløbet
-                        'Fill
-                        KreditTekst = Format(Linie("Kredit"), "#,##0.00")
-                        ' Left-aligns the text and right-aligns the amount within 60 characters.
-                        ' "Kontingent" (10 characters) with an 8-character amount gets 42 spaces
-                        ' between them.
-                        LinieTo = Linie("LangPosteringText").ToString & Space(60 - Len(KreditTekst) - Len(Linie("LangPosteringText"))) & KreditTekst
+                        'Total opkrævning
+                        'Denne post indeholder beløbet for alle de kontingenter og gebyrer, de tidligere er videregivet til Deres kunde.
+                        'Filling
+                        OpkrevningsFil.WriteLine("BS042" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0280" & 0.ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & CInt(BetalerTable.Rows(0).Item("MedlemNummer")).ToString("D15") & 0.ToString("D9") & Format(Row("PeriodeTil"), "ddMMyyyy") & "1" & Convert.ToInt32(Betaler_Total * 100).ToString("D13") & BetalerTable.Rows(0).Item("MedlemNummer").ToString & Space(30 - Len(BetalerTable.Rows(0).Item("MedlemNummer").ToString())) & 0.ToString("D2") & Space(23))
 
-                        Linier(LinieTo_count) = "BS052" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0241" & (LinieTo_count + 1).ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & CInt(BetalerTable.Rows(0).Item("MedlemNummer")).ToString("D15") & 0.ToString("D9") & " " & LinieTo & Space(60 - Len(LinieTo)) & Space(16)
-                        ' The lines are buffered rather than written, because the BS042 total must
-                        ' come before them but is only known once all lines are summed.
-                        Betaler_Total += CDec(Linie("Kredit"))
+                        'Skrives linierne ud til Fil
+                        For ArrayCounter = 0 To LinieTo_count
+                            OpkrevningsFil.WriteLine(Linier(ArrayCounter))
+                            Linier(ArrayCounter) = ""
+                        Next
                     Next
-                    Betaler_Count += 1
-                    Opkrevning_Total += Betaler_Total
+                    'Slutrecord BS092
+                    'Pbs Nummer
+                    'Transaktionstype
+                    'Løbenummeret er altid '00000'
+                    'Fill
+                    OpkrevningsFil.WriteLine("BS092" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0112" & 0.ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & Space(4) & Betaler_Count.ToString("D11") & Convert.ToInt32(Opkrevning_Total * 100).ToString("D15") & LinieCount.ToString("D11") & Space(15) & Opkrevning_Count.ToString("D11") & Space(34))
 
-                    'Total opkrævning
-                    'Denne post indeholder beløbet for alle de kontingenter og gebyrer, de tidligere er videregivet til Deres kunde.
+                    'Slutrecord BS992 for leverancen
                     'Filling
-                    OpkrevningsFil.WriteLine("BS042" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0280" & 0.ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & CInt(BetalerTable.Rows(0).Item("MedlemNummer")).ToString("D15") & 0.ToString("D9") & Format(Row("PeriodeTil"), "ddMMyyyy") & "1" & Convert.ToInt32(Betaler_Total * 100).ToString("D13") & BetalerTable.Rows(0).Item("MedlemNummer").ToString & Space(30 - Len(BetalerTable.Rows(0).Item("MedlemNummer").ToString())) & 0.ToString("D2") & Space(23))
+                    OpkrevningsFil.WriteLine("BS992" & SystemPBSTable.Rows(0).Item("Se_Nummer").ToString & SystemPBSTable.Rows(0).Item("PBS_Delsystem").ToString & "0601" & transCount.ToString("D11") & Betaler_Count.ToString("D11") & Convert.ToInt32(Opkrevning_Total * 100).ToString("D15") & LinieCount.ToString("D11") & 0.ToString("D15") & Opkrevning_Count.ToString("D11") & 0.ToString("D34"))
 
-                    'Skrives linierne ud til Fil
-                    For ArrayCounter = 0 To LinieTo_count
-                        OpkrevningsFil.WriteLine(Linier(ArrayCounter))
-                        Linier(ArrayCounter) = ""
-                    Next
-                Next
-                'Slutrecord BS092
-                'Pbs Nummer
-                'Transaktionstype
-                'Løbenummeret er altid '00000'
-                'Fill
-                OpkrevningsFil.WriteLine("BS092" & SystemPBSTable.Rows(0).Item("PBS_Nummer").ToString & "0112" & 0.ToString("D5") & SystemPBSTable.Rows(0).Item("PBS_DebitorGruppe").ToString & Space(4) & Betaler_Count.ToString("D11") & Convert.ToInt32(Opkrevning_Total * 100).ToString("D15") & LinieCount.ToString("D11") & Space(15) & Opkrevning_Count.ToString("D11") & Space(34))
-
-                'Slutrecord BS992 for leverancen
-                'Filling
-                OpkrevningsFil.WriteLine("BS992" & SystemPBSTable.Rows(0).Item("Se_Nummer").ToString & SystemPBSTable.Rows(0).Item("PBS_Delsystem").ToString & "0601" & transCount.ToString("D11") & Betaler_Count.ToString("D11") & Convert.ToInt32(Opkrevning_Total * 100).ToString("D15") & LinieCount.ToString("D11") & 0.ToString("D15") & Opkrevning_Count.ToString("D11") & 0.ToString("D34"))
-
-                FakturaLinierTable.Dispose()
-                BetalerTable.Dispose()
-            End If
-
-            OpkrevningsFil.Close()
-            OpkrevningsFil.Dispose()
+                    FakturaLinierTable.Dispose()
+                    BetalerTable.Dispose()
+                End If
+            Finally
+                OpkrevningsFil.Close()
+                OpkrevningsFil.Dispose()
+            End Try
+            Gemt = True
 
         End If
 
@@ -466,7 +474,7 @@ Module Opkrevning
         FakturaTable.Dispose()
         dialog.Dispose()
         ' Stamps today into PeriodeFra on every posting still flagged 3 and clears the flag.
-        resetOpkrevningMarkering(3, True)   'OpkrevType = 3 ==> PBS
+        If Gemt Then resetOpkrevningMarkering(3, True)   'OpkrevType = 3 ==> PBS
 
 
     End Sub
@@ -545,7 +553,7 @@ Module Opkrevning
 
         client.UseDefaultCredentials = False
         client.Credentials = New System.Net.NetworkCredential(My.Settings.smtpUser, My.Settings.smtpPwd)
-        client.EnableSsl = False
+        client.EnableSsl = My.Settings.smtpSSL
 
         'check mailopsætning
         eMailTable = New dsOpkrevning.System_eMailDataTable
