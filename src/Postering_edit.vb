@@ -12,6 +12,8 @@ Public Class Postering_edit
     ''' </summary>
     Public PosteringOversigt As dsKasseKladde.PosteringOversigtDataTable
     Public PosteringOversigtTA As dsKasseKladdeTableAdapters.PosteringOversigtTableAdapter
+    Private rowBeingEdited As dsKasseKladdePosteringEdit.PosteringerRow
+    Private sidsteBogforDato As Date
 
     Private Sub Postering_edit_KeyPress( _
                  ByVal sender As Object, _
@@ -113,6 +115,7 @@ Public Class Postering_edit
             ' A date outside the fiscal year is replaced by the year's end date.
             dtpBogforDato.Value = getRegnskabSlutDato(My.MySettings.Default.currRegnskab)
         End If
+        sidsteBogforDato = dtpBogforDato.Value
 
         'Maus normal
         Me.Cursor = Cursors.Default
@@ -245,6 +248,11 @@ Public Class Postering_edit
 
         'Add record
         DsKasseKladdePosteringEdit.Posteringer.AddPosteringerRow(PosteringerRow)
+        If rowBeingEdited IsNot Nothing AndAlso rowBeingEdited.RowState <> DataRowState.Detached Then
+            rowBeingEdited.Delete()
+            PosteringerTableAdapter.Update(DsKasseKladdePosteringEdit.Posteringer)
+        End If
+        rowBeingEdited = Nothing
 
         'Calculate balance
         Me.Labelbalance.Text = DsKasseKladdePosteringEdit.Posteringer.Compute("sum(Debet) - sum(Kredit) + sum(DebetMoms) - sum(KreditMoms)", "").ToString()
@@ -273,19 +281,21 @@ Public Class Postering_edit
                                 CInt(KasseKladdeDataGridView.SelectedRows(0).Cells("dgwPosteringident").Value))
 
             'Get modified values
-            tbPosteringsTekst.Text = rowToModify.KortPosteringText
+            tbPosteringsTekst.Text = rowToModify.LangPosteringText
+            ComboBoxKontoNr.SelectedValue = rowToModify.Konto
+            Dim autoMoms As Boolean = ComboBoxKontoNr.SelectedIndex >= 0 AndAlso _
+                CInt(DslookupKonti.KontoPlanNummer.Rows(ComboBoxKontoNr.SelectedIndex).Item("DriftFinans")) = 1 AndAlso _
+                CBool(DslookupKonti.KontoPlanNummer.Rows(ComboBoxKontoNr.SelectedIndex).Item("AutoAfloftMoms"))
             ' A row without a positive credit amount is treated as a debit posting.
             If rowToModify.Kredit > 0 Then
-                tbBelob.Text = rowToModify.Kredit.ToString()
-                tbMoms.Text = rowToModify.KreditMoms.ToString()
+                tbBelob.Text = (rowToModify.Kredit + If(autoMoms, rowToModify.KreditMoms, 0D)).ToString()
+                If Not autoMoms Then tbMoms.Text = rowToModify.KreditMoms.ToString()
                 cbKreditDebet.SelectedValue = 1
             Else
-                tbBelob.Text = rowToModify.Debet.ToString()
-                tbMoms.Text = rowToModify.DebetMoms.ToString()
+                tbBelob.Text = (rowToModify.Debet + If(autoMoms, rowToModify.DebetMoms, 0D)).ToString()
+                If Not autoMoms Then tbMoms.Text = rowToModify.DebetMoms.ToString()
                 cbKreditDebet.SelectedValue = 2
             End If
-
-            ComboBoxKontoNr.SelectedValue = rowToModify.Konto
             ' Enabled is set before the member is chosen, because disabling the box clears its
             ' selection through EnabledChanged.
             cbMedlem.Enabled = (CInt(ComboBoxKontoNr.SelectedValue) = getDebitorKonto(My.MySettings.Default.currRegnskab))
@@ -293,9 +303,8 @@ Public Class Postering_edit
             cbKreditor.Enabled = (CInt(ComboBoxKontoNr.SelectedValue) = getKreditorKonto(My.MySettings.Default.currRegnskab))
             cbKreditor.SelectedValue = rowToModify.KreditorIdent
 
-            'Rediger og slet postering
-            rowToModify.Delete()
-            PosteringerTableAdapter.Update(DsKasseKladdePosteringEdit.Posteringer)
+            'Rediger postering (den gamle slettes ved registrering)
+            rowBeingEdited = rowToModify
 
             'Calculate balance
             Me.Labelbalance.Text = DsKasseKladdePosteringEdit.Posteringer.Compute("sum(Debet) - sum(Kredit) + sum(DebetMoms) - sum(KreditMoms)", "").ToString()
@@ -357,7 +366,7 @@ Public Class Postering_edit
         Dim changed As Boolean = False
 
         For Each row As dsKasseKladdePosteringEdit.PosteringerRow In DsKasseKladdePosteringEdit.Posteringer
-            changed = (row.RowState <> DataRowState.Unchanged)
+            changed = changed Or (row.RowState <> DataRowState.Unchanged)
         Next
 
         ' Answering No closes the form without writing the pending rows.
@@ -393,7 +402,14 @@ Public Class Postering_edit
             Dim BilagExistsTA As New dsKasseKladdePosteringEditTableAdapters.BilagExistsTableAdapter
 
             BilagExistsTA.Connection.ConnectionString = rdConnStr
-            BilagExistsTA.Fill(BilagExists, CInt(tbBilagNummer.Text), My.MySettings.Default.currRegnskab)
+            Dim nytBilagNummer As Integer
+            If Not Integer.TryParse(tbBilagNummer.Text, nytBilagNummer) Then
+                MessageBox.Show("Bilagnummer skal være et tal", constPROGRAMNAVN, _
+                                MessageBoxButtons.OK, MessageBoxIcon.Information)
+                tbBilagNummer.Focus()
+                Exit Sub
+            End If
+            BilagExistsTA.Fill(BilagExists, nytBilagNummer, My.MySettings.Default.currRegnskab)
 
             If BilagExists.Rows.Count > 0 Then
                 MessageBox.Show("Bilagnummeret er brugt", constPROGRAMNAVN, _
@@ -405,7 +421,7 @@ Public Class Postering_edit
                 For Each row As dsKasseKladdePosteringEdit.PosteringerRow In DsKasseKladdePosteringEdit.Posteringer
                     ' A voucher number that is free is given to every row of the open voucher
                     ' before it is saved.
-                    row.BilagNummer = CInt(tbBilagNummer.Text)
+                    row.BilagNummer = nytBilagNummer
                 Next
             End If
 
@@ -428,10 +444,12 @@ Public Class Postering_edit
         If Not DatoIRegnskab(CDate(dtpBogforDato.Value.ToString("dd-MM-yyyy")), My.MySettings.Default.currRegnskab) Then
             MessageBox.Show("Datoen ligger uden for den aktuelle regnskabsperiode", constPROGRAMNAVN, _
                             MessageBoxButtons.OK, MessageBoxIcon.Information)
+            dtpBogforDato.Value = sidsteBogforDato
             dtpBogforDato.Focus()
-            ' The rows keep their previous date, but the picker still shows the rejected one.
+            ' The picker is set back to the previous date, which the rows still hold.
             Exit Sub
         End If
+        sidsteBogforDato = dtpBogforDato.Value
 
         'Find dato
         For Each row As dsKasseKladdePosteringEdit.PosteringerRow In DsKasseKladdePosteringEdit.Posteringer

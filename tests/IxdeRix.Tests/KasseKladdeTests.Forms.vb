@@ -107,7 +107,7 @@ Partial Public Class KasseKladdeTests
             f.btnRedigerPostering.PerformClick()
         End Using
         Assert.Equal("3000 Kontingent", vist)
-        Assert.Equal(1, TestDb.Scalar("SELECT COUNT(*) FROM Posteringer"))
+        Assert.Equal(2, TestDb.Scalar("SELECT COUNT(*) FROM Posteringer"))
     End Sub
 
     ' Job 3
