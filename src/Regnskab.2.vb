@@ -302,6 +302,8 @@ Partial Public Class Regnskab
 
 #Region "DataGridView Float Format Events"
 
+    Private Shared ReadOnly boldFont As New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold)
+
     'Hvis cellens Value er Nothing, skal cellen farves og fonten sættes til bold.
     Private Sub DriftRegnskabDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DriftRegnskabDataGridView.CellFormatting
         ' A null account number marks a row that is not an account. The whole row is coloured and
@@ -310,7 +312,7 @@ Partial Public Class Regnskab
             If IsDBNull(e.Value) Then
                 For Each cell As DataGridViewCell In DriftRegnskabDataGridView.Rows(e.RowIndex).Cells
                     cell.Style.BackColor = Color.LightBlue
-                    cell.Style.Font = New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold)
+                    cell.Style.Font = boldFont
                 Next
             End If
         End If
@@ -322,7 +324,7 @@ Partial Public Class Regnskab
             If IsDBNull(e.Value) Then
                 For Each cell As DataGridViewCell In FinansRegnskabDataGridView.Rows(e.RowIndex).Cells
                     cell.Style.BackColor = Color.LightBlue
-                    cell.Style.Font = New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold)
+                    cell.Style.Font = boldFont
                 Next
             End If
         End If
@@ -334,7 +336,7 @@ Partial Public Class Regnskab
             If IsDBNull(e.Value) Then
                 For Each cell As DataGridViewCell In DebitorerDataGridView.Rows(e.RowIndex).Cells
                     cell.Style.BackColor = Color.LightBlue
-                    cell.Style.Font = New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold)
+                    cell.Style.Font = boldFont
                 Next
             End If
         End If
@@ -346,7 +348,7 @@ Partial Public Class Regnskab
             If IsDBNull(e.Value) Then
                 For Each cell As DataGridViewCell In KreditorerDataGridView.Rows(e.RowIndex).Cells
                     cell.Style.BackColor = Color.LightBlue
-                    cell.Style.Font = New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold)
+                    cell.Style.Font = boldFont
                 Next
             End If
         End If
