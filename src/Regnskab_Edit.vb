@@ -56,7 +56,7 @@ Public Class Regnskab_Edit
 
         ' Er der nogle posteringer, der ligger udenfor de nye datoer?
         Dim antal As Integer = 0
-        antal = ArsRegnskabTableAdapter.qPosteringerUderforDatoer(funcArsRegnskab.getRegnskabStartDato(parmRegnskab), parmRegnskab, funcArsRegnskab.getRegnskabSlutDato(parmRegnskab))
+        antal = ArsRegnskabTableAdapter.qPosteringerUderforDatoer(FraDatoDateTimePicker.Value, parmRegnskab, TildatoDateTimePicker.Value)
 
         If antal > 0 Then
             MsgBox("Der er posteringer, der er bogført uden for den angivne regnskabsperiode.", vbInformation + vbOKOnly, evtaNor.Settings.constPROGRAMNAVN)
@@ -86,6 +86,9 @@ Public Class Regnskab_Edit
         End If
         ' data
         ArsRegnskabBindingSource.EndEdit()
+        If Not Me.cbKopierKontoplan.Checked Then
+            DsArsRegnskabEdit.ArsRegnskab.Rows(0).Item("Parent") = DBNull.Value
+        End If
 
         ' Update data source
         ArsRegnskabTableAdapter.Update(DsArsRegnskabEdit.ArsRegnskab)
