@@ -55,7 +55,7 @@ Public Class Regnskab_Opret
             Exit Sub
         End If
         ' Zero is accepted; only non-numeric or negative text is refused.
-        If (Not IsNumeric(TextBoxMomsPct.Text)) OrElse (Val(TextBoxMomsPct.Text) < 0) Then
+        If (Not IsNumeric(TextBoxMomsPct.Text)) OrElse (CDbl(TextBoxMomsPct.Text) < 0) Then
             MsgBox("Momsprocent skal være positivt tal", MsgBoxStyle.Information, evtaNor.Settings.constPROGRAMNAVN)
             TextBoxMomsPct.Focus()
             Exit Sub
@@ -73,12 +73,12 @@ Public Class Regnskab_Opret
         NyArsRegnskab = DsArsRegnskabEdit.ArsRegnskab.NewArsRegnskabRow
         NyArsRegnskab.AfdelingID = parmAfdelingID
         NyArsRegnskab.ArsRegnskabNavn = ArsRegnskabNavnTextBox.Text
-        ' Formatting and parsing back keeps only the date, dropping the time of day the picker
+        ' Taking the Date part keeps only the date, dropping the time of day the picker
         ' carries.
-        NyArsRegnskab.FraDato = CDate(FraDatoDateTimePicker.Value.ToString("dd-MM-yyyy"))
-        NyArsRegnskab.Tildato = CDate(TildatoDateTimePicker.Value.ToString("dd-MM-yyyy"))
+        NyArsRegnskab.FraDato = FraDatoDateTimePicker.Value.Date
+        NyArsRegnskab.Tildato = TildatoDateTimePicker.Value.Date
         NyArsRegnskab.Afsluttet = False
-        NyArsRegnskab.MomsPct = CDec(Val(TextBoxMomsPct.Text))
+        NyArsRegnskab.MomsPct = CDec(TextBoxMomsPct.Text)
         If cbKopierKontoplan.Checked Then
             NyArsRegnskab.Parent = CInt(KopierKontoplanFra.SelectedValue)
         Else
