@@ -11,6 +11,13 @@ Partial Public Class Setup
 
     End Sub
 
+    Private Sub Setup_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        If LogoBilledePictureBox.Image IsNot Nothing Then
+            LogoBilledePictureBox.Image.Dispose()
+            LogoBilledePictureBox.Image = Nothing
+        End If
+    End Sub
+
     Private Sub Setup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Connection strings must be set before any Fill below. The user table reads through the
@@ -75,9 +82,11 @@ Partial Public Class Setup
         Else
             ' Only a missing file is ignored; the picture box then keeps no image. Any other
             ' failure raised by Image.FromFile, such as an unreadable image, propagates out of
-            ' Load. Image.FromFile keeps the file locked while the image is in use.
+            ' Load. The image is copied, so the file is not kept locked.
             Try
-                LogoBilledePictureBox.Image = Image.FromFile(DsSetup.StamData.Rows(0).Item("Logo").ToString)
+                Using logo As Image = Image.FromFile(DsSetup.StamData.Rows(0).Item("Logo").ToString)
+                    LogoBilledePictureBox.Image = New Bitmap(logo)
+                End Using
             Catch ex As FileNotFoundException
             End Try
         End If
