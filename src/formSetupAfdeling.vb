@@ -32,7 +32,7 @@ Public Class formSetupAfdeling
 
 
         Me.PapirFakturaerTableAdapter.Fill(Me.DsAfdeling.PapirFakturaer)
-        Me.KontiRykkerGebyrTableAdapter.Fill(Me.DsAfdeling.KontiRykkerGebyr, My.Settings.currRegnskab)
+        Me.KontiRykkerGebyrTableAdapter.Fill(Me.DsAfdeling.KontiRykkerGebyr, formSetupAfdelingRegnskabID)
 
 
         Me.AfdelingTableAdapter.Fill(Me.DsAfdeling.Afdeling, formSetupAfdelingAfdelingID)
