@@ -50,7 +50,9 @@ Public Class formSetupForening
         If SelectLogo.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Only the file path goes into the record. Image.FromFile keeps the file locked while
             ' the image is shown.
+            Dim gammelLogo As System.Drawing.Image = PictureBox1.Image
             PictureBox1.Image = System.Drawing.Image.FromFile(SelectLogo.FileName)
+            If gammelLogo IsNot Nothing Then gammelLogo.Dispose()
             LogoTextBox.Text = SelectLogo.FileName
         End If
     End Sub
@@ -60,7 +62,9 @@ Public Class formSetupForening
         If CheckBoxLogo.Checked Then
             ButtonGetLogo.Enabled = True
         Else
+            Dim gammelLogo As System.Drawing.Image = PictureBox1.Image
             PictureBox1.Image = Nothing
+            If gammelLogo IsNot Nothing Then gammelLogo.Dispose()
             LogoTextBox.Text = String.Empty
             ButtonGetLogo.Enabled = False
         End If
