@@ -11,9 +11,12 @@ Module funcAftaler
         Dim myCommand As New SqlCommand("DELETE FROM Aftaler WHERE AftaleIdent = @Aftale", MySqlConn)
         myCommand.Parameters.Add("@Aftale", SqlDbType.Int).Value = AftaleIdent
 
-        MySqlConn.Open()
-        myCommand.ExecuteNonQuery()
-        MySqlConn.Close()
+        Try
+            MySqlConn.Open()
+            myCommand.ExecuteNonQuery()
+        Finally
+            MySqlConn.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' The settled-to date and the cleared one-off payment and VAT amounts are written in one
@@ -48,9 +51,12 @@ Module funcAftaler
         myCommand.Parameters.Add(myParam1)
         myCommand.Parameters("@Aftale").Value = AftaleIdent
 
-        MySqlConn.Open()
-        myCommand.ExecuteNonQuery()
-        MySqlConn.Close()
+        Try
+            MySqlConn.Open()
+            myCommand.ExecuteNonQuery()
+        Finally
+            MySqlConn.Close()
+        End Try
     End Sub
 
 End Module
