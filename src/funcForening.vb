@@ -42,8 +42,11 @@ Module funcForening
 
     'open connection, execute command and close it again
     rdLoginConn.Open()
-    rdLoginCmd.ExecuteNonQuery()
-    rdLoginConn.Close()
+    Try
+      rdLoginCmd.ExecuteNonQuery()
+    Finally
+      rdLoginConn.Close()
+    End Try
 
   End Sub
 
@@ -96,25 +99,29 @@ Module funcForening
     rdLoginCmd.Parameters.Add(thisParam)
 
     rdLoginConn2.Open()
-    rdLoginReader = rdLoginCmd2.ExecuteReader()
-    While rdLoginReader.Read()
+    Try
+      rdLoginReader = rdLoginCmd2.ExecuteReader()
+      While rdLoginReader.Read()
 
-      If Not IsDBNull(rdLoginReader("LoginTime")) Then
+        If Not IsDBNull(rdLoginReader("LoginTime")) Then
 
-        rdLoginCmd.Parameters("@UsrID").Value = UserID
-        rdLoginCmd.Parameters("@Login").Value = rdLoginReader("LoginTime")
-        rdLoginCmd.Parameters("@Logout").Value = Now
+          rdLoginCmd.Parameters("@UsrID").Value = UserID
+          rdLoginCmd.Parameters("@Login").Value = rdLoginReader("LoginTime")
+          rdLoginCmd.Parameters("@Logout").Value = Now
 
-        ' The insert uses its own connection because the reader still holds rdLoginConn2 open, and
-        ' a plain SqlConnection accepts no second command while a reader is active.
-        rdLoginConn.Open()
-        rdLoginCmd.ExecuteNonQuery()
-        rdLoginConn.Close()
+          ' The insert uses its own connection because the reader still holds rdLoginConn2 open, and
+          ' a plain SqlConnection accepts no second command while a reader is active.
+          rdLoginConn.Open()
+          rdLoginCmd.ExecuteNonQuery()
+          rdLoginConn.Close()
 
-      End If
+        End If
 
-    End While
-    rdLoginConn2.Close()
+      End While
+    Finally
+      rdLoginConn.Close()
+      rdLoginConn2.Close()
+    End Try
 
     'open connection and clear out the loginTime
     Dim rdLoginConn3 As New SqlClient.SqlConnection(evtaNor.Settings.rdLoginConnStr)
