@@ -335,9 +335,12 @@ Module funcKasseKladde
         Cmd.Parameters.Add(myParamSwSpecial)
         Cmd.Parameters("@swSpecial").Value = P.swSpecial
 
-        Conn.Open()
-        Cmd.ExecuteNonQuery()
-        Conn.Close()
+        Try
+            Conn.Open()
+            Cmd.ExecuteNonQuery()
+        Finally
+            Conn.Close()
+        End Try
     End Sub
 
     Public Sub SletPostering(ByVal PosteringIdent As Integer)
@@ -485,93 +488,96 @@ Module funcKasseKladde
         Cmd2.Parameters("@Regnskab").Value = Regnskab
         Cmd2.Parameters("@Type").Value = Type
 
-        Conn.Open()
-        Conn3.Open()
-        Dim DR As SqlDataReader = Cmd.ExecuteReader
-        Do While DR.Read
-            ' BogforDato ends up as the PeriodeFra of the last row read. The VAT lines take that
-            ' date, so the lines of one voucher are expected to share it.
-            BogforDato = DR("PeriodeFra")
-            Cmd3.Parameters("@PosteringIdent").Value = DR("PosteringIdent")
-            Cmd3.ExecuteNonQuery()
-        Loop
-        DR.Close()
-        Conn2.Open()
-        DR2 = Cmd2.ExecuteReader
-        Do While DR2.Read
-            ' Only a positive total produces a VAT line, and a zero or negative total adds
-            ' nothing. Example: line VAT of 25.00 and 12.50 on the credit side gives one credit
-            ' line of 37.50 on the credit VAT account.
-            If CDbl(DR2("kMoms")) > 0 Then
-                Dim P As New typePostering
+        Try
+            Conn.Open()
+            Conn3.Open()
+            Dim DR As SqlDataReader = Cmd.ExecuteReader
+            Do While DR.Read
+                ' BogforDato ends up as the PeriodeFra of the last row read. The VAT lines take that
+                ' date, so the lines of one voucher are expected to share it.
+                BogforDato = DR("PeriodeFra")
+                Cmd3.Parameters("@PosteringIdent").Value = DR("PosteringIdent")
+                Cmd3.ExecuteNonQuery()
+            Loop
+            DR.Close()
+            Conn2.Open()
+            DR2 = Cmd2.ExecuteReader
+            Do While DR2.Read
+                ' Only a positive total produces a VAT line, and a zero or negative total adds
+                ' nothing. Example: line VAT of 25.00 and 12.50 on the credit side gives one credit
+                ' line of 37.50 on the credit VAT account.
+                If CDbl(DR2("kMoms")) > 0 Then
+                    Dim P As New typePostering
 
-                ' VAT lines are always type P, whatever Type was passed. They carry zero
-                ' KreditMoms and DebetMoms, so they add nothing to a later VAT sum of this
-                ' voucher.
-                P.PosteringType = "P"
-                P.BilagNummer = BilagNummer
-                P.Bogførdato = BogforDato
-                P.HestIdent = 0
-                P.AftaleIdent = 0
-                P.PeriodeFra = DBNull.Value
-                P.PeriodeTil = DBNull.Value
-                P.KortPosteringText = "Moms"
-                P.LangPosteringText = "Moms"
-                ' The account and ArsRegnskab come from My.Settings.currRegnskab, not from the
-                ' Regnskab argument, so VAT lines land in the current year even when another year
-                ' is posted.
-                P.Konto = getKreditMomsKonto(My.Settings.currRegnskab)
-                P.MedlemIdent = 0
-                P.BetalerMedlemIdent = 0
-                P.Kredit = DR2("kMoms")
-                P.Debet = 0
-                P.MomsKonto = 0
-                P.KreditMoms = 0
-                P.DebetMoms = 0
-                P.Flag = 0
-                P.MomsAfregningsDato = DBNull.Value
-                P.KreditorIdent = 0
-                P.ArsRegnskab = My.Settings.currRegnskab
-                P.OpkrevMedie = 0
-                P.swSpecial = DBNull.Value.ToString
+                    ' VAT lines are always type P, whatever Type was passed. They carry zero
+                    ' KreditMoms and DebetMoms, so they add nothing to a later VAT sum of this
+                    ' voucher.
+                    P.PosteringType = "P"
+                    P.BilagNummer = BilagNummer
+                    P.Bogførdato = BogforDato
+                    P.HestIdent = 0
+                    P.AftaleIdent = 0
+                    P.PeriodeFra = DBNull.Value
+                    P.PeriodeTil = DBNull.Value
+                    P.KortPosteringText = "Moms"
+                    P.LangPosteringText = "Moms"
+                    ' The account and ArsRegnskab come from My.Settings.currRegnskab, not from the
+                    ' Regnskab argument, so VAT lines land in the current year even when another year
+                    ' is posted.
+                    P.Konto = getKreditMomsKonto(My.Settings.currRegnskab)
+                    P.MedlemIdent = 0
+                    P.BetalerMedlemIdent = 0
+                    P.Kredit = DR2("kMoms")
+                    P.Debet = 0
+                    P.MomsKonto = 0
+                    P.KreditMoms = 0
+                    P.DebetMoms = 0
+                    P.Flag = 0
+                    P.MomsAfregningsDato = DBNull.Value
+                    P.KreditorIdent = 0
+                    P.ArsRegnskab = My.Settings.currRegnskab
+                    P.OpkrevMedie = 0
+                    P.swSpecial = DBNull.Value.ToString
 
-                insertPostering(P)
-            End If
+                    insertPostering(P)
+                End If
 
-            If CDbl(DR2("dMoms")) > 0 Then
-                Dim P As New typePostering
+                If CDbl(DR2("dMoms")) > 0 Then
+                    Dim P As New typePostering
 
-                P.PosteringType = "P"
-                P.BilagNummer = BilagNummer
-                P.Bogførdato = BogforDato
-                P.HestIdent = 0
-                P.AftaleIdent = 0
-                P.PeriodeFra = DBNull.Value
-                P.PeriodeTil = DBNull.Value
-                P.KortPosteringText = "Moms"
-                P.LangPosteringText = "Moms"
-                P.Konto = getDebetMomsKonto(My.Settings.currRegnskab)
-                P.MedlemIdent = 0
-                P.BetalerMedlemIdent = 0
-                P.Kredit = 0
-                P.Debet = DR2("dMoms")
-                P.MomsKonto = 0
-                P.KreditMoms = 0
-                P.DebetMoms = 0
-                P.Flag = 0
-                P.MomsAfregningsDato = DBNull.Value
-                P.KreditorIdent = 0
-                P.ArsRegnskab = My.Settings.currRegnskab
-                P.OpkrevMedie = 0
-                P.swSpecial = DBNull.Value.ToString
+                    P.PosteringType = "P"
+                    P.BilagNummer = BilagNummer
+                    P.Bogførdato = BogforDato
+                    P.HestIdent = 0
+                    P.AftaleIdent = 0
+                    P.PeriodeFra = DBNull.Value
+                    P.PeriodeTil = DBNull.Value
+                    P.KortPosteringText = "Moms"
+                    P.LangPosteringText = "Moms"
+                    P.Konto = getDebetMomsKonto(My.Settings.currRegnskab)
+                    P.MedlemIdent = 0
+                    P.BetalerMedlemIdent = 0
+                    P.Kredit = 0
+                    P.Debet = DR2("dMoms")
+                    P.MomsKonto = 0
+                    P.KreditMoms = 0
+                    P.DebetMoms = 0
+                    P.Flag = 0
+                    P.MomsAfregningsDato = DBNull.Value
+                    P.KreditorIdent = 0
+                    P.ArsRegnskab = My.Settings.currRegnskab
+                    P.OpkrevMedie = 0
+                    P.swSpecial = DBNull.Value.ToString
 
-                insertPostering(P)
-            End If
-        Loop
-        DR2.Close()
-        Conn3.Close()
-        Conn.Close()
-        Conn2.Close()
+                    insertPostering(P)
+                End If
+            Loop
+            DR2.Close()
+        Finally
+            Conn3.Close()
+            Conn.Close()
+            Conn2.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -834,7 +840,7 @@ Module funcKasseKladde
                 ' Each line up to the 092 line is handled once. An unknown record type or
                 ' transaction code shows a message and the line is skipped, so the rest of the
                 ' section is still imported.
-                Do While Mid(Linie, 3, 3) <> "092"
+                Do While Linie IsNot Nothing AndAlso Mid(Linie, 3, 3) <> "092"
                     Select Case Mid(Linie, 3, 3)
                         Case "042"
                             Select Case Mid(Linie, 14, 4)
@@ -972,7 +978,7 @@ Module funcKasseKladde
                 laes0211 = True
                 laes0215 = True
                 Linie = laesFil.ReadLine
-                Do Until Mid(Linie, 3, 3) = "092"
+                Do Until Linie Is Nothing OrElse Mid(Linie, 3, 3) = "092"
                     SystemKontostr = Mid(Linie, 30, 15)   ' Medlemsnummer / Systemkontostreng
                     Do
                         Select Case Mid(Linie, 3, 3)
@@ -1046,7 +1052,7 @@ Module funcKasseKladde
                                 SideNummer = 0
                         End Select
                         Linie = laesFil.ReadLine
-                    Loop While SystemKontostr = Mid(Linie, 30, 15)
+                    Loop While Linie IsNot Nothing AndAlso SystemKontostr = Mid(Linie, 30, 15)
                 Loop
             Case Else
                 MsgBox("Ukendt SektionsType: " & Mid(Linie, 14, 4), vbCritical, My.Settings.ProgramNavn.ToString)
@@ -1086,38 +1092,41 @@ Module funcKasseKladde
         End With
         If dlgOpen.ShowDialog = DialogResult.OK Then
             laesFil = New StreamReader(dlgOpen.FileName)
-            ' One temporary voucher number is taken for the whole file. All payment lines from it
-            ' share that number, so setBilagBogforDato and SletBilag act on the file as one draft
-            ' voucher.
-            tmpBilagnummer = getTmpBilagNummer()
-            Do
-                Linie = laesFil.ReadLine
-                If Not Linie Is Nothing Then
-                    Type = Mid(Linie, 3, 3)
-                    Select Case Type
-                        Case "002"
-                            ForeningTableAdapter = New dsForeningStamDataTableAdapters.ForeningTableAdapter
-                            ForeningTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
-                            GL_ForeningCVR = ForeningTableAdapter.getCVR(My.Settings.ForeningIdent)
-                            ForeningTableAdapter.Dispose()
+            Try
+                ' One temporary voucher number is taken for the whole file. All payment lines from it
+                ' share that number, so setBilagBogforDato and SletBilag act on the file as one draft
+                ' voucher.
+                tmpBilagnummer = getTmpBilagNummer()
+                Do
+                    Linie = laesFil.ReadLine
+                    If Not Linie Is Nothing Then
+                        Type = Mid(Linie, 3, 3)
+                        Select Case Type
+                            Case "002"
+                                ForeningTableAdapter = New dsForeningStamDataTableAdapters.ForeningTableAdapter
+                                ForeningTableAdapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
+                                GL_ForeningCVR = ForeningTableAdapter.getCVR(My.Settings.ForeningIdent)
+                                ForeningTableAdapter.Dispose()
 
-                            ' The CVR is in columns 6-13. On a mismatch reading stops, but
-                            ' sections already read before this line stay saved.
-                            If Mid(Linie, 6, 8) <> GL_ForeningCVR Then
-                                MsgBox("Indlæsning af PBS-fil." & ControlChars.NewLine & "Der er konstateret fejl i leverancen." & ControlChars.NewLine & "Leverance CVR=" & Mid(Linie, 6, 8) & ControlChars.NewLine & "Dit CVR =" & GL_ForeningCVR, vbCritical, My.Settings.ProgramNavn.ToString)
-                                Exit Do
-                            End If
-                        Case "012"
-                            ' laesSektion advances Linie to the 092 line, so the next ReadLine
-                            ' here continues after the section.
-                            laesSektion(laesFil, Linie, tmpBilagnummer, AdvisWarning)
-                        Case "992"
-                        Case Else
-                    End Select
-                End If
-            Loop While Not Linie Is Nothing
+                                ' The CVR is in columns 6-13. On a mismatch reading stops, but
+                                ' sections already read before this line stay saved.
+                                If Mid(Linie, 6, 8) <> GL_ForeningCVR Then
+                                    MsgBox("Indlæsning af PBS-fil." & ControlChars.NewLine & "Der er konstateret fejl i leverancen." & ControlChars.NewLine & "Leverance CVR=" & Mid(Linie, 6, 8) & ControlChars.NewLine & "Dit CVR =" & GL_ForeningCVR, vbCritical, My.Settings.ProgramNavn.ToString)
+                                    Exit Do
+                                End If
+                            Case "012"
+                                ' laesSektion advances Linie to the 092 line, or to Nothing at the
+                                ' end of the file, so the next ReadLine here continues after the section.
+                                laesSektion(laesFil, Linie, tmpBilagnummer, AdvisWarning)
+                            Case "992"
+                            Case Else
+                        End Select
+                    End If
+                Loop While Not Linie Is Nothing
 
-            laesFil.Close()
+            Finally
+                laesFil.Close()
+            End Try
             If AdvisWarning Then
                 MsgBox("Indlæsning af PBS-fil medførte advis'er.", MsgBoxStyle.Information, My.Settings.ProgramNavn.ToString)
             End If
