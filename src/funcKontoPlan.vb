@@ -21,7 +21,7 @@ Module funcKontoPlan
                 oConn.Open()
                 oRead = oCmd.ExecuteReader
                 ' COUNT always returns one row. The result stays False when there are no entries
-                ' and also when the query fails after the message is shown.
+                ' and is True when the query fails after the message is shown.
                 Do While oRead.Read = True
                     If CInt(oRead(0)) > 0 Then
                         KontoHasPosteringer = True
@@ -31,6 +31,7 @@ Module funcKontoPlan
                 Loop
                 oRead.Close()
             Catch ex As Exception
+                KontoHasPosteringer = True
                 MessageBox.Show(ex.Message, evtaNor.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End Using
@@ -74,8 +75,8 @@ Module funcKontoPlan
     Public Function getKontoChain() As Integer
         Dim strConnString As String = evtaNor.Settings.rdConnStr
         ' MAX runs over every year because KontoIdent is shared between years, e.g. a highest
-        ' KontoIdent of 57 gives 58. On an empty table MAX returns NULL, CInt fails, the message
-        ' is shown and 0 is returned.
+        ' KontoIdent of 57 gives 58. On an empty table MAX returns NULL, which counts as 0, so 1
+        ' is returned.
         Dim strSQL As String = "SELECT MAX(KontoIdent) FROM KontoPlan"
         Dim nextIdent As Integer = 0
         Using oConn As New SqlConnection(strConnString)
@@ -85,7 +86,7 @@ Module funcKontoPlan
                 oConn.Open()
                 oRead = oCmd.ExecuteReader
                 Do While oRead.Read = True
-                    nextIdent = CInt(oRead(0)) + 1
+                    nextIdent = If(IsDBNull(oRead(0)), 0, CInt(oRead(0))) + 1
                 Loop
                 oRead.Close()
             Catch ex As Exception
