@@ -85,12 +85,14 @@ Module funcMedlem
         MsgBox("Husk at slette evt. samlefakturering")
         Dim sqlCmd As SqlCommand
         Dim connStr As String = evtaNor.Settings.rdConnStr
-        Dim sqlConnection1 As New SqlConnection(connStr)
-        sqlCmd = New SqlCommand("DELETE FROM Medlemmer WHERE MedlemIdent = @MedlemIdent", sqlConnection1)
-        sqlCmd.Parameters.AddWithValue("@MedlemIdent", MedlemIdent)
-        sqlConnection1.Open()
-        sqlCmd.ExecuteNonQuery()
-        sqlConnection1.Close()
+        Using sqlConnection1 As New SqlConnection(connStr)
+            sqlCmd = New SqlCommand("DELETE FROM Medlemmer WHERE MedlemIdent = @MedlemIdent", sqlConnection1)
+            sqlCmd.Parameters.AddWithValue("@MedlemIdent", MedlemIdent)
+            sqlConnection1.Open()
+            sqlCmd.ExecuteNonQuery()
+            sletMedlem = True
+            sqlConnection1.Close()
+        End Using
     End Function
 
     Public Function getFakturaMedlem(ByVal MedlemIdent As Integer) As Integer
