@@ -10,6 +10,7 @@ Public Class formIxdeRix
     Dim frmKasseKladde As KasseKladde
     Dim frmKontoplan As KontoPlan
     Dim frmSetup As Setup
+    Dim erLoggetInd As Boolean
 
 
     ''' <summary>
@@ -17,8 +18,10 @@ Public Class formIxdeRix
     ''' confirmed.
     ''' </summary>
     Private Sub ixdeRix_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        funcForening.closeLoginTime(My.Settings.UserID)
-        funcForening.saveUserSettings(My.Settings.UserID)
+        If erLoggetInd Then
+            funcForening.closeLoginTime(My.Settings.UserID)
+            funcForening.saveUserSettings(My.Settings.UserID)
+        End If
     End Sub
 
     Private Sub ixdeRix_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -28,6 +31,7 @@ Public Class formIxdeRix
         If frmLogin.ShowDialog() = DialogResult.OK Then
             'ixdeRix kan kun starte efter at brugen er logget ind.
             funcForening.setLoginTime(My.Settings.UserID)
+            erLoggetInd = True
             funcForening.getUserSettings(My.Settings.UserID)
             ' The connection string must be set before Fill. The designer creates the adapter
             ' without one.
@@ -62,7 +66,7 @@ Public Class formIxdeRix
 
     Private Sub MedlemToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MedlemToolStripMenuItem.Click
         ' A second click maximises and activates the existing window instead of opening another.
-        If frmMedlem Is Nothing Then
+        If frmMedlem Is Nothing OrElse frmMedlem.IsDisposed Then
             frmMedlem = New Medlem
             frmMedlem.soegMedlem = 0
             frmMedlem.MdiParent = Me
@@ -83,7 +87,7 @@ Public Class formIxdeRix
     End Sub
 
     Private Sub KatalogToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KatalogToolStripMenuItem.Click
-        If frmKatalog Is Nothing Then
+        If frmKatalog Is Nothing OrElse frmKatalog.IsDisposed Then
             frmKatalog = New Katalog
             frmKatalog.MdiParent = Me
             frmKatalog.BindingContext = New BindingContext
@@ -98,7 +102,7 @@ Public Class formIxdeRix
         ' AppStarting shows while the child window is being created, and the cursor is reset after
         ' Show or Activate.
         Me.Cursor = Cursors.AppStarting
-        If frmRegnskab Is Nothing Then
+        If frmRegnskab Is Nothing OrElse frmRegnskab.IsDisposed Then
             frmRegnskab = New Regnskab
             frmRegnskab.MdiParent = Me
             frmRegnskab.BindingContext = New BindingContext
@@ -112,7 +116,7 @@ Public Class formIxdeRix
     End Sub
     Private Sub KassekladdeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KassekladdeToolStripMenuItem.Click
         Me.Cursor = Cursors.AppStarting
-        If frmKasseKladde Is Nothing Then
+        If frmKasseKladde Is Nothing OrElse frmKasseKladde.IsDisposed Then
             frmKasseKladde = New KasseKladde
             frmKasseKladde.MdiParent = Me
             frmKasseKladde.BindingContext = New BindingContext
@@ -126,7 +130,7 @@ Public Class formIxdeRix
     End Sub
 
     Private Sub OpsætningToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpsætningToolStripMenuItem.Click
-        If frmSetup Is Nothing Then
+        If frmSetup Is Nothing OrElse frmSetup.IsDisposed Then
             frmSetup = New Setup
             frmSetup.MdiParent = Me
             frmSetup.BindingContext = New BindingContext
@@ -139,7 +143,7 @@ Public Class formIxdeRix
     End Sub
     Private Sub KontoplanToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KontoplanToolStripMenuItem.Click
         ' The chart of accounts of the current fiscal year.
-        If frmKontoplan Is Nothing Then
+        If frmKontoplan Is Nothing OrElse frmKontoplan.IsDisposed Then
             frmKontoplan = New KontoPlan
             frmKontoplan.parmKontoPlanArsRegnskab = My.Settings.currRegnskab
             frmKontoplan.MdiParent = Me
