@@ -18,8 +18,8 @@ Public Class FormStopAftale
             Exit Sub
         End If
 
-        ' Formatting and parsing again drops the picker's time of day, so only the date is stored.
-        Me.DsAftaleEdit.Aftaler.Rows(0)("SlutDato") = CDate(SlutDatoDateTimePicker.Value.ToString("dd-MM-yyyy"))
+        ' Taking the date part drops the picker's time of day, so only the date is stored.
+        Me.DsAftaleEdit.Aftaler.Rows(0)("SlutDato") = SlutDatoDateTimePicker.Value.Date
 
         ' EndEdit pushes pending bound edits into the row before Update writes it.
         Me.AftalerBindingSource.EndEdit()

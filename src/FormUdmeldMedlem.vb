@@ -35,8 +35,8 @@ Public Class FormUdmeldMedlem
             ' and resigning 15-04 gives 15, so the agreement ends 15-04. On the same day or
             ' earlier, it ends at the paid-up date.
             If DateDiff(DateInterval.Day, aftale.OpkrævetTilDato, MedlemUdmeldDatoDateTimePicker.Value) > 0 Then
-                ' The string round trip drops the picker's time of day.
-                aftale.SlutDato = CDate((MedlemUdmeldDatoDateTimePicker.Value).ToString("dd-MM-yyyy"))
+                ' Taking the date part drops the picker's time of day.
+                aftale.SlutDato = MedlemUdmeldDatoDateTimePicker.Value.Date
             Else
                 aftale.SlutDato = aftale.OpkrævetTilDato
             End If
@@ -48,7 +48,7 @@ Public Class FormUdmeldMedlem
         aftalerTA.Update(aftaler)
 
         ' Opdater udmeldelsesdato
-        Me.DsUdmeldMedlem.Medlemmer.Rows(0)("MedlemUdmeldDato") = CDate((MedlemUdmeldDatoDateTimePicker.Value).ToString("dd-MM-yyyy"))
+        Me.DsUdmeldMedlem.Medlemmer.Rows(0)("MedlemUdmeldDato") = MedlemUdmeldDatoDateTimePicker.Value.Date
 
         Me.MedlemmerBindingSource.EndEdit()
 

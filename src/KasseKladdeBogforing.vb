@@ -276,7 +276,7 @@ Module KasseKladdeBogforing
                 .PosteringType = "K"
                 .BilagNummer = FakturaNummer
                 .BogførDato = BogforDato
-                .PeriodeFra = Today.ToString("dd-MM-yyyy")
+                .PeriodeFra = Today
                 .PeriodeTil = ForFaldsDato
 
                 .KortPosteringText = "Kreditnota " & FakturaNummer.ToString

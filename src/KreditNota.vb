@@ -22,9 +22,9 @@ Public Class KreditNota
         Dim rsPost As New typePostering
 
         wsDato = DateTimePickerBogfoerDato.Value
-        ' Formatting the date to a string and back drops the picker's time of day. The check runs
+        ' Taking the date part drops the picker's time of day. The check runs
         ' before anything is read or posted, so a rejected date writes nothing.
-        If DatoIRegnskab(CDate(wsDato.ToString("dd-MM-yyyy")), My.Settings.currRegnskab) = False Then
+        If DatoIRegnskab(wsDato.Date, My.Settings.currRegnskab) = False Then
             MessageBox.Show("Bogføringsdato er ikke inden for den aktuelle " & _
                             "regnskabsperiode", evtaNor.Settings.constPROGRAMNAVN, _
                             MessageBoxButtons.OK, _
@@ -60,7 +60,7 @@ Public Class KreditNota
                     rsPost.PosteringType = "K"
                     rsPost.BilagNummer = wsBilagsNr
                     wsDato = DateTimePickerBogfoerDato.Value
-                    rsPost.Bogførdato = CDate(wsDato.ToString("dd-MM-yyyy"))
+                    rsPost.Bogførdato = wsDato.Date
                     rsPost.HestIdent = 0
                     rsPost.AftaleIdent = 0
                     rsPost.PeriodeFra = DBNull.Value
@@ -121,7 +121,7 @@ Public Class KreditNota
                     rsPost.PosteringType = "L"
                     rsPost.BilagNummer = wsBilagsNr
                     wsDato = DateTimePickerBogfoerDato.Value
-                    rsPost.Bogførdato = CDate(wsDato.ToString("dd-MM-yyyy"))
+                    rsPost.Bogførdato = wsDato.Date
                     rsPost.HestIdent = 0
                     rsPost.AftaleIdent = 0
                     rsPost.PeriodeFra = DBNull.Value

@@ -55,7 +55,7 @@ Public Class Postering_edit
         LookupKreditDebetTableAdapter.Fill(DsKasseKladdePosteringEdit.lookupKreditDebet)
 
         'Medlemmer (debitor)
-        SkyldigeMedlemmerTableAdapter.Fill(DslookupMedlem.SkyldigeMedlemmer, CDate(dtpBogforDato.Value.ToString("dd-MM-yyyy")), getDebitorKonto(My.MySettings.Default.currRegnskab), My.MySettings.Default.currAfdeling)
+        SkyldigeMedlemmerTableAdapter.Fill(DslookupMedlem.SkyldigeMedlemmer, dtpBogforDato.Value.Date, getDebitorKonto(My.MySettings.Default.currRegnskab), My.MySettings.Default.currAfdeling)
 
         'Kreditorer
         KreditorerTableAdapter.Fill(DsKasseKladdePosteringEdit.Kreditorer)
@@ -111,7 +111,7 @@ Public Class Postering_edit
         Me.Labelbalance.Text = DsKasseKladdePosteringEdit.Posteringer.Compute("sum(Debet) - sum(Kredit) + sum(DebetMoms) - sum(KreditMoms)", "").ToString()
 
         'check bogfordato inden for aktuelt regnskabsår
-        If Not DatoIRegnskab(CDate(dtpBogforDato.Value.ToString("dd-MM-yyyy")), My.MySettings.Default.currRegnskab) Then
+        If Not DatoIRegnskab(dtpBogforDato.Value.Date, My.MySettings.Default.currRegnskab) Then
             ' A date outside the fiscal year is replaced by the year's end date.
             dtpBogforDato.Value = getRegnskabSlutDato(My.MySettings.Default.currRegnskab)
         End If
@@ -215,9 +215,9 @@ Public Class Postering_edit
             ' Val reads only the leading digits, and text without digits gives 0.
             .BilagNummer = CInt(Val(tbBilagNummer.Text))
             .TmpBilagNummer = tmpBilagNummer
-            ' Passing the value through a date string drops the time of day, so stored dates only
+            ' Taking the date part drops the time of day, so stored dates only
             ' hold the day.
-            .PeriodeFra = CDate(dtpBogforDato.Value.ToString("dd-MM-yyyy"))
+            .PeriodeFra = dtpBogforDato.Value.Date
             .PeriodeTil = Today
             ' The short text is cut to 25 characters. The long text keeps all of it, up to the
             ' box's 43-character limit.
@@ -441,7 +441,7 @@ Public Class Postering_edit
     Private Sub dtpBogforDato_ValueChanged(sender As Object, e As EventArgs) Handles dtpBogforDato.CloseUp
 
         'check bogfordato inden for aktuelt regnskabsår
-        If Not DatoIRegnskab(CDate(dtpBogforDato.Value.ToString("dd-MM-yyyy")), My.MySettings.Default.currRegnskab) Then
+        If Not DatoIRegnskab(dtpBogforDato.Value.Date, My.MySettings.Default.currRegnskab) Then
             MessageBox.Show("Datoen ligger uden for den aktuelle regnskabsperiode", constPROGRAMNAVN, _
                             MessageBoxButtons.OK, MessageBoxIcon.Information)
             dtpBogforDato.Value = sidsteBogforDato
@@ -454,7 +454,7 @@ Public Class Postering_edit
         'Find dato
         For Each row As dsKasseKladdePosteringEdit.PosteringerRow In DsKasseKladdePosteringEdit.Posteringer
             ' A voucher has a single booking date, so every row gets the new date.
-            row.PeriodeFra = CDate(dtpBogforDato.Value.ToString("dd-MM-yyyy"))
+            row.PeriodeFra = dtpBogforDato.Value.Date
         Next
 
         'Save changes
@@ -464,7 +464,7 @@ Public Class Postering_edit
         PosteringOversigtTA.Fill(PosteringOversigt, My.Settings.currRegnskab)
 
         'Opdatering af debitorliste
-        SkyldigeMedlemmerTableAdapter.Fill(DslookupMedlem.SkyldigeMedlemmer, CDate(dtpBogforDato.Value.ToString("dd-MM-yyyy")), getDebitorKonto(My.MySettings.Default.currRegnskab), My.MySettings.Default.currAfdeling)
+        SkyldigeMedlemmerTableAdapter.Fill(DslookupMedlem.SkyldigeMedlemmer, dtpBogforDato.Value.Date, getDebitorKonto(My.MySettings.Default.currRegnskab), My.MySettings.Default.currAfdeling)
         ' The debtor list depends on the date, so it is reloaded and any earlier member choice is
         ' dropped.
         Me.cbMedlem.SelectedValue = 0

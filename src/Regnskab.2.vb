@@ -93,9 +93,9 @@ Partial Public Class Regnskab
     Private Sub btnUdskrivDebitorListe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUdskrivDebitorListe.Click
         Try
             Dim rapport As New DebitorListeRapport
-            ' The string round trip drops the time of day. For example, a value of 31-12 14:30
+            ' Taking the date part drops the time of day. For example, a value of 31-12 14:30
             ' becomes 31-12 00:00.
-            rapport.Dato = CDate(dtpSlutDato.Value.ToString("dd-MM-yyyy"))
+            rapport.Dato = dtpSlutDato.Value.Date
             rapport.ShowDialog()
         Catch ex As ArgumentOutOfRangeException
         Catch ex As Exception
@@ -199,7 +199,7 @@ Partial Public Class Regnskab
                     ' collected or Genopkrev is checked. Or and And here always evaluate both
                     ' sides.
                     If (IsDBNull(row.Cells("OpkrevetDatoDataGridViewTextBoxColumn").Value) Or CheckBoxGenopkrev.Checked) And row.Cells("colPosteringType").Value.ToString = "F" Then
-                        FinansRapportTableAdapter.FupOpkrev(CDate(Today.ToString("dd-MM-yyyy")), CInt(row.Cells("PosteringIdentDataGridViewTextBoxColumn").Value))
+                        FinansRapportTableAdapter.FupOpkrev(Today, CInt(row.Cells("PosteringIdentDataGridViewTextBoxColumn").Value))
                     End If
                 Next
             End If

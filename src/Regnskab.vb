@@ -3,14 +3,14 @@ Partial Public Class Regnskab
 
     Private Sub fillFinansRegnskab()
         ' Primo balance is taken from the fiscal year start up to the day before the chosen start.
-        ' A range starting 01-03 gives a primo period ending 28-02, or 29-02 in a leap year. The
-        ' string round trip drops the time of day from the pickers.
+        ' A range starting 01-03 gives a primo period ending 28-02, or 29-02 in a leap year. Taking
+        ' the date part drops the time of day from the pickers.
         Me.FinansRapportTableAdapter.Fill(Me.DsRegnskabView1.FinansRapport _
                                          , My.Settings.currRegnskab _
                                          , funcArsRegnskab.getRegnskabStartDato(My.Settings.currRegnskab) _
-                                         , DateAdd(DateInterval.Day, -1, CDate(dtpStartDato.Value.ToString("dd-MM-yyyy"))) _
-                                         , dtpStartDato.Value.ToString("dd-MM-yyyy") _
-                                         , dtpSlutDato.Value.ToString("dd-MM-yyyy") _
+                                         , DateAdd(DateInterval.Day, -1, dtpStartDato.Value.Date) _
+                                         , dtpStartDato.Value.Date _
+                                         , dtpSlutDato.Value.Date _
                                          )
 
         ' tilføj balance (positive og negative)
@@ -43,8 +43,8 @@ Partial Public Class Regnskab
 
         Me.DriftRapportTableAdapter.Fill(Me.DsRegnskabView1.DriftRapport _
                                              , My.Settings.currRegnskab _
-                                             , dtpStartDato.Value.ToString("dd-MM-yyyy") _
-                                             , dtpSlutDato.Value.ToString("dd-MM-yyyy") _
+                                             , dtpStartDato.Value.Date _
+                                             , dtpSlutDato.Value.Date _
                                              )
 
 
@@ -112,7 +112,7 @@ Partial Public Class Regnskab
     Private Sub fillDebitorer()
         ' Debtor balances are taken only as of the end date, for the current fiscal year's debtor
         ' account and the current department. The start date plays no part.
-        Me.DebitorerTableAdapter1.Fill(Me.DsRegnskabView2.Debitorer, CDate(dtpSlutDato.Value.ToString("dd-MM-yyyy")), FastKontoOpslag.getDebitorKonto(My.Settings.currRegnskab), My.Settings.currAfdeling)
+        Me.DebitorerTableAdapter1.Fill(Me.DsRegnskabView2.Debitorer, dtpSlutDato.Value.Date, FastKontoOpslag.getDebitorKonto(My.Settings.currRegnskab), My.Settings.currAfdeling)
         ' tilføj sum af kunde saldoer
         Dim col As DataColumn = Me.DsRegnskabView2.Debitorer.SaldoColumn
         Dim newRow As dsRegnskabView.DebitorerRow = Me.DsRegnskabView2.Debitorer.NewDebitorerRow

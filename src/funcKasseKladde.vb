@@ -697,8 +697,8 @@ Module funcKasseKladde
         P1.PosteringType = "P"
         P1.BilagNummer = BilagNummer
         P1.tmpBilagNummer = 0
-        P1.Bogførdato = CDate(Today.ToString("dd-MM-yyyy"))
-        P1.PeriodeFra = CDate(Today.ToString("dd-MM-yyyy"))
+        P1.Bogførdato = Today
+        P1.PeriodeFra = Today
         P1.PeriodeTil = DBNull.Value
         P1.Debet = 0
         P1.MomsKonto = 0
@@ -719,8 +719,8 @@ Module funcKasseKladde
         P2.PosteringType = "P"
         P2.BilagNummer = BilagNummer
         P2.tmpBilagNummer = 0
-        P2.Bogførdato = CDate(Today.ToString("dd-MM-yyyy"))
-        P2.PeriodeFra = CDate(Today.ToString("dd-MM-yyyy"))
+        P2.Bogførdato = Today
+        P2.PeriodeFra = Today
         P2.PeriodeTil = DBNull.Value
         P2.KortPosteringText = P1.KortPosteringText
         P2.LangPosteringText = P1.LangPosteringText
