@@ -478,6 +478,14 @@ Partial Public Class KasseKladdeTests
         Indlaes_PBS()
         UiHelper.StopWatching()
         Assert.Equal(1, Linjer("PosteringType = 'I'").Rows.Count)
+
+        ' A file that ends inside a section, without its 092 line, is read to its end.
+        TestDb.Exec("UPDATE [System] SET SE_Nummer = '12345678'")
+        IO.File.WriteAllLines(file, {PbsLinie("002", cvr:="12345678"), PbsLinie("012", "0211"), PbsLinie("042", "0236", "7", 5000, "070326")})
+        UiHelper.OnDialog(Of Form)(open)
+        Indlaes_PBS()
+        UiHelper.StopWatching()
+        Assert.Equal(2, Linjer("PosteringType = 'I'").Rows.Count)
     End Sub
 
 End Class

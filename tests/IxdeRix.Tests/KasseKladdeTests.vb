@@ -115,4 +115,11 @@ Public Class KasseKladdeTests
         Assert.NotNull(t.FindByMedlemIdent(1))
     End Sub
 
+    ''' <summary>The invoice tab's due date: the first weekday of the next month, also from a month's last day
+    ''' (31 January gives Sunday 1 February, so Monday 2 February).</summary>
+    <Fact>
+    Public Sub Due_date_is_the_first_weekday_of_the_next_month()
+        Assert.Equal(#2/2/2026#, Dato.CalcForfaldsDato(#1/31/2026#))
+    End Sub
+
 End Class

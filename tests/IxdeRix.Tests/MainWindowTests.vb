@@ -66,7 +66,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub Each_menu_item_opens_its_window_once_as_a_maximised_child()
+    Public Sub Each_menu_item_opens_its_window_once_as_a_maximised_child_and_anew_after_it_is_closed()
         Klub(1)
         Dim w = BagLogin()
         UiHelper.AnswerMessageBoxes(DialogResult.OK)
@@ -78,6 +78,10 @@ Public Class MainWindowTests
             Dim children = w.MdiChildren.Where(Function(c) c.GetType Is types(i)).ToList()
             Assert.Equal(1, children.Count)
             Assert.Equal(FormWindowState.Maximized, children(0).WindowState)
+            ' A window closed by the user opens anew from its menu item.
+            children(0).Close()
+            items(i).PerformClick()
+            Assert.False(w.MdiChildren.Single(Function(c) c.GetType Is types(i)).IsDisposed)
         Next
         w.Close()
         UiHelper.StopWatching()

@@ -141,13 +141,14 @@ Public Class OpkrevningTests
     End Sub
 
     ''' <summary>Saves in the next file dialog with the proposed name in the folder (Mono's dialog
-    ''' opens in the folder used last, not always in InitialDirectory).</summary>
+    ''' opens in the folder used last, not always in InitialDirectory); with no folder it cancels the dialog.</summary>
     Private Sub SaveInFileDialog(ByVal folder As String)
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name = "DialogForm" AndAlso x.Visible AndAlso x.AcceptButton IsNot Nothing)
                                If d IsNot Nothing Then
                                    t.Stop()
+                                   If folder Is Nothing Then d.CancelButton.PerformClick() : Exit Sub
                                    Dim name = d.Controls.OfType(Of ComboBox).First(Function(c) c.Text.StartsWith("11112222"))
                                    name.Text = Path.Combine(folder, name.Text)
                                    d.AcceptButton.PerformClick()
@@ -254,6 +255,18 @@ Public Class OpkrevningTests
             Assert.Equal(0, CInt(Head(i)("Markering")))
             Assert.True(IsDBNull(Head(i)("PeriodeFra")))
         Next
+    End Sub
+
+    <Fact>
+    Public Sub Cancelling_the_pbs_file_keeps_the_marks()
+        Seed()
+        Dim id = Faktura(7, 3)
+        UiHelper.AnswerMessageBoxes(DialogResult.OK)
+        SaveInFileDialog(Nothing)
+        Opkraev(id, True)
+        UiHelper.StopWatching()
+        Assert.Equal(3, CInt(Head(id)("Markering")))
+        Assert.True(IsDBNull(Head(id)("PeriodeFra")))
     End Sub
 
     <Fact>

@@ -331,6 +331,11 @@ Partial Public Class SetupTests
         Dim texts = UiHelper.AnswerMessageBoxes(DialogResult.OK)
         d.btnGem.PerformClick()
         Assert.Equal({"Der er posteringer, der er bogført uden for den angivne regnskabsperiode."}, texts)
+        ' A period narrowed past a posting inside the saved one is refused too.
+        TestDb.Exec("UPDATE Posteringer SET BogførDato = @p0", #12/15/2026#)
+        d.TildatoDateTimePicker.Value = #11/30/2026#
+        d.btnGem.PerformClick()
+        Assert.Equal(2, texts.Count)
         UiHelper.StopWatching()
     End Sub
 

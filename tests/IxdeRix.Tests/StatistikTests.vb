@@ -102,13 +102,17 @@ Partial Public Class StatistikTests
         Dim ny = CType(f.EditStatistikAldersGrupperBindingSource.AddNew(), DataRowView)
         ny("TilAlder") = 69
         ny.EndEdit()
+        ' A band added below the last one takes its place in the chain by its upper age.
+        ny = CType(f.EditStatistikAldersGrupperBindingSource.AddNew(), DataRowView)
+        ny("TilAlder") = 30
+        ny.EndEdit()
         f.ButtonGem.PerformClick()
         Assert.Equal(DialogResult.OK, f.DialogResult)
         Dim medlemVindue As New dsStatistik
         Dim adapter As New dsStatistikTableAdapters.viewStatistikAldersGrupperTableAdapter
         adapter.Connection.ConnectionString = evtaNor.Settings.rdConnStr
         adapter.Fill(medlemVindue.viewStatistikAldersGrupper)
-        Assert.Equal({"  - 12", "13 - 19", "20 - 24", "25 - 59", "60 - 69", "70 -   "}, medlemVindue.viewStatistikAldersGrupper.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Tekst"))).ToArray())
+        Assert.Equal({"  - 12", "13 - 19", "20 - 24", "25 - 30", "31 - 59", "60 - 69", "70 -   "}, medlemVindue.viewStatistikAldersGrupper.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Tekst"))).ToArray())
         Assert.Equal(999, CInt(TestDb.Scalar("SELECT TilAlder FROM StatistikAldersGrupper WHERE FraAlder = 70")))
     End Sub
 
