@@ -93,9 +93,9 @@ Partial Public Class Regnskab
     Private Sub btnUdskrivDebitorListe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUdskrivDebitorListe.Click
         Try
             Dim rapport As New DebitorListeRapport
-            ' The string round trip drops the time of day. For example, a value of 31-12 14:30
+            ' Taking the date part drops the time of day. For example, a value of 31-12 14:30
             ' becomes 31-12 00:00.
-            rapport.Dato = CDate(dtpSlutDato.Value.ToString("dd-MM-yyyy"))
+            rapport.Dato = dtpSlutDato.Value.Date
             rapport.ShowDialog()
         Catch ex As ArgumentOutOfRangeException
         Catch ex As Exception
@@ -199,7 +199,7 @@ Partial Public Class Regnskab
                     ' collected or Genopkrev is checked. Or and And here always evaluate both
                     ' sides.
                     If (IsDBNull(row.Cells("OpkrevetDatoDataGridViewTextBoxColumn").Value) Or CheckBoxGenopkrev.Checked) And row.Cells("colPosteringType").Value.ToString = "F" Then
-                        FinansRapportTableAdapter.FupOpkrev(CDate(Today.ToString("dd-MM-yyyy")), CInt(row.Cells("PosteringIdentDataGridViewTextBoxColumn").Value))
+                        FinansRapportTableAdapter.FupOpkrev(Today, CInt(row.Cells("PosteringIdentDataGridViewTextBoxColumn").Value))
                     End If
                 Next
             End If
@@ -302,6 +302,8 @@ Partial Public Class Regnskab
 
 #Region "DataGridView Float Format Events"
 
+    Private Shared ReadOnly boldFont As New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold)
+
     'Hvis cellens Value er Nothing, skal cellen farves og fonten sættes til bold.
     Private Sub DriftRegnskabDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DriftRegnskabDataGridView.CellFormatting
         ' A null account number marks a row that is not an account. The whole row is coloured and
@@ -310,7 +312,7 @@ Partial Public Class Regnskab
             If IsDBNull(e.Value) Then
                 For Each cell As DataGridViewCell In DriftRegnskabDataGridView.Rows(e.RowIndex).Cells
                     cell.Style.BackColor = Color.LightBlue
-                    cell.Style.Font = New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold)
+                    cell.Style.Font = boldFont
                 Next
             End If
         End If
@@ -322,7 +324,7 @@ Partial Public Class Regnskab
             If IsDBNull(e.Value) Then
                 For Each cell As DataGridViewCell In FinansRegnskabDataGridView.Rows(e.RowIndex).Cells
                     cell.Style.BackColor = Color.LightBlue
-                    cell.Style.Font = New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold)
+                    cell.Style.Font = boldFont
                 Next
             End If
         End If
@@ -334,7 +336,7 @@ Partial Public Class Regnskab
             If IsDBNull(e.Value) Then
                 For Each cell As DataGridViewCell In DebitorerDataGridView.Rows(e.RowIndex).Cells
                     cell.Style.BackColor = Color.LightBlue
-                    cell.Style.Font = New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold)
+                    cell.Style.Font = boldFont
                 Next
             End If
         End If
@@ -346,7 +348,7 @@ Partial Public Class Regnskab
             If IsDBNull(e.Value) Then
                 For Each cell As DataGridViewCell In KreditorerDataGridView.Rows(e.RowIndex).Cells
                     cell.Style.BackColor = Color.LightBlue
-                    cell.Style.Font = New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold)
+                    cell.Style.Font = boldFont
                 Next
             End If
         End If
