@@ -3,7 +3,7 @@ Option Explicit On
 
 Namespace dsStatistikTableAdapters
 
-    '''<summary>The age groups' list on the Medlem window; its Fill comes with the statistics issue's view.</summary>
+    '''<summary>The age groups' list on the Medlem window; its Fill reads the statistics' view.</summary>
     Public Class viewStatistikAldersGrupperTableAdapter
         Inherits Global.IxdeRix.InitAdapterBase
     End Class

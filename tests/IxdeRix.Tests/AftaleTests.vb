@@ -1,4 +1,4 @@
-''' <summary>Issue 8: a member's agreements (Aftaler) through AftaleEdit, FormStopAftale and funcAftaler.</summary>
+''' <summary>A member's agreements (Aftaler) through AftaleEdit, FormStopAftale and funcAftaler.</summary>
 Public Class AftaleTests
 
     ''' <summary>Department 1 with subscription 1 (Kontingent) and cash sale 3 (T-shirt), subscription 2
@@ -24,7 +24,7 @@ Public Class AftaleTests
         End Using
     End Function
 
-    ' Job 1: the service given by the caller (the catalogue's btnNyAftale), the member chosen.
+    ' The service given by the caller (the catalogue's btnNyAftale), the member chosen.
     <Fact>
     Public Sub Create_inserts_the_agreement_from_the_first_of_next_month()
         Klub()
@@ -50,7 +50,6 @@ Public Class AftaleTests
         Assert.True(IsDBNull(r("SlutDato")))
     End Sub
 
-    ' Job 2
     <Fact>
     Public Sub Edit_saves_the_changes_and_a_closed_agreement_is_read_only()
         Klub()
@@ -73,7 +72,6 @@ Public Class AftaleTests
         Assert.Equal(DialogResult.Cancel, result)
     End Sub
 
-    ' Job 3
     <Fact>
     Public Sub Stop_proposes_the_day_before_the_collected_to_date_and_refuses_one_before_the_start()
         Klub()
@@ -92,7 +90,6 @@ Public Class AftaleTests
         Assert.Equal(#3/31/2026#, CDate(Aftale(1)("SlutDato")))
     End Sub
 
-    ' Job 4
     <Fact>
     Public Sub Restart_adds_a_new_agreement_for_the_same_member_and_service_without_one_off_amounts()
         Klub()
@@ -107,7 +104,6 @@ Public Class AftaleTests
         Assert.Equal(#4/30/2026#, CDate(Aftale(1)("SlutDato")))
     End Sub
 
-    ' Job 5
     <Fact>
     Public Sub Delete_removes_only_the_agreement()
         Klub()
@@ -117,7 +113,6 @@ Public Class AftaleTests
         Assert.Equal(2, CInt(TestDb.Scalar("SELECT MedlemIdent FROM Aftaler")))
     End Sub
 
-    ' Job 6
     <Fact>
     Public Sub Settling_sets_the_collected_to_date_and_clears_the_one_off_amounts()
         Klub()

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Issue 13 through the cash journal's windows and modules (they need funcMedlem, dsMedlem,
+''' <summary>The cash journal through its windows and modules (they need funcMedlem, dsMedlem,
 ''' funcArsRegnskab and formPbsAdvis in the build).</summary>
 Partial Public Class KasseKladdeTests
 
@@ -21,7 +21,6 @@ Partial Public Class KasseKladdeTests
         Return TestDb.Table("SELECT * FROM Posteringer WHERE " & where & " ORDER BY PosteringIdent")
     End Function
 
-    ' Job 1
     <Fact>
     Public Sub Draft_vouchers_of_the_year_are_listed_and_unbalanced_ones_marked()
         Klub()
@@ -40,7 +39,6 @@ Partial Public Class KasseKladdeTests
         End Using
     End Sub
 
-    ' Job 2
     <Fact>
     Public Sub New_voucher_saves_type_P_draft_lines_with_automatic_VAT()
         Klub()
@@ -85,7 +83,6 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(#3/5/2026#, t.Rows(1)("PeriodeFra"))
     End Sub
 
-    ' Job 2 (edit)
     <Fact>
     Public Sub Edited_voucher_is_read_back_and_a_line_taken_up_for_change()
         Klub()
@@ -110,7 +107,6 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(2, TestDb.Scalar("SELECT COUNT(*) FROM Posteringer"))
     End Sub
 
-    ' Job 3
     <Fact>
     Public Sub Voucher_is_deleted_and_marks_set_and_cleared()
         Klub()
@@ -129,7 +125,6 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(2, TestDb.Scalar("SELECT TmpBilagNummer FROM Posteringer"))
     End Sub
 
-    ' Job 4
     <Fact>
     Public Sub Balanced_vouchers_are_posted_with_VAT_lines()
         Klub()
@@ -159,7 +154,6 @@ Partial Public Class KasseKladdeTests
         TestDb.Exec("INSERT INTO Aftaler (MedlemIdent, YdelseIdent, StartDato, EngangsBetaling, EngangsMoms, [OpkrævetTilDato]) VALUES (1, 1, @p0, 50, 0, @p0)", #6/1/2026#)
     End Sub
 
-    ' Job 6
     <Fact>
     Public Sub Subscriptions_are_billed_per_period_without_the_free_month()
         Klub()
@@ -179,7 +173,6 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(#10/1/2026#, TestDb.Scalar("SELECT [OpkrævetTilDato] FROM Aftaler"))
     End Sub
 
-    ' Job 7
     <Fact>
     Public Sub Reversing_drafts_removes_agreement_lines_and_moves_the_date_back()
         Klub()
@@ -195,7 +188,6 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(#6/1/2026#, TestDb.Scalar("SELECT [OpkrævetTilDato] FROM Aftaler"))
     End Sub
 
-    ' Job 8
     <Fact>
     Public Sub Manual_draft_adds_cash_sales_and_free_lines_and_deletes_a_line()
         Klub()
@@ -228,7 +220,7 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(200D, CDec(t.Rows(0)("Kredit")))
     End Sub
 
-    ' Issue 19: a new invoice draft starts without an account, so a line without one is refused
+    ' A new invoice draft starts without an account, so a line without one is refused
     <Fact>
     Public Sub New_invoice_draft_starts_without_an_account_and_refuses_a_line_without_one()
         Klub()
@@ -254,7 +246,6 @@ Partial Public Class KasseKladdeTests
         w.Close()
     End Sub
 
-    ' Job 9
     <Fact>
     Public Sub Posting_drafts_makes_invoices_and_credit_notes()
         Klub()
@@ -278,7 +269,6 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(0, Linjer("[BogførDato] IS NULL").Rows.Count)
     End Sub
 
-    ' Job 11
     <Fact>
     Public Sub Payment_is_registered_from_the_invoice_number()
         Klub()
@@ -299,7 +289,7 @@ Partial Public Class KasseKladdeTests
         Assert.Equal(#3/10/2026#, t.Rows(0)("PeriodeFra"))
     End Sub
 
-    ''' <summary>The payment tab as the user opens it from the main window, after another window (issue 32); members 7 Ann and
+    ''' <summary>The payment tab as the user opens it from the main window, after another window; members 7 Ann and
     ''' 8 Bo owe 375 and 200 on invoices 100 and 101. Closing the window closes the main window.</summary>
     Private Function Indbetalinger() As KasseKladde
         Klub()
@@ -316,7 +306,7 @@ Partial Public Class KasseKladdeTests
         Return f
     End Function
 
-    ' Issue 19: a member number typed after a refused payment (no member for a credit note's number)
+    ' A member number typed after a refused payment (no member for a credit note's number)
     <Fact>
     Public Sub After_a_refused_payment_a_member_number_selects_the_member_and_its_balance()
         Dim f = Indbetalinger()
@@ -332,7 +322,7 @@ Partial Public Class KasseKladdeTests
         UiHelper.StopWatching()
     End Sub
 
-    ' Issue 25: after a payment, a search that finds nothing and on activation, no member stays chosen
+    ' After a payment, a search that finds nothing and on activation, no member stays chosen
     <Fact>
     Public Sub After_a_payment_a_failed_search_or_activation_no_member_is_chosen_until_one_is_typed()
         Dim f = Indbetalinger()
@@ -356,7 +346,7 @@ Partial Public Class KasseKladdeTests
         UiHelper.StopWatching()
     End Sub
 
-    ' Issue 33: the address box shows the member chosen (also the first, which the emptied boxes stand on), and a pick in
+    ' The address box shows the member chosen (also the first, which the emptied boxes stand on), and a pick in
     ' it or in the name box with the keys chooses that member in all three boxes, with balance and amount
     <Fact>
     Public Sub The_address_box_shows_the_member_chosen_and_a_pick_with_the_keys_in_it_or_the_name_box_chooses_that_member()
@@ -375,7 +365,7 @@ Partial Public Class KasseKladdeTests
         UiHelper.StopWatching()
     End Sub
 
-    ' Issue 29: a window fills its lists from the login's catalog when it first opens, and refills them when brought back from
+    ' A window fills its lists from the login's catalog when it first opens, and refills them when brought back from
     ' the menu, also when one of its controls had the focus
     <Fact>
     Public Sub Invoices_booked_are_offered_for_payment_when_the_journal_is_brought_back_from_the_menu()
@@ -399,13 +389,12 @@ Partial Public Class KasseKladdeTests
         f.TextBoxFakturaNummerSoeg.Text = "100"
         Kald(f, "TextBoxFakturaNummerSoeg_Leave")
         Assert.Equal({"7", "375,00"}, {f.ComboBoxMedlemNummer.Text, f.tbIndbetalingBelob.Text})
-        ' Issue 32: brought back, it fills the main window again, and its Registrér takes a click.
+        ' Brought back, it fills the main window again, and its Registrér takes a click.
         UiHelper.Klik(f.btnRegistrerIndbetaling, New Drawing.Point(5, 5))
         Assert.Equal(1, Linjer("PosteringType = 'I'").Rows.Count)
         w.Close()
     End Sub
 
-    ' Job 13 and 14
     <Fact>
     Public Sub Payments_are_marked_deleted_and_posted_under_one_voucher()
         Klub()
@@ -448,7 +437,6 @@ Partial Public Class KasseKladdeTests
         Return l.ToString
     End Function
 
-    ' Job 12
     <Fact>
     Public Sub PBS_file_gives_payment_drafts_and_notices()
         Klub()

@@ -1,7 +1,7 @@
 Imports System.Text
 Imports Microsoft.Reporting.WinForms
 
-''' <summary>Issue 13: the cash journal (vouchers, invoice drafts, payments).</summary>
+''' <summary>The cash journal (vouchers, invoice drafts, payments).</summary>
 Public Class KasseKladdeTests
 
     ''' <summary>The texts of the message boxes shown since Klub(), each answered Yes.</summary>
@@ -36,7 +36,6 @@ Public Class KasseKladdeTests
         Return Encoding.UTF8.GetString(report.Render("TEXT"))
     End Function
 
-    ' Job 5
     <Fact>
     Public Sub Posting_list_prints_the_draft_vouchers()
         Klub()
@@ -51,7 +50,6 @@ Public Class KasseKladdeTests
         End Using
     End Sub
 
-    ' Job 10
     <Fact>
     Public Sub Invoice_draft_list_prints_the_drafts_of_the_department()
         Klub()
@@ -65,7 +63,6 @@ Public Class KasseKladdeTests
         End Using
     End Sub
 
-    ' Job 13 (print)
     <Fact>
     Public Sub Payment_list_prints_the_unposted_payments()
         Klub()

@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Issue 6: the catalogue window (subscriptions and cash-sale items) and its edit dialog.</summary>
+''' <summary>The catalogue window (subscriptions and cash-sale items) and its edit dialog.</summary>
 Public Class KatalogTests
 
     ' Department 1, fiscal year 1 with operating account 10 "Kontingent"; subscription "Roning"
@@ -58,7 +58,6 @@ Public Class KatalogTests
         t.Start()
     End Sub
 
-    ' Job 1
     <Fact>
     Public Sub Browse_lists_the_departments_subscriptions_and_cash_sales_with_their_agreements()
         Seed()
@@ -95,7 +94,7 @@ Public Class KatalogTests
         dlg.btnGem.PerformClick()
     End Sub
 
-    ' Job 2: the dialog itself, then through the window's buttons
+    ' The dialog itself, then through the window's buttons
     <Fact>
     Public Sub Edit_dialog_checks_then_inserts_or_updates_the_item()
         Dim id As Integer = Seed()
@@ -153,7 +152,6 @@ Public Class KatalogTests
         UiHelper.StopWatching()
     End Sub
 
-    ' Job 3
     <Fact>
     Public Sub Delete_refuses_a_subscription_with_agreements_and_deletes_others()
         Dim id As Integer = Seed()
@@ -176,7 +174,6 @@ Public Class KatalogTests
         UiHelper.StopWatching()
     End Sub
 
-    ' Job 4
     <Fact>
     Public Sub New_agreement_is_made_for_the_selected_subscription_and_listed_below_it()
         Dim id As Integer = Seed()
@@ -195,7 +192,6 @@ Public Class KatalogTests
         UiHelper.StopWatching()
     End Sub
 
-    ' Job 5
     <Fact>
     Public Sub Recipients_list_holds_the_agreements_active_today()
         Seed()

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Issue 5 through its windows (they need funcArsRegnskab in the build).</summary>
+''' <summary>The chart of accounts through its windows (they need funcArsRegnskab in the build).</summary>
 Partial Public Class KontoPlanTests
 
     Private Function NodeTexts(ByVal node As TreeNode) As String()

@@ -1,4 +1,4 @@
-''' <summary>Issue 5: chart of accounts, fixed accounts, copy to a new year, opening balances and budget.</summary>
+''' <summary>Chart of accounts, fixed accounts, copy to a new year, opening balances and budget.</summary>
 Partial Public Class KontoPlanTests
 
     Private Function NewYear(ByVal navn As String, Optional ByVal parent As Integer = 0, Optional ByVal afsluttet As Boolean = False) As Integer

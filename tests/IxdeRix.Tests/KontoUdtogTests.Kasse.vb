@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Issue 10 in the Medlem window, the jobs that book through the cash journal: the
+''' <summary>Statements and reminders in the Medlem window, the jobs that book through the cash journal: the
 ''' reminder with its fee, the fee's reversal, an invoice draft and a credit note
 ''' (src/Medlem.Kontoudtog.Kasse.vb).</summary>
 Partial Public Class KontoUdtogTests
@@ -16,7 +16,7 @@ Partial Public Class KontoUdtogTests
             .Select(Function(r) String.Format("{0} {1} {2:0} {3:0}", r(0), r(1), r(2), r(3))).ToArray()
     End Function
 
-    ' Job 2 in the Medlem window: with the fee box ticked the fee is booked, then the reminder printed.
+    ' In the Medlem window, with the fee box ticked the fee is booked, then the reminder printed.
     <Fact>
     Public Sub Medlem_books_the_reminder_fee_and_prints_the_reminder()
         Klub()
@@ -55,7 +55,7 @@ Partial Public Class KontoUdtogTests
         w.Close()
     End Sub
 
-    ' Job 2 and 6: a member who pays by mail gets the reminder mailed, and the confirmation says Rykker.
+    ' A member who pays by mail gets the reminder mailed, and the confirmation says Rykker.
     <Fact>
     Public Sub Medlem_mails_the_reminder()
         Klub()
@@ -75,7 +75,7 @@ Partial Public Class KontoUdtogTests
         End Try
     End Sub
 
-    ' Job 3: the last fee is reversed once; a second click finds no fee to reverse.
+    ' The last fee is reversed once; a second click finds no fee to reverse.
     <Fact>
     Public Sub Medlem_reverses_the_last_reminder_fee_once()
         Klub()
@@ -92,7 +92,7 @@ Partial Public Class KontoUdtogTests
         w.Close()
     End Sub
 
-    ' Job 5: an invoice draft for the chosen member, a credit note for the chosen invoice only.
+    ' An invoice draft for the chosen member, a credit note for the chosen invoice only.
     <Fact>
     Public Sub Medlem_opens_an_invoice_draft_and_a_credit_note_for_an_invoice()
         Klub()

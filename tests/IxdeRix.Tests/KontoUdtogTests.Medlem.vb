@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Issue 10 in the Medlem window: the statement, the reminder view and the vouchers
+''' <summary>Statements and reminders in the Medlem window: the statement, the reminder view and the vouchers
 ''' (src/Medlem.Kontoudtog.vb).</summary>
 Partial Public Class KontoUdtogTests
 
@@ -13,7 +13,7 @@ Partial Public Class KontoUdtogTests
         Return w
     End Function
 
-    ' Job 1 and 2 in the Medlem window: Vis udskrift for the statement and for the reminder.
+    ' In the Medlem window, Vis udskrift for the statement and for the reminder.
     <Fact>
     Public Sub Medlem_shows_the_statement_and_the_reminder_of_the_chosen_member()
         Klub()
@@ -34,7 +34,7 @@ Partial Public Class KontoUdtogTests
         w.Close()
     End Sub
 
-    ' Job 1 and 6 in the Medlem window: Udskriv prints on paper, or mails to a member who pays by mail.
+    ' In the Medlem window, Udskriv prints on paper, or mails to a member who pays by mail.
     <Fact>
     Public Sub Medlem_prints_the_statement_or_mails_it()
         Klub()
@@ -65,7 +65,7 @@ Partial Public Class KontoUdtogTests
         End Try
     End Sub
 
-    ' Job 4: the chosen posting's voucher shown in the Faktura window, and printed.
+    ' The chosen posting's voucher shown in the Faktura window, and printed.
     <Fact>
     Public Sub Medlem_shows_and_prints_the_voucher_of_the_chosen_posting()
         Klub()

@@ -4,7 +4,7 @@ Imports System.Net.Sockets
 Imports System.Text
 Imports Microsoft.Reporting.WinForms
 
-''' <summary>Issue 10: the account statement and the reminder of one member, shown, printed and
+''' <summary>The account statement and the reminder of one member, shown, printed and
 ''' mailed. The Medlem window's buttons are in KontoUdtogTests.Medlem.vb and KontoUdtogTests.Kasse.vb.</summary>
 Partial Public Class KontoUdtogTests
 
@@ -41,7 +41,7 @@ Partial Public Class KontoUdtogTests
         Return Encoding.UTF8.GetString(report.Render("TEXT"))
     End Function
 
-    ' Job 1: the statement window (Regnskab's and Medlem's Vis).
+    ' The statement window (Regnskab's and Medlem's Vis).
     <Fact>
     Public Sub Statement_shows_the_period_after_the_opening_balance_and_the_balance_owed()
         Klub()
@@ -79,7 +79,7 @@ Partial Public Class KontoUdtogTests
         Assert.Contains("SaldoTekst = Dem tilgode", text)
     End Sub
 
-    ' Job 1: printed on paper (Udskriv in both windows, members who do not pay by mail).
+    ' Printed on paper (Udskriv in both windows, members who do not pay by mail).
     <Fact>
     Public Sub Statement_is_printed()
         Klub()
@@ -105,7 +105,7 @@ Partial Public Class KontoUdtogTests
         Assert.True(PdfFiler() > foer)
     End Sub
 
-    ' Job 2: the reminder window (Medlem's Vis udskrift under Rykker).
+    ' The reminder window (Medlem's Vis udskrift under Rykker).
     <Fact>
     Public Sub Reminder_shows_the_balance_between_the_reminder_texts()
         Klub()
@@ -122,7 +122,7 @@ Partial Public Class KontoUdtogTests
         End Using
     End Sub
 
-    ' Job 6: a statement and a reminder mailed as PDF with the department's follow-up texts.
+    ' A statement and a reminder mailed as PDF with the department's follow-up texts.
     <Fact>
     Public Sub Statement_and_reminder_are_mailed_with_their_texts()
         Klub()

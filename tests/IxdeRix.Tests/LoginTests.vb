@@ -1,4 +1,4 @@
-''' <summary>Issue 2: login, demo registration, login times, user settings and the names in the title bar.</summary>
+''' <summary>Login, demo registration, login times, user settings and the names in the title bar.</summary>
 Public Class LoginTests
 
     Private Function ClickOk(ByVal user As String, ByVal password As String, ByVal forening As String, ByVal texts As List(Of String)) As formLogin

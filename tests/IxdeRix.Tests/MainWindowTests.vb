@@ -1,4 +1,4 @@
-''' <summary>Issue 14: the main window, the start behind the login, the menu and the close.</summary>
+''' <summary>The main window, the start behind the login, the menu and the close.</summary>
 Public Class MainWindowTests
 
     ''' <summary>A user (1) with settings for department 1 and year 1, and the club's data. The login

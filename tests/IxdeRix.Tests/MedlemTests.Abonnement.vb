@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Issue 20: a subscription and an agreement made through the program's own dialogs are billed.</summary>
+''' <summary>A subscription and an agreement made through the program's own dialogs are billed.</summary>
 Partial Public Class MedlemTests
 
     ' From the main window's menu: Katalog → new subscription (Kvartal, 300), Medlem → Opret aftale with

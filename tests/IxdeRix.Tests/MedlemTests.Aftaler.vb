@@ -1,4 +1,4 @@
-''' <summary>Issue 8: the agreement buttons of the Medlem window.</summary>
+''' <summary>The agreement buttons of the Medlem window.</summary>
 Partial Public Class MedlemTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Issue 7: the Medlem window and its dialogs.</summary>
+''' <summary>The Medlem window and its dialogs.</summary>
 Partial Public Class MedlemTests
 
     ' A club behind the login: department 1, fiscal year 1 with debtor account 100, the association row.
@@ -78,7 +78,7 @@ Partial Public Class MedlemTests
         w.MedlemNrFilter.Text = "1"
         Assert.Equal(1, w.MedlemGridView.Rows.Count)
         Assert.Equal(1, w.DataGridView1.Rows.Count)
-        ' Issue 32: the posting shows in its grid.
+        ' The posting shows in its grid.
         Assert.Equal(7, CInt(w.DataGridView1(1, 0).Value))
         Assert.Equal(250D, CDec(w.TextBox1.Text))
         Assert.True(w.MedlCheck1TekstLabel1.Visible)

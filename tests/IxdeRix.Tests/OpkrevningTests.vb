@@ -3,7 +3,7 @@ Imports System.Net
 Imports System.Net.Sockets
 Imports System.Text
 
-''' <summary>Issue 11: collecting invoices on paper, by mail and through PBS, showing an invoice,
+''' <summary>Collecting invoices on paper, by mail and through PBS, showing an invoice,
 ''' changing an invoice's medium, credit notes and PBS notices.</summary>
 Public Class OpkrevningTests
 

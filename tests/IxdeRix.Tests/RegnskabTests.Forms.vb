@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Issue 12, through the Regnskab window (built once funcArsRegnskab, the statements' and billing's pieces are in).</summary>
+''' <summary>The accounts through the Regnskab window (built once funcArsRegnskab, the statements' and billing's pieces are in).</summary>
 Partial Public Class RegnskabTests
 
     Private Function OpenRegnskab() As Regnskab

@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Issue 12: the accounts window, its reports, the account card, the debtor list and the annual report.</summary>
+''' <summary>The accounts window, its reports, the account card, the debtor list and the annual report.</summary>
 Partial Public Class RegnskabTests
 
     ''' <summary>

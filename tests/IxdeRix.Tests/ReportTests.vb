@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Microsoft.Reporting.WinForms
 
-''' <summary>Issue 3: the letterhead of every report and printing a report.</summary>
+''' <summary>The letterhead of every report and printing a report.</summary>
 Public Class ReportTests
 
     <Fact>

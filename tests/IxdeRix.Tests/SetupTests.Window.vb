@@ -1,4 +1,4 @@
-''' <summary>Issue 4: the Setup window itself and the jobs its buttons start.</summary>
+''' <summary>The Setup window itself and the jobs its buttons start.</summary>
 Partial Public Class SetupTests
 
     Private Shared Function Opsaetning() As Setup

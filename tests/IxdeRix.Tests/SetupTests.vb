@@ -1,4 +1,4 @@
-''' <summary>Issue 4: the Setup window (Opsætning) and its dialogs.</summary>
+''' <summary>The Setup window (Opsætning) and its dialogs.</summary>
 Partial Public Class SetupTests
 
     ''' <summary>Association T1 (postcode 4000 Roskilde), department 1 Kajak with years 1 "2025" and 2 "2026" (child of 1), behind the login in 1 / 2.</summary>

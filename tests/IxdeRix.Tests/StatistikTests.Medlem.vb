@@ -1,4 +1,4 @@
-''' <summary>Issue 9: the Medlem window's statistics controls.</summary>
+''' <summary>The Medlem window's statistics controls.</summary>
 Partial Public Class StatistikTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports Microsoft.Reporting.WinForms
 
-''' <summary>Issue 9: the municipal grant count, the head federation count and the age groups.</summary>
+''' <summary>The municipal grant count, the head federation count and the age groups.</summary>
 Partial Public Class StatistikTests
 
     ' Members of 2023: Anna (13 on 15-06, two activities, billed on 300), Bo (33 on 15-06, enrolled

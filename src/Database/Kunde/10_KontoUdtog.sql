@@ -1,4 +1,4 @@
--- Statements and reminders (issue 10): every booked line on a debtor account (the fiscal year's
+-- Statements and reminders: every booked line on a debtor account (the fiscal year's
 -- fixed account 1), by paying member and department, with what it adds to the member's debt
 -- (debit less credit).
 CREATE VIEW viewKontoUdtog AS

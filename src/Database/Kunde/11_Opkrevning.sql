@@ -1,4 +1,4 @@
--- Billing (issue 11): the counts that formOpkrevFakturaer shows before a collection run
+-- Billing: the counts that formOpkrevFakturaer shows before a collection run
 -- (dsAcceptOpkrevning). setOpkrevningMarkering copies each marked invoice's OpkrevMedie into
 -- Flag: 1 paper, 2 e-mail, 3 PBS.
 
