@@ -360,13 +360,13 @@ Partial Public Class KasseKladde
     ''' from code at the number combo's handler therefore does not call back into the number combo.
     ''' Under Mono it fires only for a pick with the mouse: a pick with the keys is taken as the key is let go.
     ''' </summary>
-    Private Sub ComboBoxMedlemNavn_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxMedlemNavn.SelectionChangeCommitted, ComboBoxMedlemNavn.KeyUp
+    Private Sub ComboBoxMedlemNavn_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles ComboBoxMedlemNavn.SelectionChangeCommitted, ComboBoxMedlemNavn.KeyUp
         If Not ComboBoxMedlemNavn.SelectedValue Is Nothing Then
             ComboBoxMedlemNummer.SelectedValue = ComboBoxMedlemNavn.SelectedValue
         End If
     End Sub
 
-    Private Sub cbIndbetalingMedlemAdresse_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbIndbetalingMedlemAdresse.SelectionChangeCommitted
+    Private Sub cbIndbetalingMedlemAdresse_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cbIndbetalingMedlemAdresse.SelectionChangeCommitted
         If Not cbIndbetalingMedlemAdresse.SelectedValue Is Nothing Then
             ComboBoxMedlemNummer.SelectedValue = cbIndbetalingMedlemAdresse.SelectedValue
         End If

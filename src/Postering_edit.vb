@@ -438,7 +438,7 @@ Public Class Postering_edit
     ''' This runs on CloseUp, so it fires only when the calendar drop-down closes, not when the date
     ''' is typed.
     ''' </summary>
-    Private Sub dtpBogforDato_ValueChanged(sender As Object, e As EventArgs) Handles dtpBogforDato.CloseUp
+    Private Sub dtpBogforDato_CloseUp(sender As Object, e As EventArgs) Handles dtpBogforDato.CloseUp
 
         'check bogfordato inden for aktuelt regnskabsår
         If Not DatoIRegnskab(dtpBogforDato.Value.Date, My.MySettings.Default.currRegnskab) Then
