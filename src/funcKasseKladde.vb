@@ -963,11 +963,11 @@ Module funcKasseKladde
                                     Transkode = Mid(Linie, 14, 4)
                                     SideNummer = 0
 
-                                    MsgBox("Ukendt Transkode >" & Mid(Linie, 14, 4) & "<", vbCritical, My.Settings.ProgramNavn.ToString)
+                                    MsgBox("Ukendt Transkode >" & Mid(Linie, 14, 4) & "<", vbCritical, My.Settings.ProgramNavn)
 
                             End Select
                         Case Else
-                            MsgBox("Ukendt Sektion >" & Mid(Linie, 3, 3) & "<", vbCritical, My.Settings.ProgramNavn.ToString)
+                            MsgBox("Ukendt Sektion >" & Mid(Linie, 3, 3) & "<", vbCritical, My.Settings.ProgramNavn)
                     End Select
                     Linie = laesFil.ReadLine
                 Loop
@@ -1043,19 +1043,19 @@ Module funcKasseKladde
                                         DisketteAvisDt.AddPBS_AdvisRow(DisketteAvisDr)
                                         AdvisWarning = True
                                     Case Else
-                                        MsgBox("Ukendt Transkode >" & Mid(Linie, 14, 4) & "<", vbCritical, My.Settings.ProgramNavn.ToString)
+                                        MsgBox("Ukendt Transkode >" & Mid(Linie, 14, 4) & "<", vbCritical, My.Settings.ProgramNavn)
                                         SideNummer = 0
                                 End Select
                             Case "052" 'Systemkontostr. med leverancenummer xxxx
                             Case Else
-                                MsgBox("Ukendt Sektion >" & Mid(Linie, 3, 3) & "<", vbCritical, My.Settings.ProgramNavn.ToString)
+                                MsgBox("Ukendt Sektion >" & Mid(Linie, 3, 3) & "<", vbCritical, My.Settings.ProgramNavn)
                                 SideNummer = 0
                         End Select
                         Linie = laesFil.ReadLine
                     Loop While Linie IsNot Nothing AndAlso SystemKontostr = Mid(Linie, 30, 15)
                 Loop
             Case Else
-                MsgBox("Ukendt SektionsType: " & Mid(Linie, 14, 4), vbCritical, My.Settings.ProgramNavn.ToString)
+                MsgBox("Ukendt SektionsType: " & Mid(Linie, 14, 4), vbCritical, My.Settings.ProgramNavn)
         End Select
         ' Nothing is written until the whole section has been read, so an exception while reading
         ' saves nothing of this section. The two updates are separate: payments are saved before
@@ -1111,7 +1111,7 @@ Module funcKasseKladde
                                 ' The CVR is in columns 6-13. On a mismatch reading stops, but
                                 ' sections already read before this line stay saved.
                                 If Mid(Linie, 6, 8) <> GL_ForeningCVR Then
-                                    MsgBox("Indlæsning af PBS-fil." & ControlChars.NewLine & "Der er konstateret fejl i leverancen." & ControlChars.NewLine & "Leverance CVR=" & Mid(Linie, 6, 8) & ControlChars.NewLine & "Dit CVR =" & GL_ForeningCVR, vbCritical, My.Settings.ProgramNavn.ToString)
+                                    MsgBox("Indlæsning af PBS-fil." & ControlChars.NewLine & "Der er konstateret fejl i leverancen." & ControlChars.NewLine & "Leverance CVR=" & Mid(Linie, 6, 8) & ControlChars.NewLine & "Dit CVR =" & GL_ForeningCVR, vbCritical, My.Settings.ProgramNavn)
                                     Exit Do
                                 End If
                             Case "012"
@@ -1128,7 +1128,7 @@ Module funcKasseKladde
                 laesFil.Close()
             End Try
             If AdvisWarning Then
-                MsgBox("Indlæsning af PBS-fil medførte advis'er.", MsgBoxStyle.Information, My.Settings.ProgramNavn.ToString)
+                MsgBox("Indlæsning af PBS-fil medførte advis'er.", MsgBoxStyle.Information, My.Settings.ProgramNavn)
             End If
 
         End If
