@@ -1,4 +1,0 @@
-Partial Class Regnskab
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class Setup
-    Inherits System.Windows.Forms.Form
-
-End Class
