@@ -2,9 +2,11 @@ Option Strict Off
 Option Explicit On
 
 '''<summary>
-'''The rest of dsStatistik (the shell is dsStatistik.Designer.vb, the row pieces dsStatistik.2-5, the
-'''Medlem window's two tables dsStatistik.6): the other tables, the rows and row members the pieces
-'''lack, the row events, and what the shell calls (SchemaChanged, GetTypedDataSetSchema).
+'''The rest of dsStatistik (the shell is dsStatistik.Designer.vb, the row pieces
+'''dsStatistik.MedlemsTilskudPeriodeRow, dsStatistik.MedlemsTilskudDatoRow, dsStatistik.AktivitetsTilskudPeriodeRow
+'''and dsStatistik.SpecialForbundPeriodeRow, the Medlem window's two tables
+'''dsStatistik.viewStatistikAldersGrupperAndTilskudKrevetKontoDataTables): the other tables, the rows and row
+'''members the pieces lack, the row events, and what the shell calls (SchemaChanged, GetTypedDataSetSchema).
 '''</summary>
 Partial Public Class dsStatistik
     Inherits Global.System.Data.DataSet
