@@ -383,8 +383,9 @@ Public Class KontoPlan
         Dim TargetPoint As Point = senderTreeView.PointToClient(New Point(e.X, e.Y))
         Dim selectedNode As TreeNode = senderTreeView.GetNodeAt(TargetPoint)
         ' Selecting the node under the cursor gives drop feedback. It also raises AfterSelect,
-        ' which moves the binding position.
-        TreeView1.SelectedNode = selectedNode
+        ' which moves the binding position. Over an empty area the selection stays, as the
+        ' buttons that AfterSelect enabled act on it.
+        If selectedNode IsNot Nothing Then TreeView1.SelectedNode = selectedNode
 
         If selectedNode Is Nothing Then
             e.Effect = DragDropEffects.None

@@ -46,6 +46,12 @@ Partial Public Class KontoPlanTests
         Assert.False(f.tbBudget.Enabled)
         Drop(f, root.Nodes(0).Nodes(0), root.Nodes(1))
         Assert.Equal(2, root.Nodes(1).Nodes.Count)
+        ' A drag over the empty area below the nodes keeps the selection that the buttons act on.
+        Dim under = f.TreeView1.PointToScreen(New Drawing.Point(2, f.TreeView1.ClientSize.Height - 2))
+        Dim over As New DragEventArgs(New DataObject(root.Nodes(1).Nodes(0)), 0, under.X, under.Y, DragDropEffects.Move, DragDropEffects.Move)
+        f.GetType.GetMethod("TreeView1_DragOver", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f.TreeView1, over})
+        f.btnNyKonto.PerformClick()
+        Assert.Equal(3, root.Nodes(1).Nodes.Count)
 
         f.btnClose.PerformClick()
         Assert.StartsWith("Alle faste konti skal sættes op", texts.Single())
