@@ -332,7 +332,9 @@ Module Opkrevning
             'Create the file.
             Dim OpkrevningsFil As StreamWriter
             'wt (open file for writing)
-            OpkrevningsFil = New StreamWriter(dialog.FileName, False)
+            ' Records are fixed-width: one byte a character, so a name with Danish letters keeps
+            ' the fields after it in place.
+            OpkrevningsFil = New StreamWriter(dialog.FileName, False, System.Text.Encoding.GetEncoding("iso-8859-1"))
             Try
                 If OpkrevningsFil IsNot Nothing Then
 

@@ -122,6 +122,7 @@ Public Class OpkrevningTests
     Public Sub Pbs_collection_file_is_written_in_the_chosen_folder_and_postings_stamped()
         Seed()
         Dim id = Faktura(7, 3)
+        TestDb.Exec("UPDATE Medlemmer SET MedlemAdresse = 'Ærøvej 1'")
         Dim folder As String = Path.Combine(Path.GetTempPath(), "ixderix-pbs-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(folder)
         My.Settings.PBS_Path = folder
@@ -131,13 +132,14 @@ Public Class OpkrevningTests
         UiHelper.StopWatching()
         Assert.Empty(texts)
         AssertCollectedToday(id)
-        Dim lines = File.ReadAllLines(Directory.GetFiles(folder).Single())
+        Dim lines = File.ReadAllLines(Directory.GetFiles(folder).Single(), Encoding.GetEncoding("iso-8859-1"))
         Assert.Equal(New String() {"BS002", "BS012", "BS022", "BS022", "BS022", "BS022", "BS042", "BS052", "BS052", "BS092", "BS992"}, lines.Select(Function(l) l.Substring(0, 5)).ToArray())
         Assert.StartsWith("BS00212345678BS10601", lines(0))
         Assert.StartsWith("BS0421111222202800000000001000000000000012", lines(6))
         Assert.Contains("0000000025000", lines(6))
         Assert.Contains("Vedr. 12 Ole Hansen", lines(7))
-        Assert.Equal(128, lines(0).Length)
+        Assert.Contains("Ærøvej 1", lines(3))
+        Assert.All(lines, Sub(l) Assert.Equal(128, l.Length))
     End Sub
 
     ''' <summary>Saves in the next file dialog with the proposed name in the folder (Mono's dialog
