@@ -158,6 +158,7 @@ Public Class KontoPlan
 
 
     Private Sub btnSletNode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSletNode.Click
+        Dim ParentNode As TreeNode = TreeView1.SelectedNode.Parent
 
         If CInt(CType(KontoPlanBindingSource.Current, DataRowView).Row("DriftFinans")) = 0 Then
             If MessageBox.Show("Vil du slette overskrift " & CType(KontoPlanBindingSource.Current, DataRowView).Row("KontoNummer").ToString() & " - " & _
@@ -189,6 +190,9 @@ Public Class KontoPlan
                 End If
             End If
         End If
+        ' Mono selects no other node when the selected one is removed, while the buttons stay
+        ' enabled for it: the parent is selected, as Windows selects another node.
+        If TreeView1.SelectedNode Is Nothing Then TreeView1.SelectedNode = ParentNode
     End Sub
 
     Private Sub btnNyKonto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNyKonto.Click

@@ -71,7 +71,7 @@ Partial Public Class KontoPlanTests
     Public Sub Chart_editor_keeps_an_account_with_postings_and_deletes_an_empty_heading()
         TestDb.NewCustomerDb()
         Dim y = NewYear("2026")
-        AddKonto(y, 0, 0, 1000, "Indtægter", 0)
+        AddKonto(y, 0, 0, 2000, "Udgifter", 0)
         AddKonto(y, 0, 7, 1010, "Kontingent", 1)
         Book(y, 7, New Date(2026, 2, 1), 0, 100)
         MapFasteKonti(y, 7, 7, 7, 7, 7, 7)
@@ -81,16 +81,18 @@ Partial Public Class KontoPlanTests
         f.Show()
         Dim root = f.TreeView1.Nodes(0)
 
-        f.TreeView1.SelectedNode = root.Nodes(1)
+        f.TreeView1.SelectedNode = root.Nodes(0)
         f.btnSletNode.PerformClick()
         Assert.StartsWith("Der er registreret posteringer på konto", texts.Single())
-        f.TreeView1.SelectedNode = root.Nodes(0)
+        f.TreeView1.SelectedNode = root.Nodes(1)
         Assert.True(f.btnSletNode.Enabled)
         f.btnSletNode.PerformClick()
-        Assert.Equal("Vil du slette overskrift 1000 - Indtægter ?", texts(1))
+        Assert.Equal("Vil du slette overskrift 2000 - Udgifter ?", texts(1))
+        f.ButtonNyOverskrift.PerformClick()
+        Assert.Equal(2, root.Nodes.Count)
         f.btnClose.PerformClick()
 
-        Assert.Equal(New Object() {7}, TestDb.Table("SELECT KontoIdent FROM KontoPlan").Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray())
+        Assert.Equal(New Object() {7, 0}, TestDb.Table("SELECT KontoIdent FROM KontoPlan ORDER BY KontoIdent DESC").Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray())
         UiHelper.StopWatching()
     End Sub
 
